@@ -1,0 +1,31 @@
+''' <summary>
+''' Contract that NetInOut drives. The path arrives through MiPathNombreArchivo before pdmActivar
+''' and pdmAbrir, and the field lists arrive only when non-empty, just before fcnProcesar.
+''' </summary>
+Public Interface IInOut
+
+    Sub pdmAbrir()
+    Sub pdmCerrar()
+    Sub pdmGuardar()
+    Sub pdmCancelar()
+    Function fcnCargarArchivo() As List(Of String)
+    Function fcnCargarArchivoEnDatable() As DataTable
+    Function fcnProcesar(ByVal oConexionString As String, ByVal oTipoBD As NetBDAdaptador.Identificador) As Boolean
+
+    Sub pdmImprimir()
+    Sub pdmLog()
+    Sub pdmConsultarEstado()
+    Sub pdmActivar(ByVal oTipoProceso As String)
+
+
+    Property MiPathNombreArchivo() As String
+    Property Separador() As String
+    Property Tabla() As String
+
+    Function fcnParametros(ByVal lstParametros As List(Of String)) As List(Of String)
+    Function fcnInicial(ByVal lstInicial As List(Of Integer)) As List(Of Integer)
+    Function fcnAncho(ByVal lstAncho As List(Of Integer)) As List(Of Integer)
+    Function fcnPosicion(ByVal lstPosicion As List(Of Integer)) As List(Of Integer)
+    Function fcnTabla(ByVal lstTabla As List(Of String)) As List(Of String)
+
+End Interface

@@ -1,0 +1,75 @@
+Option Compare Text
+Public Class cseArchivos
+
+    ''' <summary>
+    ''' Every named column must exist in the grid, or the call throws NullReferenceException.
+    ''' </summary>
+    Protected Friend Sub pdmColumnas(ByVal oDataGridView As DataGridView)
+        With oDataGridView
+            .Columns("ID").HeaderText = "ID"
+            .Columns("DESCRIPCION").HeaderText = "Descripción"
+            .Columns("FECHACREACION").HeaderText = "Fecha creación"
+            .Columns("TAMANO").HeaderText = "Tamaño"
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Called from CellFormatting to swap the image cell's value for an icon picked by the
+    ''' extension in PATH_ARCHIVO. The icon indexes are fixed, so oImagenList needs at least 15
+    ''' images in this order.
+    ''' </summary>
+    Protected Friend Sub pdmDevolverTipoArchivo(ByVal odg As NetComponentes.NetDataGridView, ByVal oColumnaImagen As String, ByVal oImagenList As ImageList, _
+                                          ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+        Try
+            With odg
+                'Cargo la imagen que corresponda a la extensión del archivo.
+                If .Columns(e.ColumnIndex).Name = oColumnaImagen Then
+                    ' Only Nothing is skipped. A DBNull value becomes "", has no extension, and
+                    ' gets the default icon.
+                    If .Rows(e.RowIndex).Cells("PATH_ARCHIVO").Value IsNot Nothing Then
+                        Dim oExtensionArchivo = System.IO.Path.GetExtension(.Rows(e.RowIndex).Cells("PATH_ARCHIVO").Value.ToString)
+
+                        If oExtensionArchivo = ".zip" Then
+                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(2))
+                        ElseIf oExtensionArchivo = ".7z" Then
+                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(3))
+                        ElseIf oExtensionArchivo = ".bmp" Then
+                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(4))
+                        ElseIf oExtensionArchivo = ".dat" Then
+                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(5))
+                        ElseIf oExtensionArchivo = ".doc" Then
+                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(6))
+                        ElseIf oExtensionArchivo = ".docx" Then
+                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(6))
+                        ElseIf oExtensionArchivo = ".fla" Then
+                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(7))
+                        ElseIf oExtensionArchivo = ".gif" Then
+                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(8))
+                        ElseIf oExtensionArchivo = ".html" Then
+                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(9))
+                        ElseIf oExtensionArchivo = ".jpeg" Then
+                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(10))
+                        ElseIf oExtensionArchivo = ".pdf" Then
+                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(11))
+                        ElseIf oExtensionArchivo = ".rar" Then
+                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(12))
+                        ElseIf oExtensionArchivo = ".txt" Then
+                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(13))
+                        ElseIf oExtensionArchivo = ".xls" Then
+                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(14))
+                        ElseIf oExtensionArchivo = ".xlsx" Then
+                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(14))
+                        Else
+                            ' Any extension not listed, including .jpg and .htm, gets image 1.
+                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(1))
+                        End If
+                    End If
+                End If
+            End With
+        Catch ex As Exception
+            ' Only the message is passed on; the stack trace is dropped.
+            Throw New Exception(ex.Message)
+        End Try
+    End Sub
+
+End Class

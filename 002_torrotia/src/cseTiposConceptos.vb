@@ -1,0 +1,24 @@
+Imports System
+Imports SD = System.Drawing
+
+Imports cc = NetComponentes
+Imports Microsoft.VisualBasic.CompilerServices
+
+Public Class cseTiposConceptos
+
+    ''' <summary>
+    ''' Throws if a named column is missing from the grid, since Columns(name) then returns Nothing.
+    ''' </summary>
+    Protected Friend Sub pdmColumnas(ByVal oDataGridView As System.Windows.Forms.DataGridView)
+
+        With oDataGridView
+            .Columns("AUD_FEC_MODIF").Visible = False
+
+            .Columns("ID_TIPOCONCEPTO").HeaderText = "ID"
+            .Columns("DESCRIPCION").HeaderText = "Descripción"
+
+        End With
+
+    End Sub
+
+End Class

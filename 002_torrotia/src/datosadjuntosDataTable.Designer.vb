@@ -1,0 +1,6 @@
+Partial Public Class dsPersonas
+    
+    Partial Public Class datosadjuntosDataTable
+    End Class
+    
+End Class

@@ -1,0 +1,496 @@
+Option Compare Text
+Option Strict Off
+Option Explicit On
+
+Partial Public Class dsFacturador
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class comprobantesdetallesDataTable
+        Inherits Global.System.Data.TypedTableBase(Of comprobantesdetallesRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property imp_descuentoxcantidadColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnimp_descuentoxcantidad
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property imp_netoxcantidadColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnimp_netoxcantidad
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property imp_alicuotaxcantidadColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnimp_alicuotaxcantidad
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property por_alicuotaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpor_alicuota
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property imp_netoconivaxcantidadColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnimp_netoconivaxcantidad
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property id_tipoalicuotaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnid_tipoalicuota
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As comprobantesdetallesRow
+            Get
+                Return CType(Me.Rows(index),comprobantesdetallesRow)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddcomprobantesdetallesRow(ByVal row As comprobantesdetallesRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddcomprobantesdetallesRow( _
+                    ByVal id_expediente As Integer,  _
+                    ByVal id_concepto As Integer,  _
+                    ByVal id_grupoconcepto As Integer,  _
+                    ByVal id_tipoconcepto As Integer,  _
+                    ByVal id_tipomoneda As Integer,  _
+                    ByVal id_expedienteconcepto As Integer,  _
+                    ByVal grupo As String,  _
+                    ByVal tipo As String,  _
+                    ByVal descripcion As String,  _
+                    ByVal imp_unitario As Decimal,  _
+                    ByVal cantidad As Integer,  _
+                    ByVal imp_descuento As Decimal,  _
+                    ByVal por_descuento As Decimal,  _
+                    ByVal imp_neto As Decimal,  _
+                    ByVal imp_descuentoxcantidad As Decimal,  _
+                    ByVal imp_netoxcantidad As Decimal,  _
+                    ByVal imp_alicuotaxcantidad As Decimal,  _
+                    ByVal por_alicuota As Decimal,  _
+                    ByVal imp_netoconivaxcantidad As Decimal,  _
+                    ByVal id_tipoalicuota As Integer) As comprobantesdetallesRow
+            Dim rowcomprobantesdetallesRow As comprobantesdetallesRow = CType(Me.NewRow,comprobantesdetallesRow)
+            Dim columnValuesArray() As Object = New Object() {id_expediente, id_concepto, id_grupoconcepto, id_tipoconcepto, id_tipomoneda, id_expedienteconcepto, grupo, tipo, descripcion, imp_unitario, cantidad, imp_descuento, por_descuento, imp_neto, imp_descuentoxcantidad, imp_netoxcantidad, imp_alicuotaxcantidad, por_alicuota, imp_netoconivaxcantidad, id_tipoalicuota}
+            rowcomprobantesdetallesRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowcomprobantesdetallesRow)
+            Return rowcomprobantesdetallesRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As comprobantesdetallesDataTable = CType(MyBase.Clone,comprobantesdetallesDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New comprobantesdetallesDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnid_expediente = MyBase.Columns("id_expediente")
+            Me.columnid_concepto = MyBase.Columns("id_concepto")
+            Me.columnid_grupoconcepto = MyBase.Columns("id_grupoconcepto")
+            Me.columnid_tipoconcepto = MyBase.Columns("id_tipoconcepto")
+            Me.columnid_tipomoneda = MyBase.Columns("id_tipomoneda")
+            Me.columnid_expedienteconcepto = MyBase.Columns("id_expedienteconcepto")
+            Me.columngrupo = MyBase.Columns("grupo")
+            Me.columntipo = MyBase.Columns("tipo")
+            Me.columndescripcion = MyBase.Columns("descripcion")
+            Me.columnimp_unitario = MyBase.Columns("imp_unitario")
+            Me.columncantidad = MyBase.Columns("cantidad")
+            Me.columnimp_descuento = MyBase.Columns("imp_descuento")
+            Me.columnpor_descuento = MyBase.Columns("por_descuento")
+            Me.columnimp_neto = MyBase.Columns("imp_neto")
+            Me.columnimp_descuentoxcantidad = MyBase.Columns("imp_descuentoxcantidad")
+            Me.columnimp_netoxcantidad = MyBase.Columns("imp_netoxcantidad")
+            Me.columnimp_alicuotaxcantidad = MyBase.Columns("imp_alicuotaxcantidad")
+            Me.columnpor_alicuota = MyBase.Columns("por_alicuota")
+            Me.columnimp_netoconivaxcantidad = MyBase.Columns("imp_netoconivaxcantidad")
+            Me.columnid_tipoalicuota = MyBase.Columns("id_tipoalicuota")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnid_expediente = New Global.System.Data.DataColumn("id_expediente", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnid_expediente)
+            Me.columnid_concepto = New Global.System.Data.DataColumn("id_concepto", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnid_concepto)
+            Me.columnid_grupoconcepto = New Global.System.Data.DataColumn("id_grupoconcepto", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnid_grupoconcepto)
+            Me.columnid_tipoconcepto = New Global.System.Data.DataColumn("id_tipoconcepto", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnid_tipoconcepto)
+            Me.columnid_tipomoneda = New Global.System.Data.DataColumn("id_tipomoneda", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnid_tipomoneda)
+            Me.columnid_expedienteconcepto = New Global.System.Data.DataColumn("id_expedienteconcepto", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnid_expedienteconcepto)
+            Me.columngrupo = New Global.System.Data.DataColumn("grupo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columngrupo)
+            Me.columntipo = New Global.System.Data.DataColumn("tipo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntipo)
+            Me.columndescripcion = New Global.System.Data.DataColumn("descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndescripcion)
+            Me.columnimp_unitario = New Global.System.Data.DataColumn("imp_unitario", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnimp_unitario)
+            Me.columncantidad = New Global.System.Data.DataColumn("cantidad", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncantidad)
+            Me.columnimp_descuento = New Global.System.Data.DataColumn("imp_descuento", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnimp_descuento)
+            Me.columnpor_descuento = New Global.System.Data.DataColumn("por_descuento", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpor_descuento)
+            Me.columnimp_neto = New Global.System.Data.DataColumn("imp_neto", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnimp_neto)
+            Me.columnimp_descuentoxcantidad = New Global.System.Data.DataColumn("imp_descuentoxcantidad", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnimp_descuentoxcantidad)
+            Me.columnimp_netoxcantidad = New Global.System.Data.DataColumn("imp_netoxcantidad", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnimp_netoxcantidad)
+            Me.columnimp_alicuotaxcantidad = New Global.System.Data.DataColumn("imp_alicuotaxcantidad", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnimp_alicuotaxcantidad)
+            Me.columnpor_alicuota = New Global.System.Data.DataColumn("por_alicuota", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpor_alicuota)
+            Me.columnimp_netoconivaxcantidad = New Global.System.Data.DataColumn("imp_netoconivaxcantidad", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnimp_netoconivaxcantidad)
+            Me.columnid_tipoalicuota = New Global.System.Data.DataColumn("id_tipoalicuota", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnid_tipoalicuota)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("conceptosKey1", New Global.System.Data.DataColumn() {Me.columnid_expediente, Me.columnid_concepto}, false))
+            Me.columnimp_unitario.DefaultValue = CType(0,Decimal)
+            Me.columncantidad.DefaultValue = CType(0,Integer)
+            Me.columnimp_descuento.DefaultValue = CType(0,Decimal)
+            Me.columnpor_descuento.DefaultValue = CType(0,Decimal)
+            Me.columnimp_neto.DefaultValue = CType(0,Decimal)
+            Me.columnimp_descuentoxcantidad.DefaultValue = CType(0,Decimal)
+            Me.columnimp_netoxcantidad.DefaultValue = CType(0,Decimal)
+            Me.columnimp_alicuotaxcantidad.DefaultValue = CType(0,Decimal)
+            Me.columnpor_alicuota.DefaultValue = CType(0,Decimal)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function NewcomprobantesdetallesRow() As comprobantesdetallesRow
+            Return CType(Me.NewRow,comprobantesdetallesRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New comprobantesdetallesRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(comprobantesdetallesRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent comprobantesdetallesRowChanged(Me, New comprobantesdetallesRowChangeEvent(CType(e.Row,comprobantesdetallesRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent comprobantesdetallesRowChanging(Me, New comprobantesdetallesRowChangeEvent(CType(e.Row,comprobantesdetallesRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent comprobantesdetallesRowDeleted(Me, New comprobantesdetallesRowChangeEvent(CType(e.Row,comprobantesdetallesRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent comprobantesdetallesRowDeleting(Me, New comprobantesdetallesRowChangeEvent(CType(e.Row,comprobantesdetallesRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub RemovecomprobantesdetallesRow(ByVal row As comprobantesdetallesRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As dsFacturador = New dsFacturador()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "comprobantesdetallesDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class conceptos_bsqDataTable
+        Inherits Global.System.Data.TypedTableBase(Of conceptos_bsqRow)
+        
+        Private columnid_concepto As Global.System.Data.DataColumn
+        
+        Private columnid_grupoconcepto As Global.System.Data.DataColumn
+        
+        Private columnid_tipoconcepto As Global.System.Data.DataColumn
+        
+        Private columnid_tipomoneda As Global.System.Data.DataColumn
+        
+        Private columngrupo As Global.System.Data.DataColumn
+        
+        Private columntipo As Global.System.Data.DataColumn
+        
+        Private columndescripcion As Global.System.Data.DataColumn
+        
+        Private columnimp_unitario As Global.System.Data.DataColumn
+        
+        Private columnactivo As Global.System.Data.DataColumn
+        
+        Private columntipomoneda As Global.System.Data.DataColumn
+        
+        Private columnsimbolo As Global.System.Data.DataColumn
+        
+        Private columnid_tipounidad As Global.System.Data.DataColumn
+        
+        Private columncant_unidades As Global.System.Data.DataColumn
+        
+        Private columnusa_importecalculado As Global.System.Data.DataColumn
+        
+        Private columntipounidad As Global.System.Data.DataColumn
+        
+        Private columnvalor As Global.System.Data.DataColumn
+        
+        Private columnid_tipoalicuota As Global.System.Data.DataColumn
+        
+        Private columnpor_alicuota As Global.System.Data.DataColumn
+        
+        Private columnimp_unitario_coniva As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "conceptos_bsq"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property id_conceptoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnid_concepto
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property id_grupoconceptoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnid_grupoconcepto
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property id_tipoconceptoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnid_tipoconcepto
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property id_tipomonedaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnid_tipomoneda
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property grupoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columngrupo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tipoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntipo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property descripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndescripcion
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property imp_unitarioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnimp_unitario
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property activoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnactivo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tipomonedaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntipomoneda
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property simboloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsimbolo
+            End Get
+        End Property
+        
+    End Class
+    
+End Class

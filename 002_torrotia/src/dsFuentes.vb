@@ -1,0 +1,2 @@
+Partial Class dsFuentes
+End Class

@@ -1,0 +1,2 @@
+Partial Class dsGruposFormulas
+End Class

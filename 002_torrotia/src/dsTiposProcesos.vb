@@ -1,0 +1,5 @@
+Partial Class dsTiposProcesos
+    Partial Public Class tiposprocesos_bsqDataTable
+
+    End Class
+End Class

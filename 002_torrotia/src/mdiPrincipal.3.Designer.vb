@@ -1,0 +1,53 @@
+Partial Class mdiPrincipal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnBackup As NetComponentes.NetButton
+    Friend WithEvents ItemBackup As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnExpedientesEstadisticas As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnCPCC As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnCPCCTitulos As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnActividadesAdministracion As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnCPCCSubtitulos As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPaises As NetComponentes.NetButton
+    Friend WithEvents btnPaisesAdministracion As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnProvincias As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents tsmConfiguracion As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmItemFtp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NavigationPanePanel8 As DevComponents.DotNetBar.NavigationPanePanel
+    Friend WithEvents itemFacturacion As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents NavigationPanePanel9 As DevComponents.DotNetBar.NavigationPanePanel
+    Friend WithEvents itemActualizacion As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnActualizar As NetComponentes.NetButton
+    Friend WithEvents btnActualizarNovedades As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents NavigationPanePanel10 As DevComponents.DotNetBar.NavigationPanePanel
+    Friend WithEvents btnArchivos As NetComponentes.NetButton
+    Friend WithEvents itemRepositorio As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ConfiguracionRegional As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents btnFormularios As NetComponentes.NetButton
+    Friend WithEvents btnExpedientesFormularios As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnFacturacion As NetComponentes.NetButton
+    Friend WithEvents btnTiposComprobantes As NetComponentes.NetButton
+    Friend WithEvents btnConceptos As NetComponentes.NetButton
+    Friend WithEvents btnAdministracionConceptos As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnTiposConceptos As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnGruposConceptos As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnAdministracionTiposComprobantes As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPuestos As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnTiposUnidades As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnTiposAlicuotas As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnCtasCtes As NetComponentes.NetButton
+    Friend WithEvents btnFacturador As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnComprobantesEmitidos As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnCtasCtesAdministracion As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnCtasCtesLiquidaciones As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnReportesFacturacion As NetComponentes.NetButton
+    Friend WithEvents btnAfip As NetComponentes.NetButton
+    Friend WithEvents btnAfipWebService As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnRFAdministracion As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnReportesExpedientes As NetComponentes.NetButton
+    Friend WithEvents btnTareasxExpedientes As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents NavigationPanePanel11 As DevComponents.DotNetBar.NavigationPanePanel
+    Friend WithEvents btnFuentes As NetComponentes.NetButton
+    Friend WithEvents btnFuentesAdministracion As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents itemFuentes As DevComponents.DotNetBar.ButtonItem
+End Class
