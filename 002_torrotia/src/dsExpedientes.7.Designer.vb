@@ -446,7 +446,7 @@ Partial Public Class dsExpedientes
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub AddexpedientespruebasfechasRow(ByVal row As expedientespruebasfechasRow)
+        Public Overloads Sub AddexpedientespruebasfechasRow(ByVal row As expedientespruebasfechasRow)
             Me.Rows.Add(row)
         End Sub
         

@@ -7,7 +7,7 @@ Partial Public Class dsParametros
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tabledeftablascampos = CType(MyBase.Tables("deftablascampos"),deftablascamposDataTable)
         If (initTable = true) Then
             If (Not (Me.tabledeftablascampos) Is Nothing) Then
