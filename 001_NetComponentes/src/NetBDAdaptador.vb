@@ -11,6 +11,19 @@ Public Class NetBDAdaptador
         MySql = 1
         MSQL = 2
         Oracle = 3
+        ' Names torrotia uses. Every one of those adaptors connects with the program's single
+        ' MySQL/MariaDB connection string (tblTablasInternas.oConexionString), so all mean MySql.
+        BD_MYSQL = MySql
+        TextoMySQL = MySql
+        TipoMySql = MySql
+        MYSQL_SERVER = MySql
+        SQL = MySql
+        SqlServer = MySql
+        MSSQLSERVER = MySql
+        SqlConnector = MySql
+        Oledb = MySql
+        Access = MySql
+        Uno = MySql
     End Enum
     Property TipoBD As Identificador
     ''' <summary>

@@ -12,6 +12,39 @@ Public Class NetButton
         tdiSesion = 2
         tdiUsuario = 3
         tdiUsuarioInterno = 4
+        ' Names the torrotia designers use. Buttons always allowed (Salir, Ayuda, Cancelar…) take
+        ' tdiNoValida, which NetPermisos skips; buttons checked against the permissions (Agregar,
+        ' Editar, Eliminar, Reporte…) take tdiProceso.
+        Acceso = tdiNoValida
+        TODOS = tdiNoValida
+        NINGUNO = tdiNoValida
+        Ninguna = tdiNoValida
+        Imprimir = tdiNoValida
+        ENM_LECTURA = tdiNoValida
+        iPermitir = tdiNoValida
+        sinRestriccion = tdiNoValida
+        SinUso = tdiNoValida
+        Seleccionar = tdiNoValida
+        VACIO = tdiNoValida
+        SinIdentificar = tdiNoValida
+        ID = tdiNoValida
+        Espera = tdiNoValida
+        Lectura = tdiProceso
+        ADMIN = tdiProceso
+        ModificarPermiso = tdiProceso
+        PERMISO_CHEQUEADO = tdiProceso
+        ENM_INSERCION = tdiProceso
+        Agregar = tdiProceso
+        iAgregar = tdiProceso
+        PermisoAgregar = tdiProceso
+        Insertar = tdiProceso
+        WriteData = tdiProceso
+        Guardar = tdiProceso
+        Uno = tdiProceso
+        ACT = tdiProceso
+        ' Buttons that the licence scan of torrotia (cseLicencia.pdmBuscarAcceso) leaves out; no
+        ' designer sets it, so every button stays under the licence check.
+        OFICIO = 5
     End Enum
     Private oTeclaAbreviada As String
     Private oProcesoNombre As String

@@ -296,7 +296,7 @@ Public Class NetFormula
                 Case "H"
                     H.Value = CDbl(listatxt(i).Text)
                 Case "I"
-                    I.Value = CDbl(listatxt(i).Text)
+                    Me.I.Value = CDbl(listatxt(i).Text)
                 Case "J"
                     J.Value = CDbl(listatxt(i).Text)
                 Case "K"

@@ -19,6 +19,17 @@ Imports NetComponentes.NetFunciones
 
     Friend WithEvents NetArchivos As NetManejodeArchivos
 
+    ''' <summary>
+    ''' Image indexes for fcnMostrarEstado, in the forms' shared ImageList (the same icon order as
+    ''' NetPermisos): 1 is the one fcnMostrarEstado counts as an error, 7 the door-out icon, 10 the
+    ''' setting-tools icon.
+    ''' </summary>
+    Public Enum Identificador As Integer
+        ICONO_ERROR = 1
+        SALIR = 7
+        ICONO_SISTEMA = 10
+    End Enum
+
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New(ByVal container As System.ComponentModel.IContainer)
         MyClass.New()

@@ -199,7 +199,7 @@ Public Class NetManejodeArchivos
     Public Function fcnModificarAtributos(ByVal _xmlnodo As Xml.XmlNode, ByVal _nombreatributo As String, ByVal _nuevodato As String, ByVal _valorxdefecto As String) As Boolean
         Try
 
-            _xmlnodo.Attributes.GetNamedItem(_nombreatributo).Value = _xmlnodo.Attributes.GetNamedItem(_nuevodato).Value
+            _xmlnodo.Attributes.GetNamedItem(_nombreatributo).Value = _nuevodato
 
             Return True
         Catch ex As Exception
@@ -463,7 +463,7 @@ Public Class NetManejodeArchivos
     End Function
 
     Public Function fcnComprimir(ByVal _ListaArchivos As List(Of String), ByVal oPath As String, ByVal zipFic As String, ByVal oBorrarArchivos As Boolean, ByVal _nombreautomatico As Boolean, ByVal oIncluirPathdeArchivos As Boolean) As String
-        Dim crc32 As New ICSharpCode.SharpZipLib.Checksums.Crc32
+        Dim crc32 As New ICSharpCode.SharpZipLib.Checksum.Crc32
 
         Try
             ' A backslash is always added, so oPath must be passed without a trailing one to avoid

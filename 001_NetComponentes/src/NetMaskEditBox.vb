@@ -143,7 +143,7 @@ Public Class NetMaskEditBox
         Me.Focus()
     End Sub
 
-    Private Sub NetMaskEditBox_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub NetMaskEditBox_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
 
         If e.KeyChar = ChrW(Keys.Return) Then
             e.Handled = True

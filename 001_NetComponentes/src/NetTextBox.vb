@@ -15,6 +15,24 @@ Public Class NetTextBox
         bsqPath
         bsqArchivo
         bsqPathArchivo
+        ' Names the torrotia designers use: plain text fields without a picker take bsqNinguno;
+        ' the destination folder of frmGuardarComo takes bsqPath.
+        NINGUNO = bsqNinguno
+        Ninguna = bsqNinguno
+        Busqueda = bsqNinguno
+        Inteligente = bsqNinguno
+        INICIA_POR = bsqNinguno
+        SinUso = bsqNinguno
+        ID = bsqNinguno
+        NoAsignado = bsqNinguno
+        iTodos = bsqNinguno
+        Varchar = bsqNinguno
+        Texto = bsqNinguno
+        TableAdapter = bsqNinguno
+        SinIdentificador = bsqNinguno
+        Normal = bsqNinguno
+        INICIO = bsqNinguno
+        iUsuarios = bsqPath
     End Enum
 
     Public Property TipoBuscador() As Identificador

@@ -18,11 +18,54 @@ Public Class NetTextBoxSearch
         bsqArchivo
         bsqPathArchivo
         bsqDatosFiltro
+        ' Names the torrotia designers use: attachment boxes pick a file (bsqArchivo); search
+        ' boxes search data (bsqDatos), and frmExpedientes, which uses the filter button, takes
+        ' bsqDatosFiltro.
+        Archivo = bsqArchivo
+        iArchivoAbrir = bsqArchivo
+        ManejoArchivos = bsqArchivo
+        SinUso = bsqArchivo
+        INICIA_POR = bsqDatosFiltro
+        [Select] = bsqDatos
+        Uno = bsqDatos
+        EnX = bsqDatos
+        NumerosDeExpediente = bsqDatos
+        Varchar = bsqDatos
+        iExistente = bsqDatos
+        SoloTexto = bsqDatos
+        Generico = bsqDatos
+        Busqueda = bsqDatos
+        Combinado = bsqDatos
+        TextoLibre = bsqDatos
+        TextBox = bsqDatos
+        Texto = bsqDatos
+        SinIdentificar = bsqDatos
+        CODIGO_PUBLICACION = bsqDatos
     End Enum
 
     Public Enum IdentificadorBusqueda
         bsqString
         bsqDefTablasCampos
+        ' Names the torrotia designers use. Each of those forms fills StringList (or uses no
+        ' field list), which is the bsqString behaviour.
+        Todos = bsqString
+        Ninguno = bsqString
+        SinUso = bsqString
+        TipoBusquedaAvanzado = bsqString
+        SinIdentificar = bsqString
+        NumeroControl = bsqString
+        Nulo = bsqString
+        Letras = bsqString
+        Invisible = bsqString
+        Inteligente = bsqString
+        Incremental = bsqString
+        General = bsqString
+        EXPEDIENTES = bsqString
+        Descripcion = bsqString
+        ComboBoxItem = bsqString
+        CodigoApellidoNombre = bsqString
+        BuscarEnArchivosTodos = bsqString
+        Apellido = bsqString
     End Enum
     ''' <summary>
     ''' Left at the default bsqNinguno, only the text box and the clear button are shown. Enter

@@ -5,6 +5,8 @@ Public Class NetUsuarioBox
     Public Enum Identificador
         imgUsuario
         imgFinger
+        ' Name the torrotia main window uses for its user icon.
+        Femenino = imgUsuario
     End Enum
 
     Public Property TipoImagen As Identificador

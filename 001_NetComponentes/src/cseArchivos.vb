@@ -205,7 +205,7 @@ Public Class cseArchivos
     End Sub
     Public Sub pdmComprimir(ByVal _archivos() As String, ByVal zipFic As String, Optional ByVal _nombreautomatico As Boolean = False)
         ' Efectuamos la compresión
-        Dim _crc32 As New Checksums.Crc32
+        Dim _crc32 As New Checksum.Crc32
 
         ' An empty zip name means the current directory with a generated file name.
         If zipFic = "" Then

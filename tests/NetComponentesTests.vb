@@ -1,0 +1,114 @@
+''' <summary>
+''' NetComponentes through its own code: the formula box, the editor's find dialog, page printing,
+''' the SQL builder, the file cipher and the digits-only masked box. Controls are built on no shown
+''' form (run under Xvfb).
+''' </summary>
+Public Class NetComponentesTests
+
+    Private Shared Sub fcnInvocar(ByVal oObjeto As Object, ByVal oTipo As Type, ByVal oMetodo As String, ByVal oArgumento As Object)
+        oTipo.GetMethod(oMetodo, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).Invoke(oObjeto, New Object() {oArgumento})
+    End Sub
+
+    <Fact>
+    Public Sub NetFormula_CalculaLaFormulaConSusVariables()
+        Using oFormula As New NetComponentes.NetFormula
+            oFormula.txtFormula.Text = "A*B+1"
+            oFormula.pdmCrearControles("[[A|2|Base]][[B|3|Altura]]")
+            oFormula.pdmCalcular()
+            Assert.Equal("7", oFormula.txtResultado.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NetEditorTexto_BuscarSeleccionaLaCoincidencia()
+        Using oEditor As New NetComponentes.NetEditorTexto
+            oEditor.richDocumento.Text = "uno dos tres dos"
+            Dim oDialogo As New NetComponentes.frmBuscar
+            ' The editor keeps its dialog in a private WithEvents field; setting it joins the handler.
+            GetType(NetComponentes.NetEditorTexto).GetProperty("findDialog", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).SetValue(oEditor, oDialogo)
+            Dim oBuscado As String = Nothing
+            AddHandler oDialogo.Find, Sub(findWhat As String, findOption As RichTextBoxFinds) oBuscado = findWhat
+
+            oDialogo.Controls("txtBuscar").Text = "tres"
+            fcnInvocar(oDialogo.Controls("btnBuscar"), GetType(Button), "OnClick", EventArgs.Empty)
+
+            Assert.Equal("tres", oBuscado)
+            Assert.Equal(8, oEditor.richDocumento.SelectionStart)
+            Assert.Equal("tres", oEditor.richDocumento.SelectedText)
+            oDialogo.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NetRichTextBox_PrintPaginaHastaElFinal()
+        Using oTexto As New NetComponentes.NetRichTextBox, oImagen As New Bitmap(300, 300), oGraphics As Graphics = Graphics.FromImage(oImagen)
+            oTexto.Text = String.Join(vbLf, Enumerable.Range(1, 60).Select(Function(n) "Linea numero " & n & " del documento"))
+            Dim oPagina As New Rectangle(0, 0, 200, 120)
+            Dim oArgs As New System.Drawing.Printing.PrintPageEventArgs(oGraphics, oPagina, oPagina, Nothing)
+
+            Dim oSiguiente As Integer = oTexto.Print(0, oTexto.TextLength, oArgs)
+            Assert.InRange(oSiguiente, 1, oTexto.TextLength - 1)
+
+            Dim oPaginas As Integer = 1
+            Do While oSiguiente < oTexto.TextLength AndAlso oPaginas < 1000
+                oSiguiente = oTexto.Print(oSiguiente, oTexto.TextLength, oArgs)
+                oPaginas += 1
+            Loop
+            Assert.Equal(oTexto.TextLength, oSiguiente)
+            Assert.True(oPaginas > 2)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NetRichTextBox_ReemplazaLasEtiquetasDeLaPlantilla()
+        Using oTexto As New NetComponentes.NetRichTextBox
+            oTexto.Text = "Autos [[3|7]] contra [[3|7]]."
+            oTexto.pdmBuscarYReemplazar("[[3|7]]", "Perez ", True, False, True)
+            Assert.Equal("Autos Perez  contra Perez .", oTexto.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NetBDStr_ArmaElUpdate()
+        Dim oStr As New NetComponentes.NetBDStr
+        oStr.pdmBDSetValue("nombre", "Ana")
+        oStr.pdmBDSetValue("apellido", "Gil")
+        oStr.pdmBDSetWhere("id", "=", 5)
+        Assert.Equal("UPDATE CLIENTES SET NOMBRE = @NOMBRE,APELLIDO = @APELLIDO WHERE ID =@P_ID", oStr.fcnBDCrearUpdateSql("CLIENTES"))
+    End Sub
+
+    <Fact>
+    Public Sub NetEncryptador_CifraYDescifraUnArchivo()
+        Dim oDir As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "nc_" & Guid.NewGuid().ToString("N"))
+        System.IO.Directory.CreateDirectory(oDir)
+        Try
+            Dim oOriginal As String = System.IO.Path.Combine(oDir, "a.txt")
+            Dim oCifrado As String = System.IO.Path.Combine(oDir, "a.enc")
+            Dim oDescifrado As String = System.IO.Path.Combine(oDir, "b.txt")
+            Dim oContenido As String = "Expediente 123/2013 - contenido reservado"
+            System.IO.File.WriteAllText(oOriginal, oContenido)
+            Dim oEncriptador As New NetComponentes.NetEncryptador
+            ' Encrypting replaces the plain file: the original is deleted.
+            Assert.True(oEncriptador.fcnEncryptFile(oOriginal, oCifrado, "clave"))
+            Assert.False(System.IO.File.Exists(oOriginal))
+            Assert.DoesNotContain("reservado", System.IO.File.ReadAllText(oCifrado))
+            Assert.True(oEncriptador.fcnDecryptFile(oCifrado, oDescifrado, "clave"))
+            Assert.Equal(oContenido, System.IO.File.ReadAllText(oDescifrado))
+        Finally
+            System.IO.Directory.Delete(oDir, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NetMaskEditBox_SoloNumerosDescartaLetras()
+        Using oCaja As New NetComponentes.NetMaskEditBox
+            oCaja.SoloNumeros = True
+            Dim oLetra As New KeyPressEventArgs("a"c)
+            Dim oDigito As New KeyPressEventArgs("5"c)
+            fcnInvocar(oCaja, GetType(Control), "OnKeyPress", oLetra)
+            fcnInvocar(oCaja, GetType(Control), "OnKeyPress", oDigito)
+            Assert.True(oLetra.Handled)
+            Assert.False(oDigito.Handled)
+        End Using
+    End Sub
+End Class
