@@ -254,13 +254,14 @@ Partial Public Class frmABM
     End Sub
 
     'Boton para grabar un registro
-    Protected Overridable Sub btnGuardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Overridable Sub btnGuardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGuardar.Click
 
         'Verifica que el boton este habilitado
         If btnGuardar.Bloqueado Or Me.NetFunciones.fcnRequeridoYVacio(Me) = True Then
-            ' This has no Handles clause, so it runs only where it is wired or called. It returns
-            ' with buttons and tabs unchanged when blocked or when a required field is empty,
-            ' which keeps the user on the edit page.
+            ' The Handles clause calls through the overridable method, so Guardar and F10 run the
+            ' form's override, which calls this base part after saving. It returns with buttons
+            ' and tabs unchanged when blocked or when a required field is empty, which keeps the
+            ' user on the edit page.
             Exit Sub
         End If
         'Estado de los botones
@@ -413,7 +414,12 @@ Partial Public Class frmABM
     End Sub
 
 
-    Private Sub dgBase_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgBase_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgBase.DoubleClick
         If Me.dgBase.RowCount > 0 Then Me.tabResultado.SelectedTab = tbEdicion
+    End Sub
+
+    'Boton para refrescar (F5): vuelve a ejecutar la búsqueda del formulario
+    Private Sub btnRefrescar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefrescar.Click
+        If TypeOf Me Is IAbm Then CType(Me, IAbm).pdmCargarDatos()
     End Sub
 End Class

@@ -1,0 +1,267 @@
+Option Compare Text
+
+''' <summary>
+''' Alta, duplicado, edición, baja, búsqueda y reporte de TIPOSACTIVIDADES sobre el modelo frmABM.
+''' </summary>
+Public Class frmTiposActividades
+    Implements IAbm
+
+    Private objParametros As New cseParametros
+    Private objTiposActividades As New cseTiposActividades
+    Private objExportarPDF As cseExportarPDF
+
+#Region "Metodos Privados, Constructor y Load"
+
+    Public Sub New()
+
+        ' Llamada necesaria para el diseñador.
+        InitializeComponent()
+
+        ' El título se asigna antes del Load, porque frmABM lo toma como base al cargarse.
+        Me.Text = RS_FRM_TIPOSACTIVIDADES
+
+        Me.txtBuscar.StringList.Add("TIPOSACTIVIDADES.DESCRIPCION|Descripción")
+        Me.txtBuscar.StringList.Add("CPCC.DESCRIPCION|Cpcc")
+        Me.txtBuscar.StringList.Add("TIPOSACTIVIDADES.ARTICULO|Artículo")
+
+        AddHandler Me.txtBuscar.oButton.Click, AddressOf oButton_Click
+        AddHandler Me.dgBase.Click, AddressOf odgBase_Click
+        AddHandler Me.tabResultado.SelectedIndexChanged, AddressOf tabResultado_SelectedIndex
+    End Sub
+
+    Private Sub frmTiposActividades_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        'Asigno el titulo de la ventana
+        Me.Text = RS_FRM_TIPOSACTIVIDADES
+
+        'Parametros para permisos
+        Me.btnAgregar.ProcesoNombre = RS_PROCESO_FRMTIPOSACTIVIDADES_ABM
+        Me.btnDuplicar.ProcesoNombre = RS_PROCESO_FRMTIPOSACTIVIDADES_ABM
+        Me.btnEditar.ProcesoNombre = RS_PROCESO_FRMTIPOSACTIVIDADES_ABM
+        Me.btnEliminar.ProcesoNombre = RS_PROCESO_FRMTIPOSACTIVIDADES_ABM
+        Me.btnReporte.ProcesoNombre = RS_PROCESO_FRMTIPOSACTIVIDADES_ABM
+        NetPermisos.BuscarAcceso(Me, tblTablasInternas.oIdUsuarioConectado)
+
+        Try
+            Me.NetBDAdaptador.pdmConectar()
+            Me.objParametros.pdmCargarCombo(Me.boxCpcc, Me.objTiposActividades.fcnCargarCpcc(Me.NetBDAdaptador).Tables("CPCC_BSQ"), "descripcion", "id_cpcc")
+            Me.objParametros.pdmCargarCombo(Me.boxSubtitulos, Me.objTiposActividades.fcnCargarCpcc_Subtitulo(Me.NetBDAdaptador).Tables("CPCC_SUBTITULOS_BSQ"), "subtitulo", "id_cpcc_subtitulo")
+        Catch ex As Exception
+            frmDialogo.Mostrar("Error", "Error", ex)
+        Finally
+            Me.NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
+    End Sub
+#End Region
+
+#Region "Método de la interface IAbm"
+
+    Public Sub oButton_Click(ByVal sender As Object, ByVal e As EventArgs) Implements IAbm.oButton_Click
+        Me.pdmCargarDatos()
+    End Sub
+
+    Public Sub odgBase_Click(ByVal sender As Object, ByVal e As EventArgs) Implements IAbm.odgBase_Click
+        If Me.dgBase.RowCount > 0 Then
+            Me.Text = RS_FRM_TIPOSACTIVIDADES & Me.dgBase.CurrentRow.Cells("DESCRIPCION").Value.ToString
+        End If
+    End Sub
+
+    Public Sub pdmCargarDatos() Implements IAbm.pdmCargarDatos
+        Try
+            If Me.txtBuscar.CodigoABuscar = Nothing Then
+                frmDialogo.Mostrar(RS_DIALOGO_BUSQUEDA_TITULO, RS_DIALOGO_BUSQUEDA_LEYENDA, RS_DIALOGO_BUSQUEDA_MENSAJE, RS_DIALOGO_BUSQUEDA_DESCRIPCION, frmDialogo.Identificador.iInformacion)
+                Exit Sub
+            End If
+
+            Me.NetBDStr = New NetComponentes.NetBDStr
+            Me.NetBDStr.fcnLimpiarListas()
+            Me.NetBDStr.pdmBDSetValue("TIPOSACTIVIDADES.ID_TIPOACTIVIDAD")
+            Me.NetBDStr.pdmBDSetValue("TIPOSACTIVIDADES.DESCRIPCION")
+            Me.NetBDStr.pdmBDSetValue("TIPOSACTIVIDADES.ACTIVO")
+            Me.NetBDStr.pdmBDSetValue("TIPOSACTIVIDADES.ARTICULO")
+            Me.NetBDStr.pdmBDSetValue("TIPOSACTIVIDADES.CAN_DIAS_VENCE")
+            Me.NetBDStr.pdmBDSetValue("TIPOSACTIVIDADES.TIPO_DIAS_VENCE")
+            Me.NetBDStr.pdmBDSetValue("TIPOSACTIVIDADES.ID_CPCC")
+            Me.NetBDStr.pdmBDSetValue("TIPOSACTIVIDADES.ID_CPCC_SUBTITULO")
+            Me.NetBDStr.pdmBDSetValue("TIPOSACTIVIDADES.AUD_FEC_MODIF")
+            Me.NetBDStr.pdmBDSetValue("CPCC_SUBTITULOS.ID_CPCC_TITULO")
+            Me.NetBDStr.pdmBDSetValue("CPCC.DESCRIPCION AS CPCC")
+            Me.NetBDStr.pdmBDSetValue("CPCC_TITULOS.DESCRIPCION AS TITULO")
+            Me.NetBDStr.pdmBDSetValue("CPCC_SUBTITULOS.DESCRIPCION AS SUBTITULO")
+
+            ' Las tres listas se corresponden por posición: clave, tabla unida y tabla de la que cuelga.
+            Me.NetBDStr.pdmBDSetJoin("ID_CPCC")
+            Me.NetBDStr.pdmBDSetJoin("ID_CPCC_SUBTITULO")
+            Me.NetBDStr.pdmBDSetJoin("ID_CPCC_TITULO")
+            Me.NetBDStr.pdmBDSetTablasJoin("CPCC")
+            Me.NetBDStr.pdmBDSetTablasJoin("CPCC_SUBTITULOS")
+            Me.NetBDStr.pdmBDSetTablasJoin("CPCC_TITULOS")
+            Me.NetBDStr.pdmBDSetTablasOn("TIPOSACTIVIDADES")
+            Me.NetBDStr.pdmBDSetTablasOn("TIPOSACTIVIDADES")
+            Me.NetBDStr.pdmBDSetTablasOn("CPCC_SUBTITULOS")
+            Me.NetBDStr.pdmBDSetWhere(Me.txtBuscar.CodigoABuscar, "LIKE", "%" & Me.txtBuscar.oTextBox.Text & "%")
+
+            Me.dsFormTiposActividades.Tables("TIPOSACTIVIDADES").Clear()
+            Me.NetBDAdaptador.pdmConectar()
+            Try
+                Me.NetBDAdaptador.BDAdaptador.fcnBDSelectTable(Me.NetBDStr.fcnBDCrearSelectJoinSql("TIPOSACTIVIDADES"), Me.NetBDStr, Me.dsFormTiposActividades.Tables("TIPOSACTIVIDADES"))
+            Finally
+                Me.NetBDAdaptador.BDAdaptador.pdmCerrar()
+            End Try
+
+            Me.dgBase.DataSource = Me.dsFormTiposActividades.Tables("TIPOSACTIVIDADES")
+
+            Me.pdmInhabilitarHabilitarOpcionesMenu()
+
+            If Me.dgBase.RowCount > 0 And Me.oBookMark <= (Me.dgBase.RowCount - 1) Then
+                Me.dgBase.Rows(Me.oBookMark).Selected = True
+                Me.dgBase.CurrentCell = Me.dgBase.Rows(Me.oBookMark).Cells("ID_TIPOACTIVIDAD")
+            Else
+                Me.Text = RS_FRM_TIPOSACTIVIDADES
+            End If
+
+            Me.tabResultado.SelectedTab = Me.tbResultado
+
+            Me.objTiposActividades.pdmColumnas(Me.dgBase)
+        Catch ex As Exception
+            frmDialogo.Mostrar("Error", "Error", ex)
+        End Try
+    End Sub
+
+    Public Sub pdmDetalle() Implements IAbm.pdmDetalle
+        Try
+            If Me.dgBase.RowCount > 0 Then
+                With Me.dgBase.CurrentRow
+                    Me.txtDescripcion.Text = .Cells("DESCRIPCION").Value.ToString
+                    Me.boxCpcc.SelectedValue = .Cells("ID_CPCC").Value
+                    Me.boxSubtitulos.SelectedValue = .Cells("ID_CPCC_SUBTITULO").Value
+                    Me.txtArticulo.Text = .Cells("ARTICULO").Value.ToString
+                    Me.numCanDiasVence.Value = Val(.Cells("CAN_DIAS_VENCE").Value.ToString)
+                    Me.chekActivo.Checked = .Cells("ACTIVO").Value.ToString <> "N"
+                End With
+            End If
+        Catch ex As Exception
+            frmDialogo.Mostrar("Error", "Error", ex)
+        End Try
+    End Sub
+
+    Public Sub pdmEliminar() Implements IAbm.pdmEliminar
+        Try
+            If Me.dgBase.CurrentRow Is Nothing Then Exit Sub
+            Dim frmdlg As New frmDialogo
+            If frmdlg.Mostrar(RS_DIALOGO_PREGUNTA_TITULO, RS_DIALOGO_PREGUNTA_LEYENDA, RS_DIALOGO_PREGUNTA_MENSAJE, RS_DIALOGO_PREGUNTA_DESCRIPCION, frmDialogo.Identificador.iPregunta) = Windows.Forms.DialogResult.OK Then
+                Me.NetBDStr = New NetComponentes.NetBDStr
+                Me.NetBDStr.fcnLimpiarListas()
+                Me.NetBDStr.pdmBDSetWhere("ID_TIPOACTIVIDAD", " = ", Me.dgBase.CurrentRow.Cells("ID_TIPOACTIVIDAD").Value)
+                Me.NetBDAdaptador.pdmConectar()
+                Try
+                    Me.NetBDAdaptador.BDAdaptador.fcnBDDelete(Me.NetBDStr.fcnBDCrearDeleteSql("TIPOSACTIVIDADES"), Me.NetBDStr)
+                Finally
+                    Me.NetBDAdaptador.BDAdaptador.pdmCerrar()
+                End Try
+                Me.oBookMark = 0
+                Me.pdmCargarDatos()
+            End If
+            frmdlg.Dispose()
+        Catch ex As Exception
+            frmDialogo.Mostrar("Error", "Error", ex)
+        End Try
+    End Sub
+
+    Public Sub pdmGuardar() Implements IAbm.pdmGuardar
+
+    End Sub
+
+    Public Sub tabResultado_SelectedIndex(ByVal sender As Object, ByVal e As EventArgs) Implements IAbm.tabResultado_SelectedIndex
+        If Me.tabResultado.SelectedTab Is Me.tbEdicion Then
+            Me.pdmDetalle()
+        End If
+    End Sub
+#End Region
+
+    ''' <summary>
+    ''' Inserta (agregar o duplicar) o actualiza el registro en una transacción. La actualización
+    ''' exige que AUD_FEC_MODIF siga siendo el leído en la grilla; si otro usuario lo cambió no
+    ''' se actualiza nada y se revierte.
+    ''' </summary>
+    Protected Overrides Sub btnGuardar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim oTransaccion As Boolean = False
+        Try
+            If Me.btnGuardar.Bloqueado Then Exit Sub
+            If NetFunciones.fcnRequeridoYVacio(Me) Then
+                frmDialogo.Mostrar(RS_DIALOGO_REQUERIDO_TITULO, RS_DIALOGO_REQUERIDO_LEYENDA, RS_DIALOGO_REQUERIDO_MENSAJE, RS_DIALOGO_REQUERIDO_DESCRIPCION, frmDialogo.Identificador.iInformacion)
+                Exit Sub
+            End If
+
+            If Me.dgBase.RowCount = 0 Then
+                Me.oBookMark = 0
+            Else
+                Me.oBookMark = Me.dgBase.CurrentRow.Index
+            End If
+
+            Me.NetBDStr = New NetComponentes.NetBDStr
+            Me.NetBDStr.fcnLimpiarListas()
+            Me.NetBDStr.pdmBDSetValue("DESCRIPCION", Me.txtDescripcion.Text.Trim)
+            Me.NetBDStr.pdmBDSetValue("ID_CPCC", Me.boxCpcc.SelectedValue)
+            Me.NetBDStr.pdmBDSetValue("ID_CPCC_SUBTITULO", Me.boxSubtitulos.SelectedValue)
+            Me.NetBDStr.pdmBDSetValue("ARTICULO", Me.txtArticulo.Text.Trim)
+            Me.NetBDStr.pdmBDSetValue("CAN_DIAS_VENCE", CInt(Me.numCanDiasVence.Value))
+            Me.NetBDStr.pdmBDSetValue("ACTIVO", IIf(Me.chekActivo.Checked, "S", "N"))
+
+            Me.NetBDAdaptador.pdmConectar()
+            Me.NetBDAdaptador.BDAdaptador.pdmBeginTransaction()
+            oTransaccion = True
+
+            Dim lResult As Long
+            If Me.oInsertaFila Or Me.oDuplicaFila Then
+                Me.NetBDStr.pdmBDSetValue("AUD_FEC_ALTA", NetFunciones.fcnFechaActualyyyyMMddHHmmss)
+                Me.NetBDStr.pdmBDSetValue("AUD_USUARIO_ALTA", tblTablasInternas.oUsuarioConectado)
+                Me.NetBDStr.pdmBDSetValue("AUD_FEC_MODIF", NetFunciones.fcnFechaActualyyyyMMddHHmmss)
+                Me.NetBDStr.pdmBDSetValue("AUD_USUARIO_MODIF", tblTablasInternas.oUsuarioConectado)
+                lResult = Me.NetBDAdaptador.BDAdaptador.fcnBDInsert(Me.NetBDStr.fcnBDCrearInserSql("TIPOSACTIVIDADES"), Me.NetBDStr)
+            Else
+                Me.NetBDStr.pdmBDSetValue("AUD_FEC_MODIF", NetFunciones.fcnFechaActualyyyyMMddHHmmss)
+                Me.NetBDStr.pdmBDSetValue("AUD_USUARIO_MODIF", tblTablasInternas.oUsuarioConectado)
+                Me.NetBDStr.pdmBDSetWhere("ID_TIPOACTIVIDAD", " = ", Me.dgBase.CurrentRow.Cells("ID_TIPOACTIVIDAD").Value)
+                Me.NetBDStr.pdmBDSetWhere("AUD_FEC_MODIF", " = ", Me.dgBase.CurrentRow.Cells("AUD_FEC_MODIF").Value)
+                lResult = Me.NetBDAdaptador.BDAdaptador.fcnBDUpdate(Me.NetBDStr.fcnBDCrearUpdateSql("TIPOSACTIVIDADES"), Me.NetBDStr)
+            End If
+
+            If lResult > 0 Then
+                Me.NetBDAdaptador.BDAdaptador.pdmCommitTransaction()
+                oTransaccion = False
+                MyBase.btnGuardar_Click(sender, e)
+                Me.pdmCargarDatos()
+            Else
+                Me.NetBDAdaptador.BDAdaptador.pdmRollBackTransaction()
+                oTransaccion = False
+                frmDialogo.Mostrar("Cambios rechazados", "Cambios rechazados por ser asincronicos", "Los cambios fueron rechazados porque otro usuario realizo modificaciones con posterioridad a su busqueda.", "Refresque la busqueda y vuelva a realizar las modificaciones.", frmDialogo.Identificador.iError)
+            End If
+
+        Catch ex As Exception
+            If oTransaccion Then Me.NetBDAdaptador.BDAdaptador.pdmRollBackTransaction()
+            frmDialogo.Mostrar("Error", "Error", ex)
+        Finally
+            If Me.NetBDAdaptador.BDAdaptador IsNot Nothing Then Me.NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
+    End Sub
+
+    Private Sub btnEliminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEliminar.Click
+        If Me.btnEliminar.Bloqueado Then Exit Sub
+        Me.pdmEliminar()
+    End Sub
+
+    Private Sub btnExportarPDF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExportarPDF.Click
+        Me.objExportarPDF = New cseExportarPDF
+        Dim listaCabecera As New List(Of String)
+        listaCabecera.Add("descripcion")
+        listaCabecera.Add("cpcc")
+        listaCabecera.Add("articulo")
+        listaCabecera.Add("can_dias_vence")
+        Try
+            Me.objExportarPDF.pdmExportarPDF(RS_REPORTETITULO_TIPOSACTIVIDADES, listaCabecera, Me.objParametros.fcnNombreArchivoPDF("TIPOSACTIVIDADES"), Me.dsFormTiposActividades.Tables("TIPOSACTIVIDADES"), Nothing)
+        Catch ex As Exception
+            frmDialogo.Mostrar("Error", "Error", ex)
+        End Try
+    End Sub
+
+End Class
