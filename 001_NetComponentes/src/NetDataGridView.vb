@@ -31,5 +31,8 @@ Public Class NetDataGridView
     Private Sub NetDataGridView_ColumnAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewColumnEventArgs) Handles MyBase.ColumnAdded
         ' Applies to every added column, including those generated from a DataSource.
         e.Column.SortMode = DataGridViewColumnSortMode.NotSortable
+        ' Columns bound to a DataSource take the upper-case names the cse*.pdmColumnas helpers look up
+        ' (Mono's Columns(name) matches the case exactly).
+        If e.Column.DataPropertyName <> "" Then e.Column.Name = e.Column.Name.ToUpperInvariant()
     End Sub
 End Class
