@@ -163,6 +163,8 @@ Partial Public Class cseLicencia
         Dim oListaArchivos As New List(Of String)
         Dim oResultado As Boolean = False
 
+        ' CodigoControl below needs the encryptor; only fcnCrearArchivoLicenciaDemo and fcnCargarLicencia created it.
+        objEncryptador = New NetEncryptador
         objArchivos.subCrearArchivoXML(oArchivoRegistro)
 
         Try
@@ -257,7 +259,7 @@ Partial Public Class cseLicencia
             oResultado = True
 
             oListaArchivos.Add(oArchivoRegistro)
-            pdmEnviarMailRegistro(objArchivos.fcnComprimir(oListaArchivos, My.Application.Info.DirectoryPath, objArchivos.fcnNombreArchivoSinExtension(oArchivoRegistro), True, False, False))
+            objParametros.subEnviarMailRegistro(objArchivos.fcnComprimir(oListaArchivos, My.Application.Info.DirectoryPath, objArchivos.fcnNombreArchivoSinExtension(oArchivoRegistro), True, False, False))
 
             Return oResultado
         Catch ex As Exception

@@ -17,7 +17,7 @@ Partial Public Class mdiPrincipal
     ''' </summary>
     Private Sub mdiPrincipal_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         NetBDAdaptador.StringConexion = oConexionString
-        NetBDAdaptador.TipoBD = NetComponentes.NetBDAdaptador.Identificador.BD_MYSQL
+        NetBDAdaptador.TipoBD = NetComponentes.NetBDAdaptador.Identificador.MySql
         objFunciones = New NetComponentes.NetFunciones
         objCalendario = New cseCalendario
     End Sub

@@ -29,10 +29,12 @@ Partial Public Class mdiPrincipal
 
     ''' <summary>
     ''' The fields below are plain Private fields without WithEvents, so no Handles clause can bind
-    ''' to their events. Any handler for them must be added with AddHandler.
+    ''' to their events. Any handler for them must be added with AddHandler. objFunciones and
+    ''' objCalendario are created here because Load and Shown use them and Activated, which also
+    ''' creates them, may come later or (without a window manager) not at all.
     ''' </summary>
-    Private objFunciones As NetComponentes.NetFunciones
-    Private objCalendario As cseCalendario
+    Private objFunciones As New NetComponentes.NetFunciones
+    Private objCalendario As New cseCalendario
     Private objNotas As cseNotas
     ''' <summary>
     ''' With no initializer this starts as Nothing, not as an empty string, so code that reads it
