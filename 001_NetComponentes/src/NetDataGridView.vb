@@ -24,8 +24,9 @@ Public Class NetDataGridView
     End Sub
 
     Private Sub NetDataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles MyBase.CellFormatting
-        ' Runs for every formatted cell, so AllCells is reasserted on each repaint.
-        Me.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+        ' Runs for every formatted cell, so AllCells is reasserted on each repaint; set only when it
+        ' differs, since under Mono setting it formats the cells again.
+        If Me.AutoSizeColumnsMode <> DataGridViewAutoSizeColumnsMode.AllCells Then Me.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
     End Sub
 
     Private Sub NetDataGridView_ColumnAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewColumnEventArgs) Handles MyBase.ColumnAdded

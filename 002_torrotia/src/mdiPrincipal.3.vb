@@ -205,9 +205,9 @@ Partial Public Class mdiPrincipal
         Dim ofrmDialogo As New frmDialogo
         Dim oAppointment As DevComponents.Schedule.Model.Appointment = oItem.Appointment
         Try
-            ' Appointment ids above 9000000 are holidays; they are refused here before any
+            ' Holidays get ids from 9000000 up (cseCalendario); they are refused here before any
             ' confirmation, and the user is told to manage them from the holidays screen.
-            If oAppointment.Id > 9000000 Then
+            If oAppointment.Id >= 9000000 Then
                 ofrmDialogo.Mostrar("Torrotia - Información", "Atención..!", _
                     "No se pueden eliminar los eventos Feriados/Festivos.", _
                     "Los eventos Feriados/Festivos se deben administrar desde la pantalla de Feriados.", _
