@@ -118,7 +118,7 @@ Public Class cseExpedientes
 
         With frmExpedientes.dgDomicilios
             .DataSource = frmExpedientes.dsFormExpedientes
-            .DataMember = "PARTES.Partes_Domicilios"
+            .DataMember = If(frmExpedientes.dsFormExpedientes.Tables("PARTES").Rows.Count > 0, "PARTES.Partes_Domicilios", "DOMICILIOS") ' Mono cannot bind to the relation while PARTES is empty
         End With
 
         'ACCESOS
@@ -803,7 +803,7 @@ Public Class cseExpedientes
 
             With frmExpedientes.dgDomicilios
                 .DataSource = frmExpedientes.dsFormExpedientes
-                .DataMember = "PARTES.Partes_Domicilios"
+                .DataMember = If(frmExpedientes.dsFormExpedientes.Tables("PARTES").Rows.Count > 0, "PARTES.Partes_Domicilios", "DOMICILIOS") ' Mono cannot bind to the relation while PARTES is empty
             End With
 
             With frmExpedientes.dgPartes

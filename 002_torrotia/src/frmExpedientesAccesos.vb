@@ -15,7 +15,7 @@ Public Class frmExpedientesAccesos
 
     Private Sub btnGuardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGuardar.Click
         Try
-            If fcnRequeridoYVacio(Me) Then Exit Sub
+            If NetFunciones.fcnRequeridoYVacio(Me) Then Exit Sub
             If oInsertaFila = True Then
                 Me.row = frmExpedientes.dsFormExpedientes.Tables("accesos").NewRow()
                 ' The case id is set once, on insert, from the case selected in the parent grid.

@@ -78,4 +78,37 @@ Partial Class frmPersonas
     Friend WithEvents Label18 As System.Windows.Forms.Label
     Friend WithEvents chekEsCliente As System.Windows.Forms.CheckBox
     Friend WithEvents btnEtiquetas As DevComponents.DotNetBar.ButtonItem
+    'Requerido por el Diseñador de Windows Forms (frmABM tiene su propio components, privado)
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents tbUbicacion As System.Windows.Forms.TabPage
+    Friend WithEvents wbrowser As System.Windows.Forms.WebBrowser
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtObservaciones As NetComponentes.NetTextBox
+    Friend WithEvents txtNroBeneficiario As NetComponentes.NetTextBox
+    Friend WithEvents txtRegimen As NetComponentes.NetTextBox
+    Friend WithEvents boxTiposResponsables As NetComponentes.NetComboBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents tabAdjuntos As System.Windows.Forms.TabControl
+    Friend WithEvents tbAdjuntos_1 As System.Windows.Forms.TabPage
+    Friend WithEvents tbAdjuntos_2 As System.Windows.Forms.TabPage
+    Friend WithEvents dgAdjuntos As NetComponentes.NetDataGridView
+    Friend WithEvents imagenadjuntos As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents dgAdjuntosBlob As NetComponentes.NetDataGridView
+    Friend WithEvents imagenadjuntosblob As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents bnAdjuntosBlob As System.Windows.Forms.BindingNavigator
+    Friend WithEvents tbAgregarAdjuntosBlob As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tbEditarAdjuntosBlob As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tbEliminarAdjuntosBlob As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tbVerAdjuntoBlob As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblAdvertencia As System.Windows.Forms.Label
+    Friend WithEvents btnAvery5x2 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnAvery4x2 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SaveFileDialog As System.Windows.Forms.SaveFileDialog
 End Class

@@ -33,11 +33,12 @@ Public Class frmPersonasAdjuntos
                     Exit Sub
                 End If
             End If
-            If fcnRequeridoYVacio(Me) Then Exit Sub
+            If NetFunciones.fcnRequeridoYVacio(Me) Then Exit Sub
             If Me.oInsertaFila Then
                 Me.row = My.Forms.frmPersonas.dsFormPersonas.Tables("DATOSADJUNTOS").NewRow
-                Me.row("id_persona") = objParametros.fcnDevolverID(My.Forms.frmPersonas.dgBase, "id_persona")
-                Me.row("id_datoadjunto") = fcnNumeroAleatorio(9000000, 9999999)
+                ' En mayúsculas, como frmPersonas nombra sus columnas (Mono las busca distinguiendo mayúsculas).
+                Me.row("id_persona") = objParametros.fcnDevolverID(My.Forms.frmPersonas.dgBase, "ID_PERSONA")
+                Me.row("id_datoadjunto") = NetFunciones.fcnNumeroAleatorio(9000000, 9999999)
             End If
             Me.row("descripcion") = Me.txtDescripcion.Text.Trim
             ' An empty path stores DBNull in both path columns.

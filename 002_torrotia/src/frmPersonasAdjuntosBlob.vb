@@ -79,7 +79,8 @@ Public Class frmPersonasAdjuntosBlob
             If oInsertaFila = True Then
                 TamanioArchivo = objArchivos.fcnDevolverTamanioArchivo(txtArchivo.oTextBox.Text.Trim)
                 row = frmPersonas.dsFormPersonas.Tables("DATOSADJUNTOSBLOB").NewRow
-                row.Item("id_persona") = objParametros.fcnDevolverID(frmPersonas.dgBase, "id_persona")
+                ' En mayúsculas, como frmPersonas nombra sus columnas (Mono las busca distinguiendo mayúsculas).
+                row.Item("id_persona") = objParametros.fcnDevolverID(frmPersonas.dgBase, "ID_PERSONA")
                 ' Rows added here get an id drawn from 9000000 to 9999999.
                 row.Item("id_datoadjuntoblob") = NetFunciones.fcnNumeroAleatorio(9000000, 9999999)
                 ' The whole file is read into memory and stored as a hex string.

@@ -39,7 +39,7 @@ Public Class frmUsuariosPerfiles
         Try
 
             'Chequeo de requeridos cargados-----------------------------------
-            If fcnRequeridoYVacio(Me) = True Then
+            If NetFunciones.fcnRequeridoYVacio(Me) = True Then
                 Exit Sub
             End If
             '-----------------------------------------------------------------
@@ -49,7 +49,7 @@ Public Class frmUsuariosPerfiles
                 ' The new permission belongs to the user selected in the grid of the
                 ' user-management screen.
                 row.Item("id_usuario") = objParametros.fcnDevolverID(frmUsuarios.dgBase, "id_usuario")
-                row.Item("id_permiso") = fcnNumeroAleatorio(9000000, 9999999)
+                row.Item("id_permiso") = NetFunciones.fcnNumeroAleatorio(9000000, 9999999)
             End If
 
             'Cargamos los campos a actualizar--------------------------------- 

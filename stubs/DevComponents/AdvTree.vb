@@ -13,7 +13,11 @@ Namespace AdvTree
 
         Public Sub New()
             oNodes.oDestino = oNodo.Nodes
+            oNodo.Tag = Me
         End Sub
+
+        ''' <summary>The ValueMember value of the row a bound leaf shows.</summary>
+        Public Property DataKey As Object
 
         Public ReadOnly Property Nodes As NodeCollection
             Get
@@ -133,6 +137,15 @@ Namespace AdvTree
             End Get
         End Property
 
+        Public Property SelectedNode As Node
+            Get
+                Return If(oArbol.SelectedNode Is Nothing, Nothing, TryCast(oArbol.SelectedNode.Tag, Node))
+            End Get
+            Set(ByVal value As Node)
+                oArbol.SelectedNode = If(value Is Nothing, Nothing, value.oNodo)
+            End Set
+        End Property
+
         Public Property PathSeparator As String
             Get
                 Return oArbol.PathSeparator
@@ -234,7 +247,7 @@ Namespace AdvTree
                     Dim oHoja As New Node With {.Text = String.Join("  ", oTextos)}
                     If oValor IsNot Nothing Then
                         oHoja.Name = Convert.ToString(oValor.GetValue(oFila))
-                        oHoja.oNodo.Tag = oValor.GetValue(oFila)
+                        oHoja.DataKey = oValor.GetValue(oFila)
                     End If
                     oDestino.Add(oHoja)
                 Next

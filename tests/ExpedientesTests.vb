@@ -1,0 +1,427 @@
+Imports MySql.Data.MySqlClient
+
+''' <summary>
+''' The case-file screen (frmExpedientes) run from mdiPrincipal against the iusdb of db/setup.sh:
+''' create a case with every tab filled through its dialog, find it by the search and by
+''' frmExpedientesFiltros, edit it, delete it, and write its reports. Modal windows are driven by
+''' a timer: frmDialogo messages are read and closed, and each queued dialog is filled and saved.
+''' The lookups a case needs (process, party and evidence types, court, activity, concept, person)
+''' are inserted once, with a suffix that keeps them apart from other rows.
+''' </summary>
+Public Class ExpedientesTests
+
+    ''' <summary>
+    ''' Drives the modal windows: closes every frmDialogo (answering OK when its message contains
+    ''' Aceptar) and runs, once, the action queued for a window of a given Name.
+    ''' </summary>
+    Private Class cseConductor
+        Implements IDisposable
+
+        Public ReadOnly Mensajes As New List(Of String)
+        Public Aceptar As String
+        Private ReadOnly oAcciones As New List(Of KeyValuePair(Of String, Action(Of Form)))
+        Private ReadOnly oAtendidos As New List(Of Form)
+        Private WithEvents tmrConductor As New Timer With {.Interval = 100}
+
+        Public Sub New()
+            tmrConductor.Start()
+        End Sub
+
+        Public Sub Cuando(ByVal sNombre As String, ByVal oAccion As Action(Of Form))
+            oAcciones.Add(New KeyValuePair(Of String, Action(Of Form))(sNombre, oAccion))
+        End Sub
+
+        Private Sub tmrConductor_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrConductor.Tick
+            For Each oForm As Form In Application.OpenForms.Cast(Of Form).ToList
+                If Not oForm.Visible OrElse oAtendidos.Contains(oForm) Then Continue For
+                If TypeOf oForm Is torrotia.frmDialogo Then
+                    Dim sTexto As String = CType(oForm, torrotia.frmDialogo).txtMensaje.Text
+                    Mensajes.Add(sTexto)
+                    oAtendidos.Add(oForm)
+                    If Aceptar IsNot Nothing AndAlso sTexto.Contains(Aceptar) Then
+                        oForm.DialogResult = DialogResult.OK
+                    Else
+                        oForm.Close()
+                    End If
+                Else
+                    Dim i As Integer = oAcciones.FindIndex(Function(a) a.Key = oForm.Name)
+                    If i >= 0 Then
+                        Dim oAccion As Action(Of Form) = oAcciones(i).Value
+                        Dim oVentana As Form = oForm
+                        oAcciones.RemoveAt(i)
+                        oAtendidos.Add(oForm)
+                        ' Posted, so a dialog the action opens does not run inside this tick.
+                        oForm.BeginInvoke(New MethodInvoker(Sub() oAccion(oVentana)))
+                    End If
+                End If
+            Next
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            tmrConductor.Dispose()
+        End Sub
+    End Class
+
+    Private Shared ReadOnly oSufijo As String = Now.ToString("HHmmssfff")
+    Private Shared oDatosBase As Boolean
+    Private Shared idTipoProceso, idTipoParte, idTipoPrueba, idTipoActividad As Long
+
+#Region "Datos y ventanas"
+
+    Private Shared Function fcnEjecutar(ByVal sSql As String, ByVal ParamArray oValores() As Object) As Long
+        Using oCon As New MySqlConnection(TestDb.ConnectionString)
+            oCon.Open()
+            Using oCmd As New MySqlCommand(sSql, oCon)
+                For i As Integer = 0 To oValores.Length - 1
+                    oCmd.Parameters.AddWithValue("@p" & i, oValores(i))
+                Next
+                oCmd.ExecuteNonQuery()
+                Return oCmd.LastInsertedId
+            End Using
+        End Using
+    End Function
+
+    Private Shared Function fcnEscalar(ByVal sSql As String, ByVal ParamArray oValores() As Object) As Long
+        Using oCon As New MySqlConnection(TestDb.ConnectionString)
+            oCon.Open()
+            Using oCmd As New MySqlCommand(sSql, oCon)
+                For i As Integer = 0 To oValores.Length - 1
+                    oCmd.Parameters.AddWithValue("@p" & i, oValores(i))
+                Next
+                Dim o As Object = oCmd.ExecuteScalar()
+                Return If(o Is Nothing OrElse o Is DBNull.Value, 0, Convert.ToInt64(o))
+            End Using
+        End Using
+    End Function
+
+    Private Shared Sub pdmDatosBase()
+        If oDatosBase Then Exit Sub
+        Dim idGrupo As Long = fcnEjecutar("INSERT INTO gruposprocesos (descripcion) VALUES (@p0)", "CIVIL " & oSufijo)
+        idTipoProceso = fcnEjecutar("INSERT INTO tiposprocesos (activo, descripcion, id_grupoproceso) VALUES ('S', @p0, @p1)", "ORDINARIO " & oSufijo, idGrupo)
+        idTipoParte = fcnEjecutar("INSERT INTO tipospartes (activo, descripcion) VALUES ('S', @p0)", "ACTOR " & oSufijo)
+        idTipoPrueba = fcnEjecutar("INSERT INTO tipospruebas (activo, descripcion) VALUES ('S', @p0)", "PERICIAL " & oSufijo)
+        fcnEjecutar("INSERT INTO tiposfechas (descripcion, diacompleto, id_tipoprueba, permiteagendar) VALUES ('AUDIENCIA', 'S', @p0, 'S')", idTipoPrueba)
+        fcnEjecutar("INSERT INTO oficinasjudiciales (nominacion, subnominacion) VALUES (@p0, '1')", "JUZGADO CIVIL " & oSufijo)
+        idTipoActividad = fcnEjecutar("INSERT INTO tiposactividades (activo, descripcion, can_dias_vence, tipo_dias_vence) VALUES ('S', @p0, 5, 1)", "DEMANDA " & oSufijo)
+        fcnEjecutar("INSERT INTO conceptos (descripcion, imp_unitario, activo) VALUES (@p0, 1000, 'S')", "HONORARIOS " & oSufijo)
+        Dim idPersona As Long = fcnEjecutar("INSERT INTO personas (es_cliente) VALUES ('S')")
+        fcnEjecutar("INSERT INTO datospersonales (id_persona, nombre, direccion, localidad, ciudad, codigopostal, id_provincia) VALUES (@p0, @p1, 'BELGRANO 50', 'CENTRO', 'CORDOBA', '5000', 1)", idPersona, "PEREZ JUAN " & oSufijo)
+        fcnEjecutar("INSERT INTO datoslaborales (id_persona) VALUES (@p0)", idPersona)
+        oDatosBase = True
+    End Sub
+
+    ''' <summary>
+    ''' Opens Expedientes › Administración in mdiPrincipal, with the program's culture (es-AR).
+    ''' </summary>
+    Private Shared Function fcnAbrirExpedientes() As torrotia.frmExpedientes
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-AR")
+        TestDb.Preparar()
+        torrotia.tblTablasInternas.oBaseDatosConectada = "iusdb"
+        torrotia.tblTablasInternas.lstTagsLicencia = New List(Of torrotia.cseTagsLicencia)
+        pdmDatosBase()
+        ' The start of the program after the login: it shows mdiPrincipal.
+        torrotia.mdlInicio.pdmIniciarSesion()
+        Dim oMdi As torrotia.mdiPrincipal = torrotia.My.MyProject.Forms.mdiPrincipal
+        oMdi.btnExpedientesAdministracion.PerformClick()
+        Application.DoEvents()
+        Return torrotia.My.MyProject.Forms.frmExpedientes
+    End Function
+
+    Private Shared Sub pdmCerrar()
+        torrotia.My.MyProject.Forms.mdiPrincipal.Close()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Sub pdmDatos(ByVal frm As torrotia.frmExpedientes, ByVal sAutos As String)
+        frm.txtAutos.Text = sAutos
+        frm.boxAsignacion.SelectedValue = 1
+        frm.boxTiposExpedientes.SelectedValue = 1
+        frm.boxEstadosExpedientes.SelectedValue = 1
+        frm.boxTiposProcesos.SelectedValue = CInt(idTipoProceso)
+    End Sub
+
+    ''' <summary>
+    ''' A case with its data and the connected user's access (edit and delete need it), saved.
+    ''' </summary>
+    Private Shared Sub pdmCrearExpediente(ByVal frm As torrotia.frmExpedientes, ByVal oConductor As cseConductor, ByVal sAutos As String)
+        frm.btnAgregar.PerformClick()
+        pdmDatos(frm, sAutos)
+        oConductor.Cuando("frmExpedientesAccesos", Sub(f)
+                                                       Dim d As torrotia.frmExpedientesAccesos = CType(f, torrotia.frmExpedientesAccesos)
+                                                       d.boxUsuarios.SelectedValue = 1
+                                                       d.btnGuardar.PerformClick()
+                                                   End Sub)
+        frm.agregaraccesos.PerformClick()
+        frm.btnGuardar.PerformClick()
+    End Sub
+
+    Private Shared Sub pdmBuscar(ByVal frm As torrotia.frmExpedientes, ByVal sAutos As String)
+        ' The Autos field, as picked in the search box's field menu.
+        frm.txtBuscar.CodigoABuscar = "EXPEDIENTES.AUTOS"
+        frm.txtBuscar.oTextBox.Text = sAutos
+        frm.txtBuscar.oButton.PerformClick()
+    End Sub
+
+    Private Shared Function fcnIdExpediente(ByVal sAutos As String) As Long
+        Return fcnEscalar("SELECT IFNULL(MAX(id_expediente),0) FROM expedientes WHERE autos = @p0", sAutos)
+    End Function
+
+    ''' <summary>
+    ''' Removes the test's cases left in the database.
+    ''' </summary>
+    Private Shared Sub pdmBorrar(ByVal sAutos As String)
+        Dim id As Long = fcnIdExpediente(sAutos)
+        While id > 0
+            fcnEjecutar("DELETE FROM eventos WHERE id_evento IN (SELECT id_evento FROM expedientespruebasfechas f JOIN expedientespruebas p ON p.id_expedienteprueba = f.id_expedienteprueba WHERE p.id_expediente = @p0)", id)
+            fcnEjecutar("DELETE f FROM expedientespruebasfechas f JOIN expedientespruebas p ON p.id_expedienteprueba = f.id_expedienteprueba WHERE p.id_expediente = @p0", id)
+            For Each sTabla As String In New String() {"expedientespruebas", "expedientesdomicilios", "expedientespartes", "expedientesactuaciones", _
+                                                       "expedientesradicaciones", "expedientesaccesos", "expedientesetiquetas", "expedientesadjuntos", _
+                                                       "expedientesadjuntosblob", "expedientesconceptos", "expedientestareas", "expedientesubicacion", "expedientes"}
+                fcnEjecutar("DELETE FROM " & sTabla & " WHERE id_expediente = @p0", id)
+            Next
+            id = fcnIdExpediente(sAutos)
+        End While
+    End Sub
+
+#End Region
+
+    <Fact>
+    Public Sub Crear_ExpedienteConTodasSusSolapas_QuedaEnLaBaseYLaAgenda()
+        Dim sBase As String = "BASE " & oSufijo
+        Dim sAutos As String = "PEREZ C/ GOMEZ " & oSufijo
+        Dim sArchivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "escrito" & oSufijo & ".pdf")
+        IO.File.WriteAllText(sArchivo, "%PDF-1.4 prueba")
+        Using c As New cseConductor
+            Dim frm As torrotia.frmExpedientes = fcnAbrirExpedientes()
+            Try
+                ' The filing dialog takes the case from the listed row, so one case is listed first.
+                pdmCrearExpediente(frm, c, sBase)
+                pdmBuscar(frm, sBase)
+
+                frm.btnAgregar.PerformClick()
+                pdmDatos(frm, sAutos)
+
+                c.Cuando("frmExpedientesOficinasJudiciales", Sub(f)
+                                                                 Dim d As torrotia.frmExpedientesOficinasJudiciales = CType(f, torrotia.frmExpedientesOficinasJudiciales)
+                                                                 d.pdmBuscarOficinaJudicial("Nominacion", "JUZGADO CIVIL " & oSufijo, False)
+                                                                 d.boxInstancias.SelectedIndex = 0
+                                                                 d.txtNroExpediente.Text = "1234/2024"
+                                                                 d.btnGuardar.PerformClick()
+                                                             End Sub)
+                frm.tbagregaroficina.PerformClick()
+
+                c.Cuando("frmExpedientesPartes", Sub(f)
+                                                     Dim d As torrotia.frmExpedientesPartes = CType(f, torrotia.frmExpedientesPartes)
+                                                     d.txtBuscar.oTextBox.Text = "PEREZ JUAN " & oSufijo
+                                                     d.txtBuscar.oButton.PerformClick()
+                                                     d.boxTiposPartes.SelectedValue = CInt(idTipoParte)
+                                                     d.btnGuardar.PerformClick()
+                                                 End Sub)
+                frm.agregarparte.PerformClick()
+
+                c.Cuando("frmExpedientesDomicilios", Sub(f)
+                                                         Dim d As torrotia.frmExpedientesDomicilios = CType(f, torrotia.frmExpedientesDomicilios)
+                                                         d.boxTiposDomicilios.SelectedIndex = 0
+                                                         d.txtDireccion.Text = "SAN MARTIN 100"
+                                                         d.btnGuardar.PerformClick()
+                                                     End Sub)
+                frm.agregar.PerformClick()
+
+                c.Cuando("frmExpedientesPruebasFechas", Sub(f)
+                                                            Dim d As torrotia.frmExpedientesPruebasFechas = CType(f, torrotia.frmExpedientesPruebasFechas)
+                                                            d.TabVALVONIA.SelectedTab = d.tabFicha2
+                                                            d.dateFecha.Value = Today.AddDays(10)
+                                                            d.chekAgendar.Checked = True
+                                                            d.btnAgregar.PerformClick()
+                                                            d.btnGuardar.PerformClick()
+                                                        End Sub)
+                c.Cuando("frmExpedientesPruebas", Sub(f)
+                                                      Dim d As torrotia.frmExpedientesPruebas = CType(f, torrotia.frmExpedientesPruebas)
+                                                      d.boxTiposCategoriasPruebas.SelectedValue = 1
+                                                      d.boxTiposPruebas.SelectedValue = CInt(idTipoPrueba)
+                                                      d.boxEstadosPruebas.SelectedValue = 1
+                                                      d.txtDescripcion.Text = "PERICIA CONTABLE"
+                                                      d.agregarfecha.PerformClick()
+                                                      d.btnGuardar.PerformClick()
+                                                  End Sub)
+                frm.tbagregarprueba.PerformClick()
+
+                c.Cuando("frmExpedientesActuaciones", Sub(f)
+                                                          Dim d As torrotia.frmExpedientesActuaciones = CType(f, torrotia.frmExpedientesActuaciones)
+                                                          d.boxInstancias.SelectedIndex = 0
+                                                          d.boxTiposExpedientes.SelectedIndex = 0
+                                                          d.boxfTiposActividades.ComboBox.SelectedValue = CInt(idTipoActividad)
+                                                          d.txtDescripcion.Text = "INICIA DEMANDA"
+                                                          d.btnGuardar.PerformClick()
+                                                      End Sub)
+                frm.tbagregaractuacion.PerformClick()
+
+                c.Cuando("frmExpedientesConceptosEdicion", Sub(f) CType(f, torrotia.frmExpedientesConceptosEdicion).btnGuardar.PerformClick())
+                frm.tbagregarconcepto.PerformClick()
+                frm.mnuConceptos.Items.Cast(Of ToolStripItem).First(Function(i) i.Text = "HONORARIOS " & oSufijo).PerformClick()
+
+                c.Cuando("frmTareasEdicion", Sub(f)
+                                                 Dim d As torrotia.frmTareasEdicion = CType(f, torrotia.frmTareasEdicion)
+                                                 d.txtAsunto.Text = "PRESENTAR ESCRITO"
+                                                 d.btnGuardar.PerformClick()
+                                             End Sub)
+                frm.tbAgregarTarea.PerformClick()
+
+                c.Cuando("frmExpedientesAdjuntos", Sub(f)
+                                                       Dim d As torrotia.frmExpedientesAdjuntos = CType(f, torrotia.frmExpedientesAdjuntos)
+                                                       d.txtDescripcion.Text = "ESCRITO INICIAL"
+                                                       d.txtPathArchivo.oTextBox.Text = sArchivo
+                                                       d.btnGuardar.PerformClick()
+                                                   End Sub)
+                frm.tbagregaradjuntos.PerformClick()
+
+                c.Cuando("frmExpedientesAdjuntosBlob", Sub(f)
+                                                           Dim d As torrotia.frmExpedientesAdjuntosBlob = CType(f, torrotia.frmExpedientesAdjuntosBlob)
+                                                           d.txtArchivo.oTextBox.Text = sArchivo
+                                                           d.txtDescripcion.Text = "COPIA EN LA BASE"
+                                                           d.btnGuardar.PerformClick()
+                                                       End Sub)
+                frm.tbAgregarAdjuntosBlob.PerformClick()
+
+                c.Cuando("frmExpedientesAccesos", Sub(f)
+                                                      Dim d As torrotia.frmExpedientesAccesos = CType(f, torrotia.frmExpedientesAccesos)
+                                                      d.boxUsuarios.SelectedValue = 1
+                                                      d.btnGuardar.PerformClick()
+                                                  End Sub)
+                frm.agregaraccesos.PerformClick()
+
+                frm.btnGuardar.PerformClick()
+
+                Dim sMensajes As String = String.Join(" | ", c.Mensajes)
+                Dim id As Long = fcnIdExpediente(sAutos)
+                Assert.True(id > 0, sMensajes)
+                For Each sTabla As String In New String() {"expedientesradicaciones", "expedientespartes", "expedientesdomicilios", "expedientespruebas", _
+                                                           "expedientesactuaciones", "expedientesconceptos", "expedientestareas", "expedientesadjuntos", _
+                                                           "expedientesadjuntosblob", "expedientesaccesos"}
+                    Assert.True(1 = fcnEscalar("SELECT COUNT(*) FROM " & sTabla & " WHERE id_expediente = @p0", id), sTabla & ": " & sMensajes)
+                Next
+                ' The evidence date is on the agenda.
+                Assert.Equal(1L, fcnEscalar("SELECT COUNT(*) FROM eventos e JOIN expedientespruebasfechas f ON f.id_evento = e.id_evento " & _
+                                            "JOIN expedientespruebas p ON p.id_expedienteprueba = f.id_expedienteprueba WHERE p.id_expediente = @p0 " & _
+                                            "AND DATE(e.fechahora_inicio) = @p1", id, Today.AddDays(10)))
+            Finally
+                pdmCerrar()
+                pdmBorrar(sAutos)
+                pdmBorrar(sBase)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Buscar_PorAutosYPorFiltro_EncuentraElExpediente()
+        Dim sAutos As String = "BUSCAR " & oSufijo
+        Using c As New cseConductor
+            Dim frm As torrotia.frmExpedientes = fcnAbrirExpedientes()
+            Try
+                pdmCrearExpediente(frm, c, sAutos)
+
+                pdmBuscar(frm, sAutos)
+                Assert.Equal(1, frm.dgBase.RowCount)
+                Assert.Equal(sAutos, frm.dgBase.Rows(0).Cells("AUTOS").Value.ToString)
+
+                pdmBuscar(frm, "NADA QUE COINCIDA " & oSufijo)
+                Assert.Equal(0, frm.dgBase.RowCount)
+
+                c.Cuando("frmExpedientesFiltros", Sub(f)
+                                                      Dim d As torrotia.frmExpedientesFiltros = CType(f, torrotia.frmExpedientesFiltros)
+                                                      d.txtAutos.Text = sAutos
+                                                      d.boxEstadosExpedientes.SelectedIndex = -1
+                                                      d.boxTiposExpedientes.SelectedIndex = -1
+                                                      d.boxAsignacion.SelectedIndex = -1
+                                                      d.btnGuardar.PerformClick()
+                                                  End Sub)
+                frm.txtBuscar.oButtonFiltro.PerformClick()
+                Assert.True(frm.txtBuscar.oButtonFiltro.Checked)
+                Assert.Equal(1, frm.dgBase.RowCount)
+                Assert.Equal(sAutos, frm.dgBase.Rows(0).Cells("AUTOS").Value.ToString)
+            Finally
+                pdmCerrar()
+                pdmBorrar(sAutos)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Editar_CambiaLosAutos()
+        Dim sAutos As String = "EDITAR " & oSufijo
+        Using c As New cseConductor
+            Dim frm As torrotia.frmExpedientes = fcnAbrirExpedientes()
+            Try
+                pdmCrearExpediente(frm, c, sAutos)
+                pdmBuscar(frm, sAutos)
+                Dim id As Long = fcnIdExpediente(sAutos)
+
+                frm.btnEditar.PerformClick()
+                Assert.Equal(sAutos, frm.txtAutos.Text)
+                frm.txtAutos.Text = sAutos & " MOD"
+                frm.btnGuardar.PerformClick()
+
+                Assert.Equal(id, fcnIdExpediente(sAutos & " MOD"))
+            Finally
+                pdmCerrar()
+                pdmBorrar(sAutos)
+                pdmBorrar(sAutos & " MOD")
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Eliminar_BorraElExpedienteConfirmado()
+        Dim sAutos As String = "ELIMINAR " & oSufijo
+        Using c As New cseConductor
+            Dim frm As torrotia.frmExpedientes = fcnAbrirExpedientes()
+            Try
+                pdmCrearExpediente(frm, c, sAutos)
+                pdmBuscar(frm, sAutos)
+                Assert.True(fcnIdExpediente(sAutos) > 0)
+
+                c.Aceptar = "todos sus datos"
+                frm.btnEliminar.PerformClick()
+
+                Assert.Equal(0L, fcnIdExpediente(sAutos))
+                Assert.Equal(0, frm.dgBase.RowCount)
+            Finally
+                pdmCerrar()
+                pdmBorrar(sAutos)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Reportes_EscribeResumenCaratulaYEtiquetas()
+        Dim sAutos As String = "REPORTES " & oSufijo
+        ' The folder fcnNombreArchivoPDF writes into, with its separators as the program builds them.
+        Dim sPrefijo As String = torrotia.mdlRecursosString.VAR_PATH_DOCUMENTOS & "00000001\"
+        Dim dInicio As Date = Now.AddSeconds(-1)
+        Using c As New cseConductor
+            Dim frm As torrotia.frmExpedientes = fcnAbrirExpedientes()
+            Try
+                pdmCrearExpediente(frm, c, sAutos)
+                pdmBuscar(frm, sAutos)
+                frm.btnEditar.PerformClick()
+
+                frm.tsbResumen.PerformClick()
+                frm.tsbCaratula.PerformClick()
+                frm.btnAvery5x2.PerformClick()
+
+                Dim sMensajes As String = String.Join(" | ", c.Mensajes)
+                Dim lstNuevos As List(Of String) = IO.Directory.GetFiles(IO.Path.GetDirectoryName(sPrefijo & "x")) _
+                    .Where(Function(s) s.StartsWith(sPrefijo) AndAlso IO.File.GetLastWriteTime(s) >= dInicio).ToList
+                Assert.True(lstNuevos.Any(Function(s) s.EndsWith("_EXPEDIENTE.PDF") AndAlso New IO.FileInfo(s).Length > 0), sMensajes)
+                Assert.True(lstNuevos.Any(Function(s) s.EndsWith("_ETIQUETAS.PDF") AndAlso New IO.FileInfo(s).Length > 0), sMensajes)
+                Dim oReporte As torrotia.frmReporteBase = torrotia.My.MyProject.Forms.frmReporteBase
+                Assert.EndsWith("rptCaratula.rdlc", oReporte.rpGeneral.LocalReport.ReportPath)
+                oReporte.Close()
+            Finally
+                pdmCerrar()
+                pdmBorrar(sAutos)
+            End Try
+        End Using
+    End Sub
+
+End Class

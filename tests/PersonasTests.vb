@@ -1,0 +1,271 @@
+Imports MySql.Data.MySqlClient
+
+''' <summary>
+''' Personas (issue 16) opened from mdiPrincipal's Personas button, run under Xvfb against the iusdb
+''' of db/setup.sh: a person with personal, location, work and category data and an attachment is
+''' saved, found, edited and deleted; a wrong CUIT is refused; the person's cases are listed and one
+''' opens in frmExpedientes. frmDialogo and frmPersonasAdjuntos are modal; timers answer them.
+''' </summary>
+Public Class PersonasTests
+
+    ''' <summary>
+    ''' Answers Aceptar to every frmDialogo that opens while it runs and keeps its message text.
+    ''' </summary>
+    Private Class cseResponderDialogos
+        Implements IDisposable
+
+        Public ReadOnly Mensajes As New List(Of String)
+        Private WithEvents tmrDialogo As New Timer With {.Interval = 100}
+
+        Public Sub New()
+            tmrDialogo.Start()
+        End Sub
+
+        Private Sub tmrDialogo_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrDialogo.Tick
+            For Each oForm As Form In Application.OpenForms.Cast(Of Form).ToList
+                If TypeOf oForm Is torrotia.frmDialogo AndAlso oForm.Visible Then
+                    Dim oDialogo As torrotia.frmDialogo = CType(oForm, torrotia.frmDialogo)
+                    Mensajes.Add(oDialogo.txtMensaje.Text)
+                    oDialogo.btnAceptar.PerformClick()
+                End If
+            Next
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            tmrDialogo.Dispose()
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' Fills the attachment dialog (frmPersonasAdjuntos) as a user does and saves it.
+    ''' </summary>
+    Private Class cseCompletarAdjunto
+        Implements IDisposable
+
+        Private ReadOnly oArchivo As String
+        Private ReadOnly oDescripcion As String
+        Private WithEvents tmrAdjunto As New Timer With {.Interval = 100}
+
+        Public Sub New(ByVal oArchivo As String, ByVal oDescripcion As String)
+            Me.oArchivo = oArchivo
+            Me.oDescripcion = oDescripcion
+            tmrAdjunto.Start()
+        End Sub
+
+        Private Sub tmrAdjunto_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrAdjunto.Tick
+            For Each oForm As Form In Application.OpenForms.Cast(Of Form).ToList
+                If TypeOf oForm Is torrotia.frmPersonasAdjuntos AndAlso oForm.Visible Then
+                    Dim frm As torrotia.frmPersonasAdjuntos = CType(oForm, torrotia.frmPersonasAdjuntos)
+                    frm.txtDescripcion.Text = oDescripcion
+                    frm.txtPathArchivo.oTextBox.Text = oArchivo
+                    frm.btnGuardar.PerformClick()
+                End If
+            Next
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            tmrAdjunto.Dispose()
+        End Sub
+    End Class
+
+    Private Shared Sub pdmLlamar(ByVal oControl As Object, ByVal oMetodo As String)
+        GetType(Control).GetMethod(oMetodo, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).Invoke(oControl, New Object() {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function fcnEscalar(ByVal oSql As String, ByVal ParamArray oValores() As Object) As Object
+        Using oConexion As New MySqlConnection(TestDb.ConnectionString)
+            oConexion.Open()
+            Using oComando As New MySqlCommand(oSql, oConexion)
+                For i As Integer = 0 To oValores.Length - 1
+                    oComando.Parameters.AddWithValue("@p" & i, oValores(i))
+                Next
+                Return oComando.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Starts the session as frmLogin leaves it (connection, user, checked licence with no
+    ''' process) and clicks Personas in mdiPrincipal's navigation pane.
+    ''' </summary>
+    Private Shared Function fcnAbrirPersonas() As torrotia.frmPersonas
+        TestDb.Preparar()
+        torrotia.tblTablasInternas.lstTagsLicencia = New List(Of torrotia.cseTagsLicencia)
+        torrotia.mdlInicio.pdmIniciarSesion()
+        Application.DoEvents()
+        pdmLlamar(torrotia.My.MyProject.Forms.mdiPrincipal.btnPersonas, "OnClick")
+        Dim frm As torrotia.frmPersonas = torrotia.My.MyProject.Forms.frmPersonas
+        Assert.True(torrotia.My.MyProject.Forms.mdiPrincipal.Tabs.TabPages.ContainsKey("frmPersonas"))
+        Return frm
+    End Function
+
+    Private Shared Sub pdmCerrar()
+        Dim oMdi As Form = Application.OpenForms("mdiPrincipal")
+        If oMdi IsNot Nothing Then oMdi.Close()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Sub pdmBuscar(ByVal frm As torrotia.frmPersonas, ByVal oTexto As String)
+        frm.txtBuscar.CodigoABuscar = "NOMBRE"
+        frm.txtBuscar.oTextBox.Text = oTexto
+        frm.pdmCargarDatos()
+    End Sub
+
+    <Fact>
+    Public Sub Persona_AltaConAdjunto_BusquedaEdicionYBaja()
+        Dim oNombre As String = "PRUEBA16 " & Now.Ticks.ToString.Substring(8)
+        Dim oArchivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "adjunto16_" & Now.Ticks.ToString & ".txt")
+        IO.File.WriteAllText(oArchivo, "contrato")
+        Using oDialogos As New cseResponderDialogos
+            Try
+                Dim frm As torrotia.frmPersonas = fcnAbrirPersonas()
+                pdmBuscar(frm, oNombre)
+                Assert.Equal(0, frm.dgBase.RowCount)
+
+                pdmLlamar(frm.btnAgregar, "OnClick")
+                ' Personal
+                frm.txtNombre.Text = oNombre
+                frm.boxTiposDocumentos.SelectedValue = 96
+                frm.txtNumeroDocumento.Text = "30111222"
+                frm.boxPaises.SelectedIndex = 0
+                frm.boxSexo.Text = "F"
+                frm.boxTiposPersonas.SelectedValue = "F"
+                frm.timeFechaNacimiento.Value = New Date(1980, 3, 7)
+                frm.txtMail.Text = "prueba16@ejemplo.com"
+                ' Ubicación
+                frm.txtDireccion.Text = "SAN MARTIN 100"
+                frm.txtCodigoPostal.Text = "5000"
+                frm.txtLocalidad.Text = "CENTRO"
+                frm.txtCiudad.Text = "CORDOBA"
+                frm.boxProvincias.SelectedIndex = 0
+                ' Laboral y categoría (responsable monotributo)
+                frm.txtEmpresa.Text = "EMPRESA 16"
+                frm.txtEmpresaCuit.Text = "20123456786"
+                frm.txtMatriculaProfesional.Text = "MP 16"
+                frm.boxTiposResponsables.SelectedIndex = frm.boxTiposResponsables.FindStringExact("RESPONSABLE MONOTRIBUTO")
+                ' Adjunto
+                frm.tabdatos.SelectedTab = frm.tbAdjunto
+                Using oAdjunto As New cseCompletarAdjunto(oArchivo, "CONTRATO")
+                    frm.agregar.PerformClick()
+                End Using
+                Assert.Equal(1, frm.dsFormPersonas.Tables("DATOSADJUNTOS").Rows.Count)
+
+                pdmLlamar(frm.btnGuardar, "OnClick")
+                Dim oId As Object = fcnEscalar("SELECT id_persona FROM datospersonales WHERE nombre = @p0", oNombre)
+                Assert.NotNull(oId)
+                Assert.Equal("CORDOBA", fcnEscalar("SELECT ciudad FROM datospersonales WHERE id_persona = @p0", oId).ToString)
+                Assert.Equal("20123456786", fcnEscalar("SELECT cuit FROM datoslaborales WHERE id_persona = @p0", oId).ToString)
+                Assert.Equal(6, CInt(fcnEscalar("SELECT id_tiporesponsable FROM datoslaborales WHERE id_persona = @p0", oId)))
+                Assert.Equal("CONTRATO", fcnEscalar("SELECT descripcion FROM datosadjuntos WHERE id_persona = @p0", oId).ToString)
+                Assert.True(IO.File.Exists(New torrotia.cseParametros().fcnCarpetaPersona(CLng(oId)) & IO.Path.GetFileName(oArchivo)))
+                ' The save searched again: the new person is in the grid.
+                Assert.Equal(1, frm.dgBase.RowCount)
+
+                pdmBuscar(frm, oNombre)
+                Assert.Equal(1, frm.dgBase.RowCount)
+                pdmLlamar(frm.btnEditar, "OnClick")
+                Assert.Equal(oNombre, frm.txtNombre.Text)
+                Assert.Equal("20123456786", frm.txtEmpresaCuit.Text)
+                Assert.Equal(1, frm.dsFormPersonas.Tables("DATOSADJUNTOS").Rows.Count)
+                frm.txtNombre.Text = oNombre & " EDITADO"
+                frm.txtRegimen.Text = "GENERAL"
+                ' Eliminar marks the stored attachment "B"; the save deletes it.
+                frm.tabdatos.SelectedTab = frm.tbAdjunto
+                frm.dgAdjuntos.CurrentCell = frm.dgAdjuntos.Rows(0).Cells("DESCRIPCION")
+                frm.eliminar.PerformClick()
+                Assert.Equal("B", frm.dsFormPersonas.Tables("DATOSADJUNTOS").Rows(0)("ABM").ToString)
+                pdmLlamar(frm.btnGuardar, "OnClick")
+                Assert.Equal("GENERAL", fcnEscalar("SELECT regimen FROM datoslaborales WHERE id_persona = @p0", oId).ToString)
+                Assert.Equal(0L, CLng(fcnEscalar("SELECT COUNT(*) FROM datosadjuntos WHERE id_persona = @p0", oId)))
+                pdmBuscar(frm, oNombre & " EDITADO")
+                Assert.Equal(1, frm.dgBase.RowCount)
+
+                pdmLlamar(frm.btnEliminar, "OnClick")
+                Assert.Equal(0, frm.dgBase.RowCount)
+                For Each oTabla As String In New String() {"personas", "datospersonales", "datoslaborales", "datosadjuntos"}
+                    Assert.Equal(0L, CLng(fcnEscalar("SELECT COUNT(*) FROM " & oTabla & " WHERE id_persona = @p0", oId)))
+                Next
+                Assert.Equal(New String() {"Cambios guardados", "Cambios guardados", torrotia.mdlRecursosString.RS_DIALOGO_PREGUNTA_MENSAJE}, oDialogos.Mensajes)
+            Finally
+                pdmCerrar()
+                IO.File.Delete(oArchivo)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Cuit_IncorrectoRechazadoConElMensaje()
+        Using oDialogos As New cseResponderDialogos
+            Try
+                Dim frm As torrotia.frmPersonas = fcnAbrirPersonas()
+                pdmLlamar(frm.btnAgregar, "OnClick")
+                frm.tabdatos.SelectedTab = frm.tbLaboral
+
+                ' Leaving the box raises Validated: the check digit of 20123456789 is wrong.
+                frm.txtEmpresaCuit.Text = "20123456789"
+                pdmLlamar(frm.txtEmpresaCuit, "OnValidated")
+                Assert.Equal(New String() {torrotia.mdlRecursosString.RS_DIALOGO_CUIT_DESCRIPCION}, oDialogos.Mensajes)
+                Assert.Equal("", frm.txtEmpresaCuit.Text)
+
+                frm.txtEmpresaCuit.Text = "20123456786"
+                pdmLlamar(frm.txtEmpresaCuit, "OnValidated")
+                Assert.Equal(1, oDialogos.Mensajes.Count)
+                Assert.Equal("20123456786", frm.txtEmpresaCuit.Text)
+            Finally
+                pdmCerrar()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Expedientes_DeLaPersonaSeListanYUnoAbreEnFrmExpedientes()
+        Dim oNombre As String = "PRUEBA16 EXP " & Now.Ticks.ToString.Substring(8)
+        Dim oAutos As String = "AUTOS " & oNombre
+        TestDb.Preparar()
+        ' The person, a case and the person as a party of it.
+        Dim oIdPersona As Object = fcnEscalar("INSERT INTO personas (es_cliente) VALUES ('S'); SELECT LAST_INSERT_ID()")
+        fcnEscalar("INSERT INTO datospersonales (id_persona, nombre, id_pais, id_tipodocumento, nrodocumento, sexo, tipopersona) VALUES (@p0, @p1, 1, 96, '1', 'M', 'F')", oIdPersona, oNombre)
+        fcnEscalar("INSERT INTO datoslaborales (id_persona, id_tiporesponsable) VALUES (@p0, 5)", oIdPersona)
+        Dim oIdExpediente As Object = fcnEscalar("INSERT INTO expedientes (autos, fecha_inicio, id_usuario) VALUES (@p0, '2024-05-02', 1); SELECT LAST_INSERT_ID()", oAutos)
+        Dim oIdTipoParte As Object = fcnEscalar("INSERT INTO tipospartes (descripcion, activo) VALUES ('ACTOR16', 'S'); SELECT LAST_INSERT_ID()")
+        fcnEscalar("INSERT INTO expedientespartes (id_expediente, id_persona, id_tipoparte) VALUES (@p0, @p1, @p2)", oIdExpediente, oIdPersona, oIdTipoParte)
+
+        Using oDialogos As New cseResponderDialogos
+            Try
+                Dim frm As torrotia.frmPersonas = fcnAbrirPersonas()
+                pdmBuscar(frm, oNombre)
+                Assert.Equal(1, frm.dgBase.RowCount)
+                frm.tabResultado.SelectedTab = frm.tbEdicion
+                frm.tabdatos.SelectedTab = frm.tbExpedientes
+                Application.DoEvents()
+
+                ' Listed under the party type, with the case title.
+                Assert.Equal(1, frm.dsFormPersonas.Tables("EXPEDIENTESPERSONAS").Rows.Count)
+                Assert.Equal("ACTOR16", frm.devExpedientes.Nodes(0).Text)
+                Assert.Contains(oAutos, frm.devExpedientes.Nodes(0).Nodes(0).Text)
+                Assert.Empty(oDialogos.Mensajes)
+
+                ' The user selects the case's node (late bound, as frmPersonas reads it).
+                Dim oArbol As Object = frm.devExpedientes
+                oArbol.SelectedNode = frm.devExpedientes.Nodes(0).Nodes(0)
+                frm.buscarexpediente.PerformClick()
+                Application.DoEvents()
+                Dim oMdi As torrotia.mdiPrincipal = torrotia.My.MyProject.Forms.mdiPrincipal
+                Assert.True(oMdi.Tabs.TabPages.ContainsKey("frmExpedientes"))
+                Dim frmExp As torrotia.frmExpedientes = torrotia.My.MyProject.Forms.frmExpedientes
+                Assert.Equal(CInt(oIdExpediente), CInt(frmExp.dgBase.CurrentRow.Cells("ID_EXPEDIENTE").Value))
+                Assert.Same(frmExp.tbEdicion, frmExp.tabResultado.SelectedTab)
+            Finally
+                pdmCerrar()
+                fcnEscalar("DELETE FROM expedientespartes WHERE id_expediente = @p0", oIdExpediente)
+                fcnEscalar("DELETE FROM expedientes WHERE id_expediente = @p0", oIdExpediente)
+                fcnEscalar("DELETE FROM tipospartes WHERE id_tipoparte = @p0", oIdTipoParte)
+                fcnEscalar("DELETE FROM datoslaborales WHERE id_persona = @p0", oIdPersona)
+                fcnEscalar("DELETE FROM datospersonales WHERE id_persona = @p0", oIdPersona)
+                fcnEscalar("DELETE FROM personas WHERE id_persona = @p0", oIdPersona)
+            End Try
+        End Using
+    End Sub
+
+End Class
