@@ -1790,3 +1790,68 @@ INSERT INTO deftablascampos (id_tablacampo, id_tabla, nombre_campo, titulo, orde
   (23, 10, 'ARCHIVO', 'Archivo', 2, 'S', 0, 500, '2024/01/01 00:00:00','instalacion','2024/01/01 00:00:00','instalacion'),
   (24, 11, 'ARCHIVO', 'Archivo', 1, 'S', 0, 500, '2024/01/01 00:00:00','instalacion','2024/01/01 00:00:00','instalacion'),
   (25, 11, 'FECHA_PUBLICACION', 'Fecha publicación', 2, 'S', 0, 500, '2024/01/01 00:00:00','instalacion','2024/01/01 00:00:00','instalacion');
+
+-- Formulas applied to case files, and official form templates with their field layout.
+CREATE TABLE IF NOT EXISTS expedientesformulas (
+  id_expedienteformula INT NOT NULL AUTO_INCREMENT,
+  id_expediente INT NOT NULL,
+  descripcion VARCHAR(250) NULL,
+  observaciones TEXT NULL,
+  aud_fec_alta DATETIME NULL,
+  aud_usuario_alta VARCHAR(45) NULL,
+  aud_fec_modif DATETIME NULL,
+  aud_usuario_modif VARCHAR(45) NULL,
+  PRIMARY KEY (id_expedienteformula),
+  KEY expedientesformulas_1 (id_expediente)
+) ENGINE=InnoDB;
+
+CREATE TABLE IF NOT EXISTS expedientesdetallesformulas (
+  id_expedientedetalleformula INT NOT NULL AUTO_INCREMENT,
+  id_expedienteformula INT NOT NULL,
+  descripcion VARCHAR(250) NULL,
+  formula TEXT NULL,
+  variables TEXT NULL,
+  resultado VARCHAR(250) NULL,
+  aud_fec_alta DATETIME NULL,
+  aud_usuario_alta VARCHAR(45) NULL,
+  aud_fec_modif DATETIME NULL,
+  aud_usuario_modif VARCHAR(45) NULL,
+  PRIMARY KEY (id_expedientedetalleformula),
+  KEY expedientesdetallesformulas_1 (id_expedienteformula)
+) ENGINE=InnoDB;
+
+CREATE TABLE IF NOT EXISTS plantillasformularios (
+  id_plantillaformulario INT NOT NULL AUTO_INCREMENT,
+  nombre VARCHAR(250) NULL,
+  descripcion VARCHAR(250) NULL,
+  codigoplantilla VARCHAR(250) NULL,
+  archivo_imagen VARCHAR(250) NULL,
+  archivo_reporte VARCHAR(250) NULL,
+  activo VARCHAR(1) NULL,
+  actualizar VARCHAR(1) NULL,
+  aud_fec_alta DATETIME NULL,
+  aud_usuario_alta VARCHAR(45) NULL,
+  aud_fec_modif DATETIME NULL,
+  aud_usuario_modif VARCHAR(45) NULL,
+  PRIMARY KEY (id_plantillaformulario)
+) ENGINE=InnoDB;
+
+CREATE TABLE IF NOT EXISTS esquemasplantillas (
+  id_esquemaplantilla INT NOT NULL AUTO_INCREMENT,
+  id_plantillaformulario INT NOT NULL,
+  hoja INT NULL,
+  tipo_campo VARCHAR(45) NULL,
+  nombre VARCHAR(250) NULL,
+  orden INT NULL,
+  posicion VARCHAR(45) NULL,
+  tamano INT NULL,
+  maxlength INT NULL,
+  es_requerido VARCHAR(1) NULL,
+  activo VARCHAR(1) NULL,
+  aud_fec_alta DATETIME NULL,
+  aud_usuario_alta VARCHAR(45) NULL,
+  aud_fec_modif DATETIME NULL,
+  aud_usuario_modif VARCHAR(45) NULL,
+  PRIMARY KEY (id_esquemaplantilla),
+  KEY esquemasplantillas_1 (id_plantillaformulario)
+) ENGINE=InnoDB;

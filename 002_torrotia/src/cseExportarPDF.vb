@@ -220,7 +220,10 @@ Public Class cseExportarPDF
 
                 Dim cb As iTextSharp.text.pdf.PdfContentByte = writer.DirectContent
 
-                Dim imgChart As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(Zed.GraphPane.GetImage(), System.Drawing.Imaging.ImageFormat.Bmp)
+                ' iTextSharp.LGPLv2.Core reads images only from bytes, so the chart goes through a PNG stream.
+                Dim msChart As New System.IO.MemoryStream
+                Zed.GraphPane.GetImage().Save(msChart, System.Drawing.Imaging.ImageFormat.Png)
+                Dim imgChart As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(msChart.ToArray())
                 ' Absolute position in points from the bottom-left corner of the page. The image
                 ' is drawn on the direct content, so it does not flow with the text and can
                 ' overlap it.
@@ -1091,11 +1094,11 @@ Public Class cseExportarPDF
     Function fcnUnirPDF(ByVal lstArchivos As List(Of String), ByVal oPathNombreArchivoSaliente As String, ByVal pBar As Windows.Forms.ProgressBar) As Boolean
 
         Dim doc As New iTextSharp.text.Document()
+        Dim fs As System.IO.FileStream = Nothing
 
         Try
 
             Dim copy As iTextSharp.text.pdf.PdfCopy
-            Dim fs As System.IO.FileStream
             Dim reader As iTextSharp.text.pdf.PdfReader
             Dim n As Integer
 
@@ -1145,10 +1148,11 @@ Public Class cseExportarPDF
         Finally
 
             ' The bar is reset and the document closed on both success and failure. Closing the
-            ' document also closes the output stream.
+            ' document does not close the output stream in iTextSharp.LGPLv2.Core, so it is closed here.
             pBar.Value = 0
 
             doc.Close()
+            If fs IsNot Nothing Then fs.Dispose()
 
 
         End Try

@@ -104,7 +104,8 @@ Public Class frmTareasEdicion
             If Me.oInsertaFila = True Then
                 'Si la fila es nueva
                 Me.row = Me.odsForm.Tables("EXPEDIENTESTAREAS").NewRow
-                Me.row("ID_EXPEDIENTE") = objParametros.fcnDevolverID(frmExpedientes.dgBase, "ID_EXPEDIENTE")    'ID del expediente
+                ' Opened from frmTareas (odsForm is its dsTareas) the case is the one chosen there.
+                Me.row("ID_EXPEDIENTE") = objParametros.fcnDevolverID(If(TypeOf Me.odsForm Is dsTareas, frmTareas.dgBase, frmExpedientes.dgBase), "ID_EXPEDIENTE")    'ID del expediente
                 ' The ID is drawn at random between 9000000 and 9999999.
                 Me.row("ID_EXPEDIENTETAREA") = NetFunciones.fcnNumeroAleatorio(9000000, 9999999)
                 Me.row("ID_USUARIO") = oIdUsuarioConectado
