@@ -1855,3 +1855,6 @@ CREATE TABLE IF NOT EXISTS esquemasplantillas (
   PRIMARY KEY (id_esquemaplantilla),
   KEY esquemasplantillas_1 (id_plantillaformulario)
 ) ENGINE=InnoDB;
+
+-- Root of the tree of sources (cseFuentesBusquedas.pdmCargarTreeView starts at id 1).
+INSERT INTO fuentes (id_fuente, descripcion, id_subfuentede, aud_fec_alta, aud_usuario_alta, aud_fec_modif, aud_usuario_modif) VALUES (1, 'FUENTES DEL DERECHO', 0, '2024/01/01 00:00:00','instalacion','2024/01/01 00:00:00','instalacion');

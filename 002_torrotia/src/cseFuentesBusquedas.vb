@@ -164,7 +164,9 @@ Public Class cseFuentesBusquedas
                 .DataSource = odsFuentes
                 ' Bound through the relation, so the grid shows only the attachments of the
                 ' current text row.
-                .DataMember = "FUENTESTEXTOS.FK_fuentestextos_fuentesadjuntos"
+                ' Mono cannot bind through the relation while FUENTESTEXTOS is empty ("list position"), so
+                ' the empty attachments table is bound instead.
+                .DataMember = If(odsFuentes.Tables("FUENTESTEXTOS").Rows.Count > 0, "FUENTESTEXTOS.FK_fuentestextos_fuentesadjuntos", "FUENTESADJUNTOS")
             End With
 
             '-- Cargo tree view
@@ -212,7 +214,9 @@ Public Class cseFuentesBusquedas
 
             With dgAdjuntos
                 .DataSource = odsFuentes
-                .DataMember = "FUENTESTEXTOS.FK_fuentestextos_fuentesadjuntos"
+                ' Mono cannot bind through the relation while FUENTESTEXTOS is empty ("list position"), so
+                ' the empty attachments table is bound instead.
+                .DataMember = If(odsFuentes.Tables("FUENTESTEXTOS").Rows.Count > 0, "FUENTESTEXTOS.FK_fuentestextos_fuentesadjuntos", "FUENTESADJUNTOS")
             End With
 
             With dgTextos

@@ -54,7 +54,9 @@ Public Class frmFuentesBusquedas
             .DataSource = dsFormFuentes
             ' Binding through the relation makes the attachments grid follow the current text row.
             ' tabTextos_SelectedIndexChanged later replaces this with a filtered DataView.
-            .DataMember = "FUENTESTEXTOS.FK_fuentestextos_fuentesadjuntos"
+            ' Mono cannot bind through the relation while FUENTESTEXTOS is empty ("list position"), so
+            ' the empty attachments table is bound instead.
+            .DataMember = If(dsFormFuentes.Tables("FUENTESTEXTOS").Rows.Count > 0, "FUENTESTEXTOS.FK_fuentestextos_fuentesadjuntos", "FUENTESADJUNTOS")
         End With
         Dim odgt As NetDataGridView = dgTextos
         With odgt

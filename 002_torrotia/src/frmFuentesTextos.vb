@@ -35,12 +35,12 @@ Partial Public Class frmFuentesTextos
     Private Sub btnGuardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGuardar.Click
         Try
 
-            If fcnRequeridoYVacio(Me) Then Exit Sub
+            If NetFunciones.fcnRequeridoYVacio(Me) Then Exit Sub
 
             If oInsertaFila Then
                 row = frmFuentes.dsFormFuentes.Tables("fuentestextos").NewRow
                 row("id_fuente") = frmFuentes.oId_Fuente
-                row("id_fuentetexto") = fcnNumeroAleatorio(9000000, 9999999)
+                row("id_fuentetexto") = NetFunciones.fcnNumeroAleatorio(9000000, 9999999)
             End If
 
                 ' The date is stored as text without the time, so 5 March 2014 becomes
