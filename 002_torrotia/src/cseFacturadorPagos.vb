@@ -180,12 +180,10 @@ Public Class cseFacturadorPagos
                     Dim oDatosLogin As cseAfipLogin
                     oDatosLogin = New cseAfipLogin
 
-                    ' On first use the login file is created before it is read, so the read always
-                    ' finds a file.
+                    ' Without a saved login the default FechaUltimoIngreso (2018) forces the login
+                    ' below, which writes the file. (The file used to be written here first, from the
+                    ' client before any login, so an empty Token and Sign were reused for 30 minutes.)
                     If objArchivos.fcnVerificarSiExisteArchivo(VAR_PATH & "\AfipLogin.xml") Then
-                        oDatosLogin.fcnLeerAfipLogin(oDatosLogin)
-                    Else
-                        oDatosLogin.fcnCrearAfipLogin(oAfipWsfev1)
                         oDatosLogin.fcnLeerAfipLogin(oDatosLogin)
                     End If
 

@@ -446,7 +446,9 @@ Partial Public Class frmComprobantesEmitidos
                     NetBDStr.pdmBDSetValue("ACTIVO", "S")
                     NetBDStr.pdmBDSetValue("IMP_UNITARIO", oRowDetalle("IMP_UNITARIO"))
                     NetBDStr.pdmBDSetValue("POR_DESCUENTO", oRowDetalle("POR_DESCUENTO"))
-                    NetBDStr.pdmBDSetValue("POR_ALICUOTA", oRowDetalle("POR_ALICUOTA"))
+                    ' POR_ALICUOTA is a String column of dsComprobantesEmitidos (written with the current
+                    ' culture, "10,50" in es-AR), so it goes back to the database as a number.
+                    NetBDStr.pdmBDSetValue("POR_ALICUOTA", CDec(oRowDetalle("POR_ALICUOTA")))
                     NetBDStr.pdmBDSetValue("IMP_ALICUOTAXCANTIDAD", oRowDetalle("IMP_ALICUOTAXCANTIDAD"))
                     NetBDStr.pdmBDSetValue("IMP_DESCUENTOXCANTIDAD", oRowDetalle("IMP_DESCUENTOXCANTIDAD"))
                     NetBDStr.pdmBDSetValue("IMP_NETOXCANTIDAD", oRowDetalle("IMP_NETOXCANTIDAD"))

@@ -48,6 +48,9 @@ Public Class frmCtasCtesLiquidaciones_acobrar
         NetBDAdaptador.pdmConectar()
         objParametros.pdmCargarCombo(boxPuestos, objFacturador.fcnCargarPuestos(NetBDAdaptador).Tables("PUESTOS_BSQ"), "descripcion", "id_puesto")
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+        ' The receipt types of the point of sale shown first: Mono raises no SelectedValueChanged when
+        ' ValueMember is set, so the combo would stay empty while that point of sale stays chosen.
+        boxPuestos_SelectedValueChanged(boxPuestos, EventArgs.Empty)
 
         ' This screen uses only the general tab of the base form.
         TabVALVONIA.TabPages.Remove(tabFicha2)
