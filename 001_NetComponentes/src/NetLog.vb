@@ -531,7 +531,11 @@ Imports NetComponentes.NetFunciones
             'Armo el path del archivo imagen
             oPathArchivo = oPath & "\" & oNombreArchivo & ".jpg"
             'Grabo el archivo
-            oImagen.Save(oPathArchivo)
+            ' Written through a FileStream: the imaging library opens a file name on its own, and
+            ' outside Windows it does not read the backslashes of the path as folders.
+            Using oArchivo As New FileStream(oPathArchivo, FileMode.Create)
+                oImagen.Save(oArchivo, oImagen.RawFormat)
+            End Using
         Catch ex As Exception
             Throw New Exception("Error al generar la imagen.. " & ex.Message)
         End Try

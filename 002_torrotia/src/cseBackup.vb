@@ -22,7 +22,9 @@ Public Class cseBackup
             oProceso.StartInfo.FileName = "cmd.exe"
             oProceso.StartInfo.UseShellExecute = False
             oProceso.StartInfo.CreateNoWindow = True
-            oProceso.StartInfo.WorkingDirectory = VAR_PATH_BACKUP
+            ' The folder with the separator of the running system: outside Windows the process
+            ' cannot start in a folder written with backslashes.
+            oProceso.StartInfo.WorkingDirectory = VAR_PATH_BACKUP.Replace("\"c, IO.Path.DirectorySeparatorChar)
             oProceso.StartInfo.RedirectStandardInput = True
             oProceso.StartInfo.RedirectStandardOutput = True
             oProceso.Start()
@@ -49,7 +51,9 @@ Public Class cseBackup
             oProceso.StartInfo.FileName = "cmd.exe"
             oProceso.StartInfo.UseShellExecute = False
             oProceso.StartInfo.CreateNoWindow = True
-            oProceso.StartInfo.WorkingDirectory = VAR_PATH_BACKUP
+            ' The folder with the separator of the running system: outside Windows the process
+            ' cannot start in a folder written with backslashes.
+            oProceso.StartInfo.WorkingDirectory = VAR_PATH_BACKUP.Replace("\"c, IO.Path.DirectorySeparatorChar)
             oProceso.StartInfo.RedirectStandardInput = True
             oProceso.StartInfo.RedirectStandardOutput = True
             oProceso.Start()

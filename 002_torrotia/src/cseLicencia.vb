@@ -348,37 +348,39 @@ Partial Public Class cseLicencia
         Return tblTablasInternas.lstTagsLicencia
     End Function
 
-    Protected Friend Sub pdmBuscarAcceso(ByVal oForm As Form)
-        Dim oControl As Control
+    Protected Friend Sub pdmBuscarAcceso(ByVal oForm As Control)
         Dim oControl1 As Control
         Dim oControl2 As Control
         Dim oButton As NetComponentes.NetButton
 
 
-        For Each oControl In oForm.Controls
-            For Each oControl1 In oControl.Controls
-                If TypeOf oControl1 Is DevComponents.DotNetBar.NavigationPanePanel Then
-                    For Each oControl2 In oControl1.Controls
-                        If TypeOf oControl2 Is NetComponentes.NetButton Then
-                            'obtengo ref a propia del proyec
-                            oButton = CType(oControl2, NetComponentes.NetButton)
+        ' The navigation panels lie several levels down (form, DockSite1, Bar1,
+        ' PanelDockContainer1, navPrincipal), so every other container is walked until a panel is
+        ' found.
+        For Each oControl1 In oForm.Controls
+            If TypeOf oControl1 Is DevComponents.DotNetBar.NavigationPanePanel Then
+                For Each oControl2 In oControl1.Controls
+                    If TypeOf oControl2 Is NetComponentes.NetButton Then
+                        'obtengo ref a propia del proyec
+                        oButton = CType(oControl2, NetComponentes.NetButton)
 
-                            'si es oficio lo ignoro, ya se que lo puedo ejecutar
-                            If oButton.PermisoIdentificador = NetButton.Identificador.OFICIO Then
+                        'si es oficio lo ignoro, ya se que lo puedo ejecutar
+                        If oButton.PermisoIdentificador = NetButton.Identificador.OFICIO Then
+                        Else
+                            'busco si el boton esta contenido en la imagen de licencia que cargue de disco
+                            If BuscarProceso(oButton.ProcesoNombre) = True Then
+                                oButton.Bloqueado = False
                             Else
-                                'busco si el boton esta contenido en la imagen de licencia que cargue de disco
-                                If BuscarProceso(oButton.ProcesoNombre) = True Then
-                                    oButton.Bloqueado = False
-                                Else
-                                    oButton.Bloqueado = True
-                                    oButton.Enabled = False
-                                End If
+                                oButton.Bloqueado = True
+                                oButton.Enabled = False
                             End If
-
                         End If
-                    Next
-                End If
-            Next
+
+                    End If
+                Next
+            Else
+                pdmBuscarAcceso(oControl1)
+            End If
         Next
     End Sub
 

@@ -140,19 +140,29 @@ Public Class frmActualizacion
                     End If
                 End If
 
-                row("estado") = 2
-                Me.dtArchivosOrdenados.AcceptChanges()
+                pdmMarcarEstado(row, 2)
             Next
         Catch oEx As Exception
             Dim oRowAux As DataRow
 
             oRowAux = Me.dtArchivosOrdenados.Select("archivo = '" & _nombrearchivo & "'").First
-            oRowAux("estado") = 3
-            Me.dtArchivosOrdenados.AcceptChanges()
+            pdmMarcarEstado(oRowAux, 3)
 
             objLog.fcnMostrarEstado(Me.listEstado, oEx.Message, False, NetComponentes.NetLog.Identificador.ICONO_ERROR, torrotia.VAR_PATH_LOG, Nothing)
             Throw New System.Exception(oEx.ToString)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Sets the state of a row of the file list. The grid is bound to that table, so the change is
+    ''' made on the form's thread; changed from the download and processing workers it raced the
+    ''' grid's painting.
+    ''' </summary>
+    Private Sub pdmMarcarEstado(ByVal oRow As DataRow, ByVal oEstado As Integer)
+        Invoke(New MethodInvoker(Sub()
+                                     oRow("estado") = oEstado
+                                     Me.dtArchivosOrdenados.AcceptChanges()
+                                 End Sub))
     End Sub
 
 #Region "Bajando"
@@ -412,8 +422,7 @@ Public Class frmActualizacion
                             objLog.fcnMostrarEstado(Me.listEstado, "Archivo procesado: " & row("ARCHIVO").ToString, False, NetComponentes.NetLog.Identificador.SALIR, torrotia.VAR_PATH_LOG, Nothing)
 
                             dr = Me.dtArchivosOrdenados.Select("archivo = '" & row("ARCHIVO").ToString & "'").First
-                            dr("estado") = 4
-                            Me.dtArchivosOrdenados.AcceptChanges()
+                            pdmMarcarEstado(dr, 4)
                         End If
                     Case 4
                         'PLANTILLAS.
@@ -423,8 +432,7 @@ Public Class frmActualizacion
                             objLog.fcnMostrarEstado(Me.listEstado, "Archivo procesado: " & row("ARCHIVO").ToString, False, NetComponentes.NetLog.Identificador.SALIR, torrotia.VAR_PATH_LOG, Nothing)
 
                             dr = Me.dtArchivosOrdenados.Select("archivo = '" & row("ARCHIVO").ToString & "'").First
-                            dr("estado") = 4
-                            Me.dtArchivosOrdenados.AcceptChanges()
+                            pdmMarcarEstado(dr, 4)
                         End If
 
                 End Select

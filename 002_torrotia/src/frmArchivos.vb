@@ -199,7 +199,9 @@ Public Class frmArchivos
             If Me.txtDescripcion.Text.Trim <> "" Then
                 Me.oCarpetaUsuario = VAR_PATH_DOCUMENTOS & Me.objFunciones.fcnCompletarCadenaIzq(tblTablasInternas.oIdUsuarioConectado.ToString, 8, "0"c) & "\"
                 If Me.objManejoArchivos.fcnVerificarSiExisteCarpeta(Me.oCarpetaUsuario) = True Then
-                    NetFunciones.pdmEjecutarArchivo(Me.oCarpetaUsuario + Me.txtDescripcion.Text.Trim)
+                    ' The system's program gets the path with the separator of the running system;
+                    ' outside Windows it does not read backslashes as folders.
+                    NetFunciones.pdmEjecutarArchivo((Me.oCarpetaUsuario + Me.txtDescripcion.Text.Trim).Replace("\"c, IO.Path.DirectorySeparatorChar))
                 End If
             End If
         Catch ex As Exception

@@ -156,6 +156,8 @@ Namespace DotNetBar.Controls
         Private oProgressType As eProgressItemType
 
         Public ReadOnly Property BackgroundStyle As New ElementStyle
+        ' The DotNetBar visual style (frmBackup); it hides ProgressBar.Style, which takes another enum.
+        Public Shadows Property Style As eDotNetBarStyle
 
         Public Property ProgressType As eProgressItemType
             Get
