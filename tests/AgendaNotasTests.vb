@@ -5,79 +5,20 @@ Imports DevComponents.DotNetBar.Schedule
 ''' db/setup.sh): today's events in mdiPrincipal's Agenda tab, the calendar that frmCalendarioBuscar
 ''' opens, the event search, the holidays in the agenda and mdiPrincipal's Mis Notas tab.
 ''' frmCalendarioEvento builds its dates as dd/MM/yyyy text, so the tests run with the program's
-''' Spanish (Argentina) date format. frmDialogo messages are modal; a timer reads them and answers
-''' Aceptar.
+''' Spanish (Argentina) date format. frmDialogo messages are modal; a timer (cseResponder) reads
+''' them and answers Aceptar.
 ''' </summary>
 Public Class AgendaNotasTests
-    Implements IDisposable
+    Inherits PruebaPantallas
 
-    Private ReadOnly oCultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
     Private ReadOnly oMarca As String = "PRUEBA " & Now.Ticks.ToString
 
     Public Sub New()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-AR")
-        TestDb.Preparar()
         torrotia.tblTablasInternas.lstTagsLicencia = New List(Of torrotia.cseTagsLicencia)
         ' Leftovers of an interrupted run would sit in the 10:00 slot the tests press.
-        fcnContar("DELETE FROM EVENTOS WHERE EVENTO REGEXP @valor", "^PRUEBA [0-9]+( EDITADO)?$")
+        fcnContar("DELETE FROM EVENTOS WHERE EVENTO REGEXP @p0", "^PRUEBA [0-9]+( EDITADO)?$")
     End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        ' The main window last: the other forms' Closing reads it, and a new one would be made.
-        For Each oForm As Form In Application.OpenForms.Cast(Of Form).OrderBy(Function(f) TypeOf f Is torrotia.mdiPrincipal).ToList
-            oForm.Close()
-        Next
-        Threading.Thread.CurrentThread.CurrentCulture = oCultura
-    End Sub
-
-    ''' <summary>
-    ''' While it runs: answers Aceptar to every frmDialogo (keeping its message) and hands each form
-    ''' of a type given to pdmAlAbrir, once it is shown, to its action (for modal forms).
-    ''' </summary>
-    Private Class cseResponder
-        Implements IDisposable
-
-        Public ReadOnly Mensajes As New List(Of String)
-        Private ReadOnly oAcciones As New Dictionary(Of Type, Action(Of Form))
-        Private WithEvents tmrDialogo As New Timer With {.Interval = 100}
-
-        Public Sub New()
-            tmrDialogo.Start()
-        End Sub
-
-        Public Sub pdmAlAbrir(ByVal oTipo As Type, ByVal oAccion As Action(Of Form))
-            oAcciones(oTipo) = oAccion
-        End Sub
-
-        Private Sub tmrDialogo_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrDialogo.Tick
-            For Each oForm As Form In Application.OpenForms.Cast(Of Form).ToList
-                If Not oForm.Visible Then Continue For
-                If TypeOf oForm Is torrotia.frmDialogo Then
-                    Mensajes.Add(CType(oForm, torrotia.frmDialogo).txtMensaje.Text)
-                    oForm.DialogResult = DialogResult.OK
-                ElseIf oAcciones.ContainsKey(oForm.GetType) Then
-                    Dim oAccion As Action(Of Form) = oAcciones(oForm.GetType)
-                    oAcciones.Remove(oForm.GetType)
-                    oAccion(oForm)
-                End If
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            tmrDialogo.Dispose()
-        End Sub
-    End Class
-
-    ''' <summary>
-    ''' The main window as the start leaves it: shown (today's events and the notes load) and active.
-    ''' </summary>
-    Private Shared Function fcnMdi() As torrotia.mdiPrincipal
-        Dim oMdi As torrotia.mdiPrincipal = torrotia.My.MyProject.Forms.mdiPrincipal
-        oMdi.Show()
-        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(oMdi, New Object() {EventArgs.Empty})
-        Application.DoEvents()
-        Return oMdi
-    End Function
 
     ''' <summary>
     ''' Presses a mouse button on the calendar at hora of the day it shows (the stand-in paints a row
@@ -85,9 +26,7 @@ Public Class AgendaNotasTests
     ''' </summary>
     Private Shared Sub pdmPresionar(ByVal oVista As CalendarView, ByVal hora As TimeSpan, ByVal oBoton As MouseButtons, Optional ByVal bDoble As Boolean = False)
         Dim y As Integer = CInt(hora.TotalMinutes / oVista.TimeSlotDuration * 20) + oVista.AutoScrollPosition.Y + 5
-        GetType(Control).GetMethod(If(bDoble, "OnMouseDoubleClick", "OnMouseDown"), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) _
-            .Invoke(oVista, New Object() {New MouseEventArgs(oBoton, If(bDoble, 2, 1), 55, y, 0)})
-        Application.DoEvents()
+        pdmInvocar(oVista, GetType(Control), If(bDoble, "OnMouseDoubleClick", "OnMouseDown"), New MouseEventArgs(oBoton, If(bDoble, 2, 1), 55, y, 0))
     End Sub
 
     ''' <summary>
@@ -127,13 +66,7 @@ Public Class AgendaNotasTests
     End Sub
 
     Private Shared Function fcnContar(ByVal oSql As String, ByVal oValor As Object) As Integer
-        Using cnx As New MySql.Data.MySqlClient.MySqlConnection(TestDb.ConnectionString)
-            cnx.Open()
-            Using cmd As New MySql.Data.MySqlClient.MySqlCommand(oSql, cnx)
-                cmd.Parameters.AddWithValue("@valor", oValor)
-                Return CInt(cmd.ExecuteScalar)
-            End Using
-        End Using
+        Return CInt(TestDb.fcnEscalar(oSql, New Object() {oValor}))
     End Function
 
     <Fact>
@@ -167,7 +100,7 @@ Public Class AgendaNotasTests
             Assert.True(oMdi.mnuEliminar.Enabled)
             oMdi.mnuEliminar.PerformClick()
             Assert.DoesNotContain(oAsunto & " EDITADO", fcnAsuntos(oMdi.CalendarView))
-            Assert.Equal(0, fcnContar("SELECT COUNT(*) FROM EVENTOS WHERE EVENTO LIKE @valor", oMarca & "%"))
+            Assert.Equal(0, fcnContar("SELECT COUNT(*) FROM EVENTOS WHERE EVENTO LIKE @p0", oMarca & "%"))
             Assert.Equal(New String() {"Cambios guardados", "Cambios guardados", torrotia.mdlRecursosString.RS_DIALOGO_PREGUNTA_MENSAJE}, oResponder.Mensajes)
         End Using
     End Sub
@@ -197,7 +130,7 @@ Public Class AgendaNotasTests
             pdmPresionar(frmCalendario.CalendarView, TimeSpan.FromHours(10), MouseButtons.Right)
             frmCalendario.mnuEliminar.PerformClick()
             Assert.DoesNotContain("[ADMINISTRADOR] " & oMarca, fcnAsuntos(frmCalendario.CalendarView))
-            Assert.Equal(0, fcnContar("SELECT COUNT(*) FROM EVENTOS WHERE EVENTO = @valor", oMarca))
+            Assert.Equal(0, fcnContar("SELECT COUNT(*) FROM EVENTOS WHERE EVENTO = @p0", oMarca))
             Assert.Equal(New String() {"Cambios guardados", torrotia.mdlRecursosString.RS_DIALOGO_PREGUNTA_MENSAJE}, oResponder.Mensajes)
         End Using
     End Sub
@@ -230,7 +163,7 @@ Public Class AgendaNotasTests
                 Assert.Equal(New String() {"No se pueden eliminar los eventos Feriados/Festivos."}, oResponder.Mensajes)
                 Assert.Contains(oFeriado, frmCalendario.CalendarView.CalendarModel.Appointments)
             Finally
-                fcnContar("DELETE FROM DIASFERIADOS WHERE DESCRIPCION = @valor", oMarca)
+                fcnContar("DELETE FROM DIASFERIADOS WHERE DESCRIPCION = @p0", oMarca)
             End Try
         End Using
     End Sub
@@ -272,7 +205,7 @@ Public Class AgendaNotasTests
 
             ' Eliminar, confirmed.
             oMdi.eliminar.PerformClick()
-            Assert.Equal(0, fcnContar("SELECT COUNT(*) FROM NOTAS WHERE DESCRIPCION LIKE @valor", oMarca & "%"))
+            Assert.Equal(0, fcnContar("SELECT COUNT(*) FROM NOTAS WHERE DESCRIPCION LIKE @p0", oMarca & "%"))
             Assert.Equal(New String() {torrotia.mdlRecursosString.RS_DIALOGO_PREGUNTA_MENSAJE}, oResponder.Mensajes)
         End Using
     End Sub

@@ -5,10 +5,7 @@
 ''' step. Forms are shown (run under Xvfb); buttons are clicked through Control.OnClick.
 ''' </summary>
 Public Class ContactosUsuariosTests
-
-    Private Shared Sub pdmClick(ByVal oControl As Control)
-        GetType(Control).GetMethod("OnClick", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).Invoke(oControl, New Object() {EventArgs.Empty})
-    End Sub
+    Inherits PruebaPantallas
 
     Private Shared Function fcnAbrir(Of T As torrotia.frmABM)(ByVal oForm As T) As T
         oForm.Show()
@@ -22,15 +19,7 @@ Public Class ContactosUsuariosTests
     End Sub
 
     Private Shared Function fcnContar(ByVal oSql As String, ByVal ParamArray oValores() As Object) As Long
-        Using oConexion As New MySql.Data.MySqlClient.MySqlConnection(TestDb.ConnectionString)
-            oConexion.Open()
-            Using oComando As New MySql.Data.MySqlClient.MySqlCommand(oSql, oConexion)
-                For i As Integer = 0 To oValores.Length - 1
-                    oComando.Parameters.AddWithValue("@p" & i, oValores(i))
-                Next
-                Return CLng(oComando.ExecuteScalar())
-            End Using
-        End Using
+        Return CLng(TestDb.fcnEscalar(oSql, oValores))
     End Function
 
     Private Shared Function fcnUnico(ByVal oPrefijo As String) As String
@@ -67,7 +56,7 @@ Public Class ContactosUsuariosTests
             Assert.Equal(0L, fcnContar(oSql, oValor & " B"))
             Assert.Equal(0, oForm.dgBase.RowCount)
         Finally
-            oForm.Close()
+            pdmCerrar(oForm)
             oForm.Dispose()
         End Try
     End Sub
@@ -232,7 +221,7 @@ Public Class ContactosUsuariosTests
             Assert.Equal(0L, fcnContar("SELECT COUNT(*) FROM accusuarios WHERE usuario = @p0", oUsuario))
             Assert.Equal(0L, fcnContar("SELECT COUNT(*) FROM accpermisos WHERE id_usuario = @p0", oId))
         Finally
-            oForm.Close()
+            pdmCerrar(oForm)
         End Try
     End Sub
 
@@ -274,7 +263,7 @@ Public Class ContactosUsuariosTests
             Assert.Equal(0L, fcnContar("SELECT COUNT(*) FROM accperfiles WHERE descripcion = @p0", oPerfil & " B"))
             Assert.Equal(0L, fcnContar(oSql, oPerfil & " B", torrotia.RS_PROCESO_FRMPAISES_ABM))
         Finally
-            oForm.Close()
+            pdmCerrar(oForm)
         End Try
     End Sub
 

@@ -1,101 +1,66 @@
-Imports MySql.Data.MySqlClient
-
 ''' <summary>
 ''' The case-file screen (frmExpedientes) run from mdiPrincipal against the iusdb of db/setup.sh:
 ''' create a case with every tab filled through its dialog, find it by the search and by
 ''' frmExpedientesFiltros, edit it, delete it, and write its reports. Modal windows are driven by
-''' a timer: frmDialogo messages are read and closed, and each queued dialog is filled and saved.
+''' a timer (cseResponder): frmDialogo messages are read and closed, and each queued dialog is
+''' filled and saved.
 ''' The lookups a case needs (process, party and evidence types, court, activity, concept, person)
-''' are inserted once, with a suffix that keeps them apart from other rows.
+''' are inserted once for the class (cseDatosBase), with a suffix that keeps them apart from other
+''' rows, and removed after it.
 ''' </summary>
 Public Class ExpedientesTests
+    Inherits PruebaPantallas
+    Implements IClassFixture(Of ExpedientesTests.cseDatosBase)
 
     ''' <summary>
-    ''' Drives the modal windows: closes every frmDialogo (answering OK when its message contains
-    ''' Aceptar) and runs, once, the action queued for a window of a given Name.
+    ''' The lookups the cases use, inserted before the class's first test and removed after its
+    ''' last (the cases themselves are removed by each test).
     ''' </summary>
-    Private Class cseConductor
+    Public Class cseDatosBase
         Implements IDisposable
 
-        Public ReadOnly Mensajes As New List(Of String)
-        Public Aceptar As String
-        Private ReadOnly oAcciones As New List(Of KeyValuePair(Of String, Action(Of Form)))
-        Private ReadOnly oAtendidos As New List(Of Form)
-        Private WithEvents tmrConductor As New Timer With {.Interval = 100}
-
         Public Sub New()
-            tmrConductor.Start()
-        End Sub
-
-        Public Sub Cuando(ByVal sNombre As String, ByVal oAccion As Action(Of Form))
-            oAcciones.Add(New KeyValuePair(Of String, Action(Of Form))(sNombre, oAccion))
-        End Sub
-
-        Private Sub tmrConductor_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrConductor.Tick
-            For Each oForm As Form In Application.OpenForms.Cast(Of Form).ToList
-                If Not oForm.Visible OrElse oAtendidos.Contains(oForm) Then Continue For
-                If TypeOf oForm Is torrotia.frmDialogo Then
-                    Dim sTexto As String = CType(oForm, torrotia.frmDialogo).txtMensaje.Text
-                    Mensajes.Add(sTexto)
-                    oAtendidos.Add(oForm)
-                    If Aceptar IsNot Nothing AndAlso sTexto.Contains(Aceptar) Then
-                        oForm.DialogResult = DialogResult.OK
-                    Else
-                        oForm.Close()
-                    End If
-                Else
-                    Dim i As Integer = oAcciones.FindIndex(Function(a) a.Key = oForm.Name)
-                    If i >= 0 Then
-                        Dim oAccion As Action(Of Form) = oAcciones(i).Value
-                        Dim oVentana As Form = oForm
-                        oAcciones.RemoveAt(i)
-                        oAtendidos.Add(oForm)
-                        ' Posted, so a dialog the action opens does not run inside this tick.
-                        oForm.BeginInvoke(New MethodInvoker(Sub() oAccion(oVentana)))
-                    End If
-                End If
-            Next
+            pdmDatosBase()
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
-            tmrConductor.Dispose()
+            Dim idPersona As Long = fcnEscalar("SELECT IFNULL(MAX(id_persona),0) FROM datospersonales WHERE nombre = @p0", "PEREZ JUAN " & oSufijo)
+            fcnEjecutar("DELETE FROM datoslaborales WHERE id_persona = @p0", idPersona)
+            fcnEjecutar("DELETE FROM datospersonales WHERE id_persona = @p0", idPersona)
+            fcnEjecutar("DELETE FROM personas WHERE id_persona = @p0", idPersona)
+            fcnEjecutar("DELETE FROM conceptos WHERE descripcion = @p0", "HONORARIOS " & oSufijo)
+            fcnEjecutar("DELETE FROM tiposactividades WHERE id_tipoactividad = @p0", idTipoActividad)
+            fcnEjecutar("DELETE FROM oficinasjudiciales WHERE nominacion = @p0", "JUZGADO CIVIL " & oSufijo)
+            fcnEjecutar("DELETE FROM tiposfechas WHERE id_tipoprueba = @p0", idTipoPrueba)
+            fcnEjecutar("DELETE FROM tipospruebas WHERE id_tipoprueba = @p0", idTipoPrueba)
+            fcnEjecutar("DELETE FROM tipospartes WHERE id_tipoparte = @p0", idTipoParte)
+            fcnEjecutar("DELETE FROM tiposprocesos WHERE id_tipoproceso = @p0", idTipoProceso)
+            fcnEjecutar("DELETE FROM gruposprocesos WHERE descripcion = @p0", "CIVIL " & oSufijo)
         End Sub
     End Class
 
+    ''' <summary>
+    ''' The program's culture (es-AR): the screens build dates as dd/MM/yyyy text.
+    ''' </summary>
+    Public Sub New(ByVal oDatos As cseDatosBase)
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-AR")
+    End Sub
+
     Private Shared ReadOnly oSufijo As String = Now.ToString("HHmmssfff")
-    Private Shared oDatosBase As Boolean
     Private Shared idTipoProceso, idTipoParte, idTipoPrueba, idTipoActividad As Long
 
 #Region "Datos y ventanas"
 
     Private Shared Function fcnEjecutar(ByVal sSql As String, ByVal ParamArray oValores() As Object) As Long
-        Using oCon As New MySqlConnection(TestDb.ConnectionString)
-            oCon.Open()
-            Using oCmd As New MySqlCommand(sSql, oCon)
-                For i As Integer = 0 To oValores.Length - 1
-                    oCmd.Parameters.AddWithValue("@p" & i, oValores(i))
-                Next
-                oCmd.ExecuteNonQuery()
-                Return oCmd.LastInsertedId
-            End Using
-        End Using
+        Return TestDb.fcnEjecutar(sSql, oValores)
     End Function
 
     Private Shared Function fcnEscalar(ByVal sSql As String, ByVal ParamArray oValores() As Object) As Long
-        Using oCon As New MySqlConnection(TestDb.ConnectionString)
-            oCon.Open()
-            Using oCmd As New MySqlCommand(sSql, oCon)
-                For i As Integer = 0 To oValores.Length - 1
-                    oCmd.Parameters.AddWithValue("@p" & i, oValores(i))
-                Next
-                Dim o As Object = oCmd.ExecuteScalar()
-                Return If(o Is Nothing OrElse o Is DBNull.Value, 0, Convert.ToInt64(o))
-            End Using
-        End Using
+        Dim o As Object = TestDb.fcnEscalar(sSql, oValores)
+        Return If(o Is Nothing OrElse o Is DBNull.Value, 0, Convert.ToInt64(o))
     End Function
 
     Private Shared Sub pdmDatosBase()
-        If oDatosBase Then Exit Sub
         Dim idGrupo As Long = fcnEjecutar("INSERT INTO gruposprocesos (descripcion) VALUES (@p0)", "CIVIL " & oSufijo)
         idTipoProceso = fcnEjecutar("INSERT INTO tiposprocesos (activo, descripcion, id_grupoproceso) VALUES ('S', @p0, @p1)", "ORDINARIO " & oSufijo, idGrupo)
         idTipoParte = fcnEjecutar("INSERT INTO tipospartes (activo, descripcion) VALUES ('S', @p0)", "ACTOR " & oSufijo)
@@ -107,30 +72,18 @@ Public Class ExpedientesTests
         Dim idPersona As Long = fcnEjecutar("INSERT INTO personas (es_cliente) VALUES ('S')")
         fcnEjecutar("INSERT INTO datospersonales (id_persona, nombre, direccion, localidad, ciudad, codigopostal, id_provincia) VALUES (@p0, @p1, 'BELGRANO 50', 'CENTRO', 'CORDOBA', '5000', 1)", idPersona, "PEREZ JUAN " & oSufijo)
         fcnEjecutar("INSERT INTO datoslaborales (id_persona) VALUES (@p0)", idPersona)
-        oDatosBase = True
     End Sub
 
     ''' <summary>
-    ''' Opens Expedientes › Administración in mdiPrincipal, with the program's culture (es-AR).
+    ''' Opens Expedientes › Administración in mdiPrincipal.
     ''' </summary>
     Private Shared Function fcnAbrirExpedientes() As torrotia.frmExpedientes
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-AR")
-        TestDb.Preparar()
         torrotia.tblTablasInternas.oBaseDatosConectada = "iusdb"
-        torrotia.tblTablasInternas.lstTagsLicencia = New List(Of torrotia.cseTagsLicencia)
-        pdmDatosBase()
         ' The start of the program after the login: it shows mdiPrincipal.
-        torrotia.mdlInicio.pdmIniciarSesion()
-        Dim oMdi As torrotia.mdiPrincipal = torrotia.My.MyProject.Forms.mdiPrincipal
-        oMdi.btnExpedientesAdministracion.PerformClick()
+        fcnIniciarSesion().btnExpedientesAdministracion.PerformClick()
         Application.DoEvents()
         Return torrotia.My.MyProject.Forms.frmExpedientes
     End Function
-
-    Private Shared Sub pdmCerrar()
-        torrotia.My.MyProject.Forms.mdiPrincipal.Close()
-        Application.DoEvents()
-    End Sub
 
     Private Shared Sub pdmDatos(ByVal frm As torrotia.frmExpedientes, ByVal sAutos As String)
         frm.txtAutos.Text = sAutos
@@ -143,7 +96,7 @@ Public Class ExpedientesTests
     ''' <summary>
     ''' A case with its data and the connected user's access (edit and delete need it), saved.
     ''' </summary>
-    Private Shared Sub pdmCrearExpediente(ByVal frm As torrotia.frmExpedientes, ByVal oConductor As cseConductor, ByVal sAutos As String)
+    Private Shared Sub pdmCrearExpediente(ByVal frm As torrotia.frmExpedientes, ByVal oConductor As cseResponder, ByVal sAutos As String)
         frm.btnAgregar.PerformClick()
         pdmDatos(frm, sAutos)
         oConductor.Cuando("frmExpedientesAccesos", Sub(f)
@@ -191,7 +144,7 @@ Public Class ExpedientesTests
         Dim sAutos As String = "PEREZ C/ GOMEZ " & oSufijo
         Dim sArchivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "escrito" & oSufijo & ".pdf")
         IO.File.WriteAllText(sArchivo, "%PDF-1.4 prueba")
-        Using c As New cseConductor
+        Using c As New cseResponder With {.Respuesta = DialogResult.Cancel}
             Dim frm As torrotia.frmExpedientes = fcnAbrirExpedientes()
             Try
                 ' The filing dialog takes the case from the listed row, so one case is listed first.
@@ -250,7 +203,10 @@ Public Class ExpedientesTests
                                                           Dim d As torrotia.frmExpedientesActuaciones = CType(f, torrotia.frmExpedientesActuaciones)
                                                           d.boxInstancias.SelectedIndex = 0
                                                           d.boxTiposExpedientes.SelectedIndex = 0
-                                                          d.boxfTiposActividades.ComboBox.SelectedValue = CInt(idTipoActividad)
+                                                          ' The activity picked as the combo's own search leaves it: the
+                                                          ' list narrowed to that activity.
+                                                          d.boxfTiposActividades.Cargar(CInt(idTipoActividad), d.boxfTiposActividades.DataTableMember, "descripcion", "id_tipoactividad")
+                                                          Assert.Equal(CInt(idTipoActividad), CInt(d.boxfTiposActividades.ComboBox.SelectedValue))
                                                           d.txtDescripcion.Text = "INICIA DEMANDA"
                                                           d.btnGuardar.PerformClick()
                                                       End Sub)
@@ -305,7 +261,7 @@ Public Class ExpedientesTests
                                             "JOIN expedientespruebas p ON p.id_expedienteprueba = f.id_expedienteprueba WHERE p.id_expediente = @p0 " & _
                                             "AND DATE(e.fechahora_inicio) = @p1", id, Today.AddDays(10)))
             Finally
-                pdmCerrar()
+                pdmCerrarTodo()
                 pdmBorrar(sAutos)
                 pdmBorrar(sBase)
             End Try
@@ -315,7 +271,7 @@ Public Class ExpedientesTests
     <Fact>
     Public Sub Buscar_PorAutosYPorFiltro_EncuentraElExpediente()
         Dim sAutos As String = "BUSCAR " & oSufijo
-        Using c As New cseConductor
+        Using c As New cseResponder With {.Respuesta = DialogResult.Cancel}
             Dim frm As torrotia.frmExpedientes = fcnAbrirExpedientes()
             Try
                 pdmCrearExpediente(frm, c, sAutos)
@@ -340,7 +296,7 @@ Public Class ExpedientesTests
                 Assert.Equal(1, frm.dgBase.RowCount)
                 Assert.Equal(sAutos, frm.dgBase.Rows(0).Cells("AUTOS").Value.ToString)
             Finally
-                pdmCerrar()
+                pdmCerrarTodo()
                 pdmBorrar(sAutos)
             End Try
         End Using
@@ -349,7 +305,7 @@ Public Class ExpedientesTests
     <Fact>
     Public Sub Editar_CambiaLosAutos()
         Dim sAutos As String = "EDITAR " & oSufijo
-        Using c As New cseConductor
+        Using c As New cseResponder With {.Respuesta = DialogResult.Cancel}
             Dim frm As torrotia.frmExpedientes = fcnAbrirExpedientes()
             Try
                 pdmCrearExpediente(frm, c, sAutos)
@@ -363,7 +319,7 @@ Public Class ExpedientesTests
 
                 Assert.Equal(id, fcnIdExpediente(sAutos & " MOD"))
             Finally
-                pdmCerrar()
+                pdmCerrarTodo()
                 pdmBorrar(sAutos)
                 pdmBorrar(sAutos & " MOD")
             End Try
@@ -373,7 +329,7 @@ Public Class ExpedientesTests
     <Fact>
     Public Sub Eliminar_BorraElExpedienteConfirmado()
         Dim sAutos As String = "ELIMINAR " & oSufijo
-        Using c As New cseConductor
+        Using c As New cseResponder With {.Respuesta = DialogResult.Cancel}
             Dim frm As torrotia.frmExpedientes = fcnAbrirExpedientes()
             Try
                 pdmCrearExpediente(frm, c, sAutos)
@@ -386,7 +342,7 @@ Public Class ExpedientesTests
                 Assert.Equal(0L, fcnIdExpediente(sAutos))
                 Assert.Equal(0, frm.dgBase.RowCount)
             Finally
-                pdmCerrar()
+                pdmCerrarTodo()
                 pdmBorrar(sAutos)
             End Try
         End Using
@@ -395,10 +351,11 @@ Public Class ExpedientesTests
     <Fact>
     Public Sub Reportes_EscribeResumenCaratulaYEtiquetas()
         Dim sAutos As String = "REPORTES " & oSufijo
-        ' The folder fcnNombreArchivoPDF writes into, with its separators as the program builds them.
+        ' The folder fcnNombreArchivoPDF writes into, with its separators as the program builds them
+        ' (compared with "/" for both, as Mono lists the files).
         Dim sPrefijo As String = torrotia.mdlRecursosString.VAR_PATH_DOCUMENTOS & "00000001\"
         Dim dInicio As Date = Now.AddSeconds(-1)
-        Using c As New cseConductor
+        Using c As New cseResponder With {.Respuesta = DialogResult.Cancel}
             Dim frm As torrotia.frmExpedientes = fcnAbrirExpedientes()
             Try
                 pdmCrearExpediente(frm, c, sAutos)
@@ -411,14 +368,14 @@ Public Class ExpedientesTests
 
                 Dim sMensajes As String = String.Join(" | ", c.Mensajes)
                 Dim lstNuevos As List(Of String) = IO.Directory.GetFiles(IO.Path.GetDirectoryName(sPrefijo & "x")) _
-                    .Where(Function(s) s.StartsWith(sPrefijo) AndAlso IO.File.GetLastWriteTime(s) >= dInicio).ToList
+                    .Where(Function(s) s.Replace("\"c, "/"c).StartsWith(sPrefijo.Replace("\"c, "/"c)) AndAlso IO.File.GetLastWriteTime(s) >= dInicio).ToList
                 Assert.True(lstNuevos.Any(Function(s) s.EndsWith("_EXPEDIENTE.PDF") AndAlso New IO.FileInfo(s).Length > 0), sMensajes)
                 Assert.True(lstNuevos.Any(Function(s) s.EndsWith("_ETIQUETAS.PDF") AndAlso New IO.FileInfo(s).Length > 0), sMensajes)
                 Dim oReporte As torrotia.frmReporteBase = torrotia.My.MyProject.Forms.frmReporteBase
                 Assert.EndsWith("rptCaratula.rdlc", oReporte.rpGeneral.LocalReport.ReportPath)
                 oReporte.Close()
             Finally
-                pdmCerrar()
+                pdmCerrarTodo()
                 pdmBorrar(sAutos)
             End Try
         End Using

@@ -1,5 +1,3 @@
-Imports MySql.Data.MySqlClient
-
 ''' <summary>
 ''' The billing tables (issue 12) through their own screens, run under Xvfb against the iusdb of
 ''' db/setup.sh: each screen opens from its navigation-pane button, and a record is added, saved,
@@ -7,57 +5,16 @@ Imports MySql.Data.MySqlClient
 ''' here are checked in the lists the invoicing reads (cseFacturador).
 ''' </summary>
 Public Class FacturacionTablasTests
+    Inherits PruebaPantallas
 
     Private Const MARCA As String = "PRUEBA12"
 
-    ''' <summary>
-    ''' Answers every frmDialogo that opens while it runs with Aceptar (what a user does to confirm a
-    ''' deletion) and keeps its message text.
-    ''' </summary>
-    Private Class cseResponderDialogos
-        Implements IDisposable
-
-        Public ReadOnly Mensajes As New List(Of String)
-        Private WithEvents tmrDialogo As New Timer With {.Interval = 100}
-
-        Public Sub New()
-            tmrDialogo.Start()
-        End Sub
-
-        Private Sub tmrDialogo_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrDialogo.Tick
-            For Each oForm As Form In Application.OpenForms.Cast(Of Form).ToList
-                If TypeOf oForm Is torrotia.frmDialogo AndAlso oForm.Visible Then
-                    Dim oDialogo As torrotia.frmDialogo = CType(oForm, torrotia.frmDialogo)
-                    Mensajes.Add(oDialogo.txtMensaje.Text)
-                    oDialogo.btnAceptar.PerformClick()
-                End If
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            tmrDialogo.Dispose()
-        End Sub
-    End Class
-
     Private Shared Function fcnContar(ByVal oSql As String, ByVal ParamArray oValores() As Object) As Integer
-        Using oConexion As New MySqlConnection(TestDb.ConnectionString)
-            oConexion.Open()
-            Using oComando As New MySqlCommand(oSql, oConexion)
-                For i As Integer = 0 To oValores.Length - 1
-                    oComando.Parameters.AddWithValue("@p" & i, oValores(i))
-                Next
-                Return CInt(oComando.ExecuteScalar())
-            End Using
-        End Using
+        Return CInt(TestDb.fcnEscalar(oSql, oValores))
     End Function
 
     Private Shared Sub pdmEjecutar(ByVal oSql As String)
-        Using oConexion As New MySqlConnection(TestDb.ConnectionString)
-            oConexion.Open()
-            Using oComando As New MySqlCommand(oSql, oConexion)
-                oComando.ExecuteNonQuery()
-            End Using
-        End Using
+        TestDb.fcnEjecutar(oSql)
     End Sub
 
     ''' <summary>
@@ -82,7 +39,7 @@ Public Class FacturacionTablasTests
     Private Shared Sub pdmProbarABM(ByVal frm As torrotia.frmABM, ByVal txtBuscar As NetComponentes.NetTextBoxSearch, ByVal oDescripcion As String, _
                                     ByVal pdmCompletar As Action(Of String), ByVal fcnEnBase As Func(Of String, Integer), _
                                     Optional ByVal pdmVerificarAlta As Action = Nothing)
-        Using oDialogos As New cseResponderDialogos
+        Using oDialogos As New cseResponder
             Try
                 frm.Show()
                 Application.DoEvents()
@@ -113,7 +70,7 @@ Public Class FacturacionTablasTests
                 ' Only the delete confirmation was asked: no error or notice came up.
                 Assert.Equal(New String() {"El cambio no podrá deshacerse."}, oDialogos.Mensajes.ToArray)
             Finally
-                frm.Close()
+                pdmCerrar(frm)
                 frm.Dispose()
             End Try
         End Using

@@ -1,38 +1,12 @@
 ''' <summary>
 ''' The lookup screens that mdiPrincipal opens, through their own form (run under Xvfb against the
 ''' iusdb of db/setup.sh): Guardar with an empty required field is refused with the code's
-''' message; a record added with Agregar and saved with Guardar is found by the search (F5,
-''' Refrescar), edited and saved, and deleted. frmDialogo messages are modal; a timer reads them
-''' and answers Aceptar.
+''' message; a record added with Agregar and saved with Guardar is found by the search box,
+''' edited and saved, and deleted. frmDialogo messages are modal; a timer
+''' (cseResponder) reads them and answers Aceptar.
 ''' </summary>
 Public Class LookupScreensTests
-
-    ''' <summary>
-    ''' Answers Aceptar to every frmDialogo that opens while it runs and keeps its message text.
-    ''' </summary>
-    Private Class cseResponderDialogos
-        Implements IDisposable
-
-        Public ReadOnly Mensajes As New List(Of String)
-        Private WithEvents tmrDialogo As New Timer With {.Interval = 100}
-
-        Public Sub New()
-            tmrDialogo.Start()
-        End Sub
-
-        Private Sub tmrDialogo_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrDialogo.Tick
-            For Each oForm As Form In Application.OpenForms.Cast(Of Form).ToList
-                If TypeOf oForm Is torrotia.frmDialogo AndAlso oForm.Visible Then
-                    Mensajes.Add(CType(oForm, torrotia.frmDialogo).txtMensaje.Text)
-                    oForm.DialogResult = DialogResult.OK
-                End If
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            tmrDialogo.Dispose()
-        End Sub
-    End Class
+    Inherits PruebaPantallas
 
     ''' <summary>
     ''' Searches by the screen's first search field and returns the rows found.
@@ -41,7 +15,8 @@ Public Class LookupScreensTests
         Dim txtBuscar As NetComponentes.NetTextBoxSearch = CType(frm.Controls.Find("txtBuscar", True)(0), NetComponentes.NetTextBoxSearch)
         txtBuscar.CodigoABuscar = txtBuscar.StringList(0).Split("|"c)(0)
         txtBuscar.oTextBox.Text = oTexto
-        frm.btnRefrescar.PerformClick()
+        ' The search box's button: Refrescar (F5) is off until the first save.
+        txtBuscar.oButton.PerformClick()
         Return frm.dgBase.RowCount
     End Function
 
@@ -60,7 +35,6 @@ Public Class LookupScreensTests
     End Sub
 
     Private Shared Function fcnMostrar(ByVal frm As torrotia.frmABM) As torrotia.frmABM
-        TestDb.Preparar()
         frm.Show()
         Application.DoEvents()
         Return frm
@@ -70,7 +44,7 @@ Public Class LookupScreensTests
     ''' Adds one record through a screen (data another screen's combos need) and closes it.
     ''' </summary>
     Private Shared Sub pdmCrear(ByVal frm As torrotia.frmABM, ByVal oTexto As String)
-        Using oDialogos As New cseResponderDialogos
+        Using oDialogos As New cseResponder
             fcnMostrar(frm)
             fcnBuscar(frm, oTexto)
             frm.btnAgregar.PerformClick()
@@ -83,7 +57,7 @@ Public Class LookupScreensTests
 
     Private Shared Sub pdmProbar(ByVal frm As torrotia.frmABM)
         Dim oMarca As String = "PRUEBA " & Now.Ticks.ToString
-        Using oDialogos As New cseResponderDialogos
+        Using oDialogos As New cseResponder
             fcnMostrar(frm)
             Try
                 Assert.Equal(0, fcnBuscar(frm, oMarca))
@@ -113,7 +87,7 @@ Public Class LookupScreensTests
                 ' The only messages: the refusal and the delete confirmation (no error).
                 Assert.Equal(New String() {torrotia.mdlRecursosString.RS_DIALOGO_REQUERIDO_MENSAJE, torrotia.mdlRecursosString.RS_DIALOGO_PREGUNTA_MENSAJE}, oDialogos.Mensajes)
             Finally
-                frm.Close()
+                pdmCerrar(frm)
             End Try
         End Using
     End Sub

@@ -5,10 +5,6 @@
 ''' </summary>
 Public Class NetComponentesTests
 
-    Private Shared Sub fcnInvocar(ByVal oObjeto As Object, ByVal oTipo As Type, ByVal oMetodo As String, ByVal oArgumento As Object)
-        oTipo.GetMethod(oMetodo, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).Invoke(oObjeto, New Object() {oArgumento})
-    End Sub
-
     <Fact>
     Public Sub NetFormula_CalculaLaFormulaConSusVariables()
         Using oFormula As New NetComponentes.NetFormula
@@ -30,7 +26,7 @@ Public Class NetComponentesTests
             AddHandler oDialogo.Find, Sub(findWhat As String, findOption As RichTextBoxFinds) oBuscado = findWhat
 
             oDialogo.Controls("txtBuscar").Text = "tres"
-            fcnInvocar(oDialogo.Controls("btnBuscar"), GetType(Button), "OnClick", EventArgs.Empty)
+            pdmInvocar(oDialogo.Controls("btnBuscar"), GetType(Button), "OnClick", EventArgs.Empty)
 
             Assert.Equal("tres", oBuscado)
             Assert.Equal(8, oEditor.richDocumento.SelectionStart)
@@ -105,8 +101,8 @@ Public Class NetComponentesTests
             oCaja.SoloNumeros = True
             Dim oLetra As New KeyPressEventArgs("a"c)
             Dim oDigito As New KeyPressEventArgs("5"c)
-            fcnInvocar(oCaja, GetType(Control), "OnKeyPress", oLetra)
-            fcnInvocar(oCaja, GetType(Control), "OnKeyPress", oDigito)
+            pdmInvocar(oCaja, GetType(Control), "OnKeyPress", oLetra)
+            pdmInvocar(oCaja, GetType(Control), "OnKeyPress", oDigito)
             Assert.True(oLetra.Handled)
             Assert.False(oDigito.Handled)
         End Using

@@ -1,88 +1,19 @@
-Imports MySql.Data.MySqlClient
-
 ''' <summary>
 ''' Personas (issue 16) opened from mdiPrincipal's Personas button, run under Xvfb against the iusdb
 ''' of db/setup.sh: a person with personal, location, work and category data and an attachment is
 ''' saved, found, edited and deleted; a wrong CUIT is refused; the person's cases are listed and one
-''' opens in frmExpedientes. frmDialogo and frmPersonasAdjuntos are modal; timers answer them.
+''' opens in frmExpedientes. frmDialogo and frmPersonasAdjuntos are modal; a timer (cseResponder)
+''' answers them.
 ''' </summary>
 Public Class PersonasTests
-
-    ''' <summary>
-    ''' Answers Aceptar to every frmDialogo that opens while it runs and keeps its message text.
-    ''' </summary>
-    Private Class cseResponderDialogos
-        Implements IDisposable
-
-        Public ReadOnly Mensajes As New List(Of String)
-        Private WithEvents tmrDialogo As New Timer With {.Interval = 100}
-
-        Public Sub New()
-            tmrDialogo.Start()
-        End Sub
-
-        Private Sub tmrDialogo_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrDialogo.Tick
-            For Each oForm As Form In Application.OpenForms.Cast(Of Form).ToList
-                If TypeOf oForm Is torrotia.frmDialogo AndAlso oForm.Visible Then
-                    Dim oDialogo As torrotia.frmDialogo = CType(oForm, torrotia.frmDialogo)
-                    Mensajes.Add(oDialogo.txtMensaje.Text)
-                    oDialogo.btnAceptar.PerformClick()
-                End If
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            tmrDialogo.Dispose()
-        End Sub
-    End Class
-
-    ''' <summary>
-    ''' Fills the attachment dialog (frmPersonasAdjuntos) as a user does and saves it.
-    ''' </summary>
-    Private Class cseCompletarAdjunto
-        Implements IDisposable
-
-        Private ReadOnly oArchivo As String
-        Private ReadOnly oDescripcion As String
-        Private WithEvents tmrAdjunto As New Timer With {.Interval = 100}
-
-        Public Sub New(ByVal oArchivo As String, ByVal oDescripcion As String)
-            Me.oArchivo = oArchivo
-            Me.oDescripcion = oDescripcion
-            tmrAdjunto.Start()
-        End Sub
-
-        Private Sub tmrAdjunto_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrAdjunto.Tick
-            For Each oForm As Form In Application.OpenForms.Cast(Of Form).ToList
-                If TypeOf oForm Is torrotia.frmPersonasAdjuntos AndAlso oForm.Visible Then
-                    Dim frm As torrotia.frmPersonasAdjuntos = CType(oForm, torrotia.frmPersonasAdjuntos)
-                    frm.txtDescripcion.Text = oDescripcion
-                    frm.txtPathArchivo.oTextBox.Text = oArchivo
-                    frm.btnGuardar.PerformClick()
-                End If
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            tmrAdjunto.Dispose()
-        End Sub
-    End Class
+    Inherits PruebaPantallas
 
     Private Shared Sub pdmLlamar(ByVal oControl As Object, ByVal oMetodo As String)
-        GetType(Control).GetMethod(oMetodo, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).Invoke(oControl, New Object() {EventArgs.Empty})
-        Application.DoEvents()
+        pdmInvocar(oControl, GetType(Control), oMetodo, EventArgs.Empty)
     End Sub
 
     Private Shared Function fcnEscalar(ByVal oSql As String, ByVal ParamArray oValores() As Object) As Object
-        Using oConexion As New MySqlConnection(TestDb.ConnectionString)
-            oConexion.Open()
-            Using oComando As New MySqlCommand(oSql, oConexion)
-                For i As Integer = 0 To oValores.Length - 1
-                    oComando.Parameters.AddWithValue("@p" & i, oValores(i))
-                Next
-                Return oComando.ExecuteScalar()
-            End Using
-        End Using
+        Return TestDb.fcnEscalar(oSql, oValores)
     End Function
 
     ''' <summary>
@@ -90,21 +21,11 @@ Public Class PersonasTests
     ''' process) and clicks Personas in mdiPrincipal's navigation pane.
     ''' </summary>
     Private Shared Function fcnAbrirPersonas() As torrotia.frmPersonas
-        TestDb.Preparar()
-        torrotia.tblTablasInternas.lstTagsLicencia = New List(Of torrotia.cseTagsLicencia)
-        torrotia.mdlInicio.pdmIniciarSesion()
-        Application.DoEvents()
-        pdmLlamar(torrotia.My.MyProject.Forms.mdiPrincipal.btnPersonas, "OnClick")
+        pdmLlamar(fcnIniciarSesion().btnPersonas, "OnClick")
         Dim frm As torrotia.frmPersonas = torrotia.My.MyProject.Forms.frmPersonas
         Assert.True(torrotia.My.MyProject.Forms.mdiPrincipal.Tabs.TabPages.ContainsKey("frmPersonas"))
         Return frm
     End Function
-
-    Private Shared Sub pdmCerrar()
-        Dim oMdi As Form = Application.OpenForms("mdiPrincipal")
-        If oMdi IsNot Nothing Then oMdi.Close()
-        Application.DoEvents()
-    End Sub
 
     Private Shared Sub pdmBuscar(ByVal frm As torrotia.frmPersonas, ByVal oTexto As String)
         frm.txtBuscar.CodigoABuscar = "NOMBRE"
@@ -117,7 +38,7 @@ Public Class PersonasTests
         Dim oNombre As String = "PRUEBA16 " & Now.Ticks.ToString.Substring(8)
         Dim oArchivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "adjunto16_" & Now.Ticks.ToString & ".txt")
         IO.File.WriteAllText(oArchivo, "contrato")
-        Using oDialogos As New cseResponderDialogos
+        Using oDialogos As New cseResponder
             Try
                 Dim frm As torrotia.frmPersonas = fcnAbrirPersonas()
                 pdmBuscar(frm, oNombre)
@@ -146,9 +67,13 @@ Public Class PersonasTests
                 frm.boxTiposResponsables.SelectedIndex = frm.boxTiposResponsables.FindStringExact("RESPONSABLE MONOTRIBUTO")
                 ' Adjunto
                 frm.tabdatos.SelectedTab = frm.tbAdjunto
-                Using oAdjunto As New cseCompletarAdjunto(oArchivo, "CONTRATO")
-                    frm.agregar.PerformClick()
-                End Using
+                oDialogos.pdmAlAbrir(GetType(torrotia.frmPersonasAdjuntos), Sub(f)
+                                                                                 Dim d As torrotia.frmPersonasAdjuntos = CType(f, torrotia.frmPersonasAdjuntos)
+                                                                                 d.txtDescripcion.Text = "CONTRATO"
+                                                                                 d.txtPathArchivo.oTextBox.Text = oArchivo
+                                                                                 d.btnGuardar.PerformClick()
+                                                                             End Sub)
+                frm.agregar.PerformClick()
                 Assert.Equal(1, frm.dsFormPersonas.Tables("DATOSADJUNTOS").Rows.Count)
 
                 pdmLlamar(frm.btnGuardar, "OnClick")
@@ -188,7 +113,7 @@ Public Class PersonasTests
                 Next
                 Assert.Equal(New String() {"Cambios guardados", "Cambios guardados", torrotia.mdlRecursosString.RS_DIALOGO_PREGUNTA_MENSAJE}, oDialogos.Mensajes)
             Finally
-                pdmCerrar()
+                pdmCerrarTodo()
                 IO.File.Delete(oArchivo)
             End Try
         End Using
@@ -196,7 +121,7 @@ Public Class PersonasTests
 
     <Fact>
     Public Sub Cuit_IncorrectoRechazadoConElMensaje()
-        Using oDialogos As New cseResponderDialogos
+        Using oDialogos As New cseResponder
             Try
                 Dim frm As torrotia.frmPersonas = fcnAbrirPersonas()
                 pdmLlamar(frm.btnAgregar, "OnClick")
@@ -213,7 +138,7 @@ Public Class PersonasTests
                 Assert.Equal(1, oDialogos.Mensajes.Count)
                 Assert.Equal("20123456786", frm.txtEmpresaCuit.Text)
             Finally
-                pdmCerrar()
+                pdmCerrarTodo()
             End Try
         End Using
     End Sub
@@ -231,7 +156,7 @@ Public Class PersonasTests
         Dim oIdTipoParte As Object = fcnEscalar("INSERT INTO tipospartes (descripcion, activo) VALUES ('ACTOR16', 'S'); SELECT LAST_INSERT_ID()")
         fcnEscalar("INSERT INTO expedientespartes (id_expediente, id_persona, id_tipoparte) VALUES (@p0, @p1, @p2)", oIdExpediente, oIdPersona, oIdTipoParte)
 
-        Using oDialogos As New cseResponderDialogos
+        Using oDialogos As New cseResponder
             Try
                 Dim frm As torrotia.frmPersonas = fcnAbrirPersonas()
                 pdmBuscar(frm, oNombre)
@@ -257,7 +182,7 @@ Public Class PersonasTests
                 Assert.Equal(CInt(oIdExpediente), CInt(frmExp.dgBase.CurrentRow.Cells("ID_EXPEDIENTE").Value))
                 Assert.Same(frmExp.tbEdicion, frmExp.tabResultado.SelectedTab)
             Finally
-                pdmCerrar()
+                pdmCerrarTodo()
                 fcnEscalar("DELETE FROM expedientespartes WHERE id_expediente = @p0", oIdExpediente)
                 fcnEscalar("DELETE FROM expedientes WHERE id_expediente = @p0", oIdExpediente)
                 fcnEscalar("DELETE FROM tipospartes WHERE id_tipoparte = @p0", oIdTipoParte)

@@ -1,37 +1,11 @@
 ''' <summary>
 ''' The program's start through its own code (run under Xvfb against the iusdb of db/setup.sh):
 ''' the steps behind the licence check open mdiPrincipal, and the login form refuses a wrong
-''' password and stops without a licence file. frmDialogo messages are modal; a timer reads and
-''' closes them.
+''' password and stops without a licence file. frmDialogo messages are modal; a timer
+''' (cseResponder) reads and closes them.
 ''' </summary>
 Public Class StartTests
-
-    ''' <summary>
-    ''' Closes every frmDialogo that opens while it runs and keeps its message text.
-    ''' </summary>
-    Private Class cseCapturarDialogos
-        Implements IDisposable
-
-        Public ReadOnly Mensajes As New List(Of String)
-        Private WithEvents tmrDialogo As New Timer With {.Interval = 100}
-
-        Public Sub New()
-            tmrDialogo.Start()
-        End Sub
-
-        Private Sub tmrDialogo_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrDialogo.Tick
-            For Each oForm As Form In Application.OpenForms.Cast(Of Form).ToList
-                If TypeOf oForm Is torrotia.frmDialogo AndAlso oForm.Visible Then
-                    Mensajes.Add(CType(oForm, torrotia.frmDialogo).txtMensaje.Text)
-                    oForm.Close()
-                End If
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            tmrDialogo.Dispose()
-        End Sub
-    End Class
+    Inherits PruebaPantallas
 
     <Fact>
     Public Sub IniciarSesion_AbreMdiPrincipalConUsuarioYPropietario()
@@ -47,7 +21,7 @@ Public Class StartTests
         torrotia.tblTablasInternas.lstTagsLicencia = New List(Of torrotia.cseTagsLicencia)
         torrotia.tblTablasInternas.subtblPropietario()
 
-        Using oDialogos As New cseCapturarDialogos
+        Using oDialogos As New cseResponder With {.Respuesta = DialogResult.Cancel}
             torrotia.mdlInicio.pdmIniciarSesion()
 
             Dim oMdi As Form = Application.OpenForms("mdiPrincipal")
@@ -74,7 +48,7 @@ Public Class StartTests
         Dim oConexion As New MySql.Data.MySqlClient.MySqlConnectionStringBuilder(TestDb.ConnectionString)
         Dim frm As New torrotia.frmLogin
 
-        Using oDialogos As New cseCapturarDialogos
+        Using oDialogos As New cseResponder With {.Respuesta = DialogResult.Cancel}
             Try
                 frm.Show()
                 ' The connection list of the test DB instead of basededatos.xml.

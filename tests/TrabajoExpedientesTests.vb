@@ -4,112 +4,40 @@
 ''' filled from a case, merging PDFs, tasks, the statistics chart and the tasks report. Each test
 ''' works on a case of its own, made here and removed at the end. The program builds dates as
 ''' dd/MM/yyyy text, so the tests run with the Spanish (Argentina) date format. Modal windows
-''' (frmDialogo and the dialogs the screens open) are handled by a timer.
+''' (frmDialogo and the dialogs the screens open) are handled by a timer (cseResponder).
 ''' </summary>
 Public Class TrabajoExpedientesTests
-    Implements IDisposable
+    Inherits PruebaPantallas
 
-    Private ReadOnly oCultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
     Private ReadOnly oMarca As String = "PRUEBA " & Now.Ticks.ToString
     Private ReadOnly oId_Expediente As Integer
     Private ReadOnly oId_TipoProceso As Integer
 
     Public Sub New()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-AR")
-        TestDb.Preparar()
         torrotia.tblTablasInternas.lstTagsLicencia = New List(Of torrotia.cseTagsLicencia)
-        oId_TipoProceso = fcnInsertar("INSERT INTO TIPOSPROCESOS (DESCRIPCION, ACTIVO) VALUES (@valor, 'S')", oMarca)
+        oId_TipoProceso = fcnInsertar("INSERT INTO TIPOSPROCESOS (DESCRIPCION, ACTIVO) VALUES (@p0, 'S')", oMarca)
         oId_Expediente = fcnInsertar("INSERT INTO EXPEDIENTES (AUTOS, FECHA_INICIO, ID_ESTADO, ID_TIPOPROCESO, ID_TIPOEXPEDIENTE, ID_USUARIO, AUD_FEC_MODIF) " & _
-                                     "VALUES (@valor, CURDATE(), 1, " & oId_TipoProceso & ", 1, 1, NOW())", oMarca)
-        fcnEjecutar("INSERT INTO EXPEDIENTESACCESOS (ID_EXPEDIENTE, ID_USUARIO) VALUES (@valor, 1)", oId_Expediente)
+                                     "VALUES (@p0, CURDATE(), 1, " & oId_TipoProceso & ", 1, 1, NOW())", oMarca)
+        fcnEjecutar("INSERT INTO EXPEDIENTESACCESOS (ID_EXPEDIENTE, ID_USUARIO) VALUES (@p0, 1)", oId_Expediente)
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each oForm As Form In Application.OpenForms.Cast(Of Form).ToList
-            oForm.Close()
-        Next
-        fcnEjecutar("DELETE FROM EXPEDIENTESDETALLESFORMULAS WHERE ID_EXPEDIENTEFORMULA IN (SELECT ID_EXPEDIENTEFORMULA FROM EXPEDIENTESFORMULAS WHERE ID_EXPEDIENTE = @valor)", oId_Expediente)
-        fcnEjecutar("DELETE FROM EXPEDIENTESFORMULAS WHERE ID_EXPEDIENTE = @valor", oId_Expediente)
-        fcnEjecutar("DELETE FROM EXPEDIENTESTAREAS WHERE ID_EXPEDIENTE = @valor", oId_Expediente)
-        fcnEjecutar("DELETE FROM EXPEDIENTESACCESOS WHERE ID_EXPEDIENTE = @valor", oId_Expediente)
-        fcnEjecutar("DELETE FROM EXPEDIENTES WHERE ID_EXPEDIENTE = @valor", oId_Expediente)
-        fcnEjecutar("DELETE FROM TIPOSPROCESOS WHERE ID_TIPOPROCESO = @valor", oId_TipoProceso)
-        Threading.Thread.CurrentThread.CurrentCulture = oCultura
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
+        fcnEjecutar("DELETE FROM EXPEDIENTESDETALLESFORMULAS WHERE ID_EXPEDIENTEFORMULA IN (SELECT ID_EXPEDIENTEFORMULA FROM EXPEDIENTESFORMULAS WHERE ID_EXPEDIENTE = @p0)", oId_Expediente)
+        fcnEjecutar("DELETE FROM EXPEDIENTESFORMULAS WHERE ID_EXPEDIENTE = @p0", oId_Expediente)
+        fcnEjecutar("DELETE FROM EXPEDIENTESTAREAS WHERE ID_EXPEDIENTE = @p0", oId_Expediente)
+        fcnEjecutar("DELETE FROM EXPEDIENTESACCESOS WHERE ID_EXPEDIENTE = @p0", oId_Expediente)
+        fcnEjecutar("DELETE FROM EXPEDIENTES WHERE ID_EXPEDIENTE = @p0", oId_Expediente)
+        fcnEjecutar("DELETE FROM TIPOSPROCESOS WHERE ID_TIPOPROCESO = @p0", oId_TipoProceso)
     End Sub
-
-    ''' <summary>
-    ''' While it runs: answers every frmDialogo with Respuesta (keeping its message) and hands each
-    ''' form of a type given to pdmAlAbrir, once it is shown, to its action (for modal forms).
-    ''' </summary>
-    Private Class cseResponder
-        Implements IDisposable
-
-        Public ReadOnly Mensajes As New List(Of String)
-        Public Respuesta As DialogResult = DialogResult.OK
-        Private ReadOnly oAcciones As New Dictionary(Of Type, Action(Of Form))
-        Private WithEvents tmrDialogo As New Timer With {.Interval = 100}
-
-        Public Sub New()
-            tmrDialogo.Start()
-        End Sub
-
-        Public Sub pdmAlAbrir(ByVal oTipo As Type, ByVal oAccion As Action(Of Form))
-            oAcciones(oTipo) = oAccion
-        End Sub
-
-        Private Sub tmrDialogo_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrDialogo.Tick
-            For Each oForm As Form In Application.OpenForms.Cast(Of Form).ToList
-                If Not oForm.Visible Then Continue For
-                If TypeOf oForm Is torrotia.frmDialogo Then
-                    Mensajes.Add(CType(oForm, torrotia.frmDialogo).txtMensaje.Text)
-                    oForm.DialogResult = Respuesta
-                ElseIf oAcciones.ContainsKey(oForm.GetType) Then
-                    Dim oAccion As Action(Of Form) = oAcciones(oForm.GetType)
-                    oAcciones.Remove(oForm.GetType)
-                    oAccion(oForm)
-                End If
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            tmrDialogo.Dispose()
-        End Sub
-    End Class
-
-    ''' <summary>
-    ''' The main window as the start leaves it: shown and active.
-    ''' </summary>
-    Private Shared Function fcnMdi() As torrotia.mdiPrincipal
-        Dim oMdi As torrotia.mdiPrincipal = torrotia.My.MyProject.Forms.mdiPrincipal
-        oMdi.Show()
-        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(oMdi, New Object() {EventArgs.Empty})
-        Application.DoEvents()
-        Return oMdi
-    End Function
-
-    Private Shared Function fcnComando(ByVal cnx As MySql.Data.MySqlClient.MySqlConnection, ByVal oSql As String, ByVal oValor As Object) As MySql.Data.MySqlClient.MySqlCommand
-        Dim cmd As New MySql.Data.MySqlClient.MySqlCommand(oSql, cnx)
-        cmd.Parameters.AddWithValue("@valor", oValor)
-        Return cmd
-    End Function
 
     Private Shared Function fcnEjecutar(ByVal oSql As String, ByVal oValor As Object) As Object
-        Using cnx As New MySql.Data.MySqlClient.MySqlConnection(TestDb.ConnectionString)
-            cnx.Open()
-            Using cmd As MySql.Data.MySqlClient.MySqlCommand = fcnComando(cnx, oSql, oValor)
-                Return cmd.ExecuteScalar
-            End Using
-        End Using
+        Return TestDb.fcnEscalar(oSql, New Object() {oValor})
     End Function
 
     Private Shared Function fcnInsertar(ByVal oSql As String, ByVal oValor As Object) As Integer
-        Using cnx As New MySql.Data.MySqlClient.MySqlConnection(TestDb.ConnectionString)
-            cnx.Open()
-            Using cmd As MySql.Data.MySqlClient.MySqlCommand = fcnComando(cnx, oSql, oValor)
-                cmd.ExecuteNonQuery()
-                Return CInt(cmd.LastInsertedId)
-            End Using
-        End Using
+        Return CInt(TestDb.fcnEjecutar(oSql, New Object() {oValor}))
     End Function
 
     ''' <summary>
@@ -141,7 +69,7 @@ Public Class TrabajoExpedientesTests
             frm.tbAgregarTarea.PerformClick()
             Assert.Equal(1, frm.dgTareas.RowCount)
             frm.btnGuardar.PerformClick()
-            Assert.Equal(oMarca & " TAREA", fcnEjecutar("SELECT ASUNTO FROM EXPEDIENTESTAREAS WHERE ID_EXPEDIENTE = @valor", oId_Expediente))
+            Assert.Equal(oMarca & " TAREA", fcnEjecutar("SELECT ASUNTO FROM EXPEDIENTESTAREAS WHERE ID_EXPEDIENTE = @p0", oId_Expediente))
 
             ' The filter (frmTareasFiltros): no task starts last month, today's does.
             frm.txtBuscar.oButtonFiltro.PerformClick()
@@ -169,17 +97,17 @@ Public Class TrabajoExpedientesTests
                                                                       End Sub)
             frm.tbEditarTarea.PerformClick()
             frm.btnGuardar.PerformClick()
-            Assert.Equal(100, CInt(fcnEjecutar("SELECT POR_REALIZADO FROM EXPEDIENTESTAREAS WHERE ID_EXPEDIENTE = @valor", oId_Expediente)))
-            Assert.Equal("COMPLETADA", fcnEjecutar("SELECT ESTADOSTAREAS.DESCRIPCION FROM EXPEDIENTESTAREAS JOIN ESTADOSTAREAS ON ESTADOSTAREAS.ID_ESTADOTAREA = EXPEDIENTESTAREAS.ID_ESTADOTAREA WHERE ID_EXPEDIENTE = @valor", oId_Expediente))
+            Assert.Equal(100, CInt(fcnEjecutar("SELECT POR_REALIZADO FROM EXPEDIENTESTAREAS WHERE ID_EXPEDIENTE = @p0", oId_Expediente)))
+            Assert.Equal("COMPLETADA", fcnEjecutar("SELECT ESTADOSTAREAS.DESCRIPCION FROM EXPEDIENTESTAREAS JOIN ESTADOSTAREAS ON ESTADOSTAREAS.ID_ESTADOTAREA = EXPEDIENTESTAREAS.ID_ESTADOTAREA WHERE ID_EXPEDIENTE = @p0", oId_Expediente))
             Assert.Empty(oResponder.Mensajes)
         End Using
     End Sub
 
     <Fact>
     Public Sub Formulas_SeAplicanAlExpedienteYGuardanSuResultado()
-        Dim oId_Formula As Integer = fcnInsertar("INSERT INTO FORMULAS (DESCRIPCION, FORMULA, VARIABLES) VALUES (@valor, 'A+B', '[[A|2|Base]][[B|3|Extra]]')", oMarca)
-        Dim oId_Grupo As Integer = fcnInsertar("INSERT INTO GRUPOSFORMULAS (DESCRIPCION) VALUES (@valor)", oMarca)
-        Dim oId_FormulaPorGrupo As Integer = fcnInsertar("INSERT INTO FORMULASPORGRUPO (ID_FORMULA, ID_GRUPOFORMULA) VALUES (@valor, " & oId_Grupo & ")", oId_Formula)
+        Dim oId_Formula As Integer = fcnInsertar("INSERT INTO FORMULAS (DESCRIPCION, FORMULA, VARIABLES) VALUES (@p0, 'A+B', '[[A|2|Base]][[B|3|Extra]]')", oMarca)
+        Dim oId_Grupo As Integer = fcnInsertar("INSERT INTO GRUPOSFORMULAS (DESCRIPCION) VALUES (@p0)", oMarca)
+        Dim oId_FormulaPorGrupo As Integer = fcnInsertar("INSERT INTO FORMULASPORGRUPO (ID_FORMULA, ID_GRUPOFORMULA) VALUES (@p0, " & oId_Grupo & ")", oId_Formula)
         Try
             Using oResponder As New cseResponder
                 fcnMdi().btnExpedientesFormulas.PerformClick()
@@ -205,21 +133,21 @@ Public Class TrabajoExpedientesTests
                 frm.objListaFormulas(0).listatxt(0).Text = "10"
                 frm.btnGuardar.PerformClick()
                 Assert.Empty(oResponder.Mensajes)
-                Assert.Equal("13", fcnEjecutar("SELECT RESULTADO FROM EXPEDIENTESDETALLESFORMULAS JOIN EXPEDIENTESFORMULAS ON EXPEDIENTESFORMULAS.ID_EXPEDIENTEFORMULA = EXPEDIENTESDETALLESFORMULAS.ID_EXPEDIENTEFORMULA WHERE ID_EXPEDIENTE = @valor", oId_Expediente))
-                Assert.Equal("[[A|10|Base]][[B|3|Extra]]", fcnEjecutar("SELECT VARIABLES FROM EXPEDIENTESDETALLESFORMULAS JOIN EXPEDIENTESFORMULAS ON EXPEDIENTESFORMULAS.ID_EXPEDIENTEFORMULA = EXPEDIENTESDETALLESFORMULAS.ID_EXPEDIENTEFORMULA WHERE ID_EXPEDIENTE = @valor", oId_Expediente))
+                Assert.Equal("13", fcnEjecutar("SELECT RESULTADO FROM EXPEDIENTESDETALLESFORMULAS JOIN EXPEDIENTESFORMULAS ON EXPEDIENTESFORMULAS.ID_EXPEDIENTEFORMULA = EXPEDIENTESDETALLESFORMULAS.ID_EXPEDIENTEFORMULA WHERE ID_EXPEDIENTE = @p0", oId_Expediente))
+                Assert.Equal("[[A|10|Base]][[B|3|Extra]]", fcnEjecutar("SELECT VARIABLES FROM EXPEDIENTESDETALLESFORMULAS JOIN EXPEDIENTESFORMULAS ON EXPEDIENTESFORMULAS.ID_EXPEDIENTEFORMULA = EXPEDIENTESDETALLESFORMULAS.ID_EXPEDIENTEFORMULA WHERE ID_EXPEDIENTE = @p0", oId_Expediente))
             End Using
         Finally
-            fcnEjecutar("DELETE FROM FORMULASPORGRUPO WHERE ID_FORMULAPORGRUPO = @valor", oId_FormulaPorGrupo)
-            fcnEjecutar("DELETE FROM GRUPOSFORMULAS WHERE ID_GRUPOFORMULA = @valor", oId_Grupo)
-            fcnEjecutar("DELETE FROM FORMULAS WHERE ID_FORMULA = @valor", oId_Formula)
+            fcnEjecutar("DELETE FROM FORMULASPORGRUPO WHERE ID_FORMULAPORGRUPO = @p0", oId_FormulaPorGrupo)
+            fcnEjecutar("DELETE FROM GRUPOSFORMULAS WHERE ID_GRUPOFORMULA = @p0", oId_Grupo)
+            fcnEjecutar("DELETE FROM FORMULAS WHERE ID_FORMULA = @p0", oId_Formula)
         End Try
     End Sub
 
     <Fact>
     Public Sub Formularios_SeCompletaConElExpedienteYSeGuarda()
-        Dim oId_Plantilla As Integer = fcnInsertar("INSERT INTO PLANTILLASFORMULARIOS (NOMBRE, ACTIVO) VALUES (@valor, 'S')", oMarca)
-        fcnEjecutar("INSERT INTO ESQUEMASPLANTILLAS (ID_PLANTILLAFORMULARIO, HOJA, NOMBRE, ORDEN, POSICION, TAMANO, ES_REQUERIDO, ACTIVO) VALUES (@valor, 1, 'AUTOS', 1, '50;700', 12, 'S', 'S')", oId_Plantilla)
-        fcnEjecutar("INSERT INTO ESQUEMASPLANTILLAS (ID_PLANTILLAFORMULARIO, HOJA, NOMBRE, ORDEN, POSICION, TAMANO, ES_REQUERIDO, ACTIVO) VALUES (@valor, 1, 'LUGAR', 2, '50;680', 10, 'N', 'S')", oId_Plantilla)
+        Dim oId_Plantilla As Integer = fcnInsertar("INSERT INTO PLANTILLASFORMULARIOS (NOMBRE, ACTIVO) VALUES (@p0, 'S')", oMarca)
+        fcnEjecutar("INSERT INTO ESQUEMASPLANTILLAS (ID_PLANTILLAFORMULARIO, HOJA, NOMBRE, ORDEN, POSICION, TAMANO, ES_REQUERIDO, ACTIVO) VALUES (@p0, 1, 'AUTOS', 1, '50;700', 12, 'S', 'S')", oId_Plantilla)
+        fcnEjecutar("INSERT INTO ESQUEMASPLANTILLAS (ID_PLANTILLAFORMULARIO, HOJA, NOMBRE, ORDEN, POSICION, TAMANO, ES_REQUERIDO, ACTIVO) VALUES (@p0, 1, 'LUGAR', 2, '50;680', 10, 'N', 'S')", oId_Plantilla)
         Try
             Using oResponder As New cseResponder
                 fcnMdi().btnExpedientesFormularios.PerformClick()
@@ -247,8 +175,8 @@ Public Class TrabajoExpedientesTests
                 Assert.Empty(oResponder.Mensajes)
             End Using
         Finally
-            fcnEjecutar("DELETE FROM ESQUEMASPLANTILLAS WHERE ID_PLANTILLAFORMULARIO = @valor", oId_Plantilla)
-            fcnEjecutar("DELETE FROM PLANTILLASFORMULARIOS WHERE ID_PLANTILLAFORMULARIO = @valor", oId_Plantilla)
+            fcnEjecutar("DELETE FROM ESQUEMASPLANTILLAS WHERE ID_PLANTILLAFORMULARIO = @p0", oId_Plantilla)
+            fcnEjecutar("DELETE FROM PLANTILLASFORMULARIOS WHERE ID_PLANTILLAFORMULARIO = @p0", oId_Plantilla)
         End Try
     End Sub
 
@@ -310,7 +238,7 @@ Public Class TrabajoExpedientesTests
     <Fact>
     Public Sub ReporteTareas_AbreConSusFilas()
         fcnEjecutar("INSERT INTO EXPEDIENTESTAREAS (ID_EXPEDIENTE, ID_USUARIO, ID_ESTADOTAREA, ASUNTO, FECHA_INICIO, FECHA_FIN, PRIORIDAD, POR_REALIZADO, HORASASIGNADAS, HORASREALIZADAS, PRIVADA, AUD_FEC_ALTA, AUD_USUARIO_ALTA, AUD_FEC_MODIF, AUD_USUARIO_MODIF) " & _
-                    "VALUES (" & oId_Expediente & ", 1, 1, @valor, CURDATE(), CURDATE(), 1, 0, 1, 0, 'N', NOW(), 'admin', NOW(), 'admin')", oMarca & " INFORME")
+                    "VALUES (" & oId_Expediente & ", 1, 1, @p0, CURDATE(), CURDATE(), 1, 0, 1, 0, 'N', NOW(), 'admin', NOW(), 'admin')", oMarca & " INFORME")
         Using oResponder As New cseResponder
             fcnMdi().btnTareasxExpedientes.PerformClick()
             Dim frm As torrotia.frmExpedientesTareasFiltros = torrotia.My.MyProject.Forms.frmExpedientesTareasFiltros

@@ -465,7 +465,9 @@ Public Class NetTextBoxSearch
     End Sub
     Private Sub NetTextBox_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         ' Height is locked to the bottom-docked text box, so a height set elsewhere is undone on
-        ' each resize.
+        ' each resize. Docked Fill, the parent sets the height: under Mono each height set here
+        ' makes the parent lay it out again, and the two sizes went back and forth for ever.
+        If Me.Dock = DockStyle.Fill Then Exit Sub
         Me.Height = oTextBox.Height
     End Sub
 End Class

@@ -549,7 +549,7 @@ Public Class cseExpedientes
                                 .Item("ID_EXPEDIENTEETIQUETA").Visible = False
                                 .Item("ID_EXPEDIENTE").Visible = False
                                 .Item("ABM").Visible = False
-                                .Item("Descripcion").HeaderText = "Descripción"
+                                .Item("DESCRIPCION").HeaderText = "Descripción" ' Upper case: the bound column names are, and Mono looks them up case-sensitively.
                             End With
                         Case "dgPartes"
                             With .Columns

@@ -509,6 +509,11 @@ Partial Public Class dsExpedientes
             MyBase.Columns.Add(Me.columnabm)
             Me.columnnombre_apellido = New Global.System.Data.DataColumn("nombre_apellido", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnnombre_apellido)
+            ' The columns of EXPEDIENTESTAREAS that the case's save writes for a new task (frmExpedientes).
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("fecha_diligencia", GetType(Date)))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("fecha_notificacion", GetType(Date)))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("fecha_acreditacion", GetType(Date)))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("fojas", GetType(String)))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_expedientetarea}, false))
             Me.columnid_expedientetarea.Unique = true
         End Sub

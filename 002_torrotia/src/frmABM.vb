@@ -286,6 +286,11 @@ Partial Public Class frmABM
         Me.tabResultado.TabPages.Item(0).Enabled = True
 
         Me.Text = Me.oTextoTitulo
+        ' The record is saved: the form leaves add, duplicate and edit mode, or its Closing would
+        ' still ask for the required fields of the cleared edit controls.
+        Me.oInsertaFila = False
+        Me.oDuplicaFila = False
+        Me.oEditaFila = False
     End Sub
 
     Private Sub btnDuplicar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDuplicar.Click

@@ -54,7 +54,9 @@ Public Class frmExpedientesFiltros
                 ' The rows are committed before the search button is clicked, so the search runs
                 ' on the finished filter.
                 My.Forms.frmExpedientes.dsFormExpedientes.Tables("filtro").AcceptChanges()
-                My.Forms.frmExpedientes.txtBuscar.oButton.PerformClick()
+                ' What the search button runs: under Mono the other windows are disabled while this
+                ' dialog is modal, and PerformClick does nothing on a disabled button.
+                My.Forms.frmExpedientes.oButton_Click(Me, EventArgs.Empty)
                 Me.Close()
             End If
 

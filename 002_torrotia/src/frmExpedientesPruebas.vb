@@ -46,6 +46,9 @@ Public Class frmExpedientesPruebas
             If oInsertaFila Then
                 Me.Text &= " ** Insertar registro ** "
                 oID_EXPEDIENTEPRUEBA = NetFunciones.fcnNumeroAleatorio(9000000, 9999999)
+                ' A new item is not in PRUEBAS until it is saved, and the case table's foreign key
+                ' refuses dates of a missing item: its dates wait in a copy of the table until then.
+                dtFormExpedientesPruebasFechas = dtFormExpedientesPruebasFechas.Clone
                 boxPersonas.SelectedIndex = -1
             Else
                 Me.Text &= " ** Editar registro ** "
@@ -158,6 +161,7 @@ Public Class frmExpedientesPruebas
             row("ABM") = oABM
             If oInsertaFila Then
                 frmExpedientes.dsFormExpedientes.Tables("PRUEBAS").Rows.InsertAt(row, oIndice)
+                frmExpedientes.dsFormExpedientes.Tables("EXPEDIENTESPRUEBASFECHAS").Merge(dtFormExpedientesPruebasFechas)
             End If
             ' The flag travels in ABM, so the row states are cleared.
             frmExpedientes.dsFormExpedientes.Tables("PRUEBAS").AcceptChanges()
