@@ -7,6 +7,7 @@ Imports MySql.Data.MySqlClient
 ''' test starts itself: Debian's python3 with python3-pyftpdlib, and python3's smtpd module.
 ''' </summary>
 Public Class SistemaTests
+    Inherits PruebaPantallas
 
     Private Const PYTHON As String = "/usr/bin/python3"
 
