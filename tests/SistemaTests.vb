@@ -142,8 +142,9 @@ Public Class SistemaTests
                 Assert.Contains(frm.dgBase.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("PATH_ARCHIVO").Value.ToString = sZip)
                 Assert.True(IO.File.Exists(torrotia.VAR_PATH_BACKUP & sZip))
                 Dim objArchivos As New NetComponentes.NetManejodeArchivos
-                Dim sVolcado As String = objArchivos.fcnDescomprimir(torrotia.VAR_PATH_BACKUP, torrotia.VAR_PATH_BACKUP & sZip)
-                Assert.EndsWith("_BKP.SQL", sVolcado)
+                objArchivos.fcnDescomprimir(torrotia.VAR_PATH_BACKUP, torrotia.VAR_PATH_BACKUP & sZip)
+                ' The zip also holds the documents other tests wrote, so the dump is found by name.
+                Dim sVolcado As String = torrotia.VAR_PATH_BACKUP & IO.Path.GetFileName(objArchivos.fcnContenido(torrotia.VAR_PATH_BACKUP & sZip).Single(Function(z) z.Name.ToUpper.EndsWith("_BKP.SQL")).Name)
 
                 ' A country added after the backup is gone once the dump is read back.
                 fcnValor("INSERT INTO PAISES (DESCRIPCION, ACTIVO) VALUES (@p0, 'S')", "PAIS DESPUES DEL BACKUP")
