@@ -48,18 +48,6 @@ Public Class DocumentosFormulasFuentesTests
         End Sub
     End Class
 
-    Private Shared Function fcnEscalar(ByVal oSql As String, ParamArray oValores() As Object) As Object
-        Using oConexion As New MySqlConnection(TestDb.ConnectionString)
-            oConexion.Open()
-            Using oComando As New MySqlCommand(oSql, oConexion)
-                For i As Integer = 0 To oValores.Length - 1
-                    oComando.Parameters.AddWithValue("@p" & i, oValores(i))
-                Next
-                Return oComando.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
     Private Shared Sub pdmBuscar(ByVal txtBuscar As NetComponentes.NetTextBoxSearch, ByVal oCampo As String, ByVal oTexto As String)
         txtBuscar.CodigoABuscar = oCampo
         txtBuscar.oTextBox.Text = oTexto

@@ -50,36 +50,24 @@ Public Class FacturacionTests
 
 #Region "Datos"
 
-    Private Shared Function fcnValor(ByVal oSql As String, ByVal ParamArray oValores() As Object) As Object
-        Using oConexion As New MySqlConnection(TestDb.ConnectionString)
-            oConexion.Open()
-            Using oComando As New MySqlCommand(oSql, oConexion)
-                For i As Integer = 0 To oValores.Length - 1
-                    oComando.Parameters.AddWithValue("@p" & i, oValores(i))
-                Next
-                Return oComando.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
     Private Shared Function fcnInsertar(ByVal oSql As String, ByVal ParamArray oValores() As Object) As Integer
-        Return CInt(fcnValor(oSql & "; SELECT LAST_INSERT_ID()", oValores))
+        Return CInt(fcnEscalar(oSql & "; SELECT LAST_INSERT_ID()", oValores))
     End Function
 
     Private Shared Sub pdmBorrarDatos()
         Dim oComprobantes As String = "(SELECT ID_COMPROBANTEEMITIDO FROM (SELECT ID_COMPROBANTEEMITIDO FROM COMPROBANTESEMITIDOS WHERE ID_PUESTO = " & PUESTO & ") c)"
         For Each oTabla As String In {"COMPROBANTESDETALLES", "COMPROBANTESALICUOTAS", "COMPROBANTESFORMASPAGOS", "COMPROBANTESRECIBOSDETALLES"}
-            fcnValor("DELETE FROM " & oTabla & " WHERE ID_COMPROBANTEEMITIDO IN " & oComprobantes)
+            fcnEscalar("DELETE FROM " & oTabla & " WHERE ID_COMPROBANTEEMITIDO IN " & oComprobantes)
         Next
-        fcnValor("DELETE FROM COMPROBANTESEMITIDOS WHERE ID_PUESTO = " & PUESTO)
-        fcnValor("DELETE FROM TIPOSCOMPROBANTES WHERE ID_PUESTO = " & PUESTO)
-        fcnValor("DELETE FROM PUESTOS WHERE ID_PUESTO = " & PUESTO)
-        fcnValor("DELETE FROM CONCEPTOS WHERE DESCRIPCION LIKE '" & MARCA & "%'")
-        fcnValor("DELETE FROM LIQUIDACIONES WHERE ID_CUENTACORRIENTE IN (SELECT ID_CUENTACORRIENTE FROM CUENTASCORRIENTES WHERE ID_PERSONA IN (SELECT ID_PERSONA FROM DATOSPERSONALES WHERE NOMBRE LIKE '" & MARCA & "%'))")
-        fcnValor("DELETE FROM CUENTASCORRIENTES WHERE ID_PERSONA IN (SELECT ID_PERSONA FROM DATOSPERSONALES WHERE NOMBRE LIKE '" & MARCA & "%')")
-        fcnValor("DELETE FROM DATOSLABORALES WHERE ID_PERSONA IN (SELECT ID_PERSONA FROM DATOSPERSONALES WHERE NOMBRE LIKE '" & MARCA & "%')")
-        fcnValor("DELETE FROM PERSONAS WHERE ID_PERSONA IN (SELECT ID_PERSONA FROM DATOSPERSONALES WHERE NOMBRE LIKE '" & MARCA & "%')")
-        fcnValor("DELETE FROM DATOSPERSONALES WHERE NOMBRE LIKE '" & MARCA & "%'")
+        fcnEscalar("DELETE FROM COMPROBANTESEMITIDOS WHERE ID_PUESTO = " & PUESTO)
+        fcnEscalar("DELETE FROM TIPOSCOMPROBANTES WHERE ID_PUESTO = " & PUESTO)
+        fcnEscalar("DELETE FROM PUESTOS WHERE ID_PUESTO = " & PUESTO)
+        fcnEscalar("DELETE FROM CONCEPTOS WHERE DESCRIPCION LIKE '" & MARCA & "%'")
+        fcnEscalar("DELETE FROM LIQUIDACIONES WHERE ID_CUENTACORRIENTE IN (SELECT ID_CUENTACORRIENTE FROM CUENTASCORRIENTES WHERE ID_PERSONA IN (SELECT ID_PERSONA FROM DATOSPERSONALES WHERE NOMBRE LIKE '" & MARCA & "%'))")
+        fcnEscalar("DELETE FROM CUENTASCORRIENTES WHERE ID_PERSONA IN (SELECT ID_PERSONA FROM DATOSPERSONALES WHERE NOMBRE LIKE '" & MARCA & "%')")
+        fcnEscalar("DELETE FROM DATOSLABORALES WHERE ID_PERSONA IN (SELECT ID_PERSONA FROM DATOSPERSONALES WHERE NOMBRE LIKE '" & MARCA & "%')")
+        fcnEscalar("DELETE FROM PERSONAS WHERE ID_PERSONA IN (SELECT ID_PERSONA FROM DATOSPERSONALES WHERE NOMBRE LIKE '" & MARCA & "%')")
+        fcnEscalar("DELETE FROM DATOSPERSONALES WHERE NOMBRE LIKE '" & MARCA & "%'")
     End Sub
 
     Private Shared Function fcnTipoComprobante(ByVal oDescripcion As String, ByVal oTipo As Integer, ByVal oCoeCaja As Integer, ByVal oCoeCtaCte As Integer, ByVal oAfip As Integer, ByVal oAfipValida As String, ByVal oPlantilla As String, ByVal oAnula As Object) As Integer
@@ -100,22 +88,22 @@ Public Class FacturacionTests
         TestDb.Preparar()
         torrotia.tblTablasInternas.lstTagsLicencia = New List(Of torrotia.cseTagsLicencia)
         pdmBorrarDatos()
-        fcnValor("INSERT INTO PUESTOS (ID_PUESTO, DESCRIPCION, INSCRIPTO_AFIP, ACTIVO) VALUES (@p0, @p1, 'S', 'S')", PUESTO, MARCA & " CAJA")
+        fcnEscalar("INSERT INTO PUESTOS (ID_PUESTO, DESCRIPCION, INSCRIPTO_AFIP, ACTIVO) VALUES (@p0, @p1, 'S', 'S')", PUESTO, MARCA & " CAJA")
         oIdNotaCredito = fcnTipoComprobante("NOTA DE CREDITO B", 1, -1, -1, 8, "S", "rptNotaCreditoB.rdlc", 0)
         oIdFactura = fcnTipoComprobante("FACTURA B", 1, 1, 1, 6, "S", "rptFacturaB.rdlc", oIdNotaCredito)
         oIdRecibo = fcnTipoComprobante("RECIBO", 3, 1, -1, 0, "N", "rptReciboCtaCte.rdlc", 0)
-        fcnValor("INSERT INTO CONCEPTOS (DESCRIPCION, IMP_UNITARIO, ID_TIPOALICUOTA, ACTIVO) VALUES (@p0, 1000, 5, 'S'), (@p1, 200, 4, 'S')", MARCA & " HONORARIOS", MARCA & " GASTOS")
+        fcnEscalar("INSERT INTO CONCEPTOS (DESCRIPCION, IMP_UNITARIO, ID_TIPOALICUOTA, ACTIVO) VALUES (@p0, 1000, 5, 'S'), (@p1, 200, 4, 'S')", MARCA & " HONORARIOS", MARCA & " GASTOS")
         oIdPersona = fcnInsertar("INSERT INTO PERSONAS (ES_CLIENTE, AUD_FEC_MODIF) VALUES ('S', NOW())")
-        fcnValor("INSERT INTO DATOSPERSONALES (ID_PERSONA, NOMBRE, DIRECCION, CODIGOPOSTAL, LOCALIDAD, CIUDAD, ID_PROVINCIA, ID_PAIS, ID_TIPODOCUMENTO, NRODOCUMENTO) " &
+        fcnEscalar("INSERT INTO DATOSPERSONALES (ID_PERSONA, NOMBRE, DIRECCION, CODIGOPOSTAL, LOCALIDAD, CIUDAD, ID_PROVINCIA, ID_PAIS, ID_TIPODOCUMENTO, NRODOCUMENTO) " &
                  "VALUES (@p0, @p1, 'SARMIENTO 100', '1000', 'CENTRO', 'BUENOS AIRES', 1, 1, 80, '20111111112')", oIdPersona, MARCA & " CLIENTE")
-        fcnValor("INSERT INTO DATOSLABORALES (ID_PERSONA, ID_TIPORESPONSABLE) VALUES (@p0, 1)", oIdPersona)
+        fcnEscalar("INSERT INTO DATOSLABORALES (ID_PERSONA, ID_TIPORESPONSABLE) VALUES (@p0, 1)", oIdPersona)
 
-        oUrlOriginal = CStr(fcnValor("SELECT URLWSWW FROM AFIPWEBSERVICE WHERE ID_AFIPWEBSERVICE = 1"))
-        fcnValor("UPDATE AFIPWEBSERVICE SET URLWSWW = @p0 WHERE ID_AFIPWEBSERVICE = 1", New Uri(IO.Path.Combine(oCarpetaAfip, "service.asmx")).AbsoluteUri)
+        oUrlOriginal = CStr(fcnEscalar("SELECT URLWSWW FROM AFIPWEBSERVICE WHERE ID_AFIPWEBSERVICE = 1"))
+        fcnEscalar("UPDATE AFIPWEBSERVICE SET URLWSWW = @p0 WHERE ID_AFIPWEBSERVICE = 1", New Uri(IO.Path.Combine(oCarpetaAfip, "service.asmx")).AbsoluteUri)
         ' The files the service row names, relative to the Afip folder (built as the program builds it).
         IO.Directory.CreateDirectory(torrotia.mdlRecursosString.VAR_PATH_AFIP)
         For Each oArchivo As String In {"ARCHIVO_CERTIFICADO", "ARCHIVO_CLAVEPRIVADA"}
-            Dim oRuta As String = torrotia.mdlRecursosString.VAR_PATH_AFIP & CStr(fcnValor("SELECT " & oArchivo & " FROM AFIPWEBSERVICE WHERE ID_AFIPWEBSERVICE = 1"))
+            Dim oRuta As String = torrotia.mdlRecursosString.VAR_PATH_AFIP & CStr(fcnEscalar("SELECT " & oArchivo & " FROM AFIPWEBSERVICE WHERE ID_AFIPWEBSERVICE = 1"))
             If Not IO.File.Exists(oRuta) Then IO.File.WriteAllText(oRuta, "prueba " & oArchivo)
         Next
     End Sub
@@ -131,7 +119,7 @@ Public Class FacturacionTests
             If oMdi.Tabs.TabPages.Contains(oTab) Then oMdi.Tabs.TabPages.Remove(oTab)
         Next
         Application.DoEvents()
-        fcnValor("UPDATE AFIPWEBSERVICE SET URLWSWW = @p0 WHERE ID_AFIPWEBSERVICE = 1", oUrlOriginal)
+        fcnEscalar("UPDATE AFIPWEBSERVICE SET URLWSWW = @p0 WHERE ID_AFIPWEBSERVICE = 1", oUrlOriginal)
         pdmBorrarDatos()
         If IO.Directory.Exists(oCarpetaAfip) Then IO.Directory.Delete(oCarpetaAfip, True)
     End Sub
@@ -243,12 +231,12 @@ Public Class FacturacionTests
 
             Assert.Empty(oDialogos.Mensajes)
             ' Number 1 (the service had none), with a 14-digit code, the customer and the totals.
-            Dim oId As Integer = CInt(fcnValor("SELECT ID_COMPROBANTEEMITIDO FROM COMPROBANTESEMITIDOS WHERE ID_TIPOCOMPROBANTE = @p0 AND NRO_COMPROBANTE = 1 AND NOMBRE = @p1 AND IMP_NETO = 2641 AND IMP_ALICUOTA = 441", oIdFactura, MARCA & " CLIENTE"))
-            Assert.Matches("^\d{14}$", CStr(fcnValor("SELECT AFIP_CAE FROM COMPROBANTESEMITIDOS WHERE ID_COMPROBANTEEMITIDO = @p0", oId)))
-            Assert.Equal(2, CInt(fcnValor("SELECT COUNT(*) FROM COMPROBANTESDETALLES WHERE ID_COMPROBANTEEMITIDO = @p0", oId)))
-            Assert.Equal(2, CInt(fcnValor("SELECT COUNT(*) FROM COMPROBANTESALICUOTAS WHERE ID_COMPROBANTEEMITIDO = @p0", oId)))
-            Assert.Equal(2641D, CDec(fcnValor("SELECT IMPORTE FROM COMPROBANTESFORMASPAGOS WHERE ID_COMPROBANTEEMITIDO = @p0 AND ID_TIPOFORMAPAGO = 1", oId)))
-            Assert.Equal(1, CInt(fcnValor("SELECT NRO_ULTIMOEMITIDO FROM TIPOSCOMPROBANTES WHERE ID_TIPOCOMPROBANTE = @p0", oIdFactura)))
+            Dim oId As Integer = CInt(fcnEscalar("SELECT ID_COMPROBANTEEMITIDO FROM COMPROBANTESEMITIDOS WHERE ID_TIPOCOMPROBANTE = @p0 AND NRO_COMPROBANTE = 1 AND NOMBRE = @p1 AND IMP_NETO = 2641 AND IMP_ALICUOTA = 441", oIdFactura, MARCA & " CLIENTE"))
+            Assert.Matches("^\d{14}$", CStr(fcnEscalar("SELECT AFIP_CAE FROM COMPROBANTESEMITIDOS WHERE ID_COMPROBANTEEMITIDO = @p0", oId)))
+            Assert.Equal(2, CInt(fcnEscalar("SELECT COUNT(*) FROM COMPROBANTESDETALLES WHERE ID_COMPROBANTEEMITIDO = @p0", oId)))
+            Assert.Equal(2, CInt(fcnEscalar("SELECT COUNT(*) FROM COMPROBANTESALICUOTAS WHERE ID_COMPROBANTEEMITIDO = @p0", oId)))
+            Assert.Equal(2641D, CDec(fcnEscalar("SELECT IMPORTE FROM COMPROBANTESFORMASPAGOS WHERE ID_COMPROBANTEEMITIDO = @p0 AND ID_TIPOFORMAPAGO = 1", oId)))
+            Assert.Equal(1, CInt(fcnEscalar("SELECT NRO_ULTIMOEMITIDO FROM TIPOSCOMPROBANTES WHERE ID_TIPOCOMPROBANTE = @p0", oIdFactura)))
 
             ' Printed with the type's template, and the invoicer is ready for the next voucher.
             Dim frmReporte As torrotia.frmReporteBase = fcnReporte("rptFacturaB.rdlc")
@@ -269,8 +257,8 @@ Public Class FacturacionTests
             pdmEmitir(frm)
 
             Assert.Contains(oDialogos.Mensajes, Function(m) m.Contains("10048"))
-            Assert.Equal(0, CInt(fcnValor("SELECT COUNT(*) FROM COMPROBANTESEMITIDOS WHERE ID_TIPOCOMPROBANTE = @p0", oIdFactura)))
-            Assert.Equal(0, CInt(fcnValor("SELECT NRO_ULTIMOEMITIDO FROM TIPOSCOMPROBANTES WHERE ID_TIPOCOMPROBANTE = @p0", oIdFactura)))
+            Assert.Equal(0, CInt(fcnEscalar("SELECT COUNT(*) FROM COMPROBANTESEMITIDOS WHERE ID_TIPOCOMPROBANTE = @p0", oIdFactura)))
+            Assert.Equal(0, CInt(fcnEscalar("SELECT NRO_ULTIMOEMITIDO FROM TIPOSCOMPROBANTES WHERE ID_TIPOCOMPROBANTE = @p0", oIdFactura)))
         End Using
     End Sub
 
@@ -278,7 +266,7 @@ Public Class FacturacionTests
     Public Sub ComprobantesEmitidos_ListaVerificaReimprimeYAnula()
         Using oDialogos As New cseResponderDialogos
             pdmEmitir(fcnFacturador())
-            Dim oCae As String = CStr(fcnValor("SELECT AFIP_CAE FROM COMPROBANTESEMITIDOS WHERE ID_TIPOCOMPROBANTE = @p0", oIdFactura))
+            Dim oCae As String = CStr(fcnEscalar("SELECT AFIP_CAE FROM COMPROBANTESEMITIDOS WHERE ID_TIPOCOMPROBANTE = @p0", oIdFactura))
             For Each f As torrotia.frmReporteBase In Application.OpenForms.OfType(Of torrotia.frmReporteBase).ToList
                 f.Close()
             Next
@@ -305,10 +293,10 @@ Public Class FacturacionTests
             frmInicio.btnIniciarSesion.PerformClick()
             Application.DoEvents()
 
-            Assert.Equal("N", CStr(fcnValor("SELECT ACTIVO FROM COMPROBANTESEMITIDOS WHERE ID_TIPOCOMPROBANTE = @p0", oIdFactura)))
-            Dim oIdNota As Integer = CInt(fcnValor("SELECT ID_COMPROBANTECANCELA FROM COMPROBANTESEMITIDOS WHERE ID_TIPOCOMPROBANTE = @p0", oIdFactura))
-            Assert.Equal(oIdNotaCredito, CInt(fcnValor("SELECT ID_TIPOCOMPROBANTE FROM COMPROBANTESEMITIDOS WHERE ID_COMPROBANTEEMITIDO = @p0 AND NRO_COMPROBANTE = 1 AND IMP_NETO = 2641", oIdNota)))
-            Assert.Matches("^\d{14}$", CStr(fcnValor("SELECT AFIP_CAE FROM COMPROBANTESEMITIDOS WHERE ID_COMPROBANTEEMITIDO = @p0", oIdNota)))
+            Assert.Equal("N", CStr(fcnEscalar("SELECT ACTIVO FROM COMPROBANTESEMITIDOS WHERE ID_TIPOCOMPROBANTE = @p0", oIdFactura)))
+            Dim oIdNota As Integer = CInt(fcnEscalar("SELECT ID_COMPROBANTECANCELA FROM COMPROBANTESEMITIDOS WHERE ID_TIPOCOMPROBANTE = @p0", oIdFactura))
+            Assert.Equal(oIdNotaCredito, CInt(fcnEscalar("SELECT ID_TIPOCOMPROBANTE FROM COMPROBANTESEMITIDOS WHERE ID_COMPROBANTEEMITIDO = @p0 AND NRO_COMPROBANTE = 1 AND IMP_NETO = 2641", oIdNota)))
+            Assert.Matches("^\d{14}$", CStr(fcnEscalar("SELECT AFIP_CAE FROM COMPROBANTESEMITIDOS WHERE ID_COMPROBANTEEMITIDO = @p0", oIdNota)))
             Assert.NotNull(fcnReporte("rptNotaCreditoB.rdlc"))
             Assert.Equal("Cambios guardados", oDialogos.Mensajes.Last)
         End Using
@@ -334,16 +322,16 @@ Public Class FacturacionTests
             frmCuentas.btnGuardar.PerformClick()
             Application.DoEvents()
             Assert.Equal(1, frmCuentas.dgBase.RowCount)
-            Dim oIdCuenta As Integer = CInt(fcnValor("SELECT ID_CUENTACORRIENTE FROM CUENTASCORRIENTES WHERE ID_PERSONA = @p0 AND IMP_LIMITE = 5000 AND ACTIVO = 'S'", oIdPersona))
-            Dim oIdLiquidacion As Integer = CInt(fcnValor("SELECT ID_LIQUIDACION FROM LIQUIDACIONES WHERE ID_CUENTACORRIENTE = @p0", oIdCuenta))
+            Dim oIdCuenta As Integer = CInt(fcnEscalar("SELECT ID_CUENTACORRIENTE FROM CUENTASCORRIENTES WHERE ID_PERSONA = @p0 AND IMP_LIMITE = 5000 AND ACTIVO = 'S'", oIdPersona))
+            Dim oIdLiquidacion As Integer = CInt(fcnEscalar("SELECT ID_LIQUIDACION FROM LIQUIDACIONES WHERE ID_CUENTACORRIENTE = @p0", oIdCuenta))
 
             ' An invoice charged to the account: one instalment of 1210 (what the invoicing writes for
             ' a current-account payment).
             Dim oIdComprobante As Integer = fcnInsertar("INSERT INTO COMPROBANTESEMITIDOS (ID_TIPOCOMPROBANTE, NRO_COMPROBANTE, ID_PUESTO, FECHA_EMISION, ACTIVO, NOMBRE, IMP_BRUTO, IMP_ALICUOTA, IMP_NETO) " &
                                                         "VALUES (@p0, 1, @p1, NOW(), 'S', @p2, 1000, 210, 1210)", oIdFactura, PUESTO, MARCA & " CLIENTE")
-            fcnValor("INSERT INTO COMPROBANTESFORMASPAGOS (ID_COMPROBANTEEMITIDO, ID_TIPOFORMAPAGO, IMPORTE, IMP_SALDO, ID_CUENTACORRIENTE, ID_LIQUIDACION, NRO_CUOTA, FECHA_VENCIMIENTO, AUD_FEC_MODIF) " &
+            fcnEscalar("INSERT INTO COMPROBANTESFORMASPAGOS (ID_COMPROBANTEEMITIDO, ID_TIPOFORMAPAGO, IMPORTE, IMP_SALDO, ID_CUENTACORRIENTE, ID_LIQUIDACION, NRO_CUOTA, FECHA_VENCIMIENTO, AUD_FEC_MODIF) " &
                      "VALUES (@p0, 2, 1210, 1210, @p1, @p2, 1, NOW(), NOW())", oIdComprobante, oIdCuenta, oIdLiquidacion)
-            fcnValor("UPDATE LIQUIDACIONES SET IMPORTE = 1210, IMP_SALDO = 1210 WHERE ID_LIQUIDACION = @p0", oIdLiquidacion)
+            fcnEscalar("UPDATE LIQUIDACIONES SET IMPORTE = 1210, IMP_SALDO = 1210 WHERE ID_LIQUIDACION = @p0", oIdLiquidacion)
 
             ' Ctas. Ctes. › Liquidaciones: the settlement, its instalment, Cobrar.
             oMdi.btnCtasCtesLiquidaciones.PerformClick()
@@ -367,10 +355,10 @@ Public Class FacturacionTests
             Application.DoEvents()
 
             Assert.Equal("Cambios guardados", oDialogos.Mensajes.Last)
-            Assert.Equal(0D, CDec(fcnValor("SELECT IMP_SALDO FROM COMPROBANTESFORMASPAGOS WHERE ID_COMPROBANTEEMITIDO = @p0", oIdComprobante)))
-            Assert.Equal(0D, CDec(fcnValor("SELECT IMP_SALDO FROM LIQUIDACIONES WHERE ID_LIQUIDACION = @p0", oIdLiquidacion)))
-            Dim oIdReciboEmitido As Integer = CInt(fcnValor("SELECT ID_COMPROBANTEEMITIDO FROM COMPROBANTESEMITIDOS WHERE ID_TIPOCOMPROBANTE = @p0 AND NRO_COMPROBANTE = 1 AND IMP_NETO = 1210", oIdRecibo))
-            Assert.Equal(1210D, CDec(fcnValor("SELECT IMP_CANCELADO FROM COMPROBANTESRECIBOSDETALLES WHERE ID_COMPROBANTEEMITIDO = @p0 AND ID_COMPROBANTECANCELADO = @p1", oIdReciboEmitido, oIdComprobante)))
+            Assert.Equal(0D, CDec(fcnEscalar("SELECT IMP_SALDO FROM COMPROBANTESFORMASPAGOS WHERE ID_COMPROBANTEEMITIDO = @p0", oIdComprobante)))
+            Assert.Equal(0D, CDec(fcnEscalar("SELECT IMP_SALDO FROM LIQUIDACIONES WHERE ID_LIQUIDACION = @p0", oIdLiquidacion)))
+            Dim oIdReciboEmitido As Integer = CInt(fcnEscalar("SELECT ID_COMPROBANTEEMITIDO FROM COMPROBANTESEMITIDOS WHERE ID_TIPOCOMPROBANTE = @p0 AND NRO_COMPROBANTE = 1 AND IMP_NETO = 1210", oIdRecibo))
+            Assert.Equal(1210D, CDec(fcnEscalar("SELECT IMP_CANCELADO FROM COMPROBANTESRECIBOSDETALLES WHERE ID_COMPROBANTEEMITIDO = @p0 AND ID_COMPROBANTECANCELADO = @p1", oIdReciboEmitido, oIdComprobante)))
             Assert.Equal(1, fcnFilas(fcnReporte("rptReciboCtaCte.rdlc"), "comprobantesformaspagos"))
             ' Back on the list, with the settled balance.
             Assert.Same(frm.tbResultado, frm.tabResultado.SelectedTab)
@@ -385,8 +373,8 @@ Public Class FacturacionTests
             Dim oIdCuenta As Integer = fcnInsertar("INSERT INTO CUENTASCORRIENTES (ID_PERSONA, IMP_LIMITE, POR_ADICIONAL, ACTIVO, AUD_FEC_MODIF) VALUES (@p0, 0, 0, 'S', NOW())", oIdPersona)
             Dim oIdComprobante As Integer = fcnInsertar("INSERT INTO COMPROBANTESEMITIDOS (ID_TIPOCOMPROBANTE, NRO_COMPROBANTE, ID_PUESTO, FECHA_EMISION, ACTIVO, NOMBRE, IMP_BRUTO, IMP_ALICUOTA, IMP_NETO) " &
                                                         "VALUES (@p0, 7, @p1, NOW(), 'S', @p2, 1000, 210, 1210)", oIdFactura, PUESTO, MARCA & " CLIENTE")
-            fcnValor("INSERT INTO COMPROBANTESALICUOTAS (ID_COMPROBANTEEMITIDO, ID_TIPOALICUOTA, POR_ALICUOTA, IMP_ALICUOTA, IMP_NETO) VALUES (@p0, 5, 21, 210, 1000)", oIdComprobante)
-            fcnValor("INSERT INTO COMPROBANTESFORMASPAGOS (ID_COMPROBANTEEMITIDO, ID_TIPOFORMAPAGO, IMPORTE, IMP_SALDO, ID_CUENTACORRIENTE, NRO_CUOTA) VALUES (@p0, 2, 1210, 1210, @p1, 1)", oIdComprobante, oIdCuenta)
+            fcnEscalar("INSERT INTO COMPROBANTESALICUOTAS (ID_COMPROBANTEEMITIDO, ID_TIPOALICUOTA, POR_ALICUOTA, IMP_ALICUOTA, IMP_NETO) VALUES (@p0, 5, 21, 210, 1000)", oIdComprobante)
+            fcnEscalar("INSERT INTO COMPROBANTESFORMASPAGOS (ID_COMPROBANTEEMITIDO, ID_TIPOFORMAPAGO, IMPORTE, IMP_SALDO, ID_CUENTACORRIENTE, NRO_CUOTA) VALUES (@p0, 2, 1210, 1210, @p1, 1)", oIdComprobante, oIdCuenta)
 
             ' Reportes › Administración: issued vouchers, then the VAT sub-ledger, for today.
             For Each oReporte As String() In {New String() {"chkComprobantesEmitidos", "rptComprobantesEmitidos.rdlc"},

@@ -12,10 +12,6 @@ Public Class PersonasTests
         pdmInvocar(oControl, GetType(Control), oMetodo, EventArgs.Empty)
     End Sub
 
-    Private Shared Function fcnEscalar(ByVal oSql As String, ByVal ParamArray oValores() As Object) As Object
-        Return TestDb.fcnEscalar(oSql, oValores)
-    End Function
-
     ''' <summary>
     ''' Starts the session as frmLogin leaves it (connection, user, checked licence with no
     ''' process) and clicks Personas in mdiPrincipal's navigation pane.

@@ -106,25 +106,13 @@ Public Class SistemaTests
         Application.DoEvents()
     End Sub
 
-    Private Shared Function fcnValor(ByVal oSql As String, ParamArray oParametros() As Object) As Object
-        Using oConn As New MySqlConnection(TestDb.ConnectionString)
-            oConn.Open()
-            Using oCmd As New MySqlCommand(oSql, oConn)
-                For i As Integer = 0 To oParametros.Length - 1
-                    oCmd.Parameters.AddWithValue("@p" & i, oParametros(i))
-                Next
-                Return oCmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
     <Fact>
     Public Sub Backup_GeneraZipConRegistro_YRestaurarLeeElVolcado()
         TestDb.Preparar()
         ' The folders the installation leaves beside the program.
         IO.Directory.CreateDirectory(torrotia.VAR_PATH_BACKUP)
         IO.Directory.CreateDirectory(torrotia.VAR_PATH_DOCUMENTOS)
-        Dim iPaises As Long = CLng(fcnValor("SELECT COUNT(*) FROM PAISES"))
+        Dim iPaises As Long = CLng(fcnEscalar("SELECT COUNT(*) FROM PAISES"))
 
         Dim frm As New torrotia.frmBackup
         Using oDialogos As New cseResponderDialogos
@@ -138,7 +126,7 @@ Public Class SistemaTests
                 frm.txtBuscar.CodigoABuscar = "DESCRIPCION"
                 frm.txtBuscar.oTextBox.Text = "BACKUP MANUAL"
                 frm.txtBuscar.oButton.PerformClick()
-                Dim sZip As String = CStr(fcnValor("SELECT PATH_ARCHIVO FROM BACKUP ORDER BY ID_BACKUP DESC LIMIT 1"))
+                Dim sZip As String = CStr(fcnEscalar("SELECT PATH_ARCHIVO FROM BACKUP ORDER BY ID_BACKUP DESC LIMIT 1"))
                 Assert.Contains(frm.dgBase.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("PATH_ARCHIVO").Value.ToString = sZip)
                 Assert.True(IO.File.Exists(torrotia.VAR_PATH_BACKUP & sZip))
                 Dim objArchivos As New NetComponentes.NetManejodeArchivos
@@ -147,12 +135,12 @@ Public Class SistemaTests
                 Dim sVolcado As String = torrotia.VAR_PATH_BACKUP & IO.Path.GetFileName(objArchivos.fcnContenido(torrotia.VAR_PATH_BACKUP & sZip).Single(Function(z) z.Name.ToUpper.EndsWith("_BKP.SQL")).Name)
 
                 ' A country added after the backup is gone once the dump is read back.
-                fcnValor("INSERT INTO PAISES (DESCRIPCION, ACTIVO) VALUES (@p0, 'S')", "PAIS DESPUES DEL BACKUP")
+                fcnEscalar("INSERT INTO PAISES (DESCRIPCION, ACTIVO) VALUES (@p0, 'S')", "PAIS DESPUES DEL BACKUP")
                 Assert.True(New torrotia.cseBackup().fcnRestaurarBaseDatos(sVolcado))
                 ' The dump drops and recreates iusdb; pooled sessions would keep no database selected.
                 MySqlConnection.ClearAllPools()
-                Assert.Equal(iPaises, CLng(fcnValor("SELECT COUNT(*) FROM PAISES")))
-                Assert.Equal(0L, CLng(fcnValor("SELECT COUNT(*) FROM PAISES WHERE DESCRIPCION = @p0", "PAIS DESPUES DEL BACKUP")))
+                Assert.Equal(iPaises, CLng(fcnEscalar("SELECT COUNT(*) FROM PAISES")))
+                Assert.Equal(0L, CLng(fcnEscalar("SELECT COUNT(*) FROM PAISES WHERE DESCRIPCION = @p0", "PAIS DESPUES DEL BACKUP")))
 
                 IO.File.Delete(sVolcado)
                 IO.File.Delete(torrotia.VAR_PATH_BACKUP & sZip)
@@ -167,8 +155,8 @@ Public Class SistemaTests
         TestDb.Preparar()
         IO.Directory.CreateDirectory(torrotia.VAR_PATH_ACTUALIZACIONES_BACKUP)
         ' The kind of publication the file name starts with (03 = holidays) and its group.
-        fcnValor("INSERT IGNORE INTO GRUPOSPUBLICACIONES (ID_GRUPOPUBLICACION, DESCRIPCION) VALUES (1, @p0)", "CALENDARIO")
-        fcnValor("INSERT IGNORE INTO TIPOSPUBLICACIONES (ID_TIPOPUBLICACION, DESCRIPCION, ID_GRUPOPUBLICACION) VALUES (3, @p0, 1)", "FERIADOS")
+        fcnEscalar("INSERT IGNORE INTO GRUPOSPUBLICACIONES (ID_GRUPOPUBLICACION, DESCRIPCION) VALUES (1, @p0)", "CALENDARIO")
+        fcnEscalar("INSERT IGNORE INTO TIPOSPUBLICACIONES (ID_TIPOPUBLICACION, DESCRIPCION, ID_GRUPOPUBLICACION) VALUES (3, @p0, 1)", "FERIADOS")
 
         ' The update file: 03 + publication date and time, a zip with one ID¦yyyyMMdd¦description line.
         Dim iFeriado As Integer = 8000000 + CInt(Now.Ticks Mod 999999)
@@ -195,13 +183,13 @@ Public Class SistemaTests
                     pdmEsperar(Function() Not frm.bwProcesar.IsBusy, 60)
                     Assert.Empty(oDialogos.Mensajes)
 
-                    Assert.Equal(1L, CLng(fcnValor("SELECT COUNT(*) FROM PUBLICACIONES WHERE ARCHIVO = @p0", sNombre & ".zip")))
-                    Assert.Equal("FERIADO DE PRUEBA", CStr(fcnValor("SELECT DESCRIPCION FROM DIASFERIADOS WHERE ID_DIAFERIADO = @p0", iFeriado)))
+                    Assert.Equal(1L, CLng(fcnEscalar("SELECT COUNT(*) FROM PUBLICACIONES WHERE ARCHIVO = @p0", sNombre & ".zip")))
+                    Assert.Equal("FERIADO DE PRUEBA", CStr(fcnEscalar("SELECT DESCRIPCION FROM DIASFERIADOS WHERE ID_DIAFERIADO = @p0", iFeriado)))
                     Assert.True(IO.File.Exists(torrotia.VAR_PATH_ACTUALIZACIONES_BACKUP & sNombre & ".zip"))
                 Finally
                     frm.Close()
-                    fcnValor("DELETE FROM DIASFERIADOS WHERE ID_DIAFERIADO = @p0", iFeriado)
-                    fcnValor("DELETE FROM PUBLICACIONES WHERE ARCHIVO = @p0", sNombre & ".zip")
+                    fcnEscalar("DELETE FROM DIASFERIADOS WHERE ID_DIAFERIADO = @p0", iFeriado)
+                    fcnEscalar("DELETE FROM PUBLICACIONES WHERE ARCHIVO = @p0", sNombre & ".zip")
                     IO.Directory.Delete(sCarpetaFtp, True)
                 End Try
             End Using
@@ -282,7 +270,7 @@ Public Class SistemaTests
 
         ' The screen offers the user's own accounts (ids above 500000); this one copies the SMTP
         ' settings of account 1, the local server, with no password.
-        fcnValor("INSERT INTO CORREOSCUENTAS (ID_CORREOCUENTA, DESCRIPCION, DIRECCION, FIRMA, ID_USUARIO, PUERTO, SMTP, SSL_ACTIVO, USUARIO, ACTIVO) " &
+        fcnEscalar("INSERT INTO CORREOSCUENTAS (ID_CORREOCUENTA, DESCRIPCION, DIRECCION, FIRMA, ID_USUARIO, PUERTO, SMTP, SSL_ACTIVO, USUARIO, ACTIVO) " &
                  "SELECT 500001, @p0, DIRECCION, FIRMA, 1, PUERTO, SMTP, SSL_ACTIVO, USUARIO, ACTIVO FROM CORREOSCUENTAS WHERE ID_CORREOCUENTA = 1", "CUENTA DE PRUEBA")
 
         Using oSmtp As New cseServidorLocal("-u -m smtpd -n -c DebuggingServer 127.0.0.1:2525", 2525)
@@ -311,7 +299,7 @@ Public Class SistemaTests
                 Finally
                     frm.Close()
                     IO.File.Delete(sAdjunto)
-                    fcnValor("DELETE FROM CORREOSCUENTAS WHERE ID_CORREOCUENTA = 500001")
+                    fcnEscalar("DELETE FROM CORREOSCUENTAS WHERE ID_CORREOCUENTA = 500001")
                 End Try
             End Using
         End Using
@@ -393,10 +381,10 @@ Public Class SistemaTests
             objInOut.pdmActivar()
             objInOut.pdmProcesarXML(sGuion, sCsv, TestDb.ConnectionString, NetComponentes.NetBDAdaptador.Identificador.TipoMySql)
 
-            Assert.Equal("S", CStr(fcnValor("SELECT ACTIVO FROM PAISES WHERE DESCRIPCION = @p0", "PAIS CSV UNO")))
-            Assert.Equal("N", CStr(fcnValor("SELECT ACTIVO FROM PAISES WHERE DESCRIPCION = @p0", "PAIS CSV DOS")))
+            Assert.Equal("S", CStr(fcnEscalar("SELECT ACTIVO FROM PAISES WHERE DESCRIPCION = @p0", "PAIS CSV UNO")))
+            Assert.Equal("N", CStr(fcnEscalar("SELECT ACTIVO FROM PAISES WHERE DESCRIPCION = @p0", "PAIS CSV DOS")))
         Finally
-            fcnValor("DELETE FROM PAISES WHERE DESCRIPCION LIKE @p0", "PAIS CSV %")
+            fcnEscalar("DELETE FROM PAISES WHERE DESCRIPCION LIKE @p0", "PAIS CSV %")
             IO.Directory.Delete(sCarpeta, True)
         End Try
     End Sub
