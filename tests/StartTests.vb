@@ -45,6 +45,8 @@ Public Class StartTests
 
     <Fact>
     Public Sub Login_RechazaClaveIncorrecta_YSinLicenciaNoInicia()
+        ' No main window is left from an earlier test, so the check below sees only this start's.
+        Pantallas.pdmCerrarTodo()
         Dim oConexion As New MySql.Data.MySqlClient.MySqlConnectionStringBuilder(TestDb.ConnectionString)
         Dim frm As New torrotia.frmLogin
 
