@@ -30,6 +30,14 @@ Public Class frmCalendario
 
     Private Sub frmCalendario_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "Calendario / "
+        pdmMostrarBusqueda()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the search in oTodos/oFechaInicio/oFechaFin: at Load, and again from frmCalendarioBuscar
+    ''' for each search made while this calendar is open in its tab.
+    ''' </summary>
+    Protected Friend Sub pdmMostrarBusqueda()
         pdmCargarEventos()
         ' A date range opens on its first day; all events open on today.
         If oTodos <> "S" Then

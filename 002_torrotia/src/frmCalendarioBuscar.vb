@@ -36,6 +36,8 @@ Public Class frmCalendarioBuscar
             If Name = mdiPrincipal.Tabs.SelectedTab.Name Then
                 mdiPrincipal.Tabs.TabPages.Remove(mdiPrincipal.Tabs.SelectedTab)
             End If
+            ' A calendar already open only gets its tab selected, so it shows this search here.
+            If frmCalendario.Created Then frmCalendario.pdmMostrarBusqueda()
             mdiPrincipal.pdmAgregarTab(frmCalendario)
             Me.Close()
 
