@@ -33,7 +33,7 @@ Public Class cseFuentesBusquedas
             Dim rowFuentes As DataRowView
 
             For Each rowFuentes In dvResultados
-                NodoPrincipal = otvFuentes.Nodes.Add(rowFuentes("DESCRIPCION").ToString)
+                NodoPrincipal = otvFuentes.Nodes.Add(rowFuentes("ID_FUENTE").ToString, rowFuentes("DESCRIPCION").ToString)
                 NodoPrincipal.Tag = rowFuentes("ID_FUENTE")
                 pdmCargarNodo(NodoPrincipal, odsFuentes)
             Next
@@ -60,7 +60,7 @@ Public Class cseFuentesBusquedas
         Dim rowFuentes As DataRowView
 
         For Each rowFuentes In dvNodos
-            NuevoNodo = NodoPadre.Nodes.Add(rowFuentes("Descripcion").ToString)
+            NuevoNodo = NodoPadre.Nodes.Add(rowFuentes("ID_FUENTE").ToString, rowFuentes("Descripcion").ToString)
             NuevoNodo.Tag = rowFuentes("ID_FUENTE")
             ' Marks a node with image 17 when at least one FUENTESTEXTOS row belongs to it; root
             ' nodes are never marked.

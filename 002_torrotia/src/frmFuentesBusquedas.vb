@@ -143,6 +143,8 @@ Public Class frmFuentesBusquedas
                 ' The search covers the selected source and the sources found by fcnBuscarHijos.
                 ' The grid below shows only texts whose ID_FUENTE is the selected node itself.
                 objFuentesBusquedas.pdmBuscarTextos(txtBuscar.CodigoABuscar, txtBuscar.oTextBox.Text, objFuentesBusquedas.fcnBuscarHijos(row, dsFormFuentes), dsFormFuentes, dgTextos, dgAdjuntos, tvFuentes)
+                ' The search rebuilt the tree; the chosen source is chosen again (node keys are ID_FUENTE).
+                tvFuentes.SelectedNode = tvFuentes.Nodes.Find(CStr(oNodo), True).FirstOrDefault
                 objFuentes.pdmColumnasNombres(Me)
 
                 ' This replaces the relation binding set in pdmTablasTextosLimpiar with a view
