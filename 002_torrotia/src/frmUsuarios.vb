@@ -49,6 +49,8 @@ Public Class frmUsuarios
         InitializeComponent()
 
         ' Agregue cualquier inicialización después de la llamada a InitializeComponent().
+        ' Bound here, so the rows added to a new record show before any search.
+        Me.dgPerfiles.DataSource = Me.DsFormUsuarios.Tables("ACCPERMISOS")
         Me.txtBuscar.StringList.Add("USUARIO|Usuario")
         Me.txtBuscar.StringList.Add("NOMBRE_APELLIDO|Nombre, Apellido")
 
@@ -114,7 +116,6 @@ Public Class frmUsuarios
                 ' Mono builds no grid column for a Byte() field; cseUsuarios hides FOTO, so the grid needs one.
                 If Me.dgBase.Columns("FOTO") Is Nothing Then Me.dgBase.Columns.Add(New DataGridViewImageColumn With {.Name = "FOTO", .DataPropertyName = "foto"})
                 ' Both grids: cseUsuarios names the columns of dgBase and dgPerfiles.
-                Me.dgPerfiles.DataSource = Me.DsFormUsuarios.Tables("ACCPERMISOS")
                 Me.objUsuarios.pdmDataGridColumnas(Me)
             End If
 

@@ -41,6 +41,8 @@ Public Class frmUsuariosPerfilesProcesos
         InitializeComponent()
 
         ' Agregue cualquier inicialización después de la llamada a InitializeComponent().
+        ' Bound here, so the rows added to a new record show before any search.
+        Me.dgProcesos.DataSource = Me.dsFormPerfiles.Tables("ACCPERPRO")
         Me.txtBuscar.StringList.Add("DESCRIPCION|Descripción")
 
         'Agrego el handle del botón oButton del control de búsquedas
@@ -99,7 +101,6 @@ Public Class frmUsuariosPerfilesProcesos
                 Me.tabResultado.SelectedTab = Me.tbResultado
 
                 ' Both grids: cseUsuariosPerfilesProcesos names the columns of dgBase and dgProcesos.
-                Me.dgProcesos.DataSource = Me.dsFormPerfiles.Tables("ACCPERPRO")
                 Me.objUsuariosPerfilesProcesos.pdmDataGridColumnas(Me)
             End If
 
