@@ -394,12 +394,16 @@ Partial Public Class frmPersonas
     End Sub
 
     ''' <summary>
-    ''' Expedientes lista los expedientes de la persona.
+    ''' Expedientes lista los expedientes de la persona; Ubicación muestra su domicilio en el mapa,
+    ''' como frmExpedientes.ubicacion_Click.
     ''' </summary>
     Private Sub tabdatos_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabdatos.SelectedIndexChanged
         Try
             If Me.tabdatos.SelectedTab Is Me.tbExpedientes Then
                 Me.pdmCargarExpedientes()
+            ElseIf Me.tabdatos.SelectedTab Is Me.tbUbicacion Then
+                Me.wbrowser.Navigate("https://maps.google.com/maps?q=" & Uri.EscapeDataString(Me.txtDireccion.Text & ", " & _
+                                     Me.txtLocalidad.Text & ", " & Me.boxProvincias.Text & ", " & Me.boxPaises.Text))
             End If
         Catch ex As Exception
             frmDialogo.Mostrar("Error", "Error", ex)
