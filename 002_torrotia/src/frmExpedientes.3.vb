@@ -22,6 +22,8 @@ Partial Public Class frmExpedientes
         ' Llamada necesaria para el diseñador.
         InitializeComponent()
 
+        Me.Text = "Expedientes / "
+
         objParametros = New cseParametros
         objExpedientes = New cseExpedientes
         objTiposProcesos = New cseTiposProcesos

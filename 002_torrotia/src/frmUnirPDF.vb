@@ -22,6 +22,8 @@ Public Class frmUnirPDF
         ' Llamada necesaria para el diseñador.
         InitializeComponent()
 
+        Me.Text = RS_FRM_UNIRPDF
+
         Me.dtArchivos.Columns.Add("ID", GetType(Integer))
         Me.dtArchivos.Columns.Add("LENGTH", GetType(Long))
         Me.dtArchivos.Columns.Add("DESCRIPCION", GetType(String))
