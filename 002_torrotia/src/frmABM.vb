@@ -239,16 +239,18 @@ Partial Public Class frmABM
         'Tab que se inhabilita
         tabResultado.TabPages(0).Enabled = False
 
+        ' Removing the results page keeps the user on the edit page until save or cancel, which
+        ' insert it back at index 0. It was disabled while still at index 0, so those paths
+        ' re-enable Item(0) after inserting it. Under Mono the removal raises SelectedIndexChanged
+        ' and the form's tabResultado_SelectedIndex fills the edit page from the grid row, so the
+        ' controls are cleared after it.
+        Me.tabResultado.TabPages.Remove(tbResultado)
+
         'Limpia los controles del formulario
         Me.NetFunciones.pdmLimpiarControles(Me)
 
         'Habilita los controles para poder editar los datos
         Me.NetFunciones.fcnHabilitarDesHabiltarControles(Me, True)
-
-        ' Removing the results page keeps the user on the edit page until save or cancel, which
-        ' insert it back at index 0. It was disabled while still at index 0, so those paths
-        ' re-enable Item(0) after inserting it.
-        Me.tabResultado.TabPages.Remove(tbResultado)
 
         Me.Text = Me.oTextoTitulo & "  ** Insertar registro ** "
     End Sub
@@ -282,6 +284,10 @@ Partial Public Class frmABM
         Me.NetFunciones.fcnHabilitarDesHabiltarControles(Me, False)
 
         Me.tabResultado.SelectedTab = tbResultado
+        ' Under Mono the Insert leaves the selection at index 0, now tbResultado, so selecting it
+        ' changes nothing and the edit page stays displayed: the pages are shown and hidden here.
+        Me.tbEdicion.Hide()
+        Me.tbResultado.Show()
 
         Me.tabResultado.TabPages.Item(0).Enabled = True
 
@@ -342,6 +348,9 @@ Partial Public Class frmABM
 
                 Me.tabResultado.TabPages.Insert(0, tbResultado)
                 Me.tabResultado.SelectedTab = tbResultado
+                ' As in Guardar: under Mono the edit page would stay displayed.
+                Me.tbEdicion.Hide()
+                Me.tbResultado.Show()
                 'Habilita el TabPage Resultado
                 Me.tabResultado.TabPages.Item(0).Enabled = True
 

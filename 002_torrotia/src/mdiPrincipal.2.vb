@@ -512,11 +512,13 @@ Partial Public Class mdiPrincipal
 
     ''' <summary>
     ''' IMAGENMARCA has no data of its own. Its picture is chosen on every format pass from the
-    ''' row's MARCA value: "S" gives image 15, anything else gives image 16.
+    ''' row's MARCA value: "S" gives image 15, anything else gives image 16. When DataSource is
+    ''' replaced, Mono removes the generated columns one by one and paints in between; a pass
+    ''' without MARCA leaves the cell as it is.
     ''' </summary>
     Private Sub dgNotas_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgNotas.CellFormatting
         With dgNotas
-            If .Columns(e.ColumnIndex).Name = "IMAGENMARCA" Then
+            If .Columns(e.ColumnIndex).Name = "IMAGENMARCA" AndAlso .Columns.Contains("MARCA") Then
                 If .Rows(e.RowIndex).Cells("MARCA").Value.ToString = "S" Then
                     e.Value = New Drawing.Bitmap(ImageList.Images(15))
                 Else
