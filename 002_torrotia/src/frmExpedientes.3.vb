@@ -541,11 +541,11 @@ Partial Public Class frmExpedientes
 #Region "Actuaciones"
 
     Private Sub tbagregaractuacion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbagregaractuacion.Click
-        fcnAbrirDialogo(New frmExpedientesActuaciones, dgActuaciones, dsFormExpedientes.Tables("ACTUACIONES"), True)
+        fcnAbrirDialogo(frmExpedientesActuaciones, dgActuaciones, dsFormExpedientes.Tables("ACTUACIONES"), True)
     End Sub
 
     Private Sub tbeditaractuacion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbeditaractuacion.Click
-        fcnAbrirDialogo(New frmExpedientesActuaciones, dgActuaciones, dsFormExpedientes.Tables("ACTUACIONES"), False)
+        fcnAbrirDialogo(frmExpedientesActuaciones, dgActuaciones, dsFormExpedientes.Tables("ACTUACIONES"), False)
     End Sub
 
     Private Sub tbeliminaractuacion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbeliminaractuacion.Click
@@ -573,7 +573,7 @@ Partial Public Class frmExpedientes
     End Sub
 
     Private Sub tbenviarmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbenviarmail.Click
-        Dim frm As New frmEnviarMail
+        Dim frm As frmEnviarMail = frmEnviarMail
         If dgActuaciones.CurrentRow IsNot Nothing Then
             frm.row = CType(dgActuaciones.CurrentRow.DataBoundItem, DataRowView).Row
         End If
