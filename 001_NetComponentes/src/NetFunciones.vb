@@ -698,7 +698,7 @@ Public Class NetFunciones
             suma += CInt(e.ToArray.GetValue(i).ToString) * CInt(coeficientes.ToArray.GetValue(i).ToString)
         Next i
         resto = suma Mod 11
-        DVER = 11 - resto
+        DVER = (11 - resto) Mod 11
         If DVER = DV Then
             Return True
         Else
