@@ -81,7 +81,7 @@ Public Class frmCalendarioEvento
         End If
 
         Me.boxEstados.SelectedValue = objParametros.fcnConvertirInt32(row.Item("ID_ESTADO"))
-        Me.boxImportancia.SelectedValue = row.Item("IMPORTANCIA")
+        Me.boxImportancia.SelectedValue = objParametros.fcnConvertirInt32(row.Item("IMPORTANCIA"))
 
         ' Events with a nonzero ID_DEPENDENCIA have their dates and title locked.
         If CInt(row.Item("ID_DEPENDENCIA")) = 0 Then
