@@ -1351,7 +1351,7 @@ Partial Public Class dsParametros
             MyBase.Columns.Add(Me.columnciudad)
             Me.columnid_provincia = New Global.System.Data.DataColumn("id_provincia", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnid_provincia)
-            Me.columnid_tiporesponsable = New Global.System.Data.DataColumn("id_tiporesponsable", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnid_tiporesponsable = New Global.System.Data.DataColumn("id_tiporesponsable", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnid_tiporesponsable)
             Me.columndescripcion = New Global.System.Data.DataColumn("descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columndescripcion)
