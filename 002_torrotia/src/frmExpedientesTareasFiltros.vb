@@ -212,7 +212,7 @@ Public Class frmExpedientesTareasFiltros
                 If drFiltro("tipo_campo").ToString = "INTEGER" Then
                     Me.strSQL &= drFiltro("nombre_Campo").ToString & " = " & drFiltro("valor_campo").ToString & " AND "
                 ElseIf drFiltro("tipo_campo").ToString = "DATETIME" Then
-                    Me.strSQL &= drFiltro("nombre_Campo").ToString & " = " & drFiltro("valor_campo").ToString & " AND "
+                    Me.strSQL &= drFiltro("nombre_Campo").ToString & " = '" & drFiltro("valor_campo").ToString & "' AND "
                 Else
                     Me.strSQL &= drFiltro("nombre_Campo").ToString & " LIKE '%" & drFiltro("valor_campo").ToString.Replace("'", "''") & "%' AND "
                 End If
