@@ -10,11 +10,23 @@ Namespace DotNetBar
         Inherits Component
 
         Private oSubItems As New SubItemsCollection
+        Private oText As String
 
         Public Event Click As EventHandler
+        Friend Event TextCambio As EventHandler
 
         Public Property Name As String
+
         Public Property Text As String
+            Get
+                Return oText
+            End Get
+            Set(ByVal value As String)
+                oText = value
+                RaiseEvent TextCambio(Me, EventArgs.Empty)
+            End Set
+        End Property
+
         Public Property GlobalItem As Boolean
 
         Public ReadOnly Property SubItems As SubItemsCollection

@@ -337,6 +337,8 @@ Namespace DotNetBar
                                     End Sub
                 RemoveHandler oItem.Click, AddressOf pdmItemClick
                 AddHandler oItem.Click, AddressOf pdmItemClick
+                RemoveHandler oItem.TextCambio, AddressOf pdmItemTexto
+                AddHandler oItem.TextCambio, AddressOf pdmItemTexto
                 oBarra.Controls.Add(b)
                 b.BringToFront()
             Next
@@ -345,6 +347,13 @@ Namespace DotNetBar
 
         Private Sub pdmItemClick(ByVal sender As Object, ByVal e As EventArgs)
             If oItems.Contains(DirectCast(sender, BaseItem)) Then pdmSeleccionar(DirectCast(sender, ButtonItem))
+        End Sub
+
+        ''' <summary>The item's button follows its Text (designers add the items before they set it).</summary>
+        Private Sub pdmItemTexto(ByVal sender As Object, ByVal e As EventArgs)
+            For Each b As Control In oBarra.Controls
+                If b.Tag Is sender Then b.Text = DirectCast(sender, BaseItem).Text
+            Next
         End Sub
 
         ''' <summary>Shows the panel of the item, checks the item and puts its text in the title.</summary>
