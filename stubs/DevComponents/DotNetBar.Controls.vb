@@ -45,7 +45,8 @@ Namespace Editors
 
     ''' <summary>
     ''' Shows the visible InputButtonSettings of a host control as small buttons docked at its right,
-    ''' ordered by DisplayPosition, and runs the given action when one is clicked.
+    ''' ordered by DisplayPosition, and runs the given action when one is clicked. A text box host
+    ''' keeps its text beside them.
     ''' </summary>
     Friend Class cseBotonesEntrada
         Private ReadOnly oHost As Control
@@ -76,6 +77,7 @@ Namespace Editors
                 If oAjustes(i).Visible Then oOrden.Add(i)
             Next
             oOrden.Sort(Function(a, b) If(oAjustes(a).DisplayPosition <> oAjustes(b).DisplayPosition, oAjustes(a).DisplayPosition.CompareTo(oAjustes(b).DisplayPosition), a.CompareTo(b)))
+            Dim iAncho As Integer = 0
             ' Right-docked controls are placed from the end of Controls, so adding in order puts the first one outermost.
             For Each i As Integer In oOrden
                 Dim oAccion As Action = oAcciones(i)
@@ -93,7 +95,18 @@ Namespace Editors
                 AddHandler b.Click, Sub(s, e) oAccion()
                 oBotones.Add(b)
                 oHost.Controls.Add(b)
+                iAncho += b.Width
             Next
+            ' Mono lays a text box's text out over its whole width, under the buttons: the right margin
+            ' of its document (Mono's own, given back for the border first) takes their width too, so
+            ' right-aligned text ends beside them.
+            Dim oCampoDocumento As Reflection.FieldInfo = GetType(TextBoxBase).GetField("document", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            If Not TypeOf oHost Is TextBoxBase OrElse oCampoDocumento Is Nothing Then Return
+            Dim oDocumento As Object = oCampoDocumento.GetValue(oHost)
+            oDocumento.GetType.GetMethod("UpdateMargins", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(oDocumento, Nothing)
+            Dim oMargen As Reflection.FieldInfo = oDocumento.GetType.GetField("right_margin", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            oMargen.SetValue(oDocumento, CInt(oMargen.GetValue(oDocumento)) + iAncho)
+            GetType(TextBoxBase).GetMethod("CalculateDocument", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(oHost, Nothing)
         End Sub
     End Class
 
