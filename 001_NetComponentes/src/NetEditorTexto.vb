@@ -310,43 +310,48 @@ Imports System
 
     Private Sub richDocumento_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles richDocumento.SelectionChanged
         ' SelectionFont is Nothing when the selection mixes fonts, and the toolbar is then left as
-        ' it was.
-        If Not richDocumento.SelectionFont Is Nothing Then
-            ' cambiamos el estado de las fuentes
-            tsbNegrita.Checked = richDocumento.SelectionFont.Bold
-            tsbItalica.Checked = richDocumento.SelectionFont.Italic
-            tsbSubrayado.Checked = richDocumento.SelectionFont.Underline
-            tsbTachado.Checked = richDocumento.SelectionFont.Strikeout
+        ' it was. So it is when Mono's RichTextBox cannot read the selection's font or alignment
+        ' (NullReferenceException while the caret is in a wrapped paragraph or on the empty last line).
+        Try
+            If Not richDocumento.SelectionFont Is Nothing Then
+                ' cambiamos el estado de las fuentes
+                tsbNegrita.Checked = richDocumento.SelectionFont.Bold
+                tsbItalica.Checked = richDocumento.SelectionFont.Italic
+                tsbSubrayado.Checked = richDocumento.SelectionFont.Underline
+                tsbTachado.Checked = richDocumento.SelectionFont.Strikeout
 
-            ' Seleccionamos la alineacion
-            Select Case richDocumento.SelectionAlignment
-                Case NetRichTextBox.RichTextAlign.Left
-                    tsbAlinearIzquierda.Checked = True
-                    tsbCentrar.Checked = False
-                    tsbAlinearDerecha.Checked = False
-                    tsbJustificar.Checked = False
-                Case NetRichTextBox.RichTextAlign.Center
-                    tsbAlinearIzquierda.Checked = False
-                    tsbCentrar.Checked = True
-                    tsbAlinearDerecha.Checked = False
-                    tsbJustificar.Checked = False
-                Case NetRichTextBox.RichTextAlign.Right
-                    tsbAlinearIzquierda.Checked = False
-                    tsbCentrar.Checked = False
-                    tsbAlinearDerecha.Checked = True
-                    tsbJustificar.Checked = False
-                Case NetRichTextBox.RichTextAlign.Justify
-                    tsbCentrar.Checked = False
-                    tsbAlinearDerecha.Checked = False
-                    tsbAlinearIzquierda.Checked = False
-                    tsbJustificar.Checked = True
-            End Select
+                ' Seleccionamos la alineacion
+                Select Case richDocumento.SelectionAlignment
+                    Case NetRichTextBox.RichTextAlign.Left
+                        tsbAlinearIzquierda.Checked = True
+                        tsbCentrar.Checked = False
+                        tsbAlinearDerecha.Checked = False
+                        tsbJustificar.Checked = False
+                    Case NetRichTextBox.RichTextAlign.Center
+                        tsbAlinearIzquierda.Checked = False
+                        tsbCentrar.Checked = True
+                        tsbAlinearDerecha.Checked = False
+                        tsbJustificar.Checked = False
+                    Case NetRichTextBox.RichTextAlign.Right
+                        tsbAlinearIzquierda.Checked = False
+                        tsbCentrar.Checked = False
+                        tsbAlinearDerecha.Checked = True
+                        tsbJustificar.Checked = False
+                    Case NetRichTextBox.RichTextAlign.Justify
+                        tsbCentrar.Checked = False
+                        tsbAlinearDerecha.Checked = False
+                        tsbAlinearIzquierda.Checked = False
+                        tsbJustificar.Checked = True
+                End Select
 
-            tscmbFont.SelectedItem = richDocumento.SelectionFont.FontFamily.Name
-            ' The size item is chosen by its text, e.g. 9 becomes "9". Sizes whose text matches no
-            ' list entry do not select an item.
-            tscmbFontSize.SelectedItem = richDocumento.SelectionFont.Size.ToString
-        End If
+                tscmbFont.SelectedItem = richDocumento.SelectionFont.FontFamily.Name
+                ' The size item is chosen by its text, e.g. 9 becomes "9". Sizes whose text matches no
+                ' list entry ("8,25") leave the box as it is: Mono would empty it, and its TextChanged
+                ' cannot convert "".
+                If tscmbFontSize.Items.Contains(richDocumento.SelectionFont.Size.ToString) Then tscmbFontSize.SelectedItem = richDocumento.SelectionFont.Size.ToString
+            End If
+        Catch ex As NullReferenceException
+        End Try
     End Sub
 
     Private Sub tscmbFontSize_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tscmbFontSize.Click
