@@ -328,7 +328,9 @@ Public Class frmActualizacion
         With dgBase
             If .Columns(e.ColumnIndex).Name = "imagen" Then
 
-                If Not .Rows(e.RowIndex).Cells("ESTADO").Value Is Nothing Then
+                ' Bound again, the grid (under Mono) formats its rows while it removes the old columns,
+                ' ESTADO first.
+                If .Columns.Contains("ESTADO") AndAlso Not .Rows(e.RowIndex).Cells("ESTADO").Value Is Nothing Then
 
                     If .Rows(e.RowIndex).Cells("ESTADO").Value.ToString = "1" Then
                         e.Value = New Drawing.Bitmap(ImageList.Images.Item(23))

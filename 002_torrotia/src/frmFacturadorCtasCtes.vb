@@ -268,9 +268,9 @@ Public Class frmFacturadorCtasCtes
 
             Me.dgCuotas.DataSource = Me.Cuotas.oListaCuota.ToList
             With Me.dgCuotas
-                .Columns("nro_cuota").HeaderText = "Cuota"
-                .Columns("importe").HeaderText = "Importe"
-                .Columns("fechavencimiento").HeaderText = "Fecha vencimiento"
+                .Columns("NRO_CUOTA").HeaderText = "Cuota"
+                .Columns("IMPORTE").HeaderText = "Importe"
+                .Columns("FECHAVENCIMIENTO").HeaderText = "Fecha vencimiento"
 
             End With
         Catch ex As Exception
