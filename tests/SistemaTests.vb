@@ -107,53 +107,43 @@ Public Class SistemaTests
     End Sub
 
     <Fact>
-    Public Sub Backup_GeneraZipConRegistro_YRestaurarLeeElVolcado()
-        TestDb.Preparar()
-        ' The folders the installation leaves beside the program.
-        IO.Directory.CreateDirectory(torrotia.VAR_PATH_BACKUP)
-        IO.Directory.CreateDirectory(torrotia.VAR_PATH_DOCUMENTOS)
+    Public Sub Backup_GeneraZipConRegistro_YSeRestauraDesdeLaLista()
+        ' Nothing is prepared beside the program: the screen makes the folders it writes to.
         Dim iPaises As Long = CLng(fcnEscalar("SELECT COUNT(*) FROM PAISES"))
 
-        Dim frm As New torrotia.frmBackup
         Using oDialogos As New cseResponderDialogos
-            Try
-                frm.Show()
-                frm.btnGuardar.PerformClick()
-                pdmEsperar(Function() Not frm.bWorker.IsBusy, 120)
-                Assert.Empty(oDialogos.Mensajes)
+            pdmClick(fcnIniciarSesion().btnBackup)
+            Dim frm As torrotia.frmBackup = torrotia.My.MyProject.Forms.frmBackup
+            frm.btnGuardar.PerformClick()
+            pdmEsperar(Function() Not frm.bWorker.IsBusy, 120)
+            Assert.Empty(oDialogos.Mensajes)
 
-                ' The backup screen lists the new row, and its zip holds the dump.
-                frm.txtBuscar.CodigoABuscar = "DESCRIPCION"
-                frm.txtBuscar.oTextBox.Text = "BACKUP MANUAL"
-                frm.txtBuscar.oButton.PerformClick()
-                Dim sZip As String = CStr(fcnEscalar("SELECT PATH_ARCHIVO FROM BACKUP ORDER BY ID_BACKUP DESC LIMIT 1"))
-                Assert.Contains(frm.dgBase.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("PATH_ARCHIVO").Value.ToString = sZip)
-                Assert.True(IO.File.Exists(torrotia.VAR_PATH_BACKUP & sZip))
-                Dim objArchivos As New NetComponentes.NetManejodeArchivos
-                objArchivos.fcnDescomprimir(torrotia.VAR_PATH_BACKUP, torrotia.VAR_PATH_BACKUP & sZip)
-                ' The zip also holds the documents other tests wrote, so the dump is found by name.
-                Dim sVolcado As String = torrotia.VAR_PATH_BACKUP & IO.Path.GetFileName(objArchivos.fcnContenido(torrotia.VAR_PATH_BACKUP & sZip).Single(Function(z) z.Name.ToUpper.EndsWith("_BKP.SQL")).Name)
+            ' The backup screen lists the new row, and its zip is beside the program.
+            frm.txtBuscar.CodigoABuscar = "DESCRIPCION"
+            frm.txtBuscar.oTextBox.Text = "BACKUP MANUAL"
+            frm.txtBuscar.oButton.PerformClick()
+            Dim sZip As String = CStr(fcnEscalar("SELECT PATH_ARCHIVO FROM BACKUP ORDER BY ID_BACKUP DESC LIMIT 1"))
+            Dim oFila As DataGridViewRow = frm.dgBase.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("PATH_ARCHIVO").Value.ToString = sZip)
+            Assert.True(IO.File.Exists(torrotia.VAR_PATH_BACKUP & sZip))
 
-                ' A country added after the backup is gone once the dump is read back.
-                fcnEscalar("INSERT INTO PAISES (DESCRIPCION, ACTIVO) VALUES (@p0, 'S')", "PAIS DESPUES DEL BACKUP")
-                Assert.True(New torrotia.cseBackup().fcnRestaurarBaseDatos(sVolcado))
-                ' The dump drops and recreates iusdb; pooled sessions would keep no database selected.
-                MySqlConnection.ClearAllPools()
-                Assert.Equal(iPaises, CLng(fcnEscalar("SELECT COUNT(*) FROM PAISES")))
-                Assert.Equal(0L, CLng(fcnEscalar("SELECT COUNT(*) FROM PAISES WHERE DESCRIPCION = @p0", "PAIS DESPUES DEL BACKUP")))
-
-                IO.File.Delete(sVolcado)
-                IO.File.Delete(torrotia.VAR_PATH_BACKUP & sZip)
-            Finally
-                frm.Close()
-            End Try
+            ' A country added after the backup is gone once the listed backup is restored (double
+            ' click on its row, confirmed).
+            fcnEscalar("INSERT INTO PAISES (DESCRIPCION, ACTIVO) VALUES (@p0, 'S')", "PAIS DESPUES DEL BACKUP")
+            frm.dgBase.CurrentCell = oFila.Cells("PATH_ARCHIVO")
+            pdmInvocar(frm.dgBase, GetType(Control), "OnDoubleClick", EventArgs.Empty)
+            Assert.Equal(New String() {torrotia.mdlRecursosString.RS_DIALOGO_PREGUNTA_MENSAJE}, oDialogos.Mensajes)
+            ' The dump drops and recreates the database; pooled sessions would keep none selected.
+            MySqlConnection.ClearAllPools()
+            Assert.Equal(iPaises, CLng(fcnEscalar("SELECT COUNT(*) FROM PAISES")))
+            Assert.Equal(0L, CLng(fcnEscalar("SELECT COUNT(*) FROM PAISES WHERE DESCRIPCION = @p0", "PAIS DESPUES DEL BACKUP")))
+            IO.File.Delete(torrotia.VAR_PATH_BACKUP & sZip)
+            IO.File.Delete(torrotia.VAR_PATH_BACKUP & IO.Path.GetFileNameWithoutExtension(sZip) & ".SQL")
         End Using
     End Sub
 
     <Fact>
     Public Sub Actualizacion_ListaDescargaYAplicaFeriadosDelFtp()
         TestDb.Preparar()
-        IO.Directory.CreateDirectory(torrotia.VAR_PATH_ACTUALIZACIONES_BACKUP)
         ' The kind of publication the file name starts with (03 = holidays) and its group.
         fcnEscalar("INSERT IGNORE INTO GRUPOSPUBLICACIONES (ID_GRUPOPUBLICACION, DESCRIPCION) VALUES (1, @p0)", "CALENDARIO")
         fcnEscalar("INSERT IGNORE INTO TIPOSPUBLICACIONES (ID_TIPOPUBLICACION, DESCRIPCION, ID_GRUPOPUBLICACION) VALUES (3, @p0, 1)", "FERIADOS")

@@ -67,6 +67,10 @@ Public Class frmBackup
     End Sub
     Private Sub bWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bWorker.DoWork
         NetLog.fcnMostrarEstado(listEstado, RS_BACKUP_INICIO_BKPBASE, False, 16, VAR_PATH_LOG, Nothing)
+        ' The dump and the zip are written into the backup folder, and the documents folder is
+        ' listed into the zip; a fresh install has neither.
+        objArchivos.fcnCrearCarpeta(VAR_PATH_BACKUP)
+        objArchivos.fcnCrearCarpeta(VAR_PATH_DOCUMENTOS)
         Dim vOdbBk As String = objBackup.fcnBackupBaseDatos()
         Dim vListaBk As List(Of String) = New List(Of String)
 
@@ -149,6 +153,22 @@ Public Class frmBackup
             End With
         Catch ex As Exception
             frmDialogo.Mostrar("Error", "Error", ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Restores the backup listed in the row: its zip is unpacked into VAR_PATH_BACKUP and the dump
+    ''' it holds, named as the zip with the .SQL extension, is read back.
+    ''' </summary>
+    Private Sub dgBase_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgBase.DoubleClick
+        Try
+            If dgBase.CurrentRow Is Nothing Then Exit Sub
+            If frmDialogo.Mostrar(RS_FRM_RESTAURARBASEDEDATOS, RS_DIALOGO_PREGUNTA_LEYENDA, RS_DIALOGO_PREGUNTA_MENSAJE, RS_DIALOGO_PREGUNTA_DESCRIPCION, frmDialogo.Identificador.iPregunta) = Windows.Forms.DialogResult.OK Then
+                objArchivos.fcnDescomprimir(VAR_PATH_BACKUP, VAR_PATH_BACKUP & dgBase.CurrentRow.Cells("PATH_ARCHIVO").Value.ToString)
+                objBackup.fcnRestaurarBaseDatos(VAR_PATH_BACKUP & objArchivos.fcnNombreArchivoSinExtension(dgBase.CurrentRow.Cells("PATH_ARCHIVO").Value.ToString) & ".SQL")
+            End If
+        Catch ex As Exception
+            frmDialogo.Mostrar(RS_FRM_RESTAURARBASEDEDATOS, "Error", RS_DIALOGO_RESTAURACION_FALLIDA, ex.Message, frmDialogo.Identificador.iError)
         End Try
     End Sub
 
