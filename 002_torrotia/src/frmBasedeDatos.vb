@@ -26,6 +26,8 @@ Public Class frmBasedeDatos
                 oColumna.Name = oColumna.Name.ToUpper
             Next
             objBasedeDatos.pdmColumnas(dgBase)
+            ' Mono never raises DefaultValuesNeeded, so a new row takes its engine from the column.
+            dsetBasedeDatos.Tables("basededatos_bsq").Columns("motor").DefaultValue = "MySql"
             txtUsuario.DataBindings.Add("Text", bsBasedeDatos, "usuario", False, DataSourceUpdateMode.OnPropertyChanged)
             txtPassword.DataBindings.Add("Text", bsBasedeDatos, "password", False, DataSourceUpdateMode.OnPropertyChanged)
         Catch ex As Exception
@@ -38,8 +40,18 @@ Public Class frmBasedeDatos
     ''' </summary>
     Private Sub dgBase_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgBase.DefaultValuesNeeded
         Dim oId As Object = dsetBasedeDatos.Tables("basededatos_bsq").Compute("MAX(id)", "")
-        e.Row.Cells("id").Value = If(IsDBNull(oId), 1, CInt(oId) + 1)
-        e.Row.Cells("motor").Value = "MySql"
+        e.Row.Cells("ID").Value = If(IsDBNull(oId), 1, CInt(oId) + 1)
+        e.Row.Cells("MOTOR").Value = "MySql"
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono entering the new row adds two rows to the list and leaves the first one blank
+    ''' (no alias); it is dropped here, so the typed connection is one row.
+    ''' </summary>
+    Private Sub dgBase_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgBase.UserAddedRow
+        For Each oFila As DataRow In dsetBasedeDatos.Tables("basededatos_bsq").Select("alias IS NULL")
+            oFila.Delete()
+        Next
     End Sub
 
     Private Sub btnGuardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGuardar.Click
