@@ -79,8 +79,8 @@ Public Class FacturacionTests
 
     ''' <summary>
     ''' Point of sale, voucher types (invoice B, its credit note, account receipt), two concepts and a
-    ''' customer; the web service row points at a folder of this test; the certificate and key the
-    ''' service row names exist in the Afip folder.
+    ''' customer; the web service row points at a folder of this test. The certificate and key the
+    ''' service row names are the user's, made and placed in the Afip folder as the README says.
     ''' </summary>
     Public Sub New()
         ' The program's culture (amounts with a decimal comma).
@@ -100,12 +100,6 @@ Public Class FacturacionTests
 
         oUrlOriginal = CStr(fcnEscalar("SELECT URLWSWW FROM AFIPWEBSERVICE WHERE ID_AFIPWEBSERVICE = 1"))
         fcnEscalar("UPDATE AFIPWEBSERVICE SET URLWSWW = @p0 WHERE ID_AFIPWEBSERVICE = 1", New Uri(IO.Path.Combine(oCarpetaAfip, "service.asmx")).AbsoluteUri)
-        ' The files the service row names, relative to the Afip folder (built as the program builds it).
-        IO.Directory.CreateDirectory(torrotia.mdlRecursosString.VAR_PATH_AFIP)
-        For Each oArchivo As String In {"ARCHIVO_CERTIFICADO", "ARCHIVO_CLAVEPRIVADA"}
-            Dim oRuta As String = torrotia.mdlRecursosString.VAR_PATH_AFIP & CStr(fcnEscalar("SELECT " & oArchivo & " FROM AFIPWEBSERVICE WHERE ID_AFIPWEBSERVICE = 1"))
-            If Not IO.File.Exists(oRuta) Then IO.File.WriteAllText(oRuta, "prueba " & oArchivo)
-        Next
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
