@@ -45,6 +45,11 @@ Public Class frmComboForm
 
         Try
 
+            ' The grid names its bound columns in upper case (NetDataGridView) and under Mono
+            ' Columns(name) and Cells(name) match the case exactly, so the names are upper-cased.
+            valueMember = UCase(valueMember)
+            displayMember = UCase(displayMember)
+            campoAdicional = UCase(campoAdicional)
             ' Clone copies only the schema, so the filtered rows go into a separate table and
             ' datatableMember is left unchanged.
             Dim oDatatableMember As DataTable = datatableMember.Clone
@@ -220,9 +225,11 @@ Public Class frmComboForm
                 For Each dr As DataRow In drMember
                     oDataTable.ImportRow(dr)
                 Next
-                oComboForm.ComboBox.DataSource = oDataTable
+                ' The columns are set before the data, so the selection change the binding raises
+                ' already carries the value (Mono raises none when ValueMember is set afterwards).
                 oComboForm.ComboBox.ValueMember = valueMember
                 oComboForm.ComboBox.DisplayMember = displayMember
+                oComboForm.ComboBox.DataSource = oDataTable
                 Me.Close()
             Else
                 MsgBox("Debe seleccionar un registro..!!", MsgBoxStyle.Exclamation)
