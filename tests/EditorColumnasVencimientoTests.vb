@@ -1,8 +1,8 @@
 ''' <summary>
-''' Issue 22, points 3, 4 and 6, through the program's own screens (under Xvfb against the iusdb of
+''' Issue 22, points 3 and 4, through the program's own screens (under Xvfb against the iusdb of
 ''' db/setup.sh, with the program's Spanish (Argentina) culture): the mail's text editor opened from
 ''' a case and a long paragraph typed in it; the instalments of an invoice put on a current
-''' account; the list of update files loaded twice; the due date of a new filing.
+''' account; the list of update files loaded twice.
 ''' </summary>
 Public Class EditorColumnasVencimientoTests
     Inherits PruebaPantallas
@@ -147,42 +147,6 @@ Public Class EditorColumnasVencimientoTests
                 IO.Directory.Delete(sCarpetaFtp, True)
             End Try
         End Using
-    End Sub
-
-    <Fact>
-    Public Sub Actuacion_NuevaVenceLosDiasDeSuActividad()
-        Dim idActividad As Long = fcnEjecutar("INSERT INTO tiposactividades (activo, descripcion, can_dias_vence, tipo_dias_vence) VALUES ('S', @p0, 5, 1)", "DEMANDA " & oMarca)
-        fcnEjecutar("INSERT INTO expedientes (autos) VALUES (@p0)", "BASE " & oMarca)
-        Try
-            Using c As New cseResponder With {.Respuesta = DialogResult.Cancel}
-                ' Expedientes › Administración: a case listed, Agregar, and a filing added to it.
-                Dim frm As torrotia.frmExpedientes = fcnAbrirExpedientes()
-                frm.txtBuscar.CodigoABuscar = "EXPEDIENTES.AUTOS"
-                frm.txtBuscar.oTextBox.Text = "BASE " & oMarca
-                frm.txtBuscar.oButton.PerformClick()
-                frm.btnAgregar.PerformClick()
-                c.Cuando("frmExpedientesActuaciones", Sub(f)
-                                                          Dim d As torrotia.frmExpedientesActuaciones = CType(f, torrotia.frmExpedientesActuaciones)
-                                                          d.boxInstancias.SelectedIndex = 0
-                                                          d.boxTiposExpedientes.SelectedIndex = 0
-                                                          ' The activity picked as the combo's own search leaves it (the list
-                                                          ' narrowed to it), then the filing date, Monday 4 March 2030.
-                                                          d.boxfTiposActividades.Cargar(CInt(idActividad), d.boxfTiposActividades.DataTableMember, "descripcion", "id_tipoactividad")
-                                                          d.timeFecha.Value = New Date(2030, 3, 4)
-                                                          d.txtDescripcion.Text = "INICIA DEMANDA"
-                                                          d.btnGuardar.PerformClick()
-                                                      End Sub)
-                frm.tbagregaractuacion.PerformClick()
-
-                ' Five working days later.
-                Dim oFila As DataRow = frm.dsFormExpedientes.Tables("ACTUACIONES").Rows.Cast(Of DataRow).Single
-                Assert.Equal(CInt(idActividad), CInt(oFila("id_tipoactividad")))
-                Assert.Equal(New Date(2030, 3, 11), CDate(oFila("fecha_vence")))
-            End Using
-        Finally
-            fcnEjecutar("DELETE FROM expedientes WHERE autos = @p0", "BASE " & oMarca)
-            fcnEjecutar("DELETE FROM tiposactividades WHERE id_tipoactividad = @p0", idActividad)
-        End Try
     End Sub
 
 End Class

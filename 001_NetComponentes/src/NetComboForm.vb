@@ -153,11 +153,9 @@ Public Class NetComboForm
             For Each r As DataRow In rows
                 oDataTemp.ImportRow(r)
             Next
-            ' The columns are set before the data, so the selection change the binding raises
-            ' already carries the value (Mono raises none when ValueMember is set afterwards).
+            Me.ComboBox.DataSource = oDataTemp
             Me.ComboBox.ValueMember = oValueMember
             Me.ComboBox.DisplayMember = oDisplayMember
-            Me.ComboBox.DataSource = oDataTemp
 
 
         Catch ex As Exception
