@@ -84,8 +84,6 @@ Public Class DocumentosFormulasFuentesTests
                 frm.btnAgregar.PerformClick()
                 frm.txtNombre.Text = "Demanda " & oMarca
                 frm.boxTiposPlantillas.SelectedValue = oMarca
-                ' Size 9 is one NetEditor's size list offers (Mono clears the list's text for any other).
-                frm.NetEditor.richDocumento.Font = New Font(FontFamily.GenericSansSerif, 9)
                 frm.NetEditor.richDocumento.Text = "En autos [[" & oIdNodoId & "|Autos]] se presenta."
                 frm.btnGuardar.PerformClick()
                 Assert.Equal(1L, CLng(fcnEscalar("SELECT COUNT(*) FROM plantillasdocumentos WHERE nombre = @p0 AND archivoblob IS NOT NULL", "Demanda " & oMarca)))
