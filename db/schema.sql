@@ -7,6 +7,9 @@
 -- The program's SQL writes table names in both upper and lower case (ACCUSUARIOS, accusuarios), so the
 -- server must run with lower_case_table_names=1; the names below are lower case to match that setting.
 --
+-- Ids 1-499999 are published rows, which updates insert by their own id; the user's own rows of correoscuentas,
+-- diasferiados and plantillasdocumentos are numbered from 500001 (the screens list accounts above 500000).
+--
 -- Load with:  mysql -uroot -p < db/schema.sql
 -- Login:      user admin, password admin.
 
@@ -298,7 +301,7 @@ CREATE TABLE correoscuentas (
   aud_fec_modif DATETIME NULL,
   aud_usuario_modif VARCHAR(45) NULL,
   PRIMARY KEY (id_correocuenta)
-) ENGINE=InnoDB;
+) ENGINE=InnoDB AUTO_INCREMENT=500001;
 
 CREATE TABLE cpcc (
   id_cpcc INT NOT NULL AUTO_INCREMENT,
@@ -483,7 +486,7 @@ CREATE TABLE diasferiados (
   aud_fec_modif DATETIME NULL,
   aud_usuario_modif VARCHAR(45) NULL,
   PRIMARY KEY (id_diaferiado)
-) ENGINE=InnoDB;
+) ENGINE=InnoDB AUTO_INCREMENT=500001;
 
 CREATE TABLE estadosciviles (
   id_estadocivil INT NOT NULL AUTO_INCREMENT,
@@ -1046,7 +1049,7 @@ CREATE TABLE plantillasdocumentos (
   aud_fec_modif DATETIME NULL,
   aud_usuario_modif VARCHAR(45) NULL,
   PRIMARY KEY (id_plantilla)
-) ENGINE=InnoDB;
+) ENGINE=InnoDB AUTO_INCREMENT=500001;
 
 CREATE TABLE profesiones (
   id_profesion INT NOT NULL AUTO_INCREMENT,
@@ -1585,6 +1588,19 @@ INSERT INTO correoscuentas (id_correocuenta, id_usuario, descripcion, direccion,
 
 INSERT INTO ftp (id_ftp, descripcion, direccion, usuario, clave, aud_fec_alta, aud_usuario_alta, aud_fec_modif, aud_usuario_modif) VALUES
   (1, 'FTP LOCAL', 'ftp://127.0.0.1:2121/', 'anonymous', '', '2024/01/01 00:00:00','instalacion','2024/01/01 00:00:00','instalacion');
+
+-- Kinds of publication an update file names by its first two digits (frmActualizacion handles 1 to 4), and their groups.
+
+INSERT INTO grupospublicaciones (id_grupopublicacion, descripcion, aud_fec_alta, aud_usuario_alta, aud_fec_modif, aud_usuario_modif) VALUES
+  (1, 'LEGISLACION', '2024/01/01 00:00:00','instalacion','2024/01/01 00:00:00','instalacion'),
+  (2, 'CALENDARIO', '2024/01/01 00:00:00','instalacion','2024/01/01 00:00:00','instalacion'),
+  (3, 'DOCUMENTOS', '2024/01/01 00:00:00','instalacion','2024/01/01 00:00:00','instalacion');
+
+INSERT INTO tipospublicaciones (id_tipopublicacion, descripcion, id_grupopublicacion, aud_fec_alta, aud_usuario_alta, aud_fec_modif, aud_usuario_modif) VALUES
+  (1, 'NORMAS', 1, '2024/01/01 00:00:00','instalacion','2024/01/01 00:00:00','instalacion'),
+  (2, 'TRATADOS', 1, '2024/01/01 00:00:00','instalacion','2024/01/01 00:00:00','instalacion'),
+  (3, 'FERIADOS', 2, '2024/01/01 00:00:00','instalacion','2024/01/01 00:00:00','instalacion'),
+  (4, 'PLANTILLAS', 3, '2024/01/01 00:00:00','instalacion','2024/01/01 00:00:00','instalacion');
 
 -- Permissions: ACCPROCESOS.DESCRIPCION is matched (LIKE) against NetButton.ProcesoNombre by NetPermisos.BuscarAcceso;
 -- the names are the RS_PROCESO_*_ABM constants and the navigation buttons. Profile 1 holds them all; user 1 has profile 1.

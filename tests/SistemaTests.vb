@@ -144,12 +144,9 @@ Public Class SistemaTests
     <Fact>
     Public Sub Actualizacion_ListaDescargaYAplicaFeriadosDelFtp()
         TestDb.Preparar()
-        ' The kind of publication the file name starts with (03 = holidays) and its group.
-        fcnEscalar("INSERT IGNORE INTO GRUPOSPUBLICACIONES (ID_GRUPOPUBLICACION, DESCRIPCION) VALUES (1, @p0)", "CALENDARIO")
-        fcnEscalar("INSERT IGNORE INTO TIPOSPUBLICACIONES (ID_TIPOPUBLICACION, DESCRIPCION, ID_GRUPOPUBLICACION) VALUES (3, @p0, 1)", "FERIADOS")
-
-        ' The update file: 03 + publication date and time, a zip with one ID¦yyyyMMdd¦description line.
-        Dim iFeriado As Integer = 8000000 + CInt(Now.Ticks Mod 999999)
+        ' The update file: 03 (holidays) + publication date and time, a zip with one ID¦yyyyMMdd¦description
+        ' line; published rows have ids below 500000.
+        Dim iFeriado As Integer = 1 + CInt(Now.Ticks Mod 499999)
         Dim sNombre As String = "03" & Format(Now, "yyyyMMddHHmmss")
         Dim sCarpetaFtp As String = IO.Path.Combine(IO.Path.GetTempPath, "ftp_" & sNombre)
         IO.Directory.CreateDirectory(sCarpetaFtp)
@@ -258,17 +255,17 @@ Public Class SistemaTests
         Dim sAdjunto As String = IO.Path.Combine(IO.Path.GetTempPath, "adjunto_" & Format(Now, "yyyyMMddHHmmss") & ".txt")
         IO.File.WriteAllText(sAdjunto, "contenido del adjunto")
 
-        ' The screen offers the user's own accounts (ids above 500000); this one copies the SMTP
-        ' settings of account 1, the local server, with no password.
-        fcnEscalar("INSERT INTO CORREOSCUENTAS (ID_CORREOCUENTA, DESCRIPCION, DIRECCION, FIRMA, ID_USUARIO, PUERTO, SMTP, SSL_ACTIVO, USUARIO, ACTIVO) " &
-                 "SELECT 500001, @p0, DIRECCION, FIRMA, 1, PUERTO, SMTP, SSL_ACTIVO, USUARIO, ACTIVO FROM CORREOSCUENTAS WHERE ID_CORREOCUENTA = 1", "CUENTA DE PRUEBA")
+        ' The screen offers the user's own accounts (ids above 500000, as the table numbers them); this
+        ' one copies the SMTP settings of account 1, the local server, with no password.
+        Dim iCuenta As Integer = CInt(fcnEjecutar("INSERT INTO CORREOSCUENTAS (DESCRIPCION, DIRECCION, FIRMA, ID_USUARIO, PUERTO, SMTP, SSL_ACTIVO, USUARIO, ACTIVO) " &
+                 "SELECT @p0, DIRECCION, FIRMA, 1, PUERTO, SMTP, SSL_ACTIVO, USUARIO, ACTIVO FROM CORREOSCUENTAS WHERE ID_CORREOCUENTA = 1", "CUENTA DE PRUEBA"))
 
         Using oSmtp As New cseServidorLocal("-u -m smtpd -n -c DebuggingServer 127.0.0.1:2525", 2525)
             Using oDialogos As New cseResponderDialogos
                 Dim frm As torrotia.frmEnviarMail = torrotia.My.MyProject.Forms.frmEnviarMail
                 Try
                     frm.Show()
-                    frm.boxMailDe.SelectedValue = 500001
+                    frm.boxMailDe.SelectedValue = iCuenta
                     ' The "Otros" picker adds the recipient.
                     frm.btnOtros.PerformClick()
                     Dim frmOtros As torrotia.frmEnviarMailOtros = torrotia.My.MyProject.Forms.frmEnviarMailOtros
@@ -289,7 +286,7 @@ Public Class SistemaTests
                 Finally
                     frm.Close()
                     IO.File.Delete(sAdjunto)
-                    fcnEscalar("DELETE FROM CORREOSCUENTAS WHERE ID_CORREOCUENTA = 500001")
+                    fcnEscalar("DELETE FROM CORREOSCUENTAS WHERE ID_CORREOCUENTA = @p0", iCuenta)
                 End Try
             End Using
         End Using
