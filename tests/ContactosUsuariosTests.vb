@@ -226,6 +226,30 @@ Public Class ContactosUsuariosTests
     End Sub
 
     <Fact>
+    Public Sub Usuarios_ListaAdminYUnUsuarioNuevoSinFoto()
+        Dim oForm = fcnAbrir(torrotia.My.MyProject.Forms.frmUsuarios)
+        Dim oUsuario As String = fcnUnico("sinfoto").Replace(" ", "")
+        Using oDialogos As New cseResponder
+            Try
+                pdmClick(oForm.btnAgregar)
+                oForm.txtUsuario.Text = oUsuario
+                oForm.txtNombreApellido.Text = "USUARIO SIN FOTO"
+                pdmClick(oForm.btnGuardar)
+                ' A search that lists everyone, admin (no photo either) too; painting the grid sizes its columns from every cell.
+                pdmBuscar(oForm, oForm.txtBuscar, "USUARIO", "")
+                oForm.dgBase.Refresh()
+                Application.DoEvents()
+                Assert.Empty(oDialogos.Mensajes)
+                Dim lstUsuarios = oForm.dgBase.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("USUARIO").Value.ToString).ToList
+                Assert.Contains("admin", lstUsuarios)
+                Assert.Contains(oUsuario, lstUsuarios)
+            Finally
+                pdmCerrar(oForm)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Perfiles_AgregaPerfilConUnProcesoYLoElimina()
         TestDb.Preparar()
         ' frmUsuariosPerfilesProcesosAgregar writes into the default instance, as from mdiPrincipal.

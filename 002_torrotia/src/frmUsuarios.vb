@@ -113,8 +113,9 @@ Public Class frmUsuarios
 
                 Me.tabResultado.SelectedTab = Me.tbResultado
 
-                ' Mono builds no grid column for a Byte() field; cseUsuarios hides FOTO, so the grid needs one.
-                If Me.dgBase.Columns("FOTO") Is Nothing Then Me.dgBase.Columns.Add(New DataGridViewImageColumn With {.Name = "FOTO", .DataPropertyName = "foto"})
+                ' Mono builds no grid column for a Byte() field; cseUsuarios hides FOTO, so the grid needs one. An
+                ' unbound text column: bound as an image, under Mono a user without a photo (DBNull) breaks the grid.
+                If Me.dgBase.Columns("FOTO") Is Nothing Then Me.dgBase.Columns.Add("FOTO", "FOTO")
                 ' Both grids: cseUsuarios names the columns of dgBase and dgPerfiles.
                 Me.objUsuarios.pdmDataGridColumnas(Me)
             End If
