@@ -245,6 +245,7 @@ Public Class ContactosUsuariosTests
                 Assert.Contains(oUsuario, lstUsuarios)
             Finally
                 pdmCerrar(oForm)
+                TestDb.fcnEscalar("DELETE FROM accusuarios WHERE usuario = @p0", oUsuario)
             End Try
         End Using
     End Sub
