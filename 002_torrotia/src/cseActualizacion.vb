@@ -98,8 +98,6 @@ Public Class cseActualizacion
         '' Creamos el objeto de lectura de xml.
         objActualizacionLeerNovedades = New cseActualizacionLeerNovedades
         '' cargamos el archivo xml.
-        ' The package is moved into the updates' backup folder once unpacked; a fresh install has none.
-        objArchivos.fcnCrearCarpeta(VAR_PATH_ACTUALIZACIONES_BACKUP)
         Dim strArchivoAProcesar As String = objArchivos.fcnDescomprimir(VAR_PATH_ACTUALIZACIONES_ARCHIVOS, VAR_PATH_ACTUALIZACIONES_ARCHIVOS & oArchivoOrigen, True, VAR_PATH_ACTUALIZACIONES_BACKUP)
 
         ' The package is unpacked before the Try, so an unpacking failure is raised before any
@@ -195,7 +193,6 @@ Public Class cseActualizacion
         '' Creamos el objeto de lectura de novedades.
         objActualizacionLeerNovedades = New cseActualizacionLeerNovedades
         ' Extraemos el archivo que tenga adentro.
-        objArchivos.fcnCrearCarpeta(VAR_PATH_ACTUALIZACIONES_BACKUP)
         objArchivos.fcnDescomprimir(VAR_PATH_ACTUALIZACIONES_ARCHIVOS, VAR_PATH_ACTUALIZACIONES_ARCHIVOS & oArchivoOrigen, True, VAR_PATH_ACTUALIZACIONES_BACKUP)
         ' Unlike the holiday import, the reader is pointed at a .csv named after the package
         ' rather than at the value fcnDescomprimir returns.

@@ -129,6 +129,8 @@ Public Class frmActualizacion
         Dim row As DataRow
         Try
             objArchivos.fcnCrearCarpeta(VAR_PATH_ACTUALIZACIONES_ARCHIVOS)
+            ' Processing moves each package into the updates' backup folder once unpacked; a fresh install has none.
+            objArchivos.fcnCrearCarpeta(VAR_PATH_ACTUALIZACIONES_BACKUP)
             For Each row In Me.dtArchivosOrdenados.Rows
                 _nombrearchivo = row("archivo").ToString
                 oDirecionArchivoOrigen = oDireccionURL & row("archivo").ToString
