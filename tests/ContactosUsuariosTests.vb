@@ -227,10 +227,12 @@ Public Class ContactosUsuariosTests
 
     <Fact>
     Public Sub Usuarios_ListaAdminYUnUsuarioNuevoSinFoto()
-        Dim oForm = fcnAbrir(torrotia.My.MyProject.Forms.frmUsuarios)
         Dim oUsuario As String = fcnUnico("sinfoto").Replace(" ", "")
         Using oDialogos As New cseResponder
             Try
+                ' Accesos > Usuarios, from the main window after the login.
+                fcnIniciarSesion().UsuariosToolStripMenuItem.PerformClick()
+                Dim oForm As torrotia.frmUsuarios = torrotia.My.MyProject.Forms.frmUsuarios
                 pdmClick(oForm.btnAgregar)
                 oForm.txtUsuario.Text = oUsuario
                 oForm.txtNombreApellido.Text = "USUARIO SIN FOTO"
@@ -244,7 +246,7 @@ Public Class ContactosUsuariosTests
                 Assert.Contains("admin", lstUsuarios)
                 Assert.Contains(oUsuario, lstUsuarios)
             Finally
-                pdmCerrar(oForm)
+                pdmCerrarTodo()
                 TestDb.fcnEscalar("DELETE FROM accusuarios WHERE usuario = @p0", oUsuario)
             End Try
         End Using

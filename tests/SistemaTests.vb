@@ -157,10 +157,10 @@ Public Class SistemaTests
 
         Using oFtp As New cseServidorLocal("-m pyftpdlib -i 127.0.0.1 -p 2121 -d " & sCarpetaFtp, 2121)
             Using oDialogos As New cseResponderDialogos
-                Dim frm As New torrotia.frmActualizacion
                 Try
-                    frm.Show()
-                    Application.DoEvents()
+                    ' The main window's update button, after the login.
+                    fcnIniciarSesion().btnActualizarNovedades.PerformClick()
+                    Dim frm As torrotia.frmActualizacion = torrotia.My.MyProject.Forms.frmActualizacion
                     frm.btnDescargar.PerformClick()
                     Assert.Contains(frm.dgBase.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("ARCHIVO").Value.ToString = sNombre & ".zip")
                     pdmEsperar(Function() Not frm.bwDescargar.IsBusy, 60)
@@ -174,7 +174,7 @@ Public Class SistemaTests
                     Assert.Equal("FERIADO DE PRUEBA", CStr(fcnEscalar("SELECT DESCRIPCION FROM DIASFERIADOS WHERE ID_DIAFERIADO = @p0", iFeriado)))
                     Assert.True(IO.File.Exists(torrotia.VAR_PATH_ACTUALIZACIONES_BACKUP & sNombre & ".zip"))
                 Finally
-                    frm.Close()
+                    pdmCerrarTodo()
                     fcnEscalar("DELETE FROM DIASFERIADOS WHERE ID_DIAFERIADO = @p0", iFeriado)
                     fcnEscalar("DELETE FROM PUBLICACIONES WHERE ARCHIVO = @p0", sNombre & ".zip")
                     IO.Directory.Delete(sCarpetaFtp, True)
