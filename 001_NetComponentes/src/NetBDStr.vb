@@ -59,11 +59,13 @@ Public Class NetBDStr
         ' number instead of DBNull.
         strVariable = "SELECT IFNULL(MAX(" & oCampoABuscar & "),0) "
         strVariable = strVariable + " FROM " & oTabla
-        strVariable += " WHERE "
-        strVariable = strVariable + lstCondicionalParametros.Item(0) & " " & lstCondicionalOperador.Item(0) & "@P_" & lstCondicionalParametros.Item(0)
-        For j As Integer = 1 To lstCondicionalParametros.Count - 1
-            strVariable = strVariable + " AND " & lstCondicionalParametros.Item(j) & " " & lstCondicionalOperador.Item(j) & "@P_" & lstCondicionalParametros.Item(j)
-        Next
+        If lstCondicionalParametros.Count > 0 Then
+            strVariable += " WHERE "
+            strVariable = strVariable + lstCondicionalParametros.Item(0) & " " & lstCondicionalOperador.Item(0) & "@P_" & lstCondicionalParametros.Item(0)
+            For j As Integer = 1 To lstCondicionalParametros.Count - 1
+                strVariable = strVariable + " AND " & lstCondicionalParametros.Item(j) & " " & lstCondicionalOperador.Item(j) & "@P_" & lstCondicionalParametros.Item(j)
+            Next
+        End If
         Return strVariable
     End Function
     Public Function fcnBDCrearSelectCount(ByVal oCampoAContar As String, ByVal oTabla As String) As String
