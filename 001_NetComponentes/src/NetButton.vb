@@ -74,7 +74,8 @@ Public Class NetButton
         lblTask.BackColor = System.Drawing.Color.IndianRed
         lblTask.ForeColor = System.Drawing.Color.White
         'si no lo pongo mas al fondo no me posiciona bien
-        lblTask.Location = New Point(Me.Location.X, Me.Location.Y)
+        lblTask.Anchor = AnchorStyles.Top Or AnchorStyles.Right
+        lblTask.Location = New Point(Me.Width - lblTask.Width, 0)
         lblTask.Font = New Font("Arial", 6)
 
         'Lo agrego al boton
@@ -83,8 +84,8 @@ Public Class NetButton
     End Sub
     'Inserta el texto del lbl una vez que el control se crea
     Private Sub boton_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.HandleCreated
-        ' The label text is read only when the handle is created. Setting TeclaAbreviada after
-        ' that does not update the label.
+        ' The label text is read when the handle is created. Setting TeclaAbreviada after
+        ' that also updates the label.
         lblTask.Text = oTeclaAbreviada
     End Sub
 
@@ -94,6 +95,7 @@ Public Class NetButton
         End Get
         Set(ByVal value As String)
             oTeclaAbreviada = value
+            lblTask.Text = value
         End Set
     End Property
     Public Property ProcesoNombre() As String
