@@ -97,7 +97,7 @@ Public Class NetComboForm
 
     Protected Friend Sub CargarForm()
         Try
-            Dim frmSelect As New frmComboForm
+            Using frmSelect As New frmComboForm
 
             ' The dialog gets the typed text and all table settings and is shown modally, so
             ' CargarForm returns only after it closes.
@@ -115,6 +115,7 @@ Public Class NetComboForm
 
                 .ShowDialog()
             End With
+            End Using
         Catch ex As Exception
             Throw New Exception(ex.Message)
         End Try
