@@ -44,7 +44,7 @@
             RequeridoProvider.SetError(Me, "Campo obligatorio..!")
         End If
 
-        If oUsaMenuContextual Then
+        If oUsaMenuContextual AndAlso oContextMenuStrip.Items.Count = 0 Then
             With oContextMenuStrip
                 .RenderMode = System.Windows.Forms.ToolStripRenderMode.System
                 ' This item must stay at index 0: the Click handler below and
