@@ -58,7 +58,7 @@ Public Class NetFormula
         S = New Eval3.EvalVariable("S", 0.0, "S", GetType(Double))
         T = New Eval3.EvalVariable("T", 0.0, "T", GetType(Double))
         U = New Eval3.EvalVariable("U", 0.0, "U", GetType(Double))
-        V = New Eval3.EvalVariable("D", 0.0, "D", GetType(Double))
+        V = New Eval3.EvalVariable("V", 0.0, "V", GetType(Double))
         W = New Eval3.EvalVariable("W", 0.0, "W", GetType(Double))
         X = New Eval3.EvalVariable("X", 0.0, "X", GetType(Double))
         Y = New Eval3.EvalVariable("Y", 0.0, "Y", GetType(Double))
@@ -272,16 +272,17 @@ Public Class NetFormula
     End Sub
 
     ''' <summary>
-    ''' Values are copied by the field's Name. Only uppercase names match, so a field named by a
-    ''' lowercase letter is not read here.
+    ''' Values are copied by the field's Name, compared in uppercase, so a field named by a
+    ''' lowercase letter is read as well.
     ''' </summary>
     Public Sub pdmCalcular()
         'Recorre todas las cajas de texto y se llena el literal con su respectivo valor
+        Try
         For i As Integer = 0 To listatxt.Count - 1
-            Select Case listatxt(i).Name
+            Select Case listatxt(i).Name.ToUpper()
                 Case "A"
-                    ' This loop runs before the Try, so non-numeric or empty field text makes CDbl
-                    ' throw to the caller instead of showing in txtResultado.
+                    ' This loop runs inside the Try, so non-numeric or empty field text shows its
+                    ' error in txtResultado.
                     A.Value = CDbl(listatxt(i).Text)
                 Case "B"
                     B.Value = CDbl(listatxt(i).Text)
@@ -332,7 +333,6 @@ Public Class NetFormula
 
             End Select
         Next
-        Try
             'Si la formula es vacia detenemos el metodo
             If txtFormula.Text.Length = 0 Then Exit Sub
 
@@ -374,13 +374,16 @@ Public Class NetFormula
             'Recuerre cada sub lista
             For Each txt As NetTextBox In listatxt
                 Panel1.Controls.Remove(txt)
+                txt.Dispose()
             Next
             For Each lbl As Label In listalbl
                 Panel1.Controls.Remove(lbl)
+                lbl.Dispose()
             Next
             ' The lists are cleared only after all three loops, because the loops read them.
             For Each lbl As NetTextBox In listadesc
                 Panel1.Controls.Remove(lbl)
+                lbl.Dispose()
             Next
 
             'Limpiamos la Lista para que se actualice
