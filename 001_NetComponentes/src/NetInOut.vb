@@ -53,8 +53,7 @@ Public Class NetInOut
 #Region " Declaraciones "
     ''' <summary>
     ''' These lists fill up across the whole interface file and are handed to the importer only
-    ''' after the file has been read. Nothing in this class clears them, so a second
-    ''' pdmProcesarXML call appends to the first run's values.
+    ''' after the file has been read. pdmProcesarXML clears them at the start of each run.
     ''' </summary>
     Protected Friend lstParametros As New List(Of String)
     Protected Friend lstPosicion As New List(Of Int32)
@@ -106,7 +105,12 @@ Public Class NetInOut
     ''' the database.
     ''' </summary>
     Public Sub pdmProcesarXML(ByVal oArchivoInterfaz As String, ByVal oArchivoAProcesar As String, ByVal oConexionString As String, ByVal oTipoBD As NetBDAdaptador.Identificador)
-        Dim XmlRd As New Xml.XmlTextReader(oArchivoInterfaz)
+        lstParametros.Clear()
+        lstPosicion.Clear()
+        lstInicial.Clear()
+        lstAncho.Clear()
+        lstTabla.Clear()
+        Using XmlRd As New Xml.XmlTextReader(oArchivoInterfaz)
         XmlRd.WhitespaceHandling = Xml.WhitespaceHandling.None
         ' Stops the reader from fetching external resources, such as DTDs, that the interface
         ' file refers to.
@@ -150,6 +154,7 @@ Public Class NetInOut
                 Case Xml.XmlNodeType.EndElement
             End Select
         End While
+        End Using
         ' Empty lists are not passed on, but fcnProcesar runs regardless.
         If lstParametros.Count > 0 Then
             objInOut.fcnParametros(lstParametros)
