@@ -207,6 +207,9 @@ Imports System.Windows.Forms
         Catch ex As Exception
             'Lo devuelvo para que quien use la función lo capture.
             Throw ex
+        Finally
+            oMailMessage.Dispose()
+            oSmtpClient.Dispose()
         End Try
 
     End Function
