@@ -104,6 +104,7 @@ Public Class NetPermisos
         Sql = Nothing
         BuscarProceso = False
         NetBDAdaptador.pdmConectar()
+        Try
         NetBDStr.fcnLimpiarListas()
         NetBDStr.pdmBDSetValue("ACCPERMISOS.ID_PERFIL")
         NetBDStr.pdmBDSetValue("ACCPERMISOS.ID_USUARIO")
@@ -137,7 +138,9 @@ Public Class NetPermisos
         Else
             BuscarProceso = False
         End If
-        NetBDAdaptador.BDAdaptador.pdmCerrar()
+        Finally
+            NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
 
     End Function
     ''' <summary>
