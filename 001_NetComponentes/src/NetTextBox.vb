@@ -166,7 +166,7 @@ Public Class NetTextBox
         '########################################################
         '########################################################
         '########################################################
-        If oUsaMenuContextual = True Then
+        If oUsaMenuContextual = True AndAlso oContextMenuStrip.Items.Count = 0 Then
             With oContextMenuStrip
                 .RenderMode = ToolStripRenderMode.System
                 ' Image indexes follow the SetKeyName order in the designer (3 cut, 4 copy, 5
@@ -243,7 +243,7 @@ Public Class NetTextBox
         If oSoloNumeros = True Then
             If Char.IsDigit(e.KeyChar) Then
                 e.Handled = False
-            ElseIf Char.IsControl(e.KeyChar) Then
+            ElseIf Char.IsControl(e.KeyChar) AndAlso e.KeyChar <> ChrW(13) Then
                 e.Handled = False
             Else
                 e.Handled = True
@@ -381,7 +381,7 @@ Public Class NetTextBox
             oProcessStartInfo.FileName = Me.Text.Trim
             Process.Start(oProcessStartInfo)
         Catch ex As Exception
-            Throw New Exception(ex.Message)
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -392,6 +392,7 @@ Public Class NetTextBox
         Try
             If oUsaMenuContextual = True Then
                 If Me.Text.Length = 0 Then
+                    oContextMenuStrip.Items(8).Enabled = False
                     oContextMenuStrip.Items(0).Enabled = False
                     oContextMenuStrip.Items(1).Enabled = False
                     oContextMenuStrip.Items(3).Enabled = False
