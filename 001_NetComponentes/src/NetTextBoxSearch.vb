@@ -269,6 +269,7 @@ Public Class NetTextBoxSearch
         If xChar = Microsoft.VisualBasic.ChrW(Keys.Return) Then
             e.Handled = True
             SendKeys.Send("{tab}")
+            Exit Sub
         End If
 
         ' Digits and control characters such as Backspace pass, and every other character is
@@ -283,7 +284,7 @@ Public Class NetTextBoxSearch
             End If
         End If
 
-        If oSoloMayusculas Then
+        If oSoloMayusculas AndAlso Not e.Handled Then
             ' The lower-case key is suppressed and its upper-case form is inserted at the caret,
             ' replacing any selection.
             If Char.IsLower(xChar) Then
