@@ -124,6 +124,9 @@ Public Class cseAdaptadorArchivoXLS
     End Sub
 
     Public Sub pdmCerrar() Implements IAdaptador.pdmCerrar
+        If objBDAdo IsNot Nothing AndAlso objBDAdo.oConexion IsNot Nothing Then
+            objBDAdo.oConexion.Close()
+        End If
     End Sub
 
     Public Sub pdmConsultarEstado() Implements IAdaptador.pdmConsultarEstado
