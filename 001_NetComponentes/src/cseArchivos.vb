@@ -31,12 +31,13 @@ Public Class cseArchivos
 
     Public Sub pdmCargarArchivoXML(ByVal _nombrearchivo As String)
         Try
-            Dim bufferedReader As FileStream = New FileStream(_nombrearchivo, IO.FileMode.Open, IO.FileAccess.Read)
+            Using bufferedReader As FileStream = New FileStream(_nombrearchivo, IO.FileMode.Open, IO.FileAccess.Read)
             ' With no resolver, DTDs and external entities referenced by the document are not
             ' fetched during Load.
             oArchivoXml.XmlResolver = Nothing
             oArchivoXml.Load(bufferedReader)
             bufferedReader.Close()
+            End Using
         Catch ex As System.Exception
             Throw New System.Exception(ex.ToString)
         End Try
@@ -219,7 +220,7 @@ Public Class cseArchivos
             zipFic = zipFic & "\ZIP" & Now.ToString("yyMMddHHmmss") & ".zip"
 
         End If
-        Dim zipClass As New Zip.ZipOutputStream(File.Create(zipFic))
+        Using zipClass As New Zip.ZipOutputStream(File.Create(zipFic))
 
         'define the level of compression, 0 is storage, 9 means full compression
         zipClass.SetLevel(6)
@@ -254,6 +255,7 @@ Public Class cseArchivos
         ' Finish writes the zip directory; Close also closes the underlying file.
         zipClass.Finish()
         zipClass.Close()
+        End Using
 
     End Sub
     Public Function fcnDescomprimir(ByVal _carpeta As String, Optional ByVal _carpetayarchivozip As String = "", Optional _mover As Boolean = False, Optional ByVal _carpetadestino As String = Nothing) As String
@@ -268,6 +270,7 @@ Public Class cseArchivos
             Dim archivo As String = ""
 
             Dim directorio As String
+            Using zipFile
             Do
                 zipEntry = zipFile.GetNextEntry()
 
@@ -285,6 +288,7 @@ Public Class cseArchivos
                         strmOut = File.Create(archivo)
                     End Try
 
+                    Using strmOut
                     Dim size As Integer
                     ' A VB upper bound of 2048 gives a 2049-byte buffer.
                     Dim buffer(2048) As Byte
@@ -298,12 +302,14 @@ Public Class cseArchivos
                     Loop
 
                     strmOut.Close()
+                    End Using
                 Else
                     Exit Do
                 End If
             Loop While True
 
             zipFile.Close()
+            End Using
             Dim _archivo As New FileInfo(_carpetayarchivozip)
             If _mover Then
                 ' _carpetadestino is also joined by concatenation and needs a trailing separator.
@@ -325,6 +331,7 @@ Public Class cseArchivos
         Dim zipEntry As Zip.ZipEntry
         Dim nEntry() As Zip.ZipEntry = Nothing
         Dim count As Integer = -1
+        Using zipFile
 
         ' Vamos obteniendo la lista de los archivos comprimidos.
         zipEntry = zipFile.GetNextEntry()
@@ -335,6 +342,7 @@ Public Class cseArchivos
             zipEntry = zipFile.GetNextEntry()
         Loop
         zipFile.Close()
+        End Using
         Return nEntry
     End Function
 
