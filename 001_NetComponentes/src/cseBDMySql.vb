@@ -12,10 +12,12 @@ Public Class cseBDMySql
         Try
             ' VB compares a Nothing string as "", so both an empty and a Nothing connection
             ' string fall through to building one from the separate parts.
-            If oConexionString <> Nothing Then
-                oConexion.ConnectionString = oConexionString
-            Else
-                oConexion.ConnectionString = "Server=" + oServer + ";Database=" + oBaseDatos + ";Uid=" + oUsuario + ";Pwd=" + oClave + ";"
+            If oConexion.State <> ConnectionState.Open Then
+                If oConexionString <> Nothing Then
+                    oConexion.ConnectionString = oConexionString
+                Else
+                    oConexion.ConnectionString = "Server=" + oServer + ";Database=" + oBaseDatos + ";Uid=" + oUsuario + ";Pwd=" + oClave + ";"
+                End If
             End If
 
             ' An already open connection is reported as success without reopening.
