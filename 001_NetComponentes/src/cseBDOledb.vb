@@ -15,7 +15,7 @@ Public Class cseBDOledb
         Dim oEstadoRetorno As Boolean = False
         Try
             With oConexion
-                .ConnectionString = "Provider=" & oProvider & ";" & "Data Source=" & oDataSource & ";" & oProperties & ";"
+                If .State <> ConnectionState.Open Then .ConnectionString = "Provider=" & oProvider & ";" & "Data Source=" & oDataSource & ";" & oProperties & ";"
             End With
             If oConexion.State = ConnectionState.Open Then
                 oEstadoRetorno = True
