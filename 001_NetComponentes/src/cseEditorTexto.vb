@@ -26,6 +26,7 @@ Public Class cseEditorTexto
                     richTextBox.Find(SearchText, richTextBox.SelectionStart + richTextBox.SelectionLength, RichTextBoxFinds.None)
                 End If
             Case "tsbNegrita"
+                If richTextBox.SelectionFont Is Nothing Then Exit Select
                 If richTextBox.SelectionFont.Bold Then
                     ' Style And Not (Style And Bold) clears only the Bold bit and keeps the rest,
                     ' e.g. Bold Or Italic (3) becomes Italic (2).
@@ -36,6 +37,7 @@ Public Class cseEditorTexto
                 End If
 
             Case "tsbItalica"
+                If richTextBox.SelectionFont Is Nothing Then Exit Select
                 If richTextBox.SelectionFont.Italic Then
                     richTextBox.SelectionFont = New Font(richTextBox.SelectionFont, (richTextBox.SelectionFont.Style And Not (richTextBox.SelectionFont.Style And FontStyle.Italic)))
                 Else
@@ -43,6 +45,7 @@ Public Class cseEditorTexto
                 End If
 
             Case "tsbSubrayado"
+                If richTextBox.SelectionFont Is Nothing Then Exit Select
                 If richTextBox.SelectionFont.Underline Then
                     richTextBox.SelectionFont = New Font(richTextBox.SelectionFont, (richTextBox.SelectionFont.Style And Not (richTextBox.SelectionFont.Style And FontStyle.Underline)))
                 Else
@@ -50,6 +53,7 @@ Public Class cseEditorTexto
                 End If
 
             Case "tsbTachado"
+                If richTextBox.SelectionFont Is Nothing Then Exit Select
                 If richTextBox.SelectionFont.Strikeout Then
                     richTextBox.SelectionFont = New Font(richTextBox.SelectionFont, (richTextBox.SelectionFont.Style And Not (richTextBox.SelectionFont.Style And FontStyle.Strikeout)))
                 Else
