@@ -56,12 +56,13 @@ Public Class frmComboForm
             Dim wCriteriaFiltrado As String = txtFiltro.oTextBox.Text
             Dim dataRowMember() As DataRow
 
-            ' Numeric text becomes an equality test on displayMember. Other text becomes LIKE with
-            ' quotes doubled, so O'Neil gives LIKE '%O''Neil%', and empty text gives LIKE '%%'.
-            If (IsNumeric(wCriteriaFiltrado)) Then
-                wCriteriaFiltrado = displayMember & " = " & Convert.ToInt32(wCriteriaFiltrado)
+            ' Numeric text becomes an equality test on a displayMember column that is not text. Other
+            ' text becomes LIKE with quotes doubled and wildcards and brackets bracketed, so O'Neil
+            ' gives LIKE '%O''Neil%', 50% gives LIKE '%50[%]%', and empty text gives LIKE '%%'.
+            If (IsNumeric(wCriteriaFiltrado) AndAlso datatableMember.Columns(displayMember).DataType IsNot GetType(String)) Then
+                wCriteriaFiltrado = displayMember & " = " & CDec(wCriteriaFiltrado).ToString(System.Globalization.CultureInfo.InvariantCulture)
             Else
-                wCriteriaFiltrado = displayMember & " LIKE '%" & wCriteriaFiltrado.ToString.Replace("'", "''") & "%'"
+                wCriteriaFiltrado = displayMember & " LIKE '%" & EscaparLike(wCriteriaFiltrado.ToString) & "%'"
             End If
 
             dataRowMember = datatableMember.Select(wCriteriaFiltrado.ToString)
@@ -170,6 +171,21 @@ Public Class frmComboForm
 
     End Function
 
+    Private Function EscaparLike(ByVal valor As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In valor
+            Select Case c
+                Case "*"c, "%"c, "["c, "]"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
+
 
     Public Sub oButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
 
@@ -185,7 +201,7 @@ Public Class frmComboForm
         Try
             Dim intIndex As Integer
             For Each row As DataGridViewRow In Me.dgPrincipal.Rows
-                If (CStr(row.Cells(displayMember).Value).ToLower = txtFiltro.oTextBox.Text.ToLower) Then
+                If (Not IsDBNull(row.Cells(displayMember).Value) AndAlso CStr(row.Cells(displayMember).Value).ToLower = txtFiltro.oTextBox.Text.ToLower) Then
                     row.Selected = True
                     intIndex = row.Index
                     dgPrincipal.CurrentCell = dgPrincipal.Rows(intIndex).Cells(valueMember)
