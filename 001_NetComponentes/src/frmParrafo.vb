@@ -113,8 +113,9 @@ Public Class frmParrafo
     End Sub
 
     Private Sub numValor_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numValor.ValueChanged
-        ' Only these three rules use the value, so editing it switches the rule to Múltiple.
-        If boxInterlineado.Text <> "Mínimo" And boxInterlineado.Text <> "Exacto" And boxInterlineado.Text <> "Múltiple" Then
+        ' Only these three rules use the value, so setting it above zero switches the rule to
+        ' Múltiple; the fixed rules' own reset to zero keeps the rule chosen.
+        If numValor.Value <> 0 And boxInterlineado.Text <> "Mínimo" And boxInterlineado.Text <> "Exacto" And boxInterlineado.Text <> "Múltiple" Then
             boxInterlineado.Text = "Múltiple"
         End If
         pdmAplicarInterlineado(Me.richDocumento, True)
