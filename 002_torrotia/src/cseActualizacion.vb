@@ -369,6 +369,7 @@ Public Class cseActualizacion
         Dim bQuery As Boolean = False
 
         NetBDAdaptador.pdmConectar()
+        Try
         NetBDAdaptador.BDAdaptador.pdmBeginTransaction()
         NetBDStr.fcnLimpiarListas()
         NetBDStr.pdmBDSetValue("ID_TIPOPUBLICACION", oRow("ID_TIPOPUBLICACION"))
@@ -385,6 +386,12 @@ Public Class cseActualizacion
         NetBDAdaptador.BDAdaptador.fcnBDInsert(NetBDStr.fcnBDCrearInserSql("PUBLICACIONES"), NetBDStr)
         bQuery = True
         NetBDAdaptador.BDAdaptador.pdmCommitTransaction()
+        Catch ex As Exception
+            NetBDAdaptador.BDAdaptador.pdmRollBackTransaction()
+            Throw
+        Finally
+            NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
 
         Return bQuery
     End Function
