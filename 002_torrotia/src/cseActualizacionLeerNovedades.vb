@@ -39,6 +39,7 @@ Public Class cseActualizacionLeerNovedades
             objArchivos.oArchivoAleer.Close()
             Return objListaPropiedades
         Catch ex As Exception
+            If objArchivos.oArchivoAleer IsNot Nothing Then objArchivos.oArchivoAleer.Close()
             ' The new message carries ex.ToString, so the original stack trace survives as text,
             ' but the original exception type is lost to callers.
             Throw New Exception(ex.ToString)
@@ -73,6 +74,7 @@ Public Class cseActualizacionLeerNovedades
             objArchivos.oArchivoAleer.Close()
             Return objListaPropiedades
         Catch ex As Exception
+            If objArchivos.oArchivoAleer IsNot Nothing Then objArchivos.oArchivoAleer.Close()
             Throw New Exception(ex.ToString)
         End Try
     End Function
