@@ -30,38 +30,38 @@ Public Class cseArchivos
                         Dim oExtensionArchivo = System.IO.Path.GetExtension(.Rows(e.RowIndex).Cells("PATH_ARCHIVO").Value.ToString)
 
                         If oExtensionArchivo = ".zip" Then
-                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(2))
+                            e.Value = fcnImagenCache(oImagenList, 2)
                         ElseIf oExtensionArchivo = ".7z" Then
-                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(3))
+                            e.Value = fcnImagenCache(oImagenList, 3)
                         ElseIf oExtensionArchivo = ".bmp" Then
-                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(4))
+                            e.Value = fcnImagenCache(oImagenList, 4)
                         ElseIf oExtensionArchivo = ".dat" Then
-                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(5))
+                            e.Value = fcnImagenCache(oImagenList, 5)
                         ElseIf oExtensionArchivo = ".doc" Then
-                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(6))
+                            e.Value = fcnImagenCache(oImagenList, 6)
                         ElseIf oExtensionArchivo = ".docx" Then
-                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(6))
+                            e.Value = fcnImagenCache(oImagenList, 6)
                         ElseIf oExtensionArchivo = ".fla" Then
-                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(7))
+                            e.Value = fcnImagenCache(oImagenList, 7)
                         ElseIf oExtensionArchivo = ".gif" Then
-                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(8))
+                            e.Value = fcnImagenCache(oImagenList, 8)
                         ElseIf oExtensionArchivo = ".html" Then
-                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(9))
+                            e.Value = fcnImagenCache(oImagenList, 9)
                         ElseIf oExtensionArchivo = ".jpeg" Then
-                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(10))
+                            e.Value = fcnImagenCache(oImagenList, 10)
                         ElseIf oExtensionArchivo = ".pdf" Then
-                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(11))
+                            e.Value = fcnImagenCache(oImagenList, 11)
                         ElseIf oExtensionArchivo = ".rar" Then
-                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(12))
+                            e.Value = fcnImagenCache(oImagenList, 12)
                         ElseIf oExtensionArchivo = ".txt" Then
-                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(13))
+                            e.Value = fcnImagenCache(oImagenList, 13)
                         ElseIf oExtensionArchivo = ".xls" Then
-                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(14))
+                            e.Value = fcnImagenCache(oImagenList, 14)
                         ElseIf oExtensionArchivo = ".xlsx" Then
-                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(14))
+                            e.Value = fcnImagenCache(oImagenList, 14)
                         Else
                             ' Any extension not listed, including .jpg and .htm, gets image 1.
-                            e.Value = New System.Drawing.Bitmap(oImagenList.Images(1))
+                            e.Value = fcnImagenCache(oImagenList, 1)
                         End If
                     End If
                 End If
@@ -71,5 +71,21 @@ Public Class cseArchivos
             Throw New Exception(ex.Message)
         End Try
     End Sub
+
+    Private oImagenesCache As New System.Collections.Generic.Dictionary(Of ImageList, System.Collections.Generic.Dictionary(Of Integer, System.Drawing.Image))
+
+    Private Function fcnImagenCache(ByVal oImagenList As ImageList, ByVal nIndice As Integer) As System.Drawing.Image
+        Dim oPorIndice As System.Collections.Generic.Dictionary(Of Integer, System.Drawing.Image) = Nothing
+        If Not oImagenesCache.TryGetValue(oImagenList, oPorIndice) Then
+            oPorIndice = New System.Collections.Generic.Dictionary(Of Integer, System.Drawing.Image)
+            oImagenesCache(oImagenList) = oPorIndice
+        End If
+        Dim oImagen As System.Drawing.Image = Nothing
+        If Not oPorIndice.TryGetValue(nIndice, oImagen) Then
+            oImagen = oImagenList.Images(nIndice)
+            oPorIndice(nIndice) = oImagen
+        End If
+        Return oImagen
+    End Function
 
 End Class
