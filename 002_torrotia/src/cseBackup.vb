@@ -60,12 +60,13 @@ Public Class cseBackup
             Dim oSWOut As StreamWriter = oProceso.StandardInput
             Dim oSWin As StreamReader = oProceso.StandardOutput
             ' The dump file names its own database, so no database is given to mysql here.
-            oSWOut.WriteLine("mysql -u root -pDB_PASSWORD < """ & oFile & """")
+            ' When the file cannot be read or mysql fails, cmd exits with 1.
+            oSWOut.WriteLine("mysql -u root -pDB_PASSWORD < """ & oFile & """ || exit 1")
             oSWOut.Close()
             oProceso.WaitForExit()
+            ' Returns True only when cmd's exit code is zero.
+            oResultado = (oProceso.ExitCode = 0)
             oProceso.Close()
-            ' Returns True whenever cmd exits; mysql's exit code is not read.
-            oResultado = True
             Return oResultado
         Catch ex As Exception
             Throw New Exception(ex.Message)
@@ -99,7 +100,7 @@ Public Class cseBackup
     ''' </summary>
     Public Function fcnSQLUltimoBackupRealizado() As Date
         Try
-            Dim oMySqlConn As New MySqlConnection(tblTablasInternas.oConexionString)
+            Using oMySqlConn As New MySqlConnection(tblTablasInternas.oConexionString)
             Dim oMySqlCmd As MySqlCommand
             oMySqlCmd = oMySqlConn.CreateCommand
             oMySqlCmd.CommandType = CommandType.Text
@@ -113,6 +114,7 @@ Public Class cseBackup
                 ' The query runs a second time here.
                 Return CDate(oMySqlCmd.ExecuteScalar)
             End If
+            End Using
         Catch ex As Exception
             Throw New Exception(ex.Message)
         End Try
