@@ -27,9 +27,8 @@ Public Class cseCPCC_Subtitulos
       oNetBDAdaptador.BDAdaptador.fcnBDSelectTable(NetBDStr.fcnBDCrearSelectSql("CPCC_TITULOS"), NetBDStr, dsetCPCC.Tables("CPCC_TITULOS_BSQ"))
       Return dsetCPCC
     Catch ex As Exception
-      ' Unlike the other loaders, this one swallows errors. The caller gets the dataset with an
-      ' empty or partial CPCC_TITULOS_BSQ table, so a failure looks like an empty list.
-      Return dsetCPCC
+      ' As in the other loaders, errors are passed on to the caller.
+      Throw
     End Try
   End Function
 
