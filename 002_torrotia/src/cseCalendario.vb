@@ -38,7 +38,7 @@ Public Class cseCalendario
 
         For i As Integer = 1 To 47
             'Agregar items (párrafos) al Select
-            oComboBox.Items.Add(Format(TimeValue(DateAdd("n", (DefaultDate.Minute + oIntervaloEnMinutos) * i, DefaultDate)), "HH:mm"))
+            oComboBox.Items.Add(Format(TimeValue(DateAdd("n", oIntervaloEnMinutos * i, DefaultDate)), "HH:mm"))
 
         Next
     End Sub
@@ -196,6 +196,7 @@ Public Class cseCalendario
             NetBDAdaptador.BDAdaptador.pdmCerrar()
 
         Catch ex As Exception
+            NetBDAdaptador.BDAdaptador.pdmCerrar()
             Throw New Exception(ex.Message)
         End Try
     End Sub
@@ -389,6 +390,7 @@ Public Class cseCalendario
             NetBDAdaptador.BDAdaptador.pdmCerrar()
 
         Catch ex As Exception
+            NetBDAdaptador.BDAdaptador.pdmCerrar()
             Throw ex
         End Try
     End Sub
@@ -425,6 +427,7 @@ Public Class cseCalendario
 
         Dim drEvento As DataRow
         Dim eliminarArchivo As String
+        Dim bConfirmado As Boolean = False
 
         Try
             NetBDAdaptador.pdmConectar()
@@ -444,26 +447,29 @@ Public Class cseCalendario
                 Throw New Exception("No puede eliminar el evento porque no es el creador.")
             End If
 
-            ' An empty PATH_ARCHIVO means there is no attached file. Otherwise the file is removed
-            ' from disk before the row is deleted.
-            If drEvento("PATH_ARCHIVO").ToString <> "" Then
-                eliminarArchivo = VAR_PATH_DOCUMENTOS_EVENTOS & drEvento("PATH_ARCHIVO").ToString
-                objArchivos.fcnEliminarArchivo(eliminarArchivo)
-            End If
-
             NetBDStr.pdmBDSetWhere("ID_EVENTO", " = ", oID_Evento)
 
             NetBDAdaptador.BDAdaptador.fcnBDDelete(NetBDStr.fcnBDCrearDeleteSql("EVENTOS"), NetBDStr)
 
             NetBDAdaptador.BDAdaptador.pdmCommitTransaction()
+            bConfirmado = True
+
+            ' An empty PATH_ARCHIVO means there is no attached file. Otherwise the file is removed
+            ' from disk once the row delete is committed.
+            If drEvento("PATH_ARCHIVO").ToString <> "" Then
+                eliminarArchivo = VAR_PATH_DOCUMENTOS_EVENTOS & drEvento("PATH_ARCHIVO").ToString
+                objArchivos.fcnEliminarArchivo(eliminarArchivo)
+            End If
+
             ' Reloads the calendar from frmCalendario's own dataset and date range, not from the
             ' table passed in.
             pdmBuscarEventos(NetBDAdaptador, frmCalendario.dsFormCalendario, frmCalendario.CalendarView, frmCalendario.oFechaInicio, frmCalendario.oFechaFin, frmCalendario.oTodos)
 
-            ' Returns True on success. Every failure is rethrown as an Exception carrying only the
-            ' message.
+            ' Returns True on success. Every failure before the commit is rethrown as an Exception
+            ' carrying only the message.
             Return True
         Catch ex As Exception
+            If bConfirmado Then Return True
             NetBDAdaptador.BDAdaptador.pdmRollBackTransaction()
             Throw New Exception(ex.Message)
         Finally
@@ -495,19 +501,17 @@ Public Class cseCalendario
         End Try
     End Function
     ''' <summary>
-    ''' Polling entry: reloads the two-week window only when the events table shows a change, then
-    ''' refreshes the title, balloon and notification buttons.
+    ''' Polling entry: reloads the two-week window, the title and the balloon only when the events
+    ''' table shows a change; the notification buttons are refreshed on every call.
     ''' </summary>
     Protected Friend Sub pdmBuscarEventosDelDia(ByVal oNotifyIcon As NotifyIcon)
         ' Any error is swallowed, so a failed poll leaves the panel title and buttons as they
         ' were.
         Try
-            Dim oFechaHoraActual As String = Format(Now(), "yyyy-MM-dd HH:mm:ss")
-
-            oFechaHoraBase = Format(fcnSQLUltimosEventos(), "yyyy-MM-dd HH:mm:ss")
+            Dim oFechaHoraActual As String = Format(fcnSQLUltimosEventos(), "yyyy-MM-dd HH:mm:ss")
 
             ' Both sides are formatted to the second. The reload is skipped only when the latest
-            ' modification falls in the current second.
+            ' modification matches the one seen at the last completed reload.
             If oFechaHoraBase <> oFechaHoraActual Then
                 ' The window runs from seven days back at 00:00:00 to seven days ahead at
                 ' 23:59:01. An event must both start and end inside it.
@@ -527,26 +531,25 @@ Public Class cseCalendario
                     mdiPrincipal.ExPanel.TitleText = "Agenda [ " & oTotalEventos & " ] / Notas [ " & oTotalNotas & " ]"
                 End If
 
-                oFechaHoraActual = oFechaHoraBase
+                oFechaHoraBase = oFechaHoraActual
+            End If
 
-                If oActualizacionesPendientes = True Then
-                    mdiPrincipal.btnNotificacion_1.Enabled = True
-                Else
-                    mdiPrincipal.btnNotificacion_1.Enabled = False
-                End If
+            If oActualizacionesPendientes = True Then
+                mdiPrincipal.btnNotificacion_1.Enabled = True
+            Else
+                mdiPrincipal.btnNotificacion_1.Enabled = False
+            End If
 
-                If oTotalEventos > 0 Then
-                    mdiPrincipal.btnNotificacion_2.Enabled = True
-                Else
-                    mdiPrincipal.btnNotificacion_2.Enabled = False
-                End If
-                ' The backup notification turns on at seven or more days without a backup.
-                If oDiasSinHacerBackup >= 7 Then
-                    mdiPrincipal.btnNotificacion_3.Enabled = True
-                Else
-                    mdiPrincipal.btnNotificacion_3.Enabled = False
-                End If
-
+            If oTotalEventos > 0 Then
+                mdiPrincipal.btnNotificacion_2.Enabled = True
+            Else
+                mdiPrincipal.btnNotificacion_2.Enabled = False
+            End If
+            ' The backup notification turns on at seven or more days without a backup.
+            If oDiasSinHacerBackup >= 7 Then
+                mdiPrincipal.btnNotificacion_3.Enabled = True
+            Else
+                mdiPrincipal.btnNotificacion_3.Enabled = False
             End If
         Catch ex As Exception
 
