@@ -64,6 +64,12 @@ Public Class cseCorreosCuentas
         otran.Rollback()
       End If
       Throw New Exception(ex.Message)
+    Finally
+      If otran IsNot Nothing Then
+        otran.Dispose()
+      End If
+      ocmm.Dispose()
+      oConexion.Dispose()
     End Try
   End Function
 
@@ -98,11 +104,12 @@ Public Class cseCorreosCuentas
 
       dsetCorreosCuentas.Tables("CORREOSCUENTAS").Clear()
       oNetBDAdaptador.BDAdaptador.fcnBDSelectTable(NetBDStr.fcnBDCrearSelectSql("CORREOSCUENTAS"), NetBDStr, dsetCorreosCuentas.Tables("CORREOSCUENTAS"))
-      oNetBDAdaptador.BDAdaptador.pdmCerrar()
       Return dsetCorreosCuentas.Tables("CORREOSCUENTAS")
 
     Catch ex As Exception
       Throw New Exception(ex.Message)
+    Finally
+      oNetBDAdaptador.BDAdaptador.pdmCerrar()
     End Try
   End Function
 
