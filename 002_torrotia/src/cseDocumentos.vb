@@ -51,6 +51,7 @@ Public Class cseDocumentos
             Case "tsbNegrita"
                 ' SelectionFont is Nothing when the selection mixes fonts, so the style buttons
                 ' need a selection in a single font.
+                If richTextBox.SelectionFont Is Nothing Then Exit Sub
                 If richTextBox.SelectionFont.Bold Then
                     ' Style And Not (Style And Bold) clears only the Bold bit, so Bold Or Italic
                     ' (3) becomes Italic (2). The family and size come from the prototype font.
@@ -60,6 +61,7 @@ Public Class cseDocumentos
                 End If
 
             Case "tsbItalica"
+                If richTextBox.SelectionFont Is Nothing Then Exit Sub
                 If richTextBox.SelectionFont.Italic Then
                     richTextBox.SelectionFont = New Font(richTextBox.SelectionFont, CType(richTextBox.SelectionFont.Style And Not (richTextBox.SelectionFont.Style And FontStyle.Italic), FontStyle))
                 Else
@@ -67,6 +69,7 @@ Public Class cseDocumentos
                 End If
 
             Case "tsbSubrayado"
+                If richTextBox.SelectionFont Is Nothing Then Exit Sub
                 If richTextBox.SelectionFont.Underline Then
                     richTextBox.SelectionFont = New Font(richTextBox.SelectionFont, CType(richTextBox.SelectionFont.Style And Not (richTextBox.SelectionFont.Style And FontStyle.Underline), FontStyle))
                 Else
@@ -74,6 +77,7 @@ Public Class cseDocumentos
                 End If
 
             Case "tsbTachado"
+                If richTextBox.SelectionFont Is Nothing Then Exit Sub
                 If richTextBox.SelectionFont.Strikeout Then
                     richTextBox.SelectionFont = New Font(richTextBox.SelectionFont, CType(richTextBox.SelectionFont.Style And Not (richTextBox.SelectionFont.Style And FontStyle.Strikeout), FontStyle))
                 Else
@@ -161,7 +165,7 @@ Public Class cseDocumentos
                             End If
                         Next
                         'Si el string final termina con "y", pues se lo quitamos.
-                        If Mid(oCadena, oCadena.Length) = "y" Then
+                        If CInt(FilaTag("orden")) > 0 AndAlso oListaCampos.Count = 0 Then
                             oCadena = oCadena.Remove(oCadena.Length - 1).ToString
                         End If
                         'Reemplazamos el tag por el contenido real y lo desbloqueamos para que se pueda editar.
@@ -304,10 +308,11 @@ Public Class cseDocumentos
     End Function
 
     Public Sub pdmNodosDesbloquear(ByVal RichTextBox As RichTextBox)
-        ' Here the match also takes in one neighbouring non-word character on each side, unless
+        ' Here the range also takes in one neighbouring non-word character on each side, unless
         ' the tag is at the start or end of the text. The unprotected range is therefore slightly
-        ' wider than the tag.
-        Dim oRegularExpression As String = "(\W|^)\[\[(\w+)\|(\w+)\]\](\W|$)"
+        ' wider than the tag. The character after the tag is only looked at (group 4), so it can
+        ' also start the next tag.
+        Dim oRegularExpression As String = "(\W|^)\[\[(\w+)\|(\w+)\]\](?=(\W|$))"
         Dim oCadena As String = Nothing
         Dim oListaCampos As New List(Of String)
 
@@ -316,7 +321,7 @@ Public Class cseDocumentos
             For Each m As Match In Regex.Matches(RichTextBox.Text, oRegularExpression, RegexOptions.IgnoreCase)
                 With RichTextBox
                     .SelectionStart = m.Index
-                    .SelectionLength = m.Length
+                    .SelectionLength = m.Length + m.Groups(4).Length
                     .SelectionProtected = False
                 End With
                 Debug.Print(m.Value)
