@@ -29,12 +29,12 @@ Public Class cseEstadisticas
 
         Dim GraphPane As New ZedGraph.GraphPane
 
-        sFecha1 = Format(FechaDesde, "yyyy-MM-dd 00:00:01")
-        sFecha2 = Format(FechaHasta, "yyyy-MM-dd 23:59:00")
+        sFecha1 = Format(FechaDesde, "yyyy-MM-dd 00:00:00")
+        sFecha2 = Format(FechaHasta, "yyyy-MM-dd 23:59:59")
 
         Try
             GraphPane = ZedGraph.GraphPane
-            Dim cnxBase As New MySqlConnection(oConexionString)
+            Using cnxBase As New MySqlConnection(oConexionString)
             Dim oComando As MySqlCommand = cnxBase.CreateCommand
             oComando.CommandType = CommandType.Text  '--: Tipo de Comando a ejecutar
             cnxBase.Open()
@@ -51,7 +51,7 @@ Public Class cseEstadisticas
                    & "TIPOSPROCESOS.DESCRIPCION AS TIPOPROCESO, " _
                    & "TIPOSEXPEDIENTES.DESCRIPCION AS TIPOEXPEDIENTE, " _
                    & "ACCUSUARIOS.NOMBRE_APELLIDO, " _
-                   & "EXPEDIENTESACCESOS.ID_USUARIO ACCESO, COUNT(EXPEDIENTES.ID_TIPOPROCESO) AS CONT_TIPOPROCESO " _
+                   & "EXPEDIENTESACCESOS.ID_USUARIO ACCESO, COUNT(DISTINCT EXPEDIENTES.ID_EXPEDIENTE) AS CONT_TIPOPROCESO " _
                    & "FROM EXPEDIENTES LEFT JOIN ESTADOSEXPEDIENTES ON ESTADOSEXPEDIENTES.ID_ESTADO = EXPEDIENTES.ID_ESTADO  " _
                    & "LEFT JOIN TIPOSPROCESOS ON TIPOSPROCESOS.ID_TIPOPROCESO = EXPEDIENTES.ID_TIPOPROCESO " _
                    & "LEFT JOIN TIPOSEXPEDIENTES ON TIPOSEXPEDIENTES.ID_TIPOEXPEDIENTE = EXPEDIENTES.ID_TIPOEXPEDIENTE " _
@@ -61,7 +61,7 @@ Public Class cseEstadisticas
             ' BETWEEN includes both bounds, so cases opened exactly at either boundary time are
             ' counted.
             strSQL &= "WHERE EXPEDIENTES.FECHA_INICIO BETWEEN @FechaDesde AND @FechaHasta "
-            ' Groups by process type, so CONT_TIPOPROCESO is the number of joined rows in each
+            ' Groups by process type, so CONT_TIPOPROCESO is the number of distinct cases in each
             ' type.
             strSQL &= "GROUP BY EXPEDIENTES.ID_TIPOPROCESO "
 
@@ -100,6 +100,7 @@ Public Class cseEstadisticas
 
 
             Return oDataTable
+            End Using
         Catch ex As Exception
             ' Callers receive a plain Exception carrying only the original message.
             Throw New Exception(ex.Message)
