@@ -6,12 +6,14 @@ Public Class cseExpedientesTareas
     Private dsetEstadosTareas As dsEstadosTareas
 
     Public Function fcnCargarEstadosTareas(ByVal oNetBDAdaptador As NetComponentes.NetBDAdaptador) As system.data.DataSet
+        Dim bConectado As Boolean = False
         Try
             NetBDStr = New NetComponentes.NetBDStr
             dsetEstadosTareas = New dsEstadosTareas
 
             'Conectar
             oNetBDAdaptador.pdmConectar()
+            bConectado = True
 
             dsetEstadosTareas.Tables("ESTADOSTAREAS_BSQ").Clear()
 
@@ -27,9 +29,11 @@ Public Class cseExpedientesTareas
 
             oNetBDAdaptador.BDAdaptador.fcnBDSelectTable(NetBDStr.fcnBDCrearSelectSql("ESTADOSTAREAS"), NetBDStr, dsetEstadosTareas.Tables("ESTADOSTAREAS_BSQ"))
 
+            bConectado = False
             oNetBDAdaptador.BDAdaptador.pdmCerrar()
             Return dsetEstadosTareas
         Catch ex As Exception
+            If bConectado Then oNetBDAdaptador.BDAdaptador.pdmCerrar()
             'Mostrar mensaje de Error
             frmDialogo.Mostrar("Error", "Error", ex)
             ' On error the message is shown and no exception reaches the caller; the dataset
