@@ -139,6 +139,7 @@ Public Class cseFacturador
             Dim cmnd As MySqlCommand
 
             conn = New MySqlConnection(tblTablasInternas.oConexionString)
+            Try
             cmnd = conn.CreateCommand
             cmnd.CommandType = System.Data.CommandType.Text
             conn.Open()
@@ -152,6 +153,9 @@ Public Class cseFacturador
             dsetComprobantes.SelectCommand = cmnd
             dsetComprobantes.Fill(dt)
             Return dt
+            Finally
+                conn.Dispose()
+            End Try
 
         Catch ex As Exception
             Throw New Exception(ex.Message)
