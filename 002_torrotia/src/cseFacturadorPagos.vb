@@ -69,6 +69,7 @@ Public Class cseFacturadorPagos
         Dim oPor_Descuento As Decimal
         Dim oCriterioFind As String
         Dim oRowComprobantesDetalles As DataRow
+        Dim oTransaccionAbierta As Boolean = False
 
         Try
             oRowTipoComprobante = dsComprobantes.Tables("TIPOSCOMPROBANTES").Select("ID_TIPOCOMPROBANTE = " & oId_TipoComprobante).FirstOrDefault
@@ -277,6 +278,7 @@ Public Class cseFacturadorPagos
             ' includes the header, the lines, the rates, the payments, the liquidation and the
             ' counter.
             NetBDAdaptador.BDAdaptador.pdmBeginTransaction()
+            oTransaccionAbierta = True
 
             NetBDStr.fcnLimpiarListas()
             NetBDStr.pdmBDSetValue("ID_TIPOCOMPROBANTE", oId_TipoComprobante)
@@ -475,6 +477,7 @@ Public Class cseFacturadorPagos
             NetBDStr.pdmBDSetWhere("ID_TIPOCOMPROBANTE", " = ", oId_TipoComprobante)
             NetBDAdaptador.BDAdaptador.fcnBDUpdate(NetBDStr.fcnBDCrearUpdateSql("TIPOSCOMPROBANTES"), NetBDStr)
             NetBDAdaptador.BDAdaptador.pdmCommitTransaction()
+            oTransaccionAbierta = False
 
             ' Printing happens after the commit. A print exception surfaces after the voucher is
             ' already stored.
@@ -511,6 +514,10 @@ Public Class cseFacturadorPagos
         Catch ex As Exception
             ' Every failure reaches the caller as a new Exception carrying the full text of the
             ' original.
+            ' Closing the connection with the transaction still open discards its uncommitted work.
+            If oTransaccionAbierta Then
+                NetBDAdaptador.BDAdaptador.pdmCerrar()
+            End If
             Throw New Exception(ex.ToString)
         End Try
 
@@ -580,6 +587,7 @@ Public Class cseFacturadorPagos
             NetBDAdaptador.BDAdaptador.pdmCerrar()
 
         Catch ex As Exception
+            NetBDAdaptador.BDAdaptador.pdmCerrar()
             Throw New Exception(ex.ToString)
         End Try
 
