@@ -23,9 +23,9 @@ Public Class cseFormulariosEdicion
 
     Protected Friend Sub pdmColumnasLimpiar()
         ' Empties EXPEDIENTES on the default frmFormulariosEdicionGuardar instance, then binds
-        ' dgBase to the frmExpedientes table.
+        ' dgBase to that same table.
         frmFormulariosEdicionGuardar.dsFormExpedientes.Tables("EXPEDIENTES").Clear()
-        CType(frmFormulariosEdicionGuardar.dgBase, DataGridView).DataSource = frmExpedientes.dsFormExpedientes.Tables("EXPEDIENTES")
+        CType(frmFormulariosEdicionGuardar.dgBase, DataGridView).DataSource = frmFormulariosEdicionGuardar.dsFormExpedientes.Tables("EXPEDIENTES")
 
     End Sub
 End Class
