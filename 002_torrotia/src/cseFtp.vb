@@ -48,7 +48,8 @@ Public Class cseFtp
             request.Credentials = credentials
             request.Method = "LIST"
             request.Method = "NLST"
-            Dim objReader As New StreamReader(request.GetResponse().GetResponseStream)
+            Using response As WebResponse = request.GetResponse()
+            Using objReader As New StreamReader(response.GetResponseStream)
             lista.Clear()
             Do
                 sLinea = objReader.ReadLine
@@ -59,6 +60,8 @@ Public Class cseFtp
                 End If
             Loop Until sLinea Is Nothing
             objReader.Close()
+            End Using
+            End Using
             Return lista
         Catch ex As Exception
             Return Nothing
