@@ -95,7 +95,7 @@ Public Class cseFuentesBusquedas
 
         Dim msdaTexto As New MySqlDataAdapter
         Dim mscmdNetCommand As MySqlCommand
-        Dim msconNetConnection As MySqlConnection
+        Dim msconNetConnection As MySqlConnection = Nothing
 
         Try
             pdmTablasLimpiar(odsFuentes, dgTextos, dgAdjuntos)
@@ -175,6 +175,7 @@ Public Class cseFuentesBusquedas
             msconNetConnection.Close()
 
         Catch ex As Exception
+            If msconNetConnection IsNot Nothing Then msconNetConnection.Close()
             Throw New Exception(ex.Message)
         End Try
     End Sub
