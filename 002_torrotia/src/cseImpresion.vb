@@ -193,6 +193,8 @@ Public Class cseImpresion
             ' Only the message survives, so callers receive a plain Exception without the original
             ' type or stack trace.
             Throw New Exception(ex.Message)
+        Finally
+            sqlCON.Close()
         End Try
 
     End Sub
@@ -368,6 +370,8 @@ Public Class cseImpresion
 
         Catch ex As Exception
             Throw New Exception(ex.Message)
+        Finally
+            sqlCON.Close()
         End Try
 
     End Sub
@@ -591,6 +595,8 @@ Public Class cseImpresion
 
         Catch ex As Exception
             Throw New Exception(ex.Message)
+        Finally
+            sqlCON.Close()
         End Try
 
     End Sub
@@ -655,6 +661,7 @@ Public Class cseImpresion
             oListado.Add(New ReportParameter("txt_fecha", oFechaddMMyyyy))
             oListado.Add(New ReportParameter("txt_leyenda", oComprobanteLeyenda))
 
+            oFormasdePago = Nothing
             If oEsFacturador Then
                 For Each oDataRow As DataRow In oDataSet.Tables("PAGOS").Rows
                     ' In facturador mode only PAGOS rows with ID_TIPOPAGO of 5 or more are listed.
@@ -734,7 +741,7 @@ Public Class cseImpresion
 
             ' The barcode image is built only when oComprobanteAfipValida is "S". Under Option
             ' Compare Text, "s" matches as well.
-            If oComprobanteAfipValida = "S" Then oAfipImagenCodigoBarras = objBarcode.ITF25(oAfipCodigoBarras)
+            If oComprobanteAfipValida = "S" Then oAfipImagenCodigoBarras = objBarcode.ITF25(oAfipCodigoBarras) Else oAfipImagenCodigoBarras = Nothing
 
             oListado.Add(New ReportParameter("txt_imagencodigobarras", oAfipImagenCodigoBarras))
 
@@ -817,6 +824,8 @@ Public Class cseImpresion
 
         Catch ex As Exception
             Throw New Exception(ex.Message)
+        Finally
+            sqlCON.Close()
         End Try
 
     End Sub
