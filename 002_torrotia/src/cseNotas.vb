@@ -45,6 +45,7 @@ Public Class cseNotas
             'oculta nombres de columnas
             pdmColumnas(odgNotas)
         Catch ex As Exception
+            NetBDAdaptador.BDAdaptador.pdmCerrar()
             ' Callers get a plain Exception carrying only the message.
             Throw New Exception(ex.Message)
         End Try
