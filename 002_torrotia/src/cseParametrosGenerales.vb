@@ -10,7 +10,7 @@ Public Class cseParametrosGenerales
             Return oDato
         ElseIf oTipoDato = "NUMERIC" Then
             If IsNumeric(oDato) Then
-                Return CInt(oDato)
+                Return CDbl(oDato)
             Else
                 Return oDato
             End If
