@@ -101,7 +101,7 @@ Public Class csePersonas
         frmPersonas.dgBase.DataSource = frmPersonas.dsFormPersonas.Tables("PERSONAS")
         'dgAdjuntosBlob
         frmPersonas.dgAdjuntosBlob.DataSource = frmPersonas.dsFormPersonas.Tables("DATOSADJUNTOSBLOB")
-        pdmColumnasNombres(frmPersonas.dgAdjuntos)
+        pdmColumnasNombres(frmPersonas.dgAdjuntos.Parent)
 
         'AIEXPEDIENTES
         frmPersonas.devExpedientes.DataSource = frmPersonas.dsFormPersonas.Tables("EXPEDIENTESPERSONAS")
