@@ -35,6 +35,7 @@ Public Class cseRecuperarUsuario
             oNetBDAdaptador.BDAdaptador.pdmCerrar()
             Return dsetUsuarios.Tables("ACCUSUARIOS")
         Catch ex As Exception
+            oNetBDAdaptador.BDAdaptador.pdmCerrar()
             Throw New Exception(ex.Message)
         End Try
     End Function
