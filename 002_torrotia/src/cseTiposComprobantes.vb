@@ -73,10 +73,8 @@ Public Class cseTiposComprobantes
 
         Catch oExcepcion As Exception
 
-            ' Errors are swallowed, so the caller cannot tell a failed load from an empty table.
-            ' If the failure comes before the new dataset is assigned, the previous call's dataset
-            ' is returned, or Nothing on the first call.
-            Return dsetComprobantes
+            ' Errors are passed on to the caller, so a failed load is not mistaken for an empty table.
+            Throw
 
         End Try
 
@@ -100,8 +98,8 @@ Public Class cseTiposComprobantes
 
         Catch oExcepcion As Exception
 
-            ' As above, a failed load returns without raising an error.
-            Return dsetComprobantes
+            ' As above, a failed load raises the error to the caller.
+            Throw
 
         End Try
 
@@ -128,7 +126,7 @@ Public Class cseTiposComprobantes
 
         Catch oExcepcion As Exception
 
-            Return dsetComprobantes
+            Throw
 
         End Try
 
