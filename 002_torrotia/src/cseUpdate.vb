@@ -60,10 +60,10 @@ Public Class cseUpdate
             oCmdUpdate.Transaction = oTrans
             objLog.pdmLog(VAR_PATH_LOG, "Inicio actualizacion a versión 3.12.6.90", False)
 
-            ' Existing tables are altered only when present, and new tables are created only when
-            ' absent, so a rerun skips the CREATE steps. LIKE without wildcards matches the exact
-            ' table name, in any schema.
-            oCmdUpdate.CommandText = "SELECT COUNT(*) FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME LIKE 'DATOSLABORALES'"
+            ' Existing tables are altered only when present and still without the new columns, and
+            ' new tables are created only when absent, so a rerun skips the steps already done. LIKE
+            ' without wildcards matches the exact table name, in any schema.
+            oCmdUpdate.CommandText = "SELECT COUNT(*) FROM INFORMATION_SCHEMA.TABLES T WHERE T.TABLE_NAME LIKE 'DATOSLABORALES' AND NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS C WHERE C.TABLE_SCHEMA = T.TABLE_SCHEMA AND C.TABLE_NAME = T.TABLE_NAME AND C.COLUMN_NAME LIKE 'OBSERVACIONES')"
             If CInt(oCmdUpdate.ExecuteScalar) = 1 Then
                 strSQL = "ALTER TABLE iusdb.datoslaborales "
                 strSQL &= "ADD COLUMN observaciones TEXT, "
@@ -74,7 +74,7 @@ Public Class cseUpdate
                 oReturn = "1/6"
             End If
 
-            oCmdUpdate.CommandText = "SELECT COUNT(*) FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME LIKE 'EXPEDIENTESACTUACIONES'"
+            oCmdUpdate.CommandText = "SELECT COUNT(*) FROM INFORMATION_SCHEMA.TABLES T WHERE T.TABLE_NAME LIKE 'EXPEDIENTESACTUACIONES' AND NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS C WHERE C.TABLE_SCHEMA = T.TABLE_SCHEMA AND C.TABLE_NAME = T.TABLE_NAME AND C.COLUMN_NAME LIKE 'ARCHIVOBLOB')"
             If CInt(oCmdUpdate.ExecuteScalar) = 1 Then
                 strSQL = "ALTER TABLE iusdb.expedientesactuaciones "
                 ' MEDIUMBLOB holds up to 16,777,215 bytes per stored file.
@@ -141,7 +141,7 @@ Public Class cseUpdate
                 oCmdUpdate.ExecuteNonQuery()
                 oReturn &= " - 4/6"
             End If
-            oCmdUpdate.CommandText = "SELECT COUNT(*) FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME LIKE 'EVENTOS'"
+            oCmdUpdate.CommandText = "SELECT COUNT(*) FROM INFORMATION_SCHEMA.TABLES T WHERE T.TABLE_NAME LIKE 'EVENTOS' AND NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS C WHERE C.TABLE_SCHEMA = T.TABLE_SCHEMA AND C.TABLE_NAME = T.TABLE_NAME AND C.COLUMN_NAME LIKE 'ARCHIVOBLOB')"
             If CInt(oCmdUpdate.ExecuteScalar) = 1 Then
                 strSQL = "ALTER TABLE iusdb.eventos "
                 strSQL &= "ADD COLUMN archivoblob MEDIUMBLOB, "
@@ -156,7 +156,7 @@ Public Class cseUpdate
             End If
 
 
-            oCmdUpdate.CommandText = "SELECT COUNT(*) FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME LIKE 'EXPEDIENTESPRUEBAS'"
+            oCmdUpdate.CommandText = "SELECT COUNT(*) FROM INFORMATION_SCHEMA.TABLES T WHERE T.TABLE_NAME LIKE 'EXPEDIENTESPRUEBAS' AND NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS C WHERE C.TABLE_SCHEMA = T.TABLE_SCHEMA AND C.TABLE_NAME = T.TABLE_NAME AND C.COLUMN_NAME LIKE 'ARCHIVOBLOB')"
             If CInt(oCmdUpdate.ExecuteScalar) = 1 Then
                 strSQL = "ALTER TABLE iusdb.expedientespruebas "
                 strSQL &= "ADD COLUMN archivoblob MEDIUMBLOB, "
@@ -198,12 +198,15 @@ Public Class cseUpdate
             objLog.pdmLog(VAR_PATH_LOG, "Fin actualizacion a versión 3.12.6.90 - Conteo " + oReturn, False)
             ' The mail is sent only after the version row is committed. A mail failure still
             ' raises to the caller even though the upgrade is already stored.
-            pdmEnviarMail(oReturn)
+            pdmEnviarMail("3.12.6.90")
 
             Return True
 
         Catch ex As Exception
             Throw New Exception(ex.Message)
+        Finally
+            If oTrans IsNot Nothing Then oTrans.Dispose()
+            oConexion.Close()
         End Try
 
     End Function
@@ -226,7 +229,7 @@ Public Class cseUpdate
         oCuerpo(5) = "Tipo: Actualizacion"
         oCuerpo(6) = "Asunto: Actualizacion Software"
         oCuerpo(7) = "-------------------------------"
-        oCuerpo(8) = "Asunto: Actualizacion Software a versión 4.13.6.146"
+        oCuerpo(8) = "Asunto: Actualizacion Software a versión " & oDescripcion
 
         ' Mail account 1 must exist. Otherwise FirstOrDefault yields Nothing and the next line
         ' throws.
@@ -246,7 +249,7 @@ Public Class cseUpdate
         End If
         ' The notice is sent to the sending account's own address.
         sCorreos.Add(drCorreoCuenta.Item("DIRECCION").ToString)
-        objMail.fcnEnviarMail(sCorreos, "[ASISTENTE] [  Actualización de Software a versión 3.12.6.90 ] " & dtrParam.Item("NOMBRE").ToString, oCuerpo, sAdjuntos, VAR_PATH_LOG, oSSl, Nothing)
+        objMail.fcnEnviarMail(sCorreos, "[ASISTENTE] [  Actualización de Software a versión " & oDescripcion & " ] " & dtrParam.Item("NOMBRE").ToString, oCuerpo, sAdjuntos, VAR_PATH_LOG, oSSl, Nothing)
 
     End Sub
     Function fcnPQ34540_36648() As Boolean
@@ -315,6 +318,10 @@ Public Class cseUpdate
 
             oTrans.Commit()
             Try
+                NetBDStr = New NetComponentes.NetBDStr
+                NetBDAdaptador.StringConexion = tblTablasInternas.oConexionString
+                NetBDAdaptador.pdmConectar()
+                NetBDAdaptador.BDAdaptador.pdmBeginTransaction()
                 ' States are seeded only when estadostareas was created in this run, so existing
                 ' states are not inserted a second time. The UNIQUE key on descripcion would also
                 ' reject a repeated state.
@@ -325,10 +332,6 @@ Public Class cseUpdate
                     oLista.Add("COMPLETADA")
                     oLista.Add("CANCELADA")
                     oLista.Add("EN PAUSA")
-                    NetBDStr = New NetComponentes.NetBDStr
-                    NetBDAdaptador.StringConexion = tblTablasInternas.oConexionString
-                    NetBDAdaptador.pdmConectar()
-                    NetBDAdaptador.BDAdaptador.pdmBeginTransaction()
                     For Each oEstado As String In oLista
                         ' Clears the previous state's values so each insert carries only its own
                         ' columns.
@@ -368,9 +371,12 @@ Public Class cseUpdate
 
         Catch ex As Exception
             Throw New Exception(ex.Message)
+        Finally
+            oConexion.Close()
         End Try
     End Function
     Function fcnPQ312690_4156156() As Boolean
+        Dim blnAdaptador As Boolean = False
         oConexion = New MySqlConnection(tblTablasInternas.oConexionString)
         Dim oCmdUpdate As MySqlCommand = oConexion.CreateCommand()
         Dim oTrans As MySqlTransaction = Nothing
@@ -430,6 +436,7 @@ Public Class cseUpdate
             NetBDStr = New NetComponentes.NetBDStr
             NetBDAdaptador.StringConexion = tblTablasInternas.oConexionString
             NetBDAdaptador.pdmConectar()
+            blnAdaptador = True
             NetBDAdaptador.BDAdaptador.pdmBeginTransaction()
             NetBDStr.fcnLimpiarListas()
             NetBDStr.pdmBDSetValue("DESCRIPCION", "Version Actualizada 4136146")
@@ -442,15 +449,19 @@ Public Class cseUpdate
             NetBDStr.pdmBDSetWhere("ID_VERSION", " = ", 1)
             NetBDAdaptador.BDAdaptador.fcnBDUpdate(NetBDStr.fcnBDCrearUpdateSql("VERSION"), NetBDStr)
             NetBDAdaptador.BDAdaptador.pdmCommitTransaction()
+            blnAdaptador = False
             NetBDAdaptador.BDAdaptador.pdmCerrar()
 
             objLog.pdmLog(VAR_PATH_LOG, "Fin actualizacion a versión 4.13.6.146", False)
-            pdmEnviarMail(oReturn)
+            pdmEnviarMail("4.15.6.156")
 
             Return True
 
         Catch ex As Exception
             Throw New Exception(ex.Message)
+        Finally
+            If blnAdaptador Then NetBDAdaptador.BDAdaptador.pdmCerrar()
+            oConexion.Close()
         End Try
 
     End Function
