@@ -59,6 +59,8 @@ Public Class cseUsuarios
         Catch ex As Exception
             If vTran IsNot Nothing Then vTran.Rollback()
             Throw New Exception(ex.Message)
+        Finally
+            oConexion.Close()
         End Try
 
     End Function
@@ -67,6 +69,7 @@ Public Class cseUsuarios
         Dim vDataAdapter As New MySqlDataAdapter
         Dim vDataTable As New DataTable
 
+        Dim conexion As MySqlConnection = Nothing
         Try
             Dim ParamId_SuCliente As New MySqlParameter("@usuario", MySqlDbType.Text)
             ParamId_SuCliente.Value = oUsuario
@@ -74,7 +77,7 @@ Public Class cseUsuarios
             Dim ParamNo_Cliente As New MySqlParameter("@clave", MySqlDbType.String)
             ParamNo_Cliente.Value = oClave
 
-            Dim conexion As New MySqlConnection(tblTablasInternas.oConexionString)
+            conexion = New MySqlConnection(tblTablasInternas.oConexionString)
             Dim cmd As MySqlCommand = conexion.CreateCommand()
             cmd.CommandType = CommandType.Text
 
@@ -97,13 +100,16 @@ Public Class cseUsuarios
 
         Catch ex As Exception
             Throw New Exception(ex.Message)
+        Finally
+            If conexion IsNot Nothing Then conexion.Close()
         End Try
     End Function
 
     Public Sub pdmConfigurarMax_Allowed_Packet()
 
+        Dim conexion As MySqlConnection = Nothing
         Try
-            Dim conexion As New MySqlConnection(tblTablasInternas.oConexionString)
+            conexion = New MySqlConnection(tblTablasInternas.oConexionString)
             Dim cmd As MySqlCommand = conexion.CreateCommand()
             cmd.CommandType = CommandType.Text
 
@@ -118,17 +124,20 @@ Public Class cseUsuarios
 
         Catch ex As Exception
             Throw New Exception(ex.Message)
+        Finally
+            If conexion IsNot Nothing Then conexion.Close()
         End Try
 
     End Sub
 
     Public Function fcnConsultarMax_Allowed_Packet() As Long
 
+        Dim conexion As MySqlConnection = Nothing
         Try
             Dim vDataAdapter As New MySqlDataAdapter
             Dim vDataTable As New DataTable
 
-            Dim conexion As New MySqlConnection(tblTablasInternas.oConexionString)
+            conexion = New MySqlConnection(tblTablasInternas.oConexionString)
             Dim cmd As MySqlCommand = conexion.CreateCommand()
             cmd.CommandType = CommandType.Text
 
@@ -148,6 +157,8 @@ Public Class cseUsuarios
 
         Catch ex As Exception
             Return 0
+        Finally
+            If conexion IsNot Nothing Then conexion.Close()
         End Try
     End Function
 
@@ -212,13 +223,14 @@ Public Class cseUsuarios
         Dim vDataAdapter As New MySqlDataAdapter
         Dim vDataTable As New DataTable
         Dim bolResult As Boolean = False
+        Dim conexion As MySqlConnection = Nothing
 
         Try
 
             Dim vSql As String = Nothing
             Dim vResult As Integer = 0
 
-            Dim conexion As New MySqlConnection(tblTablasInternas.oConexionString)
+            conexion = New MySqlConnection(tblTablasInternas.oConexionString)
             Dim cmd As MySqlCommand = conexion.CreateCommand()
             cmd.CommandType = CommandType.Text
 
@@ -251,6 +263,8 @@ Public Class cseUsuarios
 
         Catch ex As Exception
             Throw New Exception(ex.Message)
+        Finally
+            If conexion IsNot Nothing Then conexion.Close()
         End Try
 
     End Function
