@@ -341,6 +341,7 @@ Partial Public Class frmABM
                                   frmDialogo.Identificador.iPregunta) = Windows.Forms.DialogResult.OK Then
                 'Inhabilita los botones del Menúu
                 Me.pdmInhabilitarHabilitarOpcionesMenu()
+                Me.btnRefrescar.Enabled = True
                 Me.tabBuscar.Enabled = True
                 'Botones Guardar - Cancelar
                 Me.btnGuardar.Enabled = False
