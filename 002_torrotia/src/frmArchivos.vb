@@ -135,7 +135,7 @@ Public Class frmArchivos
 
     Public Sub pdmEliminar() Implements IAbm.pdmEliminar
         Try
-            Dim frmdlg As New frmDialogo
+            Using frmdlg As New frmDialogo
             ' Files are deleted only when the user answers OK.
             If frmdlg.Mostrar("Torrotia - Espere..!", "Esta Seguro?", "El cambio no podrá deshacerse.", "Reconcideré su desición antes de presionar Aceptar", frmDialogo.Identificador.iPregunta) = Windows.Forms.DialogResult.OK Then
 
@@ -154,7 +154,7 @@ Public Class frmArchivos
 
             End If
 
-            frmdlg.Dispose()
+            End Using
 
         Catch ex As Exception
             frmDialogo.Mostrar("Error", "Error", ex.ToString, ex.ToString, frmDialogo.Identificador.iError)
