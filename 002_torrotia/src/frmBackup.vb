@@ -9,8 +9,8 @@ Public Class frmBackup
     Dim oPath As String
     Private Sub frmBackup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         btnCancelar.Visible = False
-        ' DoWork writes status lines into listEstado from the worker thread; this turns off the
-        ' cross-thread check that would otherwise throw on that access.
+        ' DoWork hands its status lines to the UI thread; this still turns off the
+        ' cross-thread check for any other control access from the worker thread.
         Me.CheckForIllegalCrossThreadCalls = False
 
         objParametros.pdmCargarOpcionesBusqueda(txtBuscar, "BACKUP")
@@ -66,21 +66,26 @@ Public Class frmBackup
         bWorker.RunWorkerAsync()
     End Sub
     Private Sub bWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bWorker.DoWork
-        NetLog.fcnMostrarEstado(listEstado, RS_BACKUP_INICIO_BKPBASE, False, 16, VAR_PATH_LOG, Nothing)
+        Me.Invoke(New MethodInvoker(Sub() NetLog.fcnMostrarEstado(listEstado, RS_BACKUP_INICIO_BKPBASE, False, 16, VAR_PATH_LOG, Nothing)))
         ' The dump and the zip are written into the backup folder, and the documents folder is
         ' listed into the zip; a fresh install has neither.
         objArchivos.fcnCrearCarpeta(VAR_PATH_BACKUP)
         objArchivos.fcnCrearCarpeta(VAR_PATH_DOCUMENTOS)
         Dim vOdbBk As String = objBackup.fcnBackupBaseDatos()
         Dim vListaBk As List(Of String) = New List(Of String)
+        ' The worker keeps its own query builder and connection, apart from the form's that a
+        ' search uses meanwhile.
+        Dim oBDStr As New NetComponentes.NetBDStr
+        Dim oBDAdaptador As New NetComponentes.NetBDAdaptador
+        oBDAdaptador.StringConexion = NetBDAdaptador.StringConexion
+        oBDAdaptador.TipoBD = NetBDAdaptador.TipoBD
 
         Try
-            ' When the dump returns Nothing, no archive is made and no row is recorded, yet
-            ' RunWorkerCompleted still logs the backup as finished.
+            ' When the dump returns Nothing, no archive is made and no row is recorded.
             If vOdbBk IsNot Nothing Then
 
-                NetLog.fcnMostrarEstado(listEstado, RS_BACKUP_FIN_BKPBASE, False, 16, VAR_PATH_LOG, Nothing)
-                NetLog.fcnMostrarEstado(listEstado, RS_BACKUP_INICIO_ARCHIVOS, False, 16, VAR_PATH_LOG, Nothing)
+                Me.Invoke(New MethodInvoker(Sub() NetLog.fcnMostrarEstado(listEstado, RS_BACKUP_FIN_BKPBASE, False, 16, VAR_PATH_LOG, Nothing)))
+                Me.Invoke(New MethodInvoker(Sub() NetLog.fcnMostrarEstado(listEstado, RS_BACKUP_INICIO_ARCHIVOS, False, 16, VAR_PATH_LOG, Nothing)))
 
                 ' The dump goes first in the list, followed by every file found under the
                 ' documents folder.
@@ -95,34 +100,36 @@ Public Class frmBackup
                 ' Once zipped, the loose dump is deleted and only the archive copy is kept.
                 objArchivos.fcnEliminarArchivo(vOdbBk)
 
-                NetBDStr = New NetComponentes.NetBDStr
-                NetBDAdaptador.pdmConectar()
-                NetBDAdaptador.BDAdaptador.pdmBeginTransaction()
-                NetBDStr.fcnLimpiarListas()
-                NetBDStr.pdmBDSetValue("DESCRIPCION", "BACKUP MANUAL")
+                oBDAdaptador.pdmConectar()
+                oBDAdaptador.BDAdaptador.pdmBeginTransaction()
+                oBDStr.fcnLimpiarListas()
+                oBDStr.pdmBDSetValue("DESCRIPCION", "BACKUP MANUAL")
                 ' Only the file name is stored; the grid rebuilds the full path by prefixing
                 ' VAR_PATH_BACKUP, so that prefix must end with a path separator.
-                NetBDStr.pdmBDSetValue("PATH_ARCHIVO", objArchivos.fcnNombreArchivo(vZip))
-                NetBDStr.pdmBDSetValue("AUD_FEC_ALTA", NetFunciones.fcnFechaActualyyyyMMddHHmmss())
-                NetBDStr.pdmBDSetValue("AUD_USUARIO_ALTA", tblTablasInternas.oUsuarioConectado)
-                NetBDStr.pdmBDSetValue("AUD_FEC_MODIF", NetFunciones.fcnFechaActualyyyyMMddHHmmss())
-                NetBDStr.pdmBDSetValue("AUD_USUARIO_MODIF", tblTablasInternas.oUsuarioConectado)
-                NetBDAdaptador.BDAdaptador.fcnBDInsert(NetBDStr.fcnBDCrearInserSql("BACKUP"), NetBDStr)
-                NetBDAdaptador.BDAdaptador.pdmCommitTransaction()
-                NetLog.fcnMostrarEstado(listEstado, RS_BACKUP_REGISTRO_GUARDADO, False, 16, VAR_PATH_LOG, Nothing)
+                oBDStr.pdmBDSetValue("PATH_ARCHIVO", objArchivos.fcnNombreArchivo(vZip))
+                oBDStr.pdmBDSetValue("AUD_FEC_ALTA", NetFunciones.fcnFechaActualyyyyMMddHHmmss())
+                oBDStr.pdmBDSetValue("AUD_USUARIO_ALTA", tblTablasInternas.oUsuarioConectado)
+                oBDStr.pdmBDSetValue("AUD_FEC_MODIF", NetFunciones.fcnFechaActualyyyyMMddHHmmss())
+                oBDStr.pdmBDSetValue("AUD_USUARIO_MODIF", tblTablasInternas.oUsuarioConectado)
+                oBDAdaptador.BDAdaptador.fcnBDInsert(oBDStr.fcnBDCrearInserSql("BACKUP"), oBDStr)
+                oBDAdaptador.BDAdaptador.pdmCommitTransaction()
+                Me.Invoke(New MethodInvoker(Sub() NetLog.fcnMostrarEstado(listEstado, RS_BACKUP_REGISTRO_GUARDADO, False, 16, VAR_PATH_LOG, Nothing)))
                 tblTablasInternas.oDiasSinHacerBackup = 0
+                e.Result = True
             End If
 
         Catch ex As Exception
             frmDialogo.Mostrar("Error", "Error", ex)
         Finally
-            NetBDAdaptador.BDAdaptador.pdmCerrar()
+            If oBDAdaptador.BDAdaptador IsNot Nothing Then oBDAdaptador.BDAdaptador.pdmCerrar()
         End Try
     End Sub
 
     Private Sub bWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bWorker.RunWorkerCompleted
-        NetLog.fcnMostrarEstado(listEstado, RS_BACKUP_FIN_ARCHIVOS, False, 16, VAR_PATH_LOG, Nothing)
-        NetLog.fcnMostrarEstado(listEstado, RS_BACKUP_FINALIZADO, False, 2, VAR_PATH_LOG, Nothing)
+        If e.Error Is Nothing AndAlso e.Result IsNot Nothing AndAlso CBool(e.Result) Then
+            NetLog.fcnMostrarEstado(listEstado, RS_BACKUP_FIN_ARCHIVOS, False, 16, VAR_PATH_LOG, Nothing)
+            NetLog.fcnMostrarEstado(listEstado, RS_BACKUP_FINALIZADO, False, 2, VAR_PATH_LOG, Nothing)
+        End If
         pbar.Visible = False
     End Sub
     Public Sub New()
@@ -131,6 +138,12 @@ Public Class frmBackup
         NetBDAdaptador.StringConexion = tblTablasInternas.oConexionString
         Me.Text = "Backup / "
     End Sub
+
+    Dim oImagenesEstado As New Dictionary(Of Integer, Image)
+    Private Function fcnImagenEstado(ByVal vIndice As Integer) As Image
+        If Not oImagenesEstado.ContainsKey(vIndice) Then oImagenesEstado(vIndice) = ImageList.Images(vIndice)
+        Return oImagenesEstado(vIndice)
+    End Function
 
     Private Sub dgBase_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgBase.CellFormatting
         Try
@@ -142,12 +155,12 @@ Public Class frmBackup
                     If .Rows(e.RowIndex).Cells("PATH_ARCHIVO").Value.ToString <> "" Then
                         oPath = VAR_PATH_BACKUP & .Rows(e.RowIndex).Cells("PATH_ARCHIVO").Value.ToString
                         If objArchivos.fcnVerificarSiExisteArchivo(oPath) = True Then
-                            e.Value = New Bitmap(ImageList.Images(17))
+                            e.Value = fcnImagenEstado(17)
                         Else
-                            e.Value = New Bitmap(ImageList.Images(18))
+                            e.Value = fcnImagenEstado(18)
                         End If
                     Else
-                        e.Value = New Bitmap(ImageList.Images(19))
+                        e.Value = fcnImagenEstado(19)
                     End If
                 End If
             End With
