@@ -46,6 +46,13 @@ Public Class frmBase
     Public Function RecorrerControl(ByRef oVControls As Control) As Boolean
         Dim poControlRQ As New NetTextBox
         Try
+            If TypeOf oVControls Is NetTextBox Then
+                poControlRQ = CType(oVControls, NetTextBox)
+                If poControlRQ.EsRequerido And poControlRQ.Text = Nothing Then
+                    poControlRQ.Focus()
+                    oFormCancel = True
+                End If
+            End If
             For Each poChildControl As Control In oVControls.Controls
                 If TypeOf poChildControl Is NetTextBox Then
                     poControlRQ = CType(poChildControl, NetTextBox)
