@@ -35,8 +35,8 @@ Public Class frmBuscarEventos
 
             ' Set before the search, so these keep the new range even if it fails.
             frmCalendario.oFechaInicio = Format(Me.dateFechaInicio.Value, "yyyy/MM/dd 00:00:00")
-            frmCalendario.oFechaFin = Format(Me.dateFechaFin.Value, "yyyy/MM/dd 23:59:01")
-            objCalendario.pdmBuscarEventos(NetBDAdaptador, dsFormCalendario, Format(Me.dateFechaInicio.Value, "yyyy/MM/dd 00:00:00"), Format(Me.dateFechaFin.Value, "yyyy/MM/dd 23:59:01"), oTodos)
+            frmCalendario.oFechaFin = Format(Me.dateFechaFin.Value, "yyyy/MM/dd 23:59:59")
+            objCalendario.pdmBuscarEventos(NetBDAdaptador, dsFormCalendario, Format(Me.dateFechaInicio.Value, "yyyy/MM/dd 00:00:00"), Format(Me.dateFechaFin.Value, "yyyy/MM/dd 23:59:59"), oTodos)
 
         Catch ex As Exception
             frmDialogo.Mostrar("Error", "Error", ex)
