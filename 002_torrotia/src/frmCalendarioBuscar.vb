@@ -23,7 +23,7 @@ Public Class frmCalendarioBuscar
                 ' The start goes to midnight and the end to the last second of its day, so a
                 ' single picked day covers the whole day.
                 frmCalendario.oFechaInicio = Format(dateFechaInicio.Value, "yyyy/MM/dd 00:00:00")
-                frmCalendario.oFechaFin = Format(dateFechaFin.Value, "yyyy/MM/dd 23:59:01")
+                frmCalendario.oFechaFin = Format(dateFechaFin.Value, "yyyy/MM/dd 23:59:59")
             End If
 
             oParam = New cseParametros
