@@ -131,7 +131,7 @@ Public Class frmCalendarioEvento
       ElseIf DateDiff(DateInterval.Day, Me.dateFechaInicio.Value, Me.dateFechaFin.Value) < 0 Then
         My.Forms.frmDialogo.Mostrar("Torrotia - Información", "Torrotia - Información", "Intervalo de dias invalido.", "La fecha fin no puede ser mayor a la fecha de inicio del evento.", frmDialogo.Identificador.iInformacion)
         Exit Sub
-      ElseIf NetArchivos.fcnVerificarSiExisteArchivo(VAR_PATH_DOCUMENTOS_EVENTOS & NetArchivos.fcnNombreArchivo(Me.txtPathArchivo.oTextBox.Text.Trim)) = True Then
+      ElseIf Me.txtPathArchivo.Enabled = True AndAlso NetArchivos.fcnVerificarSiExisteArchivo(VAR_PATH_DOCUMENTOS_EVENTOS & NetArchivos.fcnNombreArchivo(Me.txtPathArchivo.oTextBox.Text.Trim)) = True Then
         My.Forms.frmDialogo.Mostrar("Error", "Error", "Ya existe un archivo con el nombre: " & NetArchivos.fcnNombreArchivo(Me.txtPathArchivo.oTextBox.Text.Trim), "Ya existe un archivo con el nombre: " & NetArchivos.fcnNombreArchivo(Me.txtPathArchivo.oTextBox.Text.Trim), frmDialogo.Identificador.iError)
         Exit Sub
       ElseIf Me.txtArchivoBlob.oTextBox.Text.Trim <> "" Then
@@ -273,9 +273,9 @@ Public Class frmCalendarioEvento
         NetBDStr.pdmBDSetValue("IMPORTANCIA", Me.boxImportancia.SelectedValue)
         NetBDStr.pdmBDSetValue("PATH_ARCHIVO", NetArchivos.fcnNombreArchivo(Me.txtPathArchivo.oTextBox.Text.Trim))
 
-        ' Blob columns are sent only when the inner text box is enabled; otherwise the update
+        ' Blob columns are sent only when the blob box is enabled; otherwise the update
         ' leaves the stored file as it is.
-        If Me.txtArchivoBlob.oTextBox.Text.Trim <> "" And txtArchivoBlob.oTextBox.Enabled = True Then
+        If Me.txtArchivoBlob.oTextBox.Text.Trim <> "" And txtArchivoBlob.Enabled = True Then
           oTamanioArchivo = objArchivos.fcnDevolverTamanioArchivo(Me.txtArchivoBlob.oTextBox.Text.Trim)
 
           NetBDStr.pdmBDSetValue("ARCHIVOBLOB", objFunciones.fcnArchivoBytes(txtArchivoBlob.oTextBox.Text))
@@ -306,7 +306,7 @@ Public Class frmCalendarioEvento
 
         oFilasAfectadas = NetBDAdaptador.BDAdaptador.fcnBDUpdate(NetBDStr.fcnBDCrearUpdateSql("EVENTOS"), NetBDStr)
 
-        If txtPathArchivo.oTextBox.Enabled = True Then
+        If txtPathArchivo.oTextBox.Enabled = True AndAlso oFilasAfectadas > 0 Then
           Dim oArchivoDestino As String
 
           oArchivoDestino = VAR_PATH_DOCUMENTOS_EVENTOS & NetArchivos.fcnNombreArchivo(Me.txtPathArchivo.oTextBox.Text.Trim)
@@ -396,7 +396,7 @@ Public Class frmCalendarioEvento
       End If
 
     Catch ex As Exception
-      Throw New Exception(ex.Message)
+      My.Forms.frmDialogo.Mostrar("Error", "Error", ex)
     End Try
 
   End Sub
@@ -410,9 +410,10 @@ Public Class frmCalendarioEvento
       ' UBound is the last index, so adding 1 gives the length; a 1024-byte array has UBound 1023.
       Longitud = UBound(bytes) + 1
       ' FileMode.Create replaces any existing file at Path.
-      Dim fStream As New System.IO.FileStream(Path, IO.FileMode.Create, IO.FileAccess.Write)
-      fStream.Write(bytes, 0, Longitud)
-      fStream.Close()
+      Using fStream As New System.IO.FileStream(Path, IO.FileMode.Create, IO.FileAccess.Write)
+        fStream.Write(bytes, 0, Longitud)
+        fStream.Close()
+      End Using
     Catch ex As Exception
       Throw New Exception(ex.Message, ex)
     End Try
