@@ -16,9 +16,12 @@ Partial Public Class frmComprobantesEmitidos
     Public Sub pdmEliminar() Implements IAbm.pdmEliminar
 
         '
-        Dim oFechaEmisionFormateada As String = Format(Me.dgBase.CurrentRow().Cells("FECHA_EMISION").Value, "yyyyMMdd")
+        Dim oFechaEmisionFormateada As String = Format(Now, "yyyyMMdd")
         '
         oNroComprobante = 0
+        oAfipCAE = Nothing
+        oAfipFechaVencimiento = Nothing
+        oAfipCodigoBarras = Nothing
         '
         ' Instanciamos los objetos de la facturacion.
         '
@@ -274,8 +277,8 @@ Partial Public Class frmComprobantesEmitidos
                             oAfipWsfev1.Reset()
                             '
                             oAfipWsfev1.AgregaFactura(2, _
-                                                      Me.dgBase.CurrentRow().Cells("ID_TIPODOCUMENTO").Value, _
-                                                      CDbl(Me.dgBase.CurrentRow().Cells("NRODOCUMENTO").Value), _
+                                                      If(Me.dgBase.CurrentRow().Cells("ID_TIPODOCUMENTO").Value Is System.DBNull.Value, 0, CInt(Me.dgBase.CurrentRow().Cells("ID_TIPODOCUMENTO").Value)), _
+                                                      If(Me.dgBase.CurrentRow().Cells("NRODOCUMENTO").Value.ToString = "", 0, CDbl(Me.dgBase.CurrentRow().Cells("NRODOCUMENTO").Value)), _
                                                       oNroComprobante, _
                                                       oNroComprobante, _
                                                       oFechaEmisionFormateada, _
@@ -522,7 +525,7 @@ Partial Public Class frmComprobantesEmitidos
                         NetBDStr.pdmBDSetWhere("ID_LIQUIDACION", "=", ocdRows2("ID_LIQUIDACION"))
                         dsFormComprobantesEmitidos.Tables("LIQUIDACIONES_BSQ").Clear()
                         NetBDAdaptador.BDAdaptador.fcnBDSelectTable(NetBDStr.fcnBDCrearSelectSql("LIQUIDACIONES"), NetBDStr, dsFormComprobantesEmitidos.Tables("LIQUIDACIONES_BSQ"))
-                        oRowLiquidaciones = dsFormComprobantesEmitidos.Tables("LIQUIDACIONES_BSQ").Rows(0)
+                        oRowLiquidaciones = dsFormComprobantesEmitidos.Tables("LIQUIDACIONES_BSQ").Select().FirstOrDefault
                         If oRowLiquidaciones Is Nothing Then
                             Throw New Exception("No se pudo recuperar la Liquidación Nº: " & ocdRows2("ID_LIQUIDACION").ToString)
                         End If
