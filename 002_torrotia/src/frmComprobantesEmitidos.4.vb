@@ -215,6 +215,7 @@ Partial Public Class frmComprobantesEmitidos
 
             Else
                 ' Customer details are filled in only when the voucher carries a name.
+                oSeDetectoPosibleDatosDelCliente = 0
                 If dgBase.CurrentRow.Cells("NOMBRE").Value.ToString() <> "" Then
 
                     oSeDetectoPosibleDatosDelCliente = 1
