@@ -126,7 +126,7 @@ Partial Class frmComprobantesEmitidosFiltros
         'dateFechaFin
         '
         Me.dateFechaFin.Location = New System.Drawing.Point(71, 132)
-        Me.dateFechaFin.MinDate = New Date(2021, 7, 19, 16, 32, 53, 104)
+        Me.dateFechaFin.MinDate = System.Windows.Forms.DateTimePicker.MinimumDateTime
         Me.dateFechaFin.Size = New System.Drawing.Size(305, 20)
         Me.dateFechaFin.Value = New Date(2021, 7, 19, 16, 32, 53, 104)
         '
