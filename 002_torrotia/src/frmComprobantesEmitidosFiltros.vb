@@ -10,10 +10,10 @@ Public Class frmComprobantesEmitidosFiltros
 
     Private Sub btnAceptar_Click(sender As System.Object, e As System.EventArgs) Handles btnAceptar.Click
         Dim sFechaInicio, sFechaHasta As String
-        ' The time digits are fixed, so the range runs from midnight of the start day to 23:59:01
+        ' The time digits are fixed, so the range runs from midnight of the start day to 23:59:59
         ' of the end day.
         sFechaInicio = Format(Me.dateFechaInicio.Value, "yyyy/MM/dd 00:00:00")
-        sFechaHasta = Format(Me.dateFechaFin.Value, "yyyy/MM/dd 23:59:01")
+        sFechaHasta = Format(Me.dateFechaFin.Value, "yyyy/MM/dd 23:59:59")
 
         Try
             If Me.chkComprobantesEmitidos.Checked = True Then
