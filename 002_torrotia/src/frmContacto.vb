@@ -40,7 +40,7 @@ Public Class frmContacto
                 End If
 
                 ' Takes the first owner row; an empty table throws and is reported by the Catch.
-                Dim FILA_PROPIETARIO As DataRow = tblTablasInternas.dsetParametros.Tables("PROPIETARIO_BSQ")(0)
+                Dim FILA_PROPIETARIO As DataRow = tblTablasInternas.dsetParametros.Tables("PROPIETARIO_BSQ").Rows(0)
 
                 strCuerpo(0) = "Propietario: " & FILA_PROPIETARIO("NOMBRE").ToString
                 strCuerpo(1) = "Cuit: " & FILA_PROPIETARIO("CUIT").ToString
