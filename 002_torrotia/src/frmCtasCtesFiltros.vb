@@ -13,7 +13,7 @@ Public Class frmCtasCtesFiltros
         Dim ofechaInicio As String = Format(dateFechaInicio.Value, "yyyy/MM/dd 00:00:00")
         ' The end date gets a fixed late time so records from that whole day fall inside the
         ' range.
-        Dim ofechaFin As String = Format(dateFechaFin.Value, "yyyy/MM/dd 23:59:01")
+        Dim ofechaFin As String = Format(dateFechaFin.Value, "yyyy/MM/dd 23:59:59")
 
         Try
 
