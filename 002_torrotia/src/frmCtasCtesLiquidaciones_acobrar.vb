@@ -30,6 +30,8 @@ Public Class frmCtasCtesLiquidaciones_acobrar
     Dim oId_Liquidacion As Integer = Nothing
     Dim oFilasAfectadas As Long
     Dim oImp_Acobrar As Decimal = Nothing
+    Dim oImagenParcial As System.Drawing.Image                        'Imagen de cobro parcial, creada una sola vez
+    Dim oImagenTotal As System.Drawing.Image                          'Imagen de cobro total, creada una sola vez
 
     ''' <summary>
     ''' Read when the form is constructed. It throws if PROPIETARIO_BSQ has no rows.
@@ -94,9 +96,11 @@ Public Class frmCtasCtesLiquidaciones_acobrar
                 ' the pending balance, meaning a partial payment. The plain bullet (image 17)
                 ' marks rows where the full balance is collected.
                 If CDec(.Rows(e.RowIndex).Cells("IMP_SALDO").Value) <> CDec(.Rows(e.RowIndex).Cells("IMP_ACOBRAR").Value) Then
-                    e.Value = (New System.Drawing.Bitmap(ImageList.Images(16)))
+                    If oImagenParcial Is Nothing Then oImagenParcial = ImageList.Images(16)
+                    e.Value = oImagenParcial
                 Else
-                    e.Value = (New System.Drawing.Bitmap(ImageList.Images(17)))
+                    If oImagenTotal Is Nothing Then oImagenTotal = ImageList.Images(17)
+                    e.Value = oImagenTotal
                 End If
             End If
         End With
@@ -226,6 +230,7 @@ Public Class frmCtasCtesLiquidaciones_acobrar
             oLastInsert = objParametros.fcnConvertirInt32(NetBDAdaptador.BDAdaptador.fcnBDSelectScalar(NetBDStr.fcnBDCrearSelectLastInsert("COMPROBANTESEMITIDOS"), NetBDStr))
 
             'Insertar Detalles
+            oNroItem = 0
             For Each oRowItem As DataRow In odsLiquidaciones.Tables("COMPROBANTESFORMASPAGOS").Rows
                 oNroItem += 1
                 '------------------------------NetBDStr.pdmBDSetValue-Inicio de insert
@@ -311,6 +316,7 @@ Public Class frmCtasCtesLiquidaciones_acobrar
             Else
                 NetBDAdaptador.BDAdaptador.pdmRollBackTransaction()
                 frmDialogo.Mostrar("Cambios rechazados", "Cambios rechazados por ser asincronicos", "Los cambios fueron rechazados porque otro usuario realizo modificaciones con posterioridad a su busqueda.", "Refresque la busqueda y vuelva a realizar las modificaciones.", frmDialogo.Identificador.iError)
+                Return False
             End If
 
             ' The receipt is printed only when the type's IMPRIME flag is "S". It is printed as
