@@ -103,13 +103,11 @@ Public Class frmDialogo
             End With
         End If
 
-        If obj.btnAceptar.Visible = False Then
-            btnCancelar.Focus()
-        Else : btnAceptar.Focus()
-        End If
+        AddHandler obj.Shown, AddressOf pdmEnfocarBoton
 
-        obj.ShowDialog(Me)
-        Return obj.DialogResult
+        Dim oResultado As DialogResult = obj.ShowDialog(Me)
+        obj.Dispose()
+        Return oResultado
     End Function
 
     Public Function Mostrar(ByVal oTitulo As String, ByVal oTituloLeyenda As String, ByVal ex As System.Exception) As DialogResult
@@ -125,20 +123,26 @@ Public Class frmDialogo
             .lblTituloLeyenda.Text = oTituloLeyenda
             .txtDescripcion.Text = ex.ToString
             .pError.Visible = True
-            IIf(tblTablasInternas.oEnviarMailExcepcion = "S", .checkEnviarInformacion.Visible, Not .checkEnviarInformacion.Visible)
+            .checkEnviarInformacion.Visible = (tblTablasInternas.oEnviarMailExcepcion = "S")
             ' The package is built before the dialog opens, whatever the user later chooses.
             ' btnAceptar reads its path from the shared table.
             tblTablasInternas.oPathArchivoZip = objParametros.fcnCrearIncidencia(ex, True)
         End With
 
-        If obj.btnAceptar.Visible = False Then
-            btnCancelar.Focus()
-        Else : btnAceptar.Focus()
-        End If
+        AddHandler obj.Shown, AddressOf pdmEnfocarBoton
 
-        obj.ShowDialog(Me)
-        Return obj.DialogResult
+        Dim oResultado As DialogResult = obj.ShowDialog(Me)
+        obj.Dispose()
+        Return oResultado
     End Function
+
+    Private Sub pdmEnfocarBoton(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim obj As frmDialogo = CType(sender, frmDialogo)
+        If obj.btnAceptar.Visible = False Then
+            obj.btnCancelar.Focus()
+        Else : obj.btnAceptar.Focus()
+        End If
+    End Sub
 
     Private Sub btnInformacion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInformacion.Click
         If oOpcion = 0 Then
