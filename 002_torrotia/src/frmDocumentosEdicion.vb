@@ -16,9 +16,13 @@ Public Class frmDocumentosEdicion
             Me.NetEditor.richDocumento.LoadFile(oArchivo, RichTextBoxStreamType.RichText)
         End If
         ' row_autos is assigned only inside the oID_Expediente > 0 branch of pdmCargarMenuPartes.
-        ' If oID_Expediente is zero or the case row is missing, it stays Nothing and this line
-        ' throws out of Load.
-        Me.Text = "Documento / " & row_autos("AUTOS").ToString & " " & oArchivo
+        ' If oID_Expediente is zero or the case row is missing, it stays Nothing and the title
+        ' shows only the file name.
+        If Me.row_autos IsNot Nothing Then
+            Me.Text = "Documento / " & row_autos("AUTOS").ToString & " " & oArchivo
+        Else
+            Me.Text = "Documento / " & oArchivo
+        End If
         Me.Top = 0
         Me.Left = 0
         Dim ancho As Integer = mdiPrincipal.Width - (mdiPrincipal.navPrincipal.Width + 40)
@@ -46,17 +50,16 @@ Public Class frmDocumentosEdicion
                         ' CInt fails on a DBNull ID_EXPEDIENTEPARTE. The outer Catch then shows
                         ' the error and the menu is left half built.
                         If CInt(rows_partes("ID_EXPEDIENTEPARTE")) = CInt(rows_partes_domicilios("ID_EXPEDIENTEPARTE")) Then
-                            Dim item_partes_domicilios As New ToolStripMenuItem
-                            ' The fields are joined with single spaces, so an empty LOCALIDAD
-                            ' gives two spaces in a row, e.g. "Calle 1  Prov Pais".
-                            item_partes_domicilios.Text = rows_partes_domicilios("DIRECCION").ToString & " " & rows_partes_domicilios("LOCALIDAD").ToString & " " & rows_partes_domicilios("PROVINCIA").ToString & " " & rows_partes_domicilios("PAIS").ToString
-                            item_partes_domicilios.Name = rows_partes_domicilios("ID_EXPEDIENTEDOMICILIO").ToString
-                            item_partes_domicilios.ToolTipText = "Dirección"
-
                             ' Option Compare Text makes this Name match case-insensitive. If two
                             ' parties share a name, the address is offered under each of them.
                             For Each Item As ToolStripMenuItem In Me.Mnu.Items
                                 If Item.Name = rows_partes("NOMBRE").ToString Then
+                                    Dim item_partes_domicilios As New ToolStripMenuItem
+                                    ' The fields are joined with single spaces, so an empty LOCALIDAD
+                                    ' gives two spaces in a row, e.g. "Calle 1  Prov Pais".
+                                    item_partes_domicilios.Text = rows_partes_domicilios("DIRECCION").ToString & " " & rows_partes_domicilios("LOCALIDAD").ToString & " " & rows_partes_domicilios("PROVINCIA").ToString & " " & rows_partes_domicilios("PAIS").ToString
+                                    item_partes_domicilios.Name = rows_partes_domicilios("ID_EXPEDIENTEDOMICILIO").ToString
+                                    item_partes_domicilios.ToolTipText = "Dirección"
                                     Item.DropDownItems.Add(item_partes_domicilios)
                                     AddHandler item_partes_domicilios.Click, AddressOf Me.mnuItem_Clicked
                                 End If
@@ -233,7 +236,7 @@ Public Class frmDocumentosEdicion
                 MargenRight = Me.objDocumentos.fcnDevolverMargenCalculadoMult(CInt(Split(Me.oPageSetting, "|")(4)))
                 Margen = Me.objDocumentos.fcnDevolverMargenCalculadoMult(CInt(Split(Me.oPageSetting, "|")(5)))
 
-                Dim _m As New Printing.Margins(MargenLeft, MargenTop, MargenRight, Margen)
+                Dim _m As New Printing.Margins(MargenLeft, MargenRight, MargenTop, Margen)
 
                 Me.NetEditor.pgSetting.PageSettings.Margins = _m
                 ' The page-setup settings and the print document both receive the same margins, so
