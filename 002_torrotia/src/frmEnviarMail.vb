@@ -186,8 +186,8 @@ Public Class frmEnviarMail
     End Sub
 
     Public Sub pdmMostrarEstado(ByVal oTexto As String)
-        Me.ssEstadoMail.Refresh()
         Me.tsEstado.Text = oTexto
+        Me.ssEstadoMail.Refresh()
     End Sub
 
     Private Sub btnOtros_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOtros.Click
