@@ -21,6 +21,11 @@ Public Class frmEnviarMailOtros
                             agregar = False
                         End If
                     Next
+                    For Each aux As String In lstAux
+                        If mail.Trim = aux Then
+                            agregar = False
+                        End If
+                    Next
                     If agregar = True Then
                         lstAux.Add(mail.Trim)
                     End If
