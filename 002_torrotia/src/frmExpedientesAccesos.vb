@@ -9,6 +9,7 @@ Public Class frmExpedientesAccesos
             Me.Text = " ** Insertar registro ** "
         Else
             Me.Text = " ** Editar registro ** "
+            Me.boxUsuarios.SelectedValue = row.Item("id_usuario")
         End If
         TabVALVONIA.TabPages.Remove(tabFicha2)
     End Sub
