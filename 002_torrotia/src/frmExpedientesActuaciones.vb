@@ -136,7 +136,7 @@ Public Class frmExpedientesActuaciones
 
                 'Cargar archivo en la base de datos
                 If Me.txtArchivoBlob.oTextBox.Text.Trim = "" Then
-                    row.Item("archivoblob") = Nothing
+                    row.Item("archivoblob") = System.DBNull.Value
                     row.Item("pagesettingblob") = ""
                     row.Item("tipo_archivoblob") = ""
                     row.Item("tamanoblob") = 0
@@ -299,9 +299,7 @@ Public Class frmExpedientesActuaciones
             End If
 
         Catch ex As Exception
-            ' Rethrows with only the message, so the caller receives a new exception without the
-            ' original stack.
-            Throw New Exception(ex.Message)
+            frmDialogo.Mostrar("Error", "Error", ex)
         End Try
 
     End Sub
