@@ -112,7 +112,7 @@ Public Class frmExpedientesConceptosEdicion
         pdmRecalcularValores()
     End Sub
 
-    Private Sub numPorcentajeDescuento_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numPorcentajeDescuento.ValueChanged
+    Private Sub numPorcentajeDescuento_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numPorcentajeDescuento.ValueChanged, numPorcentajeIVA.ValueChanged
         pdmRecalcularValores()
     End Sub
 End Class
