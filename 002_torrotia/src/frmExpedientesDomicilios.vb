@@ -61,15 +61,15 @@ Public Class frmExpedientesDomicilios
                 row("id_expedienteparte") = objParametros.fcnDevolverID(frmExpedientes.dgPartes, "id_expedienteparte")
                 row("id_expedientedomicilio") = NetFunciones.fcnNumeroAleatorio(9000000, 9999999)
             End If
+            ' First throws when no province row matches the selected value; the Catch below shows
+            ' the error and the dialog stays open.
+            Dim oRow As DataRow = Me.dtProvincias.Select("id_provincia = '" & objParametros.fcnConvertirInt32(boxProvincias.SelectedValue) & "'").First
             row("id_tipodomicilio") = Me.boxTiposDomicilios.SelectedValue
             row("id_provincia") = Me.boxProvincias.SelectedValue
             row("direccion") = Me.txtDireccion.Text.Trim
             row("codigopostal") = Me.txtCodigoPostal.Text.Trim
             row("localidad") = Me.txtLocalidad.Text.Trim
             row("ciudad") = Me.txtCiudad.Text.Trim
-            ' First throws when no province row matches the selected value; the Catch below shows
-            ' the error and the dialog stays open.
-            Dim oRow As DataRow = Me.dtProvincias.Select("id_provincia = '" & objParametros.fcnConvertirInt32(boxProvincias.SelectedValue) & "'").First
             row("provincia") = oRow("descripcion").ToString
             row("pais") = oRow("pais").ToString
             row("id_tipodomicilio") = Me.boxTiposDomicilios.SelectedValue
