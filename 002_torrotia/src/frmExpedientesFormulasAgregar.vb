@@ -84,6 +84,7 @@ Public Class frmExpedientesFormulasAgregar
 
         Catch ex As Exception
             frmDialogo.Mostrar("Error", "Error", ex)
+            Me.NetBDAdaptador.BDAdaptador.pdmCerrar()
         End Try
 
 
