@@ -11,7 +11,7 @@ Public Class frmExpedientesOficinasJudiciales
 
         lstStringList.Clear()
         lstStringList.Add("Nominacion")
-        lstStringList.Add("SubNomonacion")
+        lstStringList.Add("SubNominacion")
         lstStringList.Add("Id_oficinajudicial")
         lstStringList.Add("Juzgado")
         lstStringList.Add("Fuero")
