@@ -12,6 +12,8 @@ Public Class frmExpedientesPartes
     Private dsFormPersonas As New dsPersonas
     Private objPersonas As New csePersonas
     Private objTiposPartes As New cseTiposPartes
+    Private imgCliente As Image
+    Private imgNoCliente As Image
 #End Region
 
 #Region " Formulario "
@@ -146,6 +148,7 @@ Public Class frmExpedientesPartes
 
         Else
             Me.NetBDAdaptador.pdmConectar()
+            Try
 
             '--Propiedades específicas del formulario.
             Me.NetBDStr = New NetComponentes.NetBDStr
@@ -210,7 +213,9 @@ Public Class frmExpedientesPartes
 
             objPersonas.pdmColumnasNombres(Me)
 
-            Me.NetBDAdaptador.BDAdaptador.pdmCerrar()
+            Finally
+                Me.NetBDAdaptador.BDAdaptador.pdmCerrar()
+            End Try
         End If
 
     End Sub
@@ -237,9 +242,11 @@ Public Class frmExpedientesPartes
                         ' A client ("S") shows the gold medal icon; any other value shows the
                         ' white bullet.
                         If .Rows(e.RowIndex).Cells("ES_CLIENTE").Value.ToString = "S" Then
-                            e.Value = New Bitmap(ImageList.Images(17))
+                            If imgCliente Is Nothing Then imgCliente = ImageList.Images(17)
+                            e.Value = imgCliente
                         Else
-                            e.Value = New Bitmap(ImageList.Images(16))
+                            If imgNoCliente Is Nothing Then imgNoCliente = ImageList.Images(16)
+                            e.Value = imgNoCliente
                         End If
                     End If
                 End If
