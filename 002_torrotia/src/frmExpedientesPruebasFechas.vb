@@ -66,8 +66,7 @@ Public Class frmExpedientesPruebasFechas
         Next
 
         objCalendario.fcnHoraInicio(30, boxHoraInicio)
-        ' Removes the rows marked Deleted above, so that grid row indexes match
-        ' dtFormTiposFechas.Rows indexes, which TabVALVONIA_SelectedIndex relies on.
+        ' Removes the rows marked Deleted above from dtFormTiposFechas.Rows.
         dtFormTiposFechas.AcceptChanges()
         dgPruebasFechas.DataSource = dtFormTiposFechas
 
@@ -136,9 +135,8 @@ Public Class frmExpedientesPruebasFechas
             btnGuardar.Enabled = False
             If dgPruebasFechas.RowCount > 0 Then
 
-                ' Takes the row by grid index, so this holds only while the grid shows
-                ' dtFormTiposFechas in its own row order.
-                rowFecha = dtFormTiposFechas.Rows(dgPruebasFechas.CurrentCell.RowIndex)
+                ' Takes the row bound to the current grid row, so this holds in any sort order.
+                rowFecha = CType(dgPruebasFechas.Rows(dgPruebasFechas.CurrentCell.RowIndex).DataBoundItem, DataRowView).Row
                 If rowFecha("FECHAHORA") IsNot DBNull.Value Then
                     dateFecha.Value = rowFecha("FECHAHORA")
                     boxHoraInicio.Text = NetFunciones.fcnHoraHHmm(rowFecha("FECHAHORA"))
