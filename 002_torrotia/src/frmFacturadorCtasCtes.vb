@@ -107,7 +107,8 @@ Public Class frmFacturadorCtasCtes
                 Me.NetBDStr.fcnLimpiarListas()
                 Call Me.NetBDStr.pdmBDSetValue("IMP_SALDO")
                 Call Me.NetBDStr.pdmBDSetWhere("ID_CUENTACORRIENTE", " = ", Me.dgBase.CurrentRow.Cells("ID_CUENTACORRIENTE").Value)
-                oSaldo = objParametros.fcnConvertirInt32(Me.NetBDAdaptador.BDAdaptador.fcnBDSelectScalar(Me.NetBDStr.fcnBDCrearSelectSql("LIQUIDACIONES"), Me.NetBDStr))
+                Dim oValorSaldo As Object = Me.NetBDAdaptador.BDAdaptador.fcnBDSelectScalarObject(Me.NetBDStr.fcnBDCrearSelectSql("LIQUIDACIONES"), Me.NetBDStr)
+                oSaldo = If(oValorSaldo Is Nothing OrElse oValorSaldo Is DBNull.Value, 0D, Convert.ToDecimal(oValorSaldo))
 
                 oLimite = Me.dgBase.CurrentRow.Cells("IMP_LIMITE").Value
                 ' A null additional percentage is treated as 0.
