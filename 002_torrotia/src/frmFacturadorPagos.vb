@@ -6,6 +6,7 @@ Imports Itextsharp.text
 Imports Itextsharp.text.pdf
 Imports System.Security.Cryptography
 Imports MySql.Data
+Imports System.Collections.Generic
 
 ''' <summary>
 ''' Payments screen for the invoice being built. It works on a copy of the invoicer's dataset and
@@ -166,6 +167,15 @@ Public Class frmFacturadorPagos
 
 #End Region
 
+	Private imagenesCache As New Dictionary(Of Integer, System.Drawing.Image)
+
+	Private Function fcnImagenCache(ByVal oIndice As Integer) As System.Drawing.Image
+		If Not imagenesCache.ContainsKey(oIndice) Then
+			imagenesCache.Add(oIndice, Me.ImageList.Images(oIndice))
+		End If
+		Return imagenesCache(oIndice)
+	End Function
+
 	''' <summary>
 	''' Icon indices follow the ImageList keys. Types 1 and 2 use 22, types 3 and 4 use 20, type 5
 	''' uses 17 and type 6 uses 24. Any other id leaves the cell unchanged.
@@ -175,17 +185,17 @@ Public Class frmFacturadorPagos
 			If .Columns(e.ColumnIndex).Name = "imagen" Then
 				If .Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value IsNot Nothing Then
 					If CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = 1 Then
-						e.Value = New System.Drawing.Bitmap(Me.ImageList.Images(22)) 'Toma la imagen directamente del Image List.
+						e.Value = fcnImagenCache(22) 'Toma la imagen directamente del Image List.
 					ElseIf CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = 2 Then
-						e.Value = New System.Drawing.Bitmap(Me.ImageList.Images(22)) 'Toma la imagen directamente del Image List.
+						e.Value = fcnImagenCache(22) 'Toma la imagen directamente del Image List.
 					ElseIf CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = 3 Then
-						e.Value = New System.Drawing.Bitmap(Me.ImageList.Images(20)) 'Toma la imagen directamente del Image List.
+						e.Value = fcnImagenCache(20) 'Toma la imagen directamente del Image List.
 					ElseIf CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = 4 Then
-						e.Value = New System.Drawing.Bitmap(Me.ImageList.Images(20)) 'Toma la imagen directamente del Image List.
+						e.Value = fcnImagenCache(20) 'Toma la imagen directamente del Image List.
 					ElseIf CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = 5 Then
-						e.Value = New System.Drawing.Bitmap(Me.ImageList.Images(17)) 'Toma la imagen directamente del Image List.
+						e.Value = fcnImagenCache(17) 'Toma la imagen directamente del Image List.
 					ElseIf CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = 6 Then
-						e.Value = New System.Drawing.Bitmap(Me.ImageList.Images(24)) 'Toma la imagen directamente del Image List.
+						e.Value = fcnImagenCache(24) 'Toma la imagen directamente del Image List.
 					End If
 				End If
 			End If
