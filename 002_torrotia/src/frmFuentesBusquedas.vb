@@ -95,13 +95,14 @@ Public Class frmFuentesBusquedas
             bnAdjuntos.Enabled = False
             tsFuncionesBasicas.Enabled = False
             objFuentesBusquedas.pdmCargarTreeView(tvFuentes, dsFormFuentes)
-            NetBDAdaptador.BDAdaptador.pdmCerrar()
             ' This runs after the tree is built, so the grids are rebound to the emptied text
             ' tables.
             pdmTablasTextosLimpiar()
 
         Catch ex As Exception
             frmDialogo.Mostrar("Error", "Error", ex)
+        Finally
+            NetBDAdaptador.BDAdaptador.pdmCerrar()
         End Try
     End Sub
 #End Region
@@ -373,7 +374,7 @@ Public Class frmFuentesBusquedas
         ' Sections are Fecha, Titulo, an optional Autor, an optional Fallos, then Texto. With
         ' AUTOR and FALLOS empty the result is "Fecha: <fecha>", "Titulo: ", "<titulo>", "Texto:
         ' ", "<texto>", one per line.
-        oTextoFinal = "Fecha: " & row.Cells("FECHA").Value.ToString() & vbCrLf & "Titulo: " & vbCrLf & row.Cells("TITULO").Value.ToString() & vbCrLf & If(row.Cells("AUTOR").Value.ToString = "", "", "Autor: " & vbCrLf & row.Cells("AUTOR").Value.ToString) & If(row.Cells("FALLOS").Value.ToString = "", "", vbCrLf & "Fallos: " & vbCrLf & row.Cells("FALLOS").Value.ToString & vbCrLf) & "Texto: " & vbCrLf & row.Cells("TEXTO").Value.ToString()
+        oTextoFinal = "Fecha: " & row.Cells("FECHA").Value.ToString() & vbCrLf & "Titulo: " & vbCrLf & row.Cells("TITULO").Value.ToString() & vbCrLf & If(row.Cells("AUTOR").Value.ToString = "", "", "Autor: " & vbCrLf & row.Cells("AUTOR").Value.ToString & vbCrLf) & If(row.Cells("FALLOS").Value.ToString = "", "", vbCrLf & "Fallos: " & vbCrLf & row.Cells("FALLOS").Value.ToString & vbCrLf) & "Texto: " & vbCrLf & row.Cells("TEXTO").Value.ToString()
         oTextoFinal = oTextoFinal
 
         Return oTextoFinal
