@@ -44,14 +44,18 @@ Public Class frmFuentesTextosAdjuntos
             End If
             row.Item("descripcion") = Me.txtDescripcion.Text.Trim
             frmFuentes.dgTextos.CurrentRow.Cells("ABM").Value = objParametros.fcnDevolverLetraABM(frmFuentes.dgTextos.CurrentRow.Cells("ABM").Value.ToString)
-            ' path_archivo keeps only the name from fcnNombreArchivo, and path_archivo_original
-            ' keeps the full path. An empty path stores DBNull in both.
-            If txtPathArchivo.oTextBox.Text.Trim <> "" Then
-                row.Item("path_archivo") = objArchivos.fcnNombreArchivo(txtPathArchivo.oTextBox.Text.Trim)
-                row.Item("path_archivo_original") = txtPathArchivo.oTextBox.Text.Trim
-            Else
-                row.Item("path_archivo") = DBNull.Value
-                row.Item("path_archivo_original") = DBNull.Value
+            ' Only a new row or one in mode "A" takes the path; in other modes the box holds the
+            ' stored name and both columns stay. path_archivo keeps only the name from
+            ' fcnNombreArchivo, and path_archivo_original keeps the full path. An empty path
+            ' stores DBNull in both.
+            If oInsertaFila OrElse Me.oABM = "A" Then
+                If txtPathArchivo.oTextBox.Text.Trim <> "" Then
+                    row.Item("path_archivo") = objArchivos.fcnNombreArchivo(txtPathArchivo.oTextBox.Text.Trim)
+                    row.Item("path_archivo_original") = txtPathArchivo.oTextBox.Text.Trim
+                Else
+                    row.Item("path_archivo") = DBNull.Value
+                    row.Item("path_archivo_original") = DBNull.Value
+                End If
             End If
             row.Item("abm") = oABM
             If oInsertaFila Then
