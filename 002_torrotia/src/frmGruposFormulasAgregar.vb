@@ -42,6 +42,8 @@ Dim objGruposFormulasAgregar As New cseGruposFormulasAgregar
 
         NetBDAdaptador.pdmConectar()
 
+        Try
+
         NetBDStr = New NetComponentes.NetBDStr
 
         NetBDStr.fcnLimpiarListas()
@@ -71,7 +73,15 @@ Dim objGruposFormulasAgregar As New cseGruposFormulasAgregar
 
         objGruposFormulasAgregar.pdmColumnas(dgBase)
 
+        Catch ex As Exception
+
+            frmDialogo.Mostrar("Error", "Error", ex)
+
+        Finally
+
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+
+        End Try
 
     End Sub
 
