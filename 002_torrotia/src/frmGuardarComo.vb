@@ -14,7 +14,7 @@ Public Class frmGuardarComo
         Try
             ' An empty or Nothing source makes Guardar do nothing, and the dialog stays open.
             If Me.oArchivoOrigen <> "" Then
-                If Me.NetArchivos.fcnVerificarSiExisteArchivo(Me.txtDestino.Text.Trim) Then
+                If Me.NetArchivos.fcnVerificarSiExisteArchivo(Me.txtDestino.Text & Me.NetArchivos.fcnNombreArchivo(Me.oArchivoOrigen)) Then
                     Call frmDialogo.Mostrar("Información ", "Información ", "El archivo ya existe.", "El archivo ya existe.", frmDialogo.Identificador.iInformacion)
                 Else
                     pbPrincipal.Visible = True
