@@ -19,10 +19,10 @@ Public Class frmNotasFiltro
 
     Private Sub btnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
 
-        ' The start date begins at 00:00:00 and the end date stops at 23:59:01. In Format, "/"
+        ' The start date begins at 00:00:00 and the end date stops at 23:59:59. In Format, "/"
         ' becomes the current culture's date separator.
         Dim oFechaInicio As String = Format(Me.dateFechaInicio.Value, "yyyy/MM/dd 00:00:00")
-        Dim oFechaFin As String = Format(Me.dateFechaFin.Value, "yyyy/MM/dd 23:59:01")
+        Dim oFechaFin As String = Format(Me.dateFechaFin.Value, "yyyy/MM/dd 23:59:59")
 
         Try
 
