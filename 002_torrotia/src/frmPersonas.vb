@@ -228,6 +228,10 @@ Partial Public Class frmPersonas
                 NetBDStr.pdmBDSetWhere("ID_PERSONA", " = ", dgBase.CurrentRow.Cells("ID_PERSONA").Value.ToString)
                 NetBDAdaptador.BDAdaptador.fcnBDUpdate(NetBDStr.fcnBDCrearUpdateSql("DATOSLABORALES"), NetBDStr)
 
+                ' File changes in the person's folder are applied only after the commit.
+                Dim lstArchivosAEliminar As New System.Collections.Generic.List(Of String)
+                Dim lstArchivosACopiar As New System.Collections.Generic.List(Of String())
+
                 For Each oFila As DataRow In dsFormPersonas.Tables("DATOSADJUNTOS").Rows
                     If oFila("ABM").ToString = "A" Then
 
@@ -242,7 +246,7 @@ Partial Public Class frmPersonas
                         NetBDStr.pdmBDSetValue("AUD_USUARIO_MODIF", tblTablasInternas.oUsuarioConectado)
                         NetBDAdaptador.BDAdaptador.fcnBDInsert(NetBDStr.fcnBDCrearInserSql("DATOSADJUNTOS"), NetBDStr)
 
-                        NetArchivos.fcnCopiarArchivo(oFila.Item("PATH_ARCHIVO_ORIGINAL").ToString, oCarpetaPersona & NetArchivos.fcnNombreArchivo(oFila.Item("PATH_ARCHIVO_ORIGINAL").ToString), True)
+                        lstArchivosACopiar.Add(New String() {oFila.Item("PATH_ARCHIVO_ORIGINAL").ToString, oCarpetaPersona & NetArchivos.fcnNombreArchivo(oFila.Item("PATH_ARCHIVO_ORIGINAL").ToString)})
 
                     ElseIf oFila("ABM").ToString = "B" And objParametros.fcnConvertirInt32(oFila("ID_DATOADJUNTO")) > 0 Then
 
@@ -251,9 +255,9 @@ Partial Public Class frmPersonas
                         NetBDAdaptador.BDAdaptador.fcnBDDelete(NetBDStr.fcnBDCrearDeleteSql("DATOSADJUNTOS"), NetBDStr)
 
                         ' The file is removed from the person's folder by its stored PATH_ARCHIVO,
-                        ' after its database row has been deleted.
+                        ' after the transaction that deletes its database row has been committed.
                         Dim oArchivoAEliminar As String = objParametros.fcnCarpetaPersona(CLng(dgBase.CurrentRow.Cells("ID_PERSONA").Value)) & oFila("PATH_ARCHIVO").ToString
-                        NetArchivos.fcnEliminarArchivo(oArchivoAEliminar)
+                        lstArchivosAEliminar.Add(oArchivoAEliminar)
 
                     ElseIf oFila("ABM").ToString = "M" Then
 
@@ -271,8 +275,8 @@ Partial Public Class frmPersonas
                         ' and the file is copied again from its source path.
                         If oFila("PATH_ARCHIVO").ToString <> oFila("PATH_ARCHIVO_MODIFICADO").ToString Then
 
-                            NetArchivos.fcnEliminarArchivo(oCarpetaPersona & oFila("PATH_ARCHIVO_MODIFICADO").ToString)
-                            NetArchivos.fcnCopiarArchivo(oFila.Item("PATH_ARCHIVO_ORIGINAL").ToString, oCarpetaPersona & NetArchivos.fcnNombreArchivo(oFila.Item("PATH_ARCHIVO_ORIGINAL").ToString), True)
+                            lstArchivosAEliminar.Add(oCarpetaPersona & oFila("PATH_ARCHIVO_MODIFICADO").ToString)
+                            lstArchivosACopiar.Add(New String() {oFila.Item("PATH_ARCHIVO_ORIGINAL").ToString, oCarpetaPersona & NetArchivos.fcnNombreArchivo(oFila.Item("PATH_ARCHIVO_ORIGINAL").ToString)})
 
                         End If
 
@@ -327,6 +331,19 @@ Partial Public Class frmPersonas
                 If lResult > 0 Then
 
                     NetBDAdaptador.BDAdaptador.pdmCommitTransaction()
+
+                    ' Removed files go first, so a new file with the same name as a removed one
+                    ' stays. A file error is shown here, as the transaction is already committed.
+                    Try
+                        For Each oArchivo As String In lstArchivosAEliminar
+                            NetArchivos.fcnEliminarArchivo(oArchivo)
+                        Next
+                        For Each oCopia As String() In lstArchivosACopiar
+                            NetArchivos.fcnCopiarArchivo(oCopia(0), oCopia(1), True)
+                        Next
+                    Catch exArchivo As Exception
+                        frmDialogo.Mostrar("Error", "Error", exArchivo)
+                    End Try
 
                     MyBase.btnGuardar_Click(sender, e)
                     pdmCargarDatos()
