@@ -44,7 +44,7 @@ Public Class frmPersonasAdjuntos
             ' An empty path stores DBNull in both path columns.
             If Me.txtPathArchivo.oTextBox.Text.Trim <> "" Then
                 Me.row("path_archivo") = objArchivos.fcnNombreArchivo(Me.txtPathArchivo.oTextBox.Text.Trim)
-                Me.row("path_archivo_original") = Me.txtPathArchivo.oTextBox.Text.Trim
+                If Me.oInsertaFila OrElse Me.oABM = "A" Then Me.row("path_archivo_original") = Me.txtPathArchivo.oTextBox.Text.Trim
             Else
                 Me.row("path_archivo") = DBNull.Value
                 Me.row("path_archivo_original") = DBNull.Value
