@@ -52,11 +52,10 @@ Public Class frmPersonasAdjuntosBlob
 
                 '''''''''''''''''''''''''''''''''''''''''''''''''''''''
                 'Verificar el tamanio de archivos que no supere los 10mb
-                Const tamanioMaximo As Double = 10000
+                Const tamanioMaximo As Double = 10240
                 TamanioArchivo = objArchivos.fcnDevolverTamanioArchivo(txtArchivo.oTextBox.Text.Trim)
-                ' The limit is compared against the raw value from fcnDevolverTamanioArchivo, but
-                ' the message divides by 1024. For example, 10240 is shown as "10 Mb" and 10001 is
-                ' rejected yet shown as 9.77.
+                ' The limit is compared against the raw value from fcnDevolverTamanioArchivo, and
+                ' the message divides by 1024. For example, 10240 is shown as "10 Mb".
                 If TamanioArchivo > tamanioMaximo Then
                     frmDialogo.Mostrar("Torrotia - Información", "Archivo", "El archivo tiene " & Math.Round(TamanioArchivo / 1024, 2).ToString & " Mb. Supero lo permitido.", "El tamaño del archivo que se almacena en la base de datos no puede superar los 10 MB.", frmDialogo.Identificador.iError)
                     Exit Sub
@@ -84,7 +83,7 @@ Public Class frmPersonasAdjuntosBlob
                 ' Rows added here get an id drawn from 9000000 to 9999999.
                 row.Item("id_datoadjuntoblob") = NetFunciones.fcnNumeroAleatorio(9000000, 9999999)
                 ' The whole file is read into memory and stored as a hex string.
-                row.Item("archivoblob") = objFunciones.fcnBytesHex(objFunciones.fcnArchivoBytes(txtArchivo.oTextBox.Text))
+                row.Item("archivoblob") = objFunciones.fcnBytesHex(objFunciones.fcnArchivoBytes(txtArchivo.oTextBox.Text.Trim))
 
                 row.Item("mar_seleccionado") = If(NetFunciones.fcnDevolverCheck(chekMarSeleccionado) = True, "S", "N")
                 row.Item("pagesetting") = "A4|False|50038|20066|50038|20066|S"
