@@ -23,7 +23,7 @@ Public Class frmTareasFiltros
         frmTareas.oAutos = Me.txtAutos.Text
         frmTareas.oFechaInicio = Format(Me.dateFechaInicio.Value, "yyyy/MM/dd 00:00:00")
         ' The end-of-day time keeps tasks on the end date inside the range.
-        frmTareas.oFechaFin = Format(Me.dateFechaFin.Value, "yyyy/MM/dd 23:59:01")
+        frmTareas.oFechaFin = Format(Me.dateFechaFin.Value, "yyyy/MM/dd 23:59:59")
 
         ' Set before Close, or FormClosed switches the list's filter toggle off.
         Me.oFiltroActivado = True
