@@ -432,13 +432,13 @@ Partial Public Class mdiPrincipal
     ''' </summary>
     Private Sub btnFacturador_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFacturador.Click
 
-        ' Read before the Try, so an empty PROPIETARIO_BSQ table raises outside this handler's
-        ' Catch.
-        Dim dtaPropietario As DataRow = dsetParametros.Tables("PROPIETARIO_BSQ").Rows(0)
-
         Dim oCamposRequeridos As List(Of String) = New List(Of String)
 
         Try
+            ' Read inside the Try, so an empty PROPIETARIO_BSQ table is reported by this
+            ' handler's Catch.
+            Dim dtaPropietario As DataRow = dsetParametros.Tables("PROPIETARIO_BSQ").Rows(0)
+
             oCamposRequeridos.Clear()
 
             ' A DBNull column gives "" from ToString, so a null field counts as missing just like
@@ -510,6 +510,9 @@ Partial Public Class mdiPrincipal
 
 #Region "Notas"
 
+    Private oImagenMarcaSi As Drawing.Image
+    Private oImagenMarcaNo As Drawing.Image
+
     ''' <summary>
     ''' IMAGENMARCA has no data of its own. Its picture is chosen on every format pass from the
     ''' row's MARCA value: "S" gives image 15, anything else gives image 16. When DataSource is
@@ -520,9 +523,11 @@ Partial Public Class mdiPrincipal
         With dgNotas
             If .Columns(e.ColumnIndex).Name = "IMAGENMARCA" AndAlso .Columns.Contains("MARCA") Then
                 If .Rows(e.RowIndex).Cells("MARCA").Value.ToString = "S" Then
-                    e.Value = New Drawing.Bitmap(ImageList.Images(15))
+                    If oImagenMarcaSi Is Nothing Then oImagenMarcaSi = New Drawing.Bitmap(ImageList.Images(15))
+                    e.Value = oImagenMarcaSi
                 Else
-                    e.Value = New Drawing.Bitmap(ImageList.Images(16))
+                    If oImagenMarcaNo Is Nothing Then oImagenMarcaNo = New Drawing.Bitmap(ImageList.Images(16))
+                    e.Value = oImagenMarcaNo
                 End If
             End If
         End With
@@ -582,13 +587,14 @@ Partial Public Class mdiPrincipal
 
         Try
 
+            Dim oDialogo As New frmDialogo
+
             NetBDAdaptador.pdmConectar()
 
             If dgNotas.RowCount > 0 Then
 
                 If Not dgNotas.CurrentRow.Cells("ID_NOTA").Value Is Nothing Then
 
-                    Dim oDialogo As New frmDialogo
                     Dim oNotas As cseNotas = New cseNotas
 
                     If oDialogo.Mostrar("Torrotia - Espere..!", "Esta Seguro?", "El cambio no podrá deshacerse.", "Reconcideré su desición antes de presionar Aceptar", frmDialogo.Identificador.iPregunta) = Windows.Forms.DialogResult.OK Then
@@ -611,7 +617,7 @@ Partial Public Class mdiPrincipal
 
             End If
 
-            frmDialogo.Dispose()
+            oDialogo.Dispose()
 
         Catch ex As Exception
             NetBDAdaptador.BDAdaptador.pdmRollBackTransaction()
@@ -640,8 +646,7 @@ Partial Public Class mdiPrincipal
     Private Sub txtBuscar_TextChanged(sender As Object, e As EventArgs) Handles txtBuscar.TextChanged
 
         Try
-            ' Clearing the search box does not reset the grid. It keeps the last filtered view
-            ' until text is typed again.
+            ' Clearing the search box resets the grid so that it shows all notes again.
             If txtBuscar.Text.Length > 0 Then
                 ' Single quotes are doubled so the search text stays inside the RowFilter string
                 ' literal. For example, O'Neil becomes 'O''Neil'. The view is sorted by ID_NOTA,
@@ -653,6 +658,9 @@ Partial Public Class mdiPrincipal
                 Else
                     txtTexto.Text = Nothing
                 End If
+            Else
+                dgNotas.DataSource = New DataView(dsFormNotas.Tables("NOTAS_BSQ"), "", "ID_NOTA", DataViewRowState.CurrentRows)
+                pdmCompletotxtTexto()
             End If
         Catch ex As Exception
             frmDialogo.Mostrar("Error", "Error", ex)
