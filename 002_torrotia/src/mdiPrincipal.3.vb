@@ -230,10 +230,10 @@ Partial Public Class mdiPrincipal
                 End If
 
             End If
-
-            ofrmDialogo.Dispose()
         Catch ex As Exception
             ofrmDialogo.Mostrar("Error", "Error", ex.Message, ex.Message, frmDialogo.Identificador.iError)
+        Finally
+            ofrmDialogo.Dispose()
         End Try
     End Sub
 
