@@ -650,21 +650,51 @@ Module mdlRecursosString
     '***************************************************************************
 
     'string con hora automatica
-    Dim oHora As String = Format(Now, "HH:mm:ss")
+    Private ReadOnly Property oHora As String
+        Get
+            Return Format(Now, "HH:mm:ss")
+        End Get
+    End Property
 
     ''' <summary>
-    ''' oHora is formatted once, when the module's fields are first initialized. Every backup line
-    ''' below carries that same HH:mm:ss prefix no matter when it is shown. It also depends on
-    ''' declaration order: oHora is declared above these fields, so it is filled before they read
-    ''' it. If it moved below them, &amp; would join Nothing as an empty string and the lines would
-    ''' have no time at all.
+    ''' oHora is formatted each time it is read. Every backup line below carries the HH:mm:ss
+    ''' prefix of the moment it is shown. It does not depend on declaration order, because oHora
+    ''' and these members are all evaluated when they are read.
     ''' </summary>
-    Public RS_BACKUP_GENERANDO As String = oHora & " Generando, por favor espere..."
-    Public RS_BACKUP_INICIO_BKPBASE As String = oHora & " Generando backup de la base."
-    Public RS_BACKUP_FIN_BKPBASE As String = oHora & " Finalizo el backup de la base."
-    Public RS_BACKUP_INICIO_ARCHIVOS As String = oHora & " Comprimiendo archivos..."
-    Public RS_BACKUP_FIN_ARCHIVOS As String = oHora & " Finalizo la comprensión de archivos."
-    Public RS_BACKUP_FINALIZADO As String = oHora & " Finalizado."
-    Public RS_BACKUP_REGISTRO_GUARDADO As String = oHora & " Registro guardado."
+    Public ReadOnly Property RS_BACKUP_GENERANDO As String
+        Get
+            Return oHora & " Generando, por favor espere..."
+        End Get
+    End Property
+    Public ReadOnly Property RS_BACKUP_INICIO_BKPBASE As String
+        Get
+            Return oHora & " Generando backup de la base."
+        End Get
+    End Property
+    Public ReadOnly Property RS_BACKUP_FIN_BKPBASE As String
+        Get
+            Return oHora & " Finalizo el backup de la base."
+        End Get
+    End Property
+    Public ReadOnly Property RS_BACKUP_INICIO_ARCHIVOS As String
+        Get
+            Return oHora & " Comprimiendo archivos..."
+        End Get
+    End Property
+    Public ReadOnly Property RS_BACKUP_FIN_ARCHIVOS As String
+        Get
+            Return oHora & " Finalizo la comprensión de archivos."
+        End Get
+    End Property
+    Public ReadOnly Property RS_BACKUP_FINALIZADO As String
+        Get
+            Return oHora & " Finalizado."
+        End Get
+    End Property
+    Public ReadOnly Property RS_BACKUP_REGISTRO_GUARDADO As String
+        Get
+            Return oHora & " Registro guardado."
+        End Get
+    End Property
 
 End Module
