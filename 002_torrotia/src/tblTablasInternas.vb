@@ -7,8 +7,8 @@ Imports torrotia.Modulo_Funciones
 ''' <summary>
 ''' Shared session values and reference-list loaders. The database loaders connect, build a query,
 ''' clear the target table, fill it and close. They share NetBDAdaptador, NetBDStr and strSQL, so
-''' run them one at a time. None uses Try/Finally, so pdmCerrar is reached only when the select
-''' returns normally.
+''' run them one at a time. Each closes in a Finally block, so pdmCerrar is reached even when the
+''' select throws.
 ''' </summary>
 Module tblTablasInternas
 
@@ -71,6 +71,7 @@ Module tblTablasInternas
         strSQL = Nothing
 
         NetBDAdaptador.pdmConectar()
+        Try
 
         NetBDStr = New NetComponentes.NetBDStr
 
@@ -97,12 +98,15 @@ Module tblTablasInternas
 
         dsetParametros.Tables("DEFTABLASCAMPOS").Clear()
         NetBDAdaptador.BDAdaptador.fcnBDSelectTable(strSQL, NetBDStr, dsetParametros.Tables("DEFTABLASCAMPOS"))
+        Finally
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
     End Sub
 
     Public Sub subtblEstadosCiviles()
 
         NetBDAdaptador.pdmConectar()
+        Try
 
         strSQL = Nothing
 
@@ -119,13 +123,16 @@ Module tblTablasInternas
         dsetParametros.Tables("ESTADOSCIVILES").Clear()
 
         NetBDAdaptador.BDAdaptador.fcnBDSelectTable(strSQL, NetBDStr, dsetParametros.Tables("ESTADOSCIVILES"))
+        Finally
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
 
     End Sub
 
     Public Sub subtblTiposDocumentos()
 
         NetBDAdaptador.pdmConectar()
+        Try
 
         strSQL = Nothing
 
@@ -140,13 +147,16 @@ Module tblTablasInternas
         dsetParametros.Tables("TIPOSDOCUMENTOS").Clear()
 
         NetBDAdaptador.BDAdaptador.fcnBDSelectTable(strSQL, NetBDStr, dsetParametros.Tables("TIPOSDOCUMENTOS"))
+        Finally
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
 
     End Sub
 
     Public Sub subtblPaises()
 
         NetBDAdaptador.pdmConectar()
+        Try
 
         strSQL = Nothing
 
@@ -162,13 +172,16 @@ Module tblTablasInternas
         dsetParametros.Tables("PAISES").Clear()
 
         NetBDAdaptador.BDAdaptador.fcnBDSelectTable(strSQL, NetBDStr, dsetParametros.Tables("PAISES"))
+        Finally
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
 
     End Sub
 
     Public Sub subtblTiposResponsables()
 
         NetBDAdaptador.pdmConectar()
+        Try
 
         strSQL = Nothing
 
@@ -185,13 +198,16 @@ Module tblTablasInternas
         dsetParametros.Tables("TIPOSRESPONSABLES_BSQ").Clear()
 
         NetBDAdaptador.BDAdaptador.fcnBDSelectTable(strSQL, NetBDStr, dsetParametros.Tables("TIPOSRESPONSABLES_BSQ"))
+        Finally
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
 
     End Sub
 
     Public Sub subtblProvincias()
 
         NetBDAdaptador.pdmConectar()
+        Try
 
         strSQL = Nothing
 
@@ -212,13 +228,16 @@ Module tblTablasInternas
         dsetParametros.Tables("PROVINCIAS").Clear()
 
         NetBDAdaptador.BDAdaptador.fcnBDSelectTable(strSQL, NetBDStr, dsetParametros.Tables("PROVINCIAS"))
+        Finally
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
 
     End Sub
 
     Public Sub subtblCategorias()
 
         NetBDAdaptador.pdmConectar()
+        Try
 
         strSQL = Nothing
 
@@ -234,13 +253,16 @@ Module tblTablasInternas
         strSQL = NetBDStr.fcnBDCrearSelectSql("CATEGORIAS")
 
         NetBDAdaptador.BDAdaptador.fcnBDSelectTable(strSQL, NetBDStr, dsetParametros.Tables("CATEGORIAS"))
+        Finally
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
 
     End Sub
 
     Public Sub subtblTiposCategoriasPruebas()
 
         NetBDAdaptador.pdmConectar()
+        Try
 
         strSQL = Nothing
 
@@ -256,13 +278,16 @@ Module tblTablasInternas
         strSQL = NetBDStr.fcnBDCrearSelectSql("TIPOSCATEGORIASPRUEBAS")
 
         NetBDAdaptador.BDAdaptador.fcnBDSelectTable(strSQL, NetBDStr, dsetParametros.Tables("TIPOSCATEGORIASPRUEBAS"))
+        Finally
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
 
     End Sub
 
     Public Sub subtblTiposExpedientes()
 
         NetBDAdaptador.pdmConectar()
+        Try
 
         strSQL = Nothing
 
@@ -278,13 +303,16 @@ Module tblTablasInternas
         strSQL = NetBDStr.fcnBDCrearSelectSql("TIPOSEXPEDIENTES")
 
         NetBDAdaptador.BDAdaptador.fcnBDSelectTable(strSQL, NetBDStr, dsetParametros.Tables("TIPOSEXPEDIENTES"))
+        Finally
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
 
     End Sub
 
     Public Sub subtblTiposDomicilios()
 
         NetBDAdaptador.pdmConectar()
+        Try
 
         strSQL = Nothing
 
@@ -300,7 +328,9 @@ Module tblTablasInternas
         strSQL = NetBDStr.fcnBDCrearSelectSql("TIPOSDOMICILIOS")
 
         NetBDAdaptador.BDAdaptador.fcnBDSelectTable(strSQL, NetBDStr, dsetParametros.Tables("TIPOSDOMICILIOS"))
+        Finally
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
 
     End Sub
 
@@ -377,6 +407,7 @@ Module tblTablasInternas
     Public Sub subtblEstadosEventos()
 
         NetBDAdaptador.pdmConectar()
+        Try
 
         strSQL = Nothing
 
@@ -392,7 +423,9 @@ Module tblTablasInternas
         strSQL = NetBDStr.fcnBDCrearSelectSql("ESTADOSEVENTOS")
 
         NetBDAdaptador.BDAdaptador.fcnBDSelectTable(strSQL, NetBDStr, dsetCalendario.Tables("ESTADOSEVENTOS"))
+        Finally
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
 
     End Sub
 
@@ -403,6 +436,7 @@ Module tblTablasInternas
     Public Sub subtblEventosdelDia_old(ByVal oFechaInicio As String, ByVal oFechaFin As String)
 
         NetBDAdaptador.pdmConectar()
+        Try
 
         strSQL = Nothing
 
@@ -427,7 +461,9 @@ Module tblTablasInternas
 
         dsetCalendario.Tables("EVENTOSDELDIA_BSQ").Clear()
         NetBDAdaptador.BDAdaptador.fcnBDSelectTable(strSQL, NetBDStr, dsetCalendario.Tables("EVENTOSDELDIA_BSQ"))
+        Finally
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
 
     End Sub
 
@@ -488,6 +524,7 @@ Module tblTablasInternas
     Public Sub subtblEstadosPruebas()
 
         NetBDAdaptador.pdmConectar()
+        Try
 
         strSQL = Nothing
 
@@ -503,7 +540,9 @@ Module tblTablasInternas
         strSQL = NetBDStr.fcnBDCrearSelectSql("ESTADOSPRUEBAS")
 
         NetBDAdaptador.BDAdaptador.fcnBDSelectTable(strSQL, NetBDStr, dsetParametros.Tables("ESTADOSPRUEBAS"))
+        Finally
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
 
     End Sub
 
@@ -515,6 +554,7 @@ Module tblTablasInternas
     Public Sub subtblPropietario()
 
         NetBDAdaptador.pdmConectar()
+        Try
 
         strSQL = Nothing
 
@@ -557,12 +597,15 @@ Module tblTablasInternas
         dsetParametros.Tables("PROPIETARIO_BSQ").Clear()
         ' The SQL is built inline here, so strSQL stays Nothing after this call.
         NetBDAdaptador.BDAdaptador.fcnBDSelectTable(NetBDStr.fcnBDCrearSelectJoinSql("PROPIETARIO"), NetBDStr, dsetParametros.Tables("PROPIETARIO_BSQ"))
+        Finally
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
     End Sub
 
     Public Sub subtblParametrosGenerales()
 
         NetBDAdaptador.pdmConectar()
+        Try
 
         strSQL = Nothing
 
@@ -578,7 +621,9 @@ Module tblTablasInternas
 
         dsetParametros.Tables("PARAMETROSGENERALES_BSQ").Clear()
         NetBDAdaptador.BDAdaptador.fcnBDSelectTable(strSQL, NetBDStr, dsetParametros.Tables("PARAMETROSGENERALES_BSQ"))
+        Finally
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
     End Sub
 
     ''' <summary>
@@ -592,10 +637,13 @@ Module tblTablasInternas
 
         NetBDStr = New NetComponentes.NetBDStr
         NetBDAdaptador.pdmConectar()
+        Try
         tblEsquemasTablas = NetBDAdaptador.BDAdaptador.fcnBDEsquemasTablas.Clone
         tblEsquemasTablas.Clear()
         tblEsquemasTablas.Merge(NetBDAdaptador.BDAdaptador.fcnBDEsquemasTablas)
+        Finally
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
     End Sub
 
     ''' <summary>
@@ -605,6 +653,7 @@ Module tblTablasInternas
     Public Sub subtblPerfiles()
 
         NetBDAdaptador.pdmConectar()
+        Try
 
         strSQL = Nothing
 
@@ -619,7 +668,9 @@ Module tblTablasInternas
         strSQL = NetBDStr.fcnBDCrearSelectSql("ACCPERFILES")
 
         NetBDAdaptador.BDAdaptador.fcnBDSelectTable(strSQL, NetBDStr, frmUsuarios.DsFormUsuarios.Tables("ACCPERFILES"))
+        Finally
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
 
     End Sub
 
@@ -652,6 +703,7 @@ Module tblTablasInternas
     Public Sub subtblTipos()
 
         NetBDAdaptador.pdmConectar()
+        Try
 
         strSQL = Nothing
 
@@ -665,7 +717,9 @@ Module tblTablasInternas
 
         dsetParametros.Tables("TIPOS_BSQ").Clear()
         NetBDAdaptador.BDAdaptador.fcnBDSelectTable(strSQL, NetBDStr, dsetParametros.Tables("TIPOS_BSQ"))
+        Finally
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
     End Sub
     ''' <summary>
     ''' ORDEN equals ID_TIPOPAGO in every row, so sorting by either gives the same order.
@@ -716,6 +770,7 @@ Module tblTablasInternas
     End Sub
     Public Sub subtblTiposComprobantesReferencias()
         NetBDAdaptador.pdmConectar()
+        Try
 
         strSQL = Nothing
 
@@ -732,7 +787,9 @@ Module tblTablasInternas
 
         dsetParametros.Tables("TIPOSCOMPROBANTESREFERENCIAS_BSQ").Clear()
         NetBDAdaptador.BDAdaptador.fcnBDSelectTable(strSQL, NetBDStr, dsetParametros.Tables("TIPOSCOMPROBANTESREFERENCIAS_BSQ"))
+        Finally
         NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
     End Sub
 
     ''' <summary>
