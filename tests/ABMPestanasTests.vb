@@ -103,6 +103,10 @@ Public Class ABMPestanasTests
                 Application.DoEvents()
                 Assert.Equal(1, oMdi.dgNotas.RowCount)
                 Assert.Equal(oMarca & " DOS", oMdi.txtTexto.Text)
+                ' Cleared: every note again.
+                oMdi.txtBuscar.Text = ""
+                Application.DoEvents()
+                Assert.Equal(oMdi.dsFormNotas.Tables("NOTAS_BSQ").Rows.Count, oMdi.dgNotas.RowCount)
                 oMdi.txtBuscar.Text = oMarca
                 oMdi.btnBuscar.PerformClick()
                 Application.DoEvents()
