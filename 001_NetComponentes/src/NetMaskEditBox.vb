@@ -154,7 +154,7 @@ Public Class NetMaskEditBox
             If Char.IsDigit(e.KeyChar) Then
                 e.Handled = False
             Else
-                If Char.IsControl(e.KeyChar) Then
+                If Char.IsControl(e.KeyChar) AndAlso e.KeyChar <> ChrW(Keys.Return) Then
                     e.Handled = False
                 Else
                     e.Handled = True
