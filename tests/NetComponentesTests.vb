@@ -16,6 +16,26 @@ Public Class NetComponentesTests
     End Sub
 
     <Fact>
+    Public Sub NetFormula_LeeLasVariablesEnMinuscula()
+        Using oFormula As New NetComponentes.NetFormula
+            oFormula.txtFormula.Text = "a*b+1"
+            oFormula.pdmCrearControles("[[a|2|Base]][[b|3|Altura]]")
+            oFormula.pdmCalcular()
+            Assert.Equal("7", oFormula.txtResultado.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NetFormula_UnaVariableVaciaMuestraElErrorEnElResultado()
+        Using oFormula As New NetComponentes.NetFormula
+            oFormula.txtFormula.Text = "A+1"
+            oFormula.pdmCrearControles("[[A||Base]]")
+            oFormula.pdmCalcular()
+            Assert.NotEqual("", oFormula.txtResultado.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub NetEditorTexto_BuscarSeleccionaLaCoincidencia()
         Using oEditor As New NetComponentes.NetEditorTexto
             oEditor.richDocumento.Text = "uno dos tres dos"
