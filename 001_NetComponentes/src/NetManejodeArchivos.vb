@@ -93,10 +93,11 @@ Public Class NetManejodeArchivos
 
         Try
 
-            Dim oStream As New FileStream(_nombrearchivo, FileMode.Open, FileAccess.Read)
+            Using oStream As New FileStream(_nombrearchivo, FileMode.Open, FileAccess.Read)
             ' Loading into the shared document replaces what it held before.
             oArchivoXml.Load(oStream)
             oStream.Close()
+            End Using
         Catch ex As Exception
             Throw New Exception("Error en archivo log " & ex.Message)
         End Try
@@ -483,7 +484,7 @@ Public Class NetManejodeArchivos
                 zipFic = oPath & zipFic & ".zip"
             End If
 
-            Dim myZip As ICSharpCode.SharpZipLib.Zip.ZipOutputStream = New ICSharpCode.SharpZipLib.Zip.ZipOutputStream(File.Create(zipFic))
+            Using myZip As ICSharpCode.SharpZipLib.Zip.ZipOutputStream = New ICSharpCode.SharpZipLib.Zip.ZipOutputStream(File.Create(zipFic))
             ' Level 6 is in SharpZipLib's range of 0 (store only) to 9 (maximum compression).
             myZip.SetLevel(6)
 
@@ -527,6 +528,7 @@ Public Class NetManejodeArchivos
 
             myZip.Finish()
             myZip.Close()
+            End Using
 
             ' Sources are deleted only after the zip has been closed, so a failure while
             ' compressing leaves every source file in place.
@@ -563,6 +565,7 @@ Public Class NetManejodeArchivos
             Dim Str As New ICSharpCode.SharpZipLib.Zip.ZipInputStream(System.IO.File.OpenRead(_carpetayarchivozip))
             Dim hacerMatricula As ICSharpCode.SharpZipLib.Zip.ZipEntry
             Dim nomA As String = ""
+            Using Str
             Do
                 hacerMatricula = Str.GetNextEntry()
                 If hacerMatricula IsNot Nothing Then
@@ -579,6 +582,7 @@ Public Class NetManejodeArchivos
                         Directory.CreateDirectory(Path.GetDirectoryName(nomA))
                         fic = File.Create(nomA)
                     End Try
+                    Using fic
                     Dim pudo As Integer
                     ' The bound of 2048 gives a 2049-byte buffer, and Read returns 0 only at the
                     ' end of the current entry.
@@ -592,11 +596,13 @@ Public Class NetManejodeArchivos
                         End If
                     Loop
                     fic.Close()
+                    End Using
                 Else
                     Exit Do
                 End If
             Loop
             Str.Close()
+            End Using
 
             Dim fi_out As New IO.FileInfo(_carpetayarchivozip)
 
@@ -621,6 +627,7 @@ Public Class NetManejodeArchivos
 
         Dim lista As ICSharpCode.SharpZipLib.Zip.ZipEntry() = Nothing
         Dim contador As Integer = -1
+        Using Str
         hacerMatricula = Str.GetNextEntry()
         While Not IsNothing((hacerMatricula))
             contador += 1
@@ -631,6 +638,7 @@ Public Class NetManejodeArchivos
             hacerMatricula = Str.GetNextEntry()
         End While
         Str.Close()
+        End Using
         ' Returns Nothing, not an empty array, when the zip has no entries, so callers must check
         ' before using Length.
         Return lista
