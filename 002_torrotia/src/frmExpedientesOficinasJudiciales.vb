@@ -131,12 +131,12 @@ Public Class frmExpedientesOficinasJudiciales
 
 
             ' Id searches reach here only after passing IsNumeric, so they compare by equality.
-            ' Every other field matches any substring, with single quotes doubled so the filter
-            ' expression stays valid.
+            ' Every other field matches any substring, with single quotes doubled and wildcards and
+            ' brackets bracketed so the filter expression stays valid.
             If IsNumeric(oText) And oCodigoABuscar = "id_oficinajudicial" Then
                 drbhModulos = dtOficinasJudiciales.Select(oBusqueda & " = " & "'" & oText & "'")
             Else
-                drbhModulos = dtOficinasJudiciales.Select(oBusqueda & " LIKE " & "'%" & Replace(oText, "'", "''") & "%'")
+                drbhModulos = dtOficinasJudiciales.Select(oBusqueda & " LIKE " & "'%" & System.Text.RegularExpressions.Regex.Replace(Replace(oText, "'", "''"), "[\[\]*%]", "[$0]") & "%'")
             End If
 
             For Each drb In drbhModulos
