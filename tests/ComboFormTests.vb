@@ -53,4 +53,26 @@ Public Class ComboFormTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Busqueda_UnNumeroHallaLaActividadQueLoNombra()
+        Dim dtActividades As New DataTable
+        dtActividades.Columns.Add("id_tipoactividad", GetType(Integer))
+        dtActividades.Columns.Add("descripcion", GetType(String))
+        dtActividades.Rows.Add(1, "DEMANDA")
+        dtActividades.Rows.Add(2, "RECURSO ART. 75")
+        Using frm As New Form, oCombo As New NetComponentes.NetComboForm, c As New cseResponder
+            frm.Controls.Add(oCombo)
+            frm.Show()
+            oCombo.Cargar(dtActividades, "descripcion", "id_tipoactividad")
+            ' The number typed in the combo and Enter: the search dialog lists the activity that
+            ' names it, and Aceptar picks it.
+            c.Cuando("frmComboForm", Sub(f) CType(f.Controls.Find("btnAceptar", True)(0), Button).PerformClick())
+            oCombo.ComboBox.Text = "75"
+            pdmInvocar(oCombo.ComboBox, GetType(Control), "OnKeyDown", New KeyEventArgs(Keys.Enter))
+
+            Assert.Empty(c.Mensajes)
+            Assert.Equal(2, CInt(oCombo.ComboBox.SelectedValue))
+        End Using
+    End Sub
+
 End Class
