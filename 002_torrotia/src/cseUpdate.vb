@@ -389,7 +389,7 @@ Public Class cseUpdate
             oCmdUpdate.Transaction = oTrans
             objLog.pdmLog(VAR_PATH_LOG, "Inicio actualizacion a versión 4.15.6.156", False)
 
-            oCmdUpdate.CommandText = "SELECT COUNT(*) FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME LIKE 'COMPROBANTESFORMASPAGOS'"
+            oCmdUpdate.CommandText = "SELECT COUNT(*) FROM INFORMATION_SCHEMA.TABLES T WHERE T.TABLE_NAME LIKE 'COMPROBANTESFORMASPAGOS' AND NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS C WHERE C.TABLE_SCHEMA = T.TABLE_SCHEMA AND C.TABLE_NAME = T.TABLE_NAME AND C.COLUMN_NAME LIKE 'NRO_CUOTA')"
             ' Existing payment rows get NULL in both new columns.
             If CInt(oCmdUpdate.ExecuteScalar) = 1 Then
                 strSQL = "ALTER TABLE iusdb.COMPROBANTESFORMASPAGOS "
@@ -412,7 +412,7 @@ Public Class cseUpdate
                 oReturn = "1/6"
             End If
 
-            oCmdUpdate.CommandText = "SELECT COUNT(*) FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME LIKE 'EXPEDIENTESPRUEBAS'"
+            oCmdUpdate.CommandText = "SELECT COUNT(*) FROM INFORMATION_SCHEMA.TABLES T WHERE T.TABLE_NAME LIKE 'EXPEDIENTESPRUEBAS' AND NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS C WHERE C.TABLE_SCHEMA = T.TABLE_SCHEMA AND C.TABLE_NAME = T.TABLE_NAME AND C.COLUMN_NAME LIKE 'FECHA_DILIGENCIA')"
             If CInt(oCmdUpdate.ExecuteScalar) = 1 Then
                 strSQL = "ALTER TABLE iusdb.EXPEDIENTESPRUEBAS "
                 strSQL &= "ADD COLUMN fecha_diligencia DATETIME, "
@@ -423,7 +423,7 @@ Public Class cseUpdate
                 oCmdUpdate.ExecuteNonQuery()
             End If
 
-            oCmdUpdate.CommandText = "SELECT COUNT(*) FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME LIKE 'EXPEDIENTESPARTES'"
+            oCmdUpdate.CommandText = "SELECT COUNT(*) FROM INFORMATION_SCHEMA.TABLES T WHERE T.TABLE_NAME LIKE 'EXPEDIENTESPARTES' AND NOT EXISTS (SELECT 1 FROM INFORMATION_SCHEMA.COLUMNS C WHERE C.TABLE_SCHEMA = T.TABLE_SCHEMA AND C.TABLE_NAME = T.TABLE_NAME AND C.COLUMN_NAME LIKE 'OBSERVACIONES')"
             If CInt(oCmdUpdate.ExecuteScalar) = 1 Then
                 strSQL = "ALTER TABLE iusdb.EXPEDIENTESPARTES "
                 strSQL &= "ADD COLUMN observaciones TEXT"
