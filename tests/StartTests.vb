@@ -77,4 +77,19 @@ Public Class StartTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Version_345ConEstadosTareasYaCreados_SeActualizaA366()
+        ' A database at 3.4.5 whose ESTADOSTAREAS already exists (an earlier run made the tables but
+        ' did not write the version): the version check at the start runs the 3.4.5 step again.
+        TestDb.fcnEjecutar("UPDATE version SET major = 3, minor = 4, build = 5, revision = 40 WHERE id_version = 1")
+        Try
+            Assert.True(New torrotia.cseUsuarios().fcnSQLVerificoVersion())
+            Assert.Equal(6, CInt(TestDb.fcnEscalar("SELECT minor FROM version WHERE id_version = 1")))
+            Assert.Equal(48, CInt(TestDb.fcnEscalar("SELECT revision FROM version WHERE id_version = 1")))
+        Finally
+            TestDb.fcnEjecutar("UPDATE version SET descripcion = 'Version 4.15.6.156', major = 4, minor = 15, build = 6, revision = 156, " & _
+                               "aud_fec_modif = '2024/01/01 00:00:00', aud_usuario_modif = 'instalacion' WHERE id_version = 1")
+        End Try
+    End Sub
+
 End Class
