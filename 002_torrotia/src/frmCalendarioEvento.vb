@@ -115,7 +115,7 @@ Public Class frmCalendarioEvento
     Dim oNewId As Integer
     Dim oFilasAfectadas As Long
 
-    ' The MDI calendar is refreshed over a window from 00:00:00 seven days before now to 23:59:01
+    ' The MDI calendar is refreshed over a window from 00:00:00 seven days before now to 23:59:59
     ' seven days after now.
     Dim oFechaDesde As Date = DateAdd(DateInterval.Day, -7, Now)
     Dim oFechaHasta As Date = DateAdd(DateInterval.Day, +7, Now)
@@ -236,7 +236,7 @@ Public Class frmCalendarioEvento
         ' oDesdeMDI decides whether the main window calendar or the calendar form is reloaded
         ' after saving.
         If oDesdeMDI = True Then
-          objCalendario.pdmBuscarEventosDelDia(NetBDAdaptador, tblTablasInternas.dsetCalendario, "EVENTOSDELDIA_BSQ", My.Forms.mdiPrincipal.CalendarView, Format(oFechaDesde, "yyyy/MM/dd 00:00:00"), Format(oFechaHasta, "yyyy/MM/dd 23:59:01"))
+          objCalendario.pdmBuscarEventosDelDia(NetBDAdaptador, tblTablasInternas.dsetCalendario, "EVENTOSDELDIA_BSQ", My.Forms.mdiPrincipal.CalendarView, Format(oFechaDesde, "yyyy/MM/dd 00:00:00"), Format(oFechaHasta, "yyyy/MM/dd 23:59:59"))
         Else
           objCalendario.pdmBuscarEventos(NetBDAdaptador, My.Forms.frmCalendario.dsFormCalendario, My.Forms.frmCalendario.CalendarView, My.Forms.frmCalendario.oFechaInicio, My.Forms.frmCalendario.oFechaFin, My.Forms.frmCalendario.oTodos)
         End If
@@ -319,7 +319,7 @@ Public Class frmCalendarioEvento
           NetBDAdaptador.BDAdaptador.pdmCommitTransaction()
 
           If oDesdeMDI = True Then
-            objCalendario.pdmBuscarEventosDelDia(NetBDAdaptador, tblTablasInternas.dsetCalendario, "EVENTOSDELDIA_BSQ", My.Forms.mdiPrincipal.CalendarView, Format(oFechaDesde, "yyyy/MM/dd 00:00:00"), Format(oFechaHasta, "yyyy/MM/dd 23:59:01"))
+            objCalendario.pdmBuscarEventosDelDia(NetBDAdaptador, tblTablasInternas.dsetCalendario, "EVENTOSDELDIA_BSQ", My.Forms.mdiPrincipal.CalendarView, Format(oFechaDesde, "yyyy/MM/dd 00:00:00"), Format(oFechaHasta, "yyyy/MM/dd 23:59:59"))
           Else
             objCalendario.pdmBuscarEventos(NetBDAdaptador, My.Forms.frmCalendario.dsFormCalendario, My.Forms.frmCalendario.CalendarView, My.Forms.frmCalendario.oFechaInicio, My.Forms.frmCalendario.oFechaFin, My.Forms.frmCalendario.oTodos)
           End If
