@@ -514,13 +514,13 @@ Public Class cseCalendario
             ' modification matches the one seen at the last completed reload.
             If oFechaHoraBase <> oFechaHoraActual Then
                 ' The window runs from seven days back at 00:00:00 to seven days ahead at
-                ' 23:59:01. An event must both start and end inside it.
+                ' 23:59:59. An event must both start and end inside it.
                 Dim dtFechaInicio As Date = DateAdd(DateInterval.Day, -7, Now())
                 Dim dtFechaFin As Date = DateAdd(DateInterval.Day, 7, Now())
                 'Buscar todos los eventos del dia
 
 
-                pdmBuscarEventosDelDia(NetBDAdaptador, dsetCalendario, "EVENTOSDELDIA_BSQ", mdiPrincipal.CalendarView, Format(dtFechaInicio, "yyyy/MM/dd 00:00:00"), Format(dtFechaFin, "yyyy/MM/dd 23:59:01"))
+                pdmBuscarEventosDelDia(NetBDAdaptador, dsetCalendario, "EVENTOSDELDIA_BSQ", mdiPrincipal.CalendarView, Format(dtFechaInicio, "yyyy/MM/dd 00:00:00"), Format(dtFechaFin, "yyyy/MM/dd 23:59:59"))
 
                 ' The balloon shows only when there are events, while the panel title is updated
                 ' either way.
