@@ -22,6 +22,7 @@ Partial Public Class frmComprobantesEmitidos
         oAfipCAE = Nothing
         oAfipFechaVencimiento = Nothing
         oAfipCodigoBarras = Nothing
+        oSeDetectoPosibleDatosDelCliente = 0
         '
         ' Instanciamos los objetos de la facturacion.
         '
