@@ -42,6 +42,13 @@ Partial Public Class frmComprobantesEmitidos
         AddHandler dgBase.CellFormatting, AddressOf odgBase_CellFormatting
     End Sub
 
+    ' Each grid image is taken from ImageList once and reused on every repaint.
+    Private oImagenesGrilla As New Dictionary(Of Integer, Image)
+    Private Function fcnImagenGrilla(ByVal vIndice As Integer) As Image
+        If Not oImagenesGrilla.ContainsKey(vIndice) Then oImagenesGrilla(vIndice) = ImageList.Images(vIndice)
+        Return oImagenesGrilla(vIndice)
+    End Function
+
     Private Sub odgBase_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
         Try
             Dim Imagen As String
@@ -49,17 +56,17 @@ Partial Public Class frmComprobantesEmitidos
                 Imagen = dgBase.Rows(e.RowIndex).Cells("ACTIVO").Value.ToString()
                 ' Only "S" and "N" get an icon. Any other ACTIVO value leaves the cell as bound.
                 If Imagen = "S" Then
-                    e.Value = New Bitmap(ImageList.Images(15))
+                    e.Value = fcnImagenGrilla(15)
                 ElseIf Imagen = "N" Then
-                    e.Value = New Bitmap(ImageList.Images(16))
+                    e.Value = fcnImagenGrilla(16)
                 End If
             End If
             ' A non-blank CAE shows image 20, and a blank one shows image 19.
             If dgBase.Columns(e.ColumnIndex).Name = "imagen_2" Then
                 If dgBase.Rows(e.RowIndex).Cells("AFIP_CAE").Value.ToString().Trim() <> "" Then
-                    e.Value = New Bitmap(ImageList.Images(20))
+                    e.Value = fcnImagenGrilla(20)
                 Else
-                    e.Value = New Bitmap(ImageList.Images(19))
+                    e.Value = fcnImagenGrilla(19)
                 End If
 
             End If
@@ -132,9 +139,9 @@ Partial Public Class frmComprobantesEmitidos
                 ' other than 1 and 2 get no icon.
                 Select Case CInt(dgComprobantesFormasPagos.Rows(e.RowIndex).Cells("ID_TIPOFORMAPAGO").Value)
                     Case 2
-                        e.Value = New Bitmap(ImageList.Images(17))
+                        e.Value = fcnImagenGrilla(17)
                     Case 1
-                        e.Value = New Bitmap(ImageList.Images(18))
+                        e.Value = fcnImagenGrilla(18)
                 End Select
             End If
         Catch ex As Exception
