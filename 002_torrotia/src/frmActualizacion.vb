@@ -326,6 +326,13 @@ Public Class frmActualizacion
 #End Region
 
 #Region "Bases"
+    ' Each grid image is taken from ImageList once and reused on every repaint.
+    Private oImagenesGrilla As New Dictionary(Of Integer, Image)
+    Private Function fcnImagenGrilla(ByVal vIndice As Integer) As Image
+        If Not oImagenesGrilla.ContainsKey(vIndice) Then oImagenesGrilla(vIndice) = ImageList.Images(vIndice)
+        Return oImagenesGrilla(vIndice)
+    End Function
+
     Private Sub dgBase_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgBase.CellFormatting
         With dgBase
             If .Columns(e.ColumnIndex).Name = "imagen" Then
@@ -335,16 +342,16 @@ Public Class frmActualizacion
                 If .Columns.Contains("ESTADO") AndAlso Not .Rows(e.RowIndex).Cells("ESTADO").Value Is Nothing Then
 
                     If .Rows(e.RowIndex).Cells("ESTADO").Value.ToString = "1" Then
-                        e.Value = New Drawing.Bitmap(ImageList.Images.Item(23))
+                        e.Value = fcnImagenGrilla(23)
 
                     ElseIf .Rows(e.RowIndex).Cells("ESTADO").Value.ToString = "2" Then
-                        e.Value = New Drawing.Bitmap(ImageList.Images(22))
+                        e.Value = fcnImagenGrilla(22)
 
                     ElseIf .Rows(e.RowIndex).Cells("ESTADO").Value.ToString = "3" Then
-                        e.Value = New Drawing.Bitmap(ImageList.Images(21))
+                        e.Value = fcnImagenGrilla(21)
 
                     ElseIf .Rows(e.RowIndex).Cells("ESTADO").Value.ToString = "4" Then
-                        e.Value = New Drawing.Bitmap(ImageList.Images(18))
+                        e.Value = fcnImagenGrilla(18)
 
                     End If
 
