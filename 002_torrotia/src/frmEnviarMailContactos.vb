@@ -150,6 +150,13 @@ Public Class frmEnviarMailContactos
         End Try
 
     End Sub
+    ' Each grid image is taken from ImageList once and reused on every repaint.
+    Private oImagenesGrilla As New Dictionary(Of Integer, Image)
+    Private Function fcnImagenGrilla(ByVal vIndice As Integer) As Image
+        If Not oImagenesGrilla.ContainsKey(vIndice) Then oImagenesGrilla(vIndice) = ImageList.Images(vIndice)
+        Return oImagenesGrilla(vIndice)
+    End Function
+
     Private Sub dgBase_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgBase.CellFormatting
         Try
             With dgBase
@@ -159,9 +166,9 @@ Public Class frmEnviarMailContactos
                         If .Rows(e.RowIndex).Cells("ES_CLIENTE").Value.ToString = "S" Then
                             ' Image 17 is the gold medal and image 16 is the white bullet, by the
                             ' ImageList keys. A null ES_CLIENTE gives "" and gets the bullet.
-                            e.Value = New Bitmap(ImageList.Images(17))
+                            e.Value = fcnImagenGrilla(17)
                         Else
-                            e.Value = New Bitmap(ImageList.Images(16))
+                            e.Value = fcnImagenGrilla(16)
                         End If
                     End If
 
