@@ -175,6 +175,13 @@ Public Class frmExpedientesPruebasFechas
 
     End Sub
 
+    ' Each grid image is taken from ImageList once and reused on every repaint.
+    Private oImagenesGrilla As New Dictionary(Of Integer, Image)
+    Private Function fcnImagenGrilla(ByVal vIndice As Integer) As Image
+        If Not oImagenesGrilla.ContainsKey(vIndice) Then oImagenesGrilla(vIndice) = ImageList.Images(vIndice)
+        Return oImagenesGrilla(vIndice)
+    End Function
+
     Private Sub dgPruebasFechas_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgPruebasFechas.CellFormatting
         If dgPruebasFechas.Columns(e.ColumnIndex).Name = "imagen" Then
 
@@ -182,9 +189,9 @@ Public Class frmExpedientesPruebasFechas
             If dgPruebasFechas.Rows(e.RowIndex).Cells("PERMITEAGENDAR").Value.ToString = "N" Then
                 ' Index 20 is the data-chooser icon, and 19 is the bell-add icon, for types that
                 ' allow the agenda.
-                e.Value = New Drawing.Bitmap(ImageList.Images(20)) 'calendario (data chooser)
+                e.Value = fcnImagenGrilla(20) 'calendario (data chooser)
             Else
-                e.Value = New Drawing.Bitmap(ImageList.Images(19))
+                e.Value = fcnImagenGrilla(19)
             End If
 
         End If
