@@ -180,8 +180,8 @@ Public Class frmDocumentosPlantillas
                     If oPageSetting.Length >= 7 And Printing.PrinterSettings.InstalledPrinters.Count > 0 Then
                         Me.NetEditor.pgSetting.PageSettings.Landscape = oPageSetting(1) = "True"
                         Dim _m As New Printing.Margins(Me.objDocumentos.fcnDevolverMargenCalculadoMult(CInt(oPageSetting(2))), _
-                                                      Me.objDocumentos.fcnDevolverMargenCalculadoMult(CInt(oPageSetting(3))), _
                                                       Me.objDocumentos.fcnDevolverMargenCalculadoMult(CInt(oPageSetting(4))), _
+                                                      Me.objDocumentos.fcnDevolverMargenCalculadoMult(CInt(oPageSetting(3))), _
                                                       Me.objDocumentos.fcnDevolverMargenCalculadoMult(CInt(oPageSetting(5))))
                         Me.NetEditor.pgSetting.PageSettings.Margins = _m
                         Me.NetEditor.PrintDocument.DefaultPageSettings.Margins = _m
