@@ -194,6 +194,7 @@ Public Class ExpedientesTests
                                                       d.boxTiposPruebas.SelectedValue = CInt(idTipoPrueba)
                                                       d.boxEstadosPruebas.SelectedValue = 1
                                                       d.txtDescripcion.Text = "PERICIA CONTABLE"
+                                                      d.txtFojas.Text = "12"
                                                       d.agregarfecha.PerformClick()
                                                       d.btnGuardar.PerformClick()
                                                   End Sub)
@@ -256,6 +257,8 @@ Public Class ExpedientesTests
                                                            "expedientesadjuntosblob", "expedientesaccesos"}
                     Assert.True(1 = fcnEscalar("SELECT COUNT(*) FROM " & sTabla & " WHERE id_expediente = @p0", id), sTabla & ": " & sMensajes)
                 Next
+                ' The evidence keeps its folios.
+                Assert.Equal(12L, fcnEscalar("SELECT fojas FROM expedientespruebas WHERE id_expediente = @p0", id))
                 ' The evidence date is on the agenda.
                 Assert.Equal(1L, fcnEscalar("SELECT COUNT(*) FROM eventos e JOIN expedientespruebasfechas f ON f.id_evento = e.id_evento " & _
                                             "JOIN expedientespruebas p ON p.id_expedienteprueba = f.id_expedienteprueba WHERE p.id_expediente = @p0 " & _
