@@ -297,6 +297,39 @@ Public Class FacturacionTests
     End Sub
 
     <Fact>
+    Public Sub ComprobantesEmitidos_AnulaUnaFacturaSinCliente()
+        Using oDialogos As New cseResponderDialogos
+            Dim frmFacturador As torrotia.frmFacturador = fcnFacturador()
+            frmFacturador.boxPersonas.SelectedValue = 0
+            pdmEmitir(frmFacturador)
+            Dim oIdFacturaEmitida As Integer = CInt(fcnEscalar("SELECT ID_COMPROBANTEEMITIDO FROM COMPROBANTESEMITIDOS WHERE ID_TIPOCOMPROBANTE = @p0 AND NOMBRE IS NULL AND NRODOCUMENTO IS NULL", oIdFactura))
+            For Each f As torrotia.frmReporteBase In Application.OpenForms.OfType(Of torrotia.frmReporteBase).ToList
+                f.Close()
+            Next
+
+            ' Listed by its number, then annulled: the credit note is authorized without a customer.
+            Dim frm As torrotia.frmComprobantesEmitidos = fcnComprobantesEmitidos("")
+            frm.txtBuscar.CodigoABuscar = "NRO_COMPROBANTE"
+            frm.txtBuscar.oTextBox.Text = "1"
+            frm.pdmCargarDatos()
+            Application.DoEvents()
+            pdmSeleccionar(frm.dgBase, "ID_COMPROBANTEEMITIDO", oIdFacturaEmitida)
+            Application.DoEvents()
+            frm.btnEliminar.PerformClick()
+            Application.DoEvents()
+            Dim frmInicio As torrotia.frmFacturadorInicio = torrotia.My.MyProject.Forms.frmFacturadorInicio
+            frmInicio.boxPuestos.SelectedValue = PUESTO
+            frmInicio.btnIniciarSesion.PerformClick()
+            Application.DoEvents()
+
+            Assert.Equal("N", CStr(fcnEscalar("SELECT ACTIVO FROM COMPROBANTESEMITIDOS WHERE ID_COMPROBANTEEMITIDO = @p0", oIdFacturaEmitida)))
+            Dim oIdNota As Integer = CInt(fcnEscalar("SELECT ID_COMPROBANTECANCELA FROM COMPROBANTESEMITIDOS WHERE ID_COMPROBANTEEMITIDO = @p0", oIdFacturaEmitida))
+            Assert.Matches("^\d{14}$", CStr(fcnEscalar("SELECT AFIP_CAE FROM COMPROBANTESEMITIDOS WHERE ID_COMPROBANTEEMITIDO = @p0 AND ID_TIPOCOMPROBANTE = @p1", oIdNota, oIdNotaCredito)))
+            Assert.Equal("Cambios guardados", oDialogos.Mensajes.Last)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CtasCtes_CuentaNuevaSuCuotaSeCobraConRecibo()
         Using oDialogos As New cseResponderDialogos
             Dim oMdi As torrotia.mdiPrincipal = fcnMdi()
