@@ -64,6 +64,7 @@ Public Class frmUsuariosPerfilesProcesosAgregar
         If txtBuscar.CodigoABuscar = Nothing Then : frmDialogo.Mostrar("Torrotia - Búsqueda", "Búsqueda", "Debe seleccionar una opción de búsqueda..", "Seleccione el campo por el que quiere realizar la búsqueda.", frmDialogo.Identificador.iInformacion) : Exit Sub : End If
 
         Me.NetBDAdaptador.pdmConectar()
+        Try
         Me.NetBDStr = New NetComponentes.NetBDStr
         Me.NetBDStr.fcnLimpiarListas()
 
@@ -89,7 +90,11 @@ Public Class frmUsuariosPerfilesProcesosAgregar
 
         Call objUsuariosPerfilesProcesosAgregar.pdmColumnas(dgBase)
 
+        Catch ex As Exception
+            frmDialogo.Mostrar("Error", "Error", ex)
+        Finally
         Me.NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
     End Sub
 
 End Class
