@@ -44,7 +44,7 @@ Public Class frmExpedientesAdjuntosBlob
                 End If
 
                 'Verificar el tamanio de archivos que no supere los 10mb
-                Const tamanioMaximo As Double = 10000
+                Const tamanioMaximo As Double = 10240
                 TamanioArchivo = objArchivos.fcnDevolverTamanioArchivo(txtArchivo.oTextBox.Text.Trim)
                 If TamanioArchivo > tamanioMaximo Then
                     frmDialogo.Mostrar("Torrotia - Información", "Archivo", "El archivo tiene " & Math.Round(TamanioArchivo / 1024, 2).ToString & " Mb. Supero lo permitido.", "El tamaño del archivo que se almacena en la base de datos no puede superar los 10 MB.", frmDialogo.Identificador.iError)
@@ -67,7 +67,7 @@ Public Class frmExpedientesAdjuntosBlob
                 row = frmExpedientes.dsFormExpedientes.Tables("EXPEDIENTESADJUNTOSBLOB").NewRow
                 row.Item("id_expediente") = objParametros.fcnDevolverID(frmExpedientes.dgBase, "id_expediente")
                 row.Item("id_expedienteadjuntoblob") = NetFunciones.fcnNumeroAleatorio(9000000, 9999999)
-                row.Item("archivoblob") = objFunciones.fcnBytesHex(objFunciones.fcnArchivoBytes(txtArchivo.oTextBox.Text))
+                row.Item("archivoblob") = objFunciones.fcnBytesHex(objFunciones.fcnArchivoBytes(txtArchivo.oTextBox.Text.Trim))
                 row.Item("pagesetting") = "A4|False|50038|20066|50038|20066|S"
                 row.Item("tipo_archivo") = objArchivos.fcnExtensionArchivo(txtArchivo.oTextBox.Text.Trim)
                 row.Item("tamano") = TamanioArchivo
