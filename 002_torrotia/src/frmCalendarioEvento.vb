@@ -137,7 +137,7 @@ Public Class frmCalendarioEvento
       ElseIf Me.txtArchivoBlob.oTextBox.Text.Trim <> "" Then
         oTamanioArchivo = objArchivos.fcnDevolverTamanioArchivo(Me.txtArchivoBlob.oTextBox.Text.Trim)
         ' The message divides by 1024 to show megabytes; a size of 12800 is reported as 12.5 Mb.
-        If oTamanioArchivo > 10000 Then
+        If oTamanioArchivo > 10240 Then
           My.Forms.frmDialogo.Mostrar("Torrotia - Información", "Archivo", "El archivo tiene " & Math.Round((oTamanioArchivo / 1024), 2).ToString & " Mb. Supero lo permitido.", "El tamaño del archivo que se almacena en la base de datos no puede superar los 10 MB.", frmDialogo.Identificador.iError)
           Exit Sub
         ElseIf objArchivos.fcnNombreArchivoSinExtension(Me.txtArchivoBlob.oTextBox.Text.Trim).Length > oLongitudNombreArchivo Then
@@ -199,7 +199,7 @@ Public Class frmCalendarioEvento
         If Me.txtArchivoBlob.oTextBox.Text.Trim <> "" Then
           oTamanioArchivo = objArchivos.fcnDevolverTamanioArchivo(Me.txtArchivoBlob.oTextBox.Text.Trim)
 
-          NetBDStr.pdmBDSetValue("ARCHIVOBLOB", objFunciones.fcnArchivoBytes(txtArchivoBlob.oTextBox.Text))
+          NetBDStr.pdmBDSetValue("ARCHIVOBLOB", objFunciones.fcnArchivoBytes(txtArchivoBlob.oTextBox.Text.Trim))
           NetBDStr.pdmBDSetValue("PAGESETTINGBLOB", "A4|False|50038|20066|50038|20066|S")
 
           NetBDStr.pdmBDSetValue("TIPO_ARCHIVOBLOB", objArchivos.fcnExtensionArchivo(txtArchivoBlob.oTextBox.Text.Trim))
@@ -278,7 +278,7 @@ Public Class frmCalendarioEvento
         If Me.txtArchivoBlob.oTextBox.Text.Trim <> "" And txtArchivoBlob.Enabled = True Then
           oTamanioArchivo = objArchivos.fcnDevolverTamanioArchivo(Me.txtArchivoBlob.oTextBox.Text.Trim)
 
-          NetBDStr.pdmBDSetValue("ARCHIVOBLOB", objFunciones.fcnArchivoBytes(txtArchivoBlob.oTextBox.Text))
+          NetBDStr.pdmBDSetValue("ARCHIVOBLOB", objFunciones.fcnArchivoBytes(txtArchivoBlob.oTextBox.Text.Trim))
           NetBDStr.pdmBDSetValue("PAGESETTINGBLOB", "A4|False|50038|20066|50038|20066|S")
 
           NetBDStr.pdmBDSetValue("TIPO_ARCHIVOBLOB", objArchivos.fcnExtensionArchivo(txtArchivoBlob.oTextBox.Text.Trim))
