@@ -189,4 +189,44 @@ Public Class PersonasTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Adjunto_BajaRechazadaPorOtroUsuario_ConservaSuArchivo()
+        Dim oNombre As String = "PRUEBA16 ADJ " & Now.Ticks.ToString.Substring(8)
+        Dim oArchivo As String = "contrato16_" & Now.Ticks.ToString & ".txt"
+        TestDb.Preparar()
+        ' A stored person with an attachment.
+        Dim oIdPersona As Long = fcnEjecutar("INSERT INTO personas (es_cliente, aud_fec_modif) VALUES ('S', NOW())")
+        fcnEscalar("INSERT INTO datospersonales (id_persona, nombre, id_pais, id_tipodocumento, nrodocumento, sexo, tipopersona) VALUES (@p0, @p1, 1, 96, '1', 'M', 'F')", oIdPersona, oNombre)
+        fcnEscalar("INSERT INTO datoslaborales (id_persona, id_tiporesponsable) VALUES (@p0, 5)", oIdPersona)
+        fcnEscalar("INSERT INTO datosadjuntos (id_persona, descripcion, path_archivo) VALUES (@p0, 'CONTRATO', @p1)", oIdPersona, oArchivo)
+        Dim oRuta As String = Nothing
+
+        Using oDialogos As New cseResponder
+            Try
+                Dim frm As torrotia.frmPersonas = fcnAbrirPersonas()
+                oRuta = New torrotia.cseParametros().fcnCarpetaPersona(oIdPersona) & oArchivo
+                IO.File.WriteAllText(oRuta, "contrato")
+                pdmBuscar(frm, oNombre)
+                pdmLlamar(frm.btnEditar, "OnClick")
+                frm.tabdatos.SelectedTab = frm.tbAdjunto
+                frm.dgAdjuntos.CurrentCell = frm.dgAdjuntos.Rows(0).Cells("DESCRIPCION")
+                frm.eliminar.PerformClick()
+                ' Another user saves the person meanwhile, so this save is rolled back.
+                fcnEscalar("UPDATE personas SET aud_fec_modif = DATE_ADD(aud_fec_modif, INTERVAL 1 MINUTE) WHERE id_persona = @p0", oIdPersona)
+                pdmLlamar(frm.btnGuardar, "OnClick")
+
+                Assert.Equal(New String() {"Los cambios fueron rechazados porque otro usuario realizo modificaciones con posterioridad a su busqueda."}, oDialogos.Mensajes)
+                Assert.Equal(1L, CLng(fcnEscalar("SELECT COUNT(*) FROM datosadjuntos WHERE id_persona = @p0", oIdPersona)))
+                Assert.True(IO.File.Exists(oRuta))
+            Finally
+                pdmCerrarTodo()
+                If oRuta IsNot Nothing Then IO.File.Delete(oRuta)
+                fcnEscalar("DELETE FROM datosadjuntos WHERE id_persona = @p0", oIdPersona)
+                fcnEscalar("DELETE FROM datoslaborales WHERE id_persona = @p0", oIdPersona)
+                fcnEscalar("DELETE FROM datospersonales WHERE id_persona = @p0", oIdPersona)
+                fcnEscalar("DELETE FROM personas WHERE id_persona = @p0", oIdPersona)
+            End Try
+        End Using
+    End Sub
+
 End Class
