@@ -104,8 +104,14 @@ Public Class EditorColumnasVencimientoTests
                 Assert.Empty(c.Mensajes)
                 Assert.Equal(3, frmCtaCte.dgCuotas.RowCount)
                 Assert.Equal("Cuota", frmCtaCte.dgCuotas.Columns(0).HeaderText)
+
+                ' A balance with cents that leaves the invoice 0,40 over the limit of 50000.
+                fcnEscalar("INSERT INTO LIQUIDACIONES (ID_CUENTACORRIENTE, IMPORTE, IMP_SALDO) VALUES (@p0, @p1, @p1)", frmCtaCte.dgBase.CurrentRow.Cells("ID_CUENTACORRIENTE").Value, 50000.4D - frmCtaCte.numTotal.Value)
+                frmCtaCte.btnGuardar.PerformClick()
+                Assert.StartsWith("Se excedio el limite de la Cta. Cte. por el importe de: 0,40", c.Mensajes.Single)
             End Using
         Finally
+            fcnEscalar("DELETE FROM LIQUIDACIONES WHERE ID_CUENTACORRIENTE IN (SELECT ID_CUENTACORRIENTE FROM CUENTASCORRIENTES WHERE ID_PERSONA = @p0)", oIdPersona)
             fcnEscalar("DELETE FROM CUENTASCORRIENTES WHERE ID_PERSONA = @p0", oIdPersona)
             fcnEscalar("DELETE FROM DATOSLABORALES WHERE ID_PERSONA = @p0", oIdPersona)
             fcnEscalar("DELETE FROM DATOSPERSONALES WHERE ID_PERSONA = @p0", oIdPersona)
