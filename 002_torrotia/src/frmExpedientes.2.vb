@@ -611,6 +611,9 @@ Partial Public Class frmExpedientes
                     NetBDAdaptador.BDAdaptador.pdmBeginTransaction()
                     ' Valor para cargar carpeta de la actuacion en el disco.
                     oCarpetaExpediente = objParametros.fcnCarpetaExpediente(dgBase.CurrentRow.Cells("ID_EXPEDIENTE").Value)
+                    ' File changes in the case folder are applied only after the commit.
+                    Dim lstArchivosAEliminar As New List(Of String)
+                    Dim lstArchivosACopiar As New List(Of String())
 
                     ' Actualiza ls tabla general.
                     '*******************************************************************************
@@ -954,9 +957,7 @@ Partial Public Class frmExpedientes
 
                             ' Copia el archivo en disco si existiera. La copia la realiza en la carpeta
                             ' del expediente.
-                            NetArchivos.fcnCopiarArchivo(orowDsActuaciones("PATH_ARCHIVO_ORIGINAL").ToString, _
-                                                         oCarpetaExpediente & NetArchivos.fcnNombreArchivo(orowDsActuaciones("PATH_ARCHIVO_ORIGINAL").ToString), _
-                                                         True)
+                            lstArchivosACopiar.Add(New String() {orowDsActuaciones("PATH_ARCHIVO_ORIGINAL").ToString, oCarpetaExpediente & NetArchivos.fcnNombreArchivo(orowDsActuaciones("PATH_ARCHIVO_ORIGINAL").ToString)})
 
                         ElseIf orowDsActuaciones("ABM").ToString = "B" And _
                             objParametros.fcnConvertirInt32(orowDsActuaciones("ID_EXPEDIENTEACTUACION")) > 0 Then ' Elimina de la tabla actuaciones.
@@ -969,9 +970,8 @@ Partial Public Class frmExpedientes
                             ' PATH_ARCHIVO is appended directly to the case folder text, so it is
                             ' treated as a name relative to that folder. It must match the name
                             ' the copy used, which is the file name of PATH_ARCHIVO_ORIGINAL. The
-                            ' file is removed immediately and is not restored if the transaction
-                            ' is later rolled back.
-                            NetArchivos.fcnEliminarArchivo(oCarpetaExpediente & orowDsActuaciones("PATH_ARCHIVO").ToString)
+                            ' file is removed only after the commit.
+                            lstArchivosAEliminar.Add(oCarpetaExpediente & orowDsActuaciones("PATH_ARCHIVO").ToString)
 
                         ElseIf orowDsActuaciones("ABM").ToString = "M" Then
                             ' Carga de datos a la BD de los eventos.
@@ -1057,10 +1057,8 @@ Partial Public Class frmExpedientes
                             If orowDsActuaciones("PATH_ARCHIVO").ToString <> _
                                orowDsActuaciones("PATH_ARCHIVO_MODIFICADO").ToString Then
 
-                                NetArchivos.fcnEliminarArchivo(oCarpetaExpediente & orowDsActuaciones("PATH_ARCHIVO_MODIFICADO").ToString)
-                                NetArchivos.fcnCopiarArchivo(orowDsActuaciones("PATH_ARCHIVO_ORIGINAL").ToString, _
-                                                             oCarpetaExpediente & NetArchivos.fcnNombreArchivo(orowDsActuaciones("PATH_ARCHIVO_ORIGINAL").ToString), _
-                                                             True)
+                                lstArchivosAEliminar.Add(oCarpetaExpediente & orowDsActuaciones("PATH_ARCHIVO_MODIFICADO").ToString)
+                                lstArchivosACopiar.Add(New String() {orowDsActuaciones("PATH_ARCHIVO_ORIGINAL").ToString, oCarpetaExpediente & NetArchivos.fcnNombreArchivo(orowDsActuaciones("PATH_ARCHIVO_ORIGINAL").ToString)})
                             End If
                             ' ID_EVENTO and AGENDAR are written only when a new event was created
                             ' in this pass, using the same test as above. Otherwise both keep
@@ -1098,9 +1096,7 @@ Partial Public Class frmExpedientes
                             NetBDStr.pdmBDSetValue("ID_EXPEDIENTE", oIDExpediente)
                             NetBDStr.pdmBDSetValue("DESCRIPCION", orowDsAdjuntos("descripcion"))
                             NetBDStr.pdmBDSetValue("PATH_ARCHIVO", orowDsAdjuntos("PATH_ARCHIVO"))
-                            NetArchivos.fcnCopiarArchivo(orowDsAdjuntos("PATH_ARCHIVO_ORIGINAL").ToString, _
-                                                         oCarpetaExpediente & NetArchivos.fcnNombreArchivo(orowDsAdjuntos("PATH_ARCHIVO_ORIGINAL").ToString), _
-                                                         True)
+                            lstArchivosACopiar.Add(New String() {orowDsAdjuntos("PATH_ARCHIVO_ORIGINAL").ToString, oCarpetaExpediente & NetArchivos.fcnNombreArchivo(orowDsAdjuntos("PATH_ARCHIVO_ORIGINAL").ToString)})
                             NetBDStr.pdmBDSetValue("AUD_FEC_ALTA", NetFunciones.fcnFechaActualyyyyMMddHHmmss)
                             NetBDStr.pdmBDSetValue("AUD_USUARIO_ALTA", tblTablasInternas.oUsuarioConectado)
                             NetBDStr.pdmBDSetValue("AUD_FEC_MODIF", NetFunciones.fcnFechaActualyyyyMMddHHmmss)
@@ -1114,8 +1110,8 @@ Partial Public Class frmExpedientes
                             NetBDStr.pdmBDSetWhere("ID_EXPEDIENTEADJUNTO", " = ", orowDsAdjuntos("ID_EXPEDIENTEADJUNTO"))
                             NetBDAdaptador.BDAdaptador.fcnBDDelete(NetBDStr.fcnBDCrearDeleteSql("EXPEDIENTESADJUNTOS"), NetBDStr)
 
-                            ' The file is removed immediately, outside the database transaction.
-                            NetArchivos.fcnEliminarArchivo(oCarpetaExpediente & orowDsAdjuntos("PATH_ARCHIVO").ToString)
+                            ' The file is removed only after the commit.
+                            lstArchivosAEliminar.Add(oCarpetaExpediente & orowDsAdjuntos("PATH_ARCHIVO").ToString)
 
                         ElseIf orowDsAdjuntos("ABM").ToString = "M" Then
 
@@ -1132,10 +1128,8 @@ Partial Public Class frmExpedientes
                             ' replacement rule as actuaciones, compared without regard to case.
                             If orowDsAdjuntos("PATH_ARCHIVO").ToString <> _
                                orowDsAdjuntos("PATH_ARCHIVO_MODIFICADO").ToString Then
-                                NetArchivos.fcnEliminarArchivo(oCarpetaExpediente & orowDsAdjuntos("PATH_ARCHIVO_MODIFICADO").ToString)
-                                NetArchivos.fcnCopiarArchivo(orowDsAdjuntos("PATH_ARCHIVO_ORIGINAL").ToString, _
-                                                             oCarpetaExpediente & NetArchivos.fcnNombreArchivo(orowDsAdjuntos("PATH_ARCHIVO_ORIGINAL").ToString), _
-                                                             True)
+                                lstArchivosAEliminar.Add(oCarpetaExpediente & orowDsAdjuntos("PATH_ARCHIVO_MODIFICADO").ToString)
+                                lstArchivosACopiar.Add(New String() {orowDsAdjuntos("PATH_ARCHIVO_ORIGINAL").ToString, oCarpetaExpediente & NetArchivos.fcnNombreArchivo(orowDsAdjuntos("PATH_ARCHIVO_ORIGINAL").ToString)})
                             End If
 
                         End If
@@ -1344,9 +1338,7 @@ Partial Public Class frmExpedientes
 
                             ' Copia el archivo en disco si existiera. La copia la realiza en la carpeta
                             ' del expediente.
-                            NetArchivos.fcnCopiarArchivo(orowDsPruebas("PATH_ARCHIVO_ORIGINAL").ToString, _
-                                                         oCarpetaExpediente & NetArchivos.fcnNombreArchivo(orowDsPruebas("PATH_ARCHIVO_ORIGINAL").ToString), _
-                                                         True)
+                            lstArchivosACopiar.Add(New String() {orowDsPruebas("PATH_ARCHIVO_ORIGINAL").ToString, oCarpetaExpediente & NetArchivos.fcnNombreArchivo(orowDsPruebas("PATH_ARCHIVO_ORIGINAL").ToString)})
 
                             ' Dates of a new evidence item are matched through the dataset key and
                             ' linked to the oIDPrueba just read back.
@@ -1419,8 +1411,8 @@ Partial Public Class frmExpedientes
                             NetBDAdaptador.BDAdaptador.fcnBDDelete(NetBDStr.fcnBDCrearDeleteSql("EXPEDIENTESPRUEBAS"), NetBDStr)
 
                             ' This uses the same relative file name rule as actuaciones. The file
-                            ' is removed immediately and is not restored on rollback.
-                            NetArchivos.fcnEliminarArchivo(oCarpetaExpediente & orowDsPruebas("PATH_ARCHIVO").ToString)
+                            ' is removed only after the commit.
+                            lstArchivosAEliminar.Add(oCarpetaExpediente & orowDsPruebas("PATH_ARCHIVO").ToString)
 
                         ElseIf orowDsPruebas("ABM").ToString = "M" Then
 
@@ -1452,10 +1444,8 @@ Partial Public Class frmExpedientes
                             ' attachments: delete the file named by PATH_ARCHIVO_MODIFICADO, then
                             ' copy PATH_ARCHIVO_ORIGINAL.
                             If orowDsPruebas("PATH_ARCHIVO").ToString <> orowDsPruebas("PATH_ARCHIVO_MODIFICADO").ToString Then
-                                NetArchivos.fcnEliminarArchivo(oCarpetaExpediente & orowDsPruebas("PATH_ARCHIVO_MODIFICADO").ToString)
-                                NetArchivos.fcnCopiarArchivo(orowDsPruebas("PATH_ARCHIVO_ORIGINAL").ToString, _
-                                                             oCarpetaExpediente & NetArchivos.fcnNombreArchivo(orowDsPruebas("PATH_ARCHIVO_ORIGINAL").ToString), _
-                                                             True)
+                                lstArchivosAEliminar.Add(oCarpetaExpediente & orowDsPruebas("PATH_ARCHIVO_MODIFICADO").ToString)
+                                lstArchivosACopiar.Add(New String() {orowDsPruebas("PATH_ARCHIVO_ORIGINAL").ToString, oCarpetaExpediente & NetArchivos.fcnNombreArchivo(orowDsPruebas("PATH_ARCHIVO_ORIGINAL").ToString)})
                             End If
 
                             For Each orowDsPruebasFechas In dsFormExpedientes.Tables("EXPEDIENTESPRUEBASFECHAS").Rows
@@ -1546,6 +1536,20 @@ Partial Public Class frmExpedientes
 
                         NetBDAdaptador.BDAdaptador.pdmCommitTransaction()
 
+                        ' Removed files go first, so a new file with the same name as a removed
+                        ' one stays. A file error is shown here, as the transaction is already
+                        ' committed.
+                        Try
+                            For Each oArchivo As String In lstArchivosAEliminar
+                                NetArchivos.fcnEliminarArchivo(oArchivo)
+                            Next
+                            For Each oCopia As String() In lstArchivosACopiar
+                                NetArchivos.fcnCopiarArchivo(oCopia(0), oCopia(1), True)
+                            Next
+                        Catch exArchivo As Exception
+                            frmDialogo.Mostrar("Error", "Error", exArchivo)
+                        End Try
+
                         MyBase.btnGuardar_Click(sender, e)
 
                         If txtBuscar.oButtonFiltro.Checked Then
@@ -1560,8 +1564,8 @@ Partial Public Class frmExpedientes
                                            "Cambios guardados", _
                                            frmDialogo.Identificador.iInformacion)
                     Else
-                        ' The rollback undoes database writes only. Files already copied into or
-                        ' deleted from the case folder during this pass stay as they are.
+                        ' No file in the case folder has been copied or deleted yet, so the
+                        ' rollback leaves the folder matching the database.
                         NetBDAdaptador.BDAdaptador.pdmRollBackTransaction()
                         frmDialogo.Mostrar("Cambios rechazados", _
                                            "Cambios rechazados por ser asincronicos", _
