@@ -147,6 +147,7 @@ Public Class frmEnviarMailContactos
             NetBDAdaptador.BDAdaptador.pdmCerrar()
         Catch ex As Exception
             frmDialogo.Mostrar("Error", "Error", ex)
+            NetBDAdaptador.BDAdaptador.pdmCerrar()
         End Try
 
     End Sub
