@@ -332,7 +332,8 @@ Public Class cseDocumentos
     End Sub
 
     Public Sub pdmNodosRemarcarYBloquear(ByVal RichTextBox As RichTextBox)
-        Dim oRegularExpression As String = "(\W|^)\[\[(\w+)\|(\w+)\]\](\W|$)"
+        ' Same pattern and range as pdmNodosDesbloquear.
+        Dim oRegularExpression As String = "(\W|^)\[\[(\w+)\|(\w+)\]\](?=(\W|$))"
         Dim oCadena As String = Nothing
         Dim oListaCampos As New List(Of String)
         Dim ForeColorSelection As Color = Color.Black
@@ -351,7 +352,7 @@ Public Class cseDocumentos
 
                 With RichTextBox
                     .SelectionStart = m.Index
-                    .SelectionLength = m.Length
+                    .SelectionLength = m.Length + m.Groups(4).Length
                     .SelectionColor = ForeColorSelection
                     .SelectionBackColor = BackColorSelection
                     ' Protected text cannot be edited or deleted until pdmNodosDesbloquear runs.
