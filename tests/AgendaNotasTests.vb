@@ -79,6 +79,11 @@ Public Class AgendaNotasTests
             pdmPresionar(oMdi.CalendarView, TimeSpan.FromHours(10), MouseButtons.Right)
             Assert.True(oMdi.mnuAgregar.Enabled)
             oMdi.mnuAgregar.PerformClick()
+            ' Starting at half past, the end offers the half hours that follow.
+            Application.DoEvents()
+            Dim frmEvento As torrotia.frmCalendarioEvento = torrotia.My.MyProject.Forms.frmCalendarioEvento
+            frmEvento.boxHoraInicio.Text = "09:30"
+            Assert.Equal(New String() {"10:00", "10:30"}, frmEvento.boxHoraFin.Items.Cast(Of Object).Take(2).Select(Function(o) o.ToString).ToArray)
             pdmGuardarEvento(oMarca)
             Assert.Contains(oAsunto, fcnAsuntos(oMdi.CalendarView))
 
