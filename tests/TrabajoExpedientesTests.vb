@@ -216,11 +216,16 @@ Public Class TrabajoExpedientesTests
         Using oResponder As New cseResponder
             fcnMdi().btnExpedientesEstadisticas.PerformClick()
             Dim frm As torrotia.frmEstadisticas = torrotia.My.MyProject.Forms.frmEstadisticas
-            ' The search starts at 00:00:01 of its first day, so a case opened today counts from yesterday on.
+            ' From yesterday to today.
             frm.dateFechaInicio.Value = Date.Today.AddDays(-1)
             frm.dateFechaFin.Value = Date.Today
             frm.btnBuscar.PerformClick()
             Assert.Empty(oResponder.Mensajes)
+            Assert.Contains(oMarca & " ( 1 ) ", frm.ZedGraph.GraphPane.CurveList.Select(Function(c) c.Label.Text))
+            ' A second user with access, and a range that starts on the day the case opened: still one case.
+            fcnEjecutar("INSERT INTO EXPEDIENTESACCESOS (ID_EXPEDIENTE, ID_USUARIO) VALUES (@p0, 2)", oId_Expediente)
+            frm.dateFechaInicio.Value = Date.Today
+            frm.btnBuscar.PerformClick()
             Assert.Contains(oMarca & " ( 1 ) ", frm.ZedGraph.GraphPane.CurveList.Select(Function(c) c.Label.Text))
 
             ' Reporte, without a password: the chart's PDF in the user's folder.
