@@ -1,6 +1,0 @@
-Partial Public Class dsPersonas
-    
-    Partial Public Class datosadjuntosDataTable
-    End Class
-    
-End Class
