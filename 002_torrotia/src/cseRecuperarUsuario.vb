@@ -45,7 +45,7 @@ Public Class cseRecuperarUsuario
         Dim oCuerpoMsj(4) As String
         Dim oListaReceptores As New List(Of String)
         Dim oAdjuntos As New List(Of String)
-        Dim oSABC As Boolean
+        Dim oSSL As Boolean
 
         Try
             objCorreosCuentas = New cseCorreosCuentas
@@ -60,7 +60,7 @@ Public Class cseRecuperarUsuario
             objMail.MailPasword = srwCorreo.Item("PASSWORD").ToString
             objMail.From = srwCorreo.Item("DIRECCION").ToString
 
-            oSABC = IIf(srwCorreo.Item("SSL_ACTIVO").ToString = "S", True, False)
+            oSSL = IIf(srwCorreo.Item("SSL_ACTIVO").ToString = "S", True, False)
 
             oListaReceptores.Add(oRowUsuario.Item("MAIL").ToString)
             oCuerpoMsj(0) = "Mail generado por Torrotia."
@@ -70,7 +70,7 @@ Public Class cseRecuperarUsuario
             oCuerpoMsj(4) = "Este mensaje contiene información confidencial y/o privilegiada. Si usted no es el destinatario o una persona expresamente autorizada por el destinatario para recibir este mensaje no debe utilizar, copiar, reenviar, distribuir o, en general, disponer en ninguna forma de la información incluida en el mismo. Si hubiera recibido este mensaje por error, sírvase informar al emisor en tal sentido mediante una respuesta inmediata y bórrelo, por favor. Muchas Gracias."
 
             objMail.RegistraLogDeEnvio = True
-            objMail.fcnEnviarMail(oListaReceptores, "[ASISTENTE DE USUARIO]", oCuerpoMsj, oAdjuntos, mdlRecursosString.VAR_PATH_LOG, oSABC, Nothing)
+            objMail.fcnEnviarMail(oListaReceptores, "[ASISTENTE DE USUARIO]", oCuerpoMsj, oAdjuntos, mdlRecursosString.VAR_PATH_LOG, oSSL, Nothing)
 
 
             Return True
