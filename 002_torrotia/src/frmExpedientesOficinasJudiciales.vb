@@ -100,7 +100,7 @@ Public Class frmExpedientesOficinasJudiciales
 
     Public Sub pdmBuscarOficinaJudicial(ByVal oCodigoABuscar As String, ByVal oText As String, ByVal oBusquedaEspecifica As Boolean)
         Dim dtNuevo As New DataTable
-        Dim drbhModulos() As DataRow
+        Dim drOficinas() As DataRow
         Dim drb As DataRow
         Dim oBusqueda As String
 
@@ -134,12 +134,12 @@ Public Class frmExpedientesOficinasJudiciales
             ' Every other field matches any substring, with single quotes doubled and wildcards and
             ' brackets bracketed so the filter expression stays valid.
             If IsNumeric(oText) And oCodigoABuscar = "id_oficinajudicial" Then
-                drbhModulos = dtOficinasJudiciales.Select(oBusqueda & " = " & "'" & oText & "'")
+                drOficinas = dtOficinasJudiciales.Select(oBusqueda & " = " & "'" & oText & "'")
             Else
-                drbhModulos = dtOficinasJudiciales.Select(oBusqueda & " LIKE " & "'%" & System.Text.RegularExpressions.Regex.Replace(Replace(oText, "'", "''"), "[\[\]*%]", "[$0]") & "%'")
+                drOficinas = dtOficinasJudiciales.Select(oBusqueda & " LIKE " & "'%" & System.Text.RegularExpressions.Regex.Replace(Replace(oText, "'", "''"), "[\[\]*%]", "[$0]") & "%'")
             End If
 
-            For Each drb In drbhModulos
+            For Each drb In drOficinas
                 dtNuevo.ImportRow(drb)
             Next
             dgBase.DataSource = dtNuevo
