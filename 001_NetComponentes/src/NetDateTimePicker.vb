@@ -60,12 +60,12 @@
         Me.ButtonCustom.Visible = True
     End Sub
 
-    Private Sub NetTextBox_ButtonCustomClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub NetDateTimePicker_ButtonCustomClick(ByVal sender As Object, ByVal e As EventArgs)
         Me.Text = Nothing
         Me.Focus()
     End Sub
 
-    Private Sub NetTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub NetDateTimePicker_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         If e.KeyChar = ChrW(Keys.Enter) Then
             e.Handled = True
             SendKeys.Send("{tab}")
@@ -76,7 +76,7 @@
     ''' Swaps the two providers: empty text shows the blinking error and hides the required marker,
     ''' filled text restores it. Validation is never cancelled, so focus can still leave.
     ''' </summary>
-    Private Sub NetTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
+    Private Sub NetDateTimePicker_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
         If Me.Enabled Then
 
             If oEsRequerido Then
@@ -93,7 +93,7 @@
         End If
     End Sub
 
-    Private Sub NetTextBox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub NetDateTimePicker_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right Then
             ' The menu opens before the item state is refreshed.
             oContextMenuStrip.Show(Me, New Point(e.X, e.Y))

@@ -89,7 +89,7 @@ Public Class NetMaskEditBox
         End Set
     End Property
 
-    Private Sub NetTextBox_ButtonCustom2Click(sender As Object, e As EventArgs) Handles Me.ButtonCustom2Click
+    Private Sub NetMaskEditBox_ButtonCustom2Click(sender As Object, e As EventArgs) Handles Me.ButtonCustom2Click
         ' When the folder dialog is cancelled the function returns Nothing, so the text is cleared
         ' rather than left unchanged.
         Select Case oTipoBuscador
@@ -106,7 +106,7 @@ Public Class NetMaskEditBox
 
     End Sub
 
-    Private Sub NetTextBox_ButtonCustomClick1(sender As Object, e As EventArgs) Handles Me.ButtonCustomClick
+    Private Sub NetMaskEditBox_ButtonCustomClick1(sender As Object, e As EventArgs) Handles Me.ButtonCustomClick
         ' The custom button, drawn with the clear icon, empties the text.
         Me.Text = Nothing
     End Sub
@@ -116,7 +116,7 @@ Public Class NetMaskEditBox
     ''' The marks are set only when the handle is created, so EsRequerido or MinLength changed later
     ''' shows no mark until Validating runs.
     ''' </summary>
-    Private Sub NetTextBox_HandleCreated(sender As Object, e As EventArgs) Handles Me.HandleCreated
+    Private Sub NetMaskEditBox_HandleCreated(sender As Object, e As EventArgs) Handles Me.HandleCreated
         Me.ButtonClear.Visible = False
         If oEsRequerido = True Then
             RequeridoProvider.SetError(Me, "Campo obligatorio..!")
