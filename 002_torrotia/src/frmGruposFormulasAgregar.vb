@@ -35,7 +35,7 @@ Dim objGruposFormulasAgregar As New cseGruposFormulasAgregar
 
     Private Sub oButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
 
-        If CStr(txtBuscar.CodigoABuscar) = Nothing Then
+        If txtBuscar.CodigoABuscar = Nothing Then
     frmDialogo.Mostrar("Torrotia - Búsqueda", "Búsqueda", "Debe seleccionar una opción de búsqueda..", "Seleccione el campo por el que quiere realizar la búsqueda.", frmDialogo.Identificador.iInformacion)
             Exit Sub
         End If
@@ -55,7 +55,7 @@ Dim objGruposFormulasAgregar As New cseGruposFormulasAgregar
 
         ' The text is wrapped in % so it matches anywhere in the field. Empty text gives '%%',
         ' which lists every non-null value.
-        NetBDStr.pdmBDSetWhere(CStr(txtBuscar.CodigoABuscar), "LIKE", "%" & CStr(txtBuscar.oTextBox.Text) & "%")
+        NetBDStr.pdmBDSetWhere(txtBuscar.CodigoABuscar, "LIKE", "%" & txtBuscar.oTextBox.Text & "%")
 
         ' Clearing first makes each search replace the previous results instead of adding to them.
         frmGruposFormulas.dsFormGruposFormulas.Tables("FORMULAS_BSQ").Clear()
