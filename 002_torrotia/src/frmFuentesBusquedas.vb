@@ -49,8 +49,7 @@ Public Class frmFuentesBusquedas
         dsFormFuentes.Tables("FUENTESADJUNTOS").Clear()
         dsFormFuentes.Tables("FUENTESTEXTOS").Clear()
 
-        Dim odg As NetDataGridView = dgAdjuntos
-        With odg
+        With dgAdjuntos
             .DataSource = dsFormFuentes
             ' Binding through the relation makes the attachments grid follow the current text row.
             ' tabTextos_SelectedIndexChanged later replaces this with a filtered DataView.
@@ -58,8 +57,7 @@ Public Class frmFuentesBusquedas
             ' the empty attachments table is bound instead.
             .DataMember = If(dsFormFuentes.Tables("FUENTESTEXTOS").Rows.Count > 0, "FUENTESTEXTOS.FK_fuentestextos_fuentesadjuntos", "FUENTESADJUNTOS")
         End With
-        Dim odgt As NetDataGridView = dgTextos
-        With odgt
+        With dgTextos
             .DataSource = dsFormFuentes
             .DataMember = "FUENTESTEXTOS"
         End With
@@ -151,8 +149,7 @@ Public Class frmFuentesBusquedas
                 ' This replaces the relation binding set in pdmTablasTextosLimpiar with a view
                 ' filtered to one source.
                 odv = New DataView(dsFormFuentes.Tables("FUENTESTEXTOS"), "ID_FUENTE = " & oNodo, "ID_FUENTE", DataViewRowState.CurrentRows)
-                Dim odg As NetDataGridView = dgTextos
-                With odg
+                With dgTextos
                     .DataSource = odv
                 End With
                 If dgTextos.RowCount > 0 Then
@@ -185,8 +182,7 @@ Public Class frmFuentesBusquedas
 
             If Not IsNothing(tvFuentes.SelectedNode) Then
                 odv = New DataView(dsFormFuentes.Tables("FUENTESTEXTOS"), "ID_FUENTE = " & CInt(tvFuentes.SelectedNode.Tag), "ID_FUENTE", DataViewRowState.CurrentRows)
-                Dim odg As NetDataGridView = dgTextos
-                With odg
+                With dgTextos
                     .DataSource = odv
                 End With
                 If dgTextos.RowCount > 0 Then
@@ -224,7 +220,6 @@ Public Class frmFuentesBusquedas
     Private Sub tabTextos_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tabTextos.SelectedIndexChanged
         Dim oId_FuenteTexto As Integer = 0
         Dim oDataView As DataView
-        Dim odg As NetDataGridView
         Try
 
             If tabTextos.SelectedTab Is tbAdjuntos Then
@@ -236,8 +231,7 @@ Public Class frmFuentesBusquedas
                 End If
 
                 oDataView = New DataView(dsFormFuentes.Tables("FUENTESADJUNTOS"), "ID_FUENTETEXTO = " & oId_FuenteTexto, "ID_FUENTETEXTO", DataViewRowState.CurrentRows)
-                odg = dgAdjuntos
-                With odg
+                With dgAdjuntos
                     .DataSource = oDataView
                 End With
                 objFuentes.pdmColumnasNombres(Me)
