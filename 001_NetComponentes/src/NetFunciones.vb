@@ -824,8 +824,7 @@ Public Class NetFunciones
                 ' MS is not closed. GDI+ may read from the stream for as long as the returned
                 ' Image lives, so closing it first can make later drawing or saving fail.
                 Dim MS As New MemoryStream(Imagen)
-                Dim I As Image = Image.FromStream(MS)
-                Return I
+                Return Image.FromStream(MS)
             Else
                 Return Nothing
             End If

@@ -419,9 +419,7 @@ Public Class cseCalendario
         NetBDAdaptador.BDAdaptador.fcnBDSelectTable(NetBDStr.fcnBDCrearSelectJoinSql("EVENTOS"), NetBDStr, dsFormCalendario.Tables("EVENTOS"))
 
         ' Throws if no event has this ID, for example a holiday's synthetic ID.
-        Dim drEvento As DataRow = dsFormCalendario.Tables("EVENTOS").Rows(0)
-
-        Return drEvento
+        Return dsFormCalendario.Tables("EVENTOS").Rows(0)
     End Function
     Protected Friend Function fcnEliminarEvento(ByVal oID_Evento As Long, ByVal NetBDAdaptador As NetComponentes.NetBDAdaptador, ByVal dsFormCalendario As DataTable) As Boolean
 

@@ -82,8 +82,7 @@ Public Class cseParametros
 
     Protected Friend Function fcnCrearIncidencia(ByVal ex As Exception, ByVal oEnviarMail As Boolean) As String
         Try
-            Dim oPathArchivo As String = objLog.fcnLogXML(tblTablasInternas.dsetParametros.Tables("PROPIETARIO_BSQ"), ex, VAR_PATH_LOG, tblTablasInternas.oIdUsuarioConectado.ToString, tblTablasInternas.oUsuarioConectado)
-            Return oPathArchivo
+            Return objLog.fcnLogXML(tblTablasInternas.dsetParametros.Tables("PROPIETARIO_BSQ"), ex, VAR_PATH_LOG, tblTablasInternas.oIdUsuarioConectado.ToString, tblTablasInternas.oUsuarioConectado)
         Catch ex2 As Exception
             ' Returns Nothing when writing the log fails. No exception reaches the caller.
             Return Nothing

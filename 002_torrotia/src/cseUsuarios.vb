@@ -151,9 +151,7 @@ Public Class cseUsuarios
             vDataAdapter.Fill(vDataTable)
 
             Dim vRow As DataRow = vDataTable(0)
-            Dim vMax_Allowed_Packet As Long = CLng(vRow("VALUE"))
-
-            Return vMax_Allowed_Packet
+            Return CLng(vRow("VALUE"))
 
         Catch ex As Exception
             Return 0

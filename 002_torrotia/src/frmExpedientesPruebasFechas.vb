@@ -79,9 +79,7 @@ Public Class frmExpedientesPruebasFechas
     ''' </summary>
     Public Shared Function CompareTwoDataTable(ByVal dt1 As DataTable, ByVal dt2 As DataTable) As DataTable
         dt1.Merge(dt2)
-        Dim dt3 As DataTable = dt2.GetChanges
-
-        Return dt3
+        Return dt2.GetChanges
 
     End Function
 
