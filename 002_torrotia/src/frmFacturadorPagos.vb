@@ -26,7 +26,7 @@ Public Class frmFacturadorPagos
 
     ''' <summary>
     ''' These values must match ID_TIPOPAGO in the TIPOSPAGOS catalog. The icon mapping in
-    ''' dgBase_CellFormatting uses the same numbers as literals.
+    ''' dgBase_CellFormatting compares against these members too.
     ''' </summary>
     Enum Identificador
         Descuento_item = 1
@@ -184,17 +184,17 @@ Public Class frmFacturadorPagos
 		With dgBase
 			If .Columns(e.ColumnIndex).Name = "imagen" Then
 				If .Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value IsNot Nothing Then
-					If CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = 1 Then
+					If CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = Identificador.Descuento_item Then
 						e.Value = fcnImagenCache(22) 'Toma la imagen directamente del Image List.
-					ElseIf CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = 2 Then
+					ElseIf CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = Identificador.Descuento_general Then
 						e.Value = fcnImagenCache(22) 'Toma la imagen directamente del Image List.
-					ElseIf CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = 3 Then
+					ElseIf CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = Identificador.Adicional_cuentacorriente Then
 						e.Value = fcnImagenCache(20) 'Toma la imagen directamente del Image List.
-					ElseIf CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = 4 Then
+					ElseIf CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = Identificador.Impuestos Then
 						e.Value = fcnImagenCache(20) 'Toma la imagen directamente del Image List.
-					ElseIf CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = 5 Then
+					ElseIf CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = Identificador.Cuenta_corriente Then
 						e.Value = fcnImagenCache(17) 'Toma la imagen directamente del Image List.
-					ElseIf CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = 6 Then
+					ElseIf CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = Identificador.Efectivo Then
 						e.Value = fcnImagenCache(24) 'Toma la imagen directamente del Image List.
 					End If
 				End If
