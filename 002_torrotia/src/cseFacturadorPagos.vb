@@ -372,7 +372,7 @@ Public Class cseFacturadorPagos
             For Each oRowPagos As DataRow In odsFacturador.Tables("PAGOS").Rows
                 ' Payment type 5 creates current-account installments and updates the liquidation.
                 ' Type 6 stores a single payment row. Other types store nothing here.
-                If CInt(oRowPagos("ID_TIPOPAGO")) = 5 Then
+                If CInt(oRowPagos("ID_TIPOPAGO")) = frmFacturadorPagos.Identificador.Cuenta_corriente Then
                     NetBDStr.fcnLimpiarListas()
                     NetBDStr.pdmBDSetValue("ID_LIQUIDACION")
                     NetBDStr.pdmBDSetWhere("ID_CUENTACORRIENTE", " = ", oRowPagos("ID_CUENTACORRIENTE"))
@@ -455,7 +455,7 @@ Public Class cseFacturadorPagos
                     NetBDStr.pdmBDSetWhere("ID_LIQUIDACION", " = ", oNroLiquidacionCtaCte)
                     NetBDAdaptador.BDAdaptador.fcnBDUpdate(NetBDStr.fcnBDCrearUpdateSql("LIQUIDACIONES"), NetBDStr)
 
-                ElseIf CInt(oRowPagos("ID_TIPOPAGO")) = 6 Then
+                ElseIf CInt(oRowPagos("ID_TIPOPAGO")) = frmFacturadorPagos.Identificador.Efectivo Then
                     NetBDStr.fcnLimpiarListas()
                     NetBDStr.pdmBDSetValue("ID_COMPROBANTEEMITIDO", oLastInsert)
                     NetBDStr.pdmBDSetValue("ID_TIPOFORMAPAGO", 1)
