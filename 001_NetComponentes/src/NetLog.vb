@@ -169,7 +169,7 @@ Imports NetComponentes.NetFunciones
             oListview.Items.Add(New ListViewItem(New String() {" ", oTexto}, oImagen)).EnsureVisible()
             ' Only image index 1 counts as an error. The count lives in this instance and is never
             ' reset, so the tab shows the total since the component was created.
-            If oImagen = 1 Then
+            If oImagen = Identificador.ICONO_ERROR Then
                 'Si es error lo meto en la cantidad de error para que ponga el (n)
                 oCantidadErrores = oCantidadErrores + 1
                 If oTabPage IsNot Nothing Then
