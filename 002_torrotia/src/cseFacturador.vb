@@ -118,7 +118,7 @@ Public Class cseFacturador
     ''' Returns the active receipt types for a point of sale. Leaving out oId_Tipo gives Ninguno,
     ''' which lists all types except ReciboCTaCte.
     ''' </summary>
-    Public Function fcnCargarComprobantesxPuestoParaFacturar(ByVal oNetBDAdaptador As NetBDAdaptador, ByVal oId_Puesto As Integer, Optional ByVal oId_Tipo As Identificador = 0) As DataTable
+    Public Function fcnCargarComprobantesxPuestoParaFacturar(ByVal oNetBDAdaptador As NetBDAdaptador, ByVal oId_Puesto As Integer, Optional ByVal oId_Tipo As Identificador = Identificador.Ninguno) As DataTable
         NetBDStr = New NetComponentes.NetBDStr
         ' This local adapter hides the field of the same name, so the field is not changed here.
         Dim dsetComprobantes As New MySqlDataAdapter
