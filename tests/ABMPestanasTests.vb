@@ -1,8 +1,8 @@
 ''' <summary>
-''' Issue 22, points 1, 2 and 5, through the program's own screens (run under Xvfb against the iusdb
-''' of db/setup.sh): frmABM's Agregar starts with an empty edit page, Guardar and Cancelar show the
-''' result grid again, and mdiPrincipal's Mis Notas search filters the notes. frmDialogo messages
-''' are modal; a timer (cseResponder) reads them and answers OK.
+''' frmABM's pages and the notes search, through the program's own screens (run under Xvfb against
+''' the iusdb of db/setup.sh): frmABM's Agregar starts with an empty edit page, Guardar and Cancelar
+''' show the result grid again, and mdiPrincipal's Mis Notas search filters the notes. frmDialogo
+''' messages are modal; a timer (cseResponder) reads them and answers OK.
 ''' </summary>
 Public Class ABMPestanasTests
     Inherits PruebaPantallas

@@ -1,8 +1,9 @@
 ''' <summary>
-''' Issue 23, points 6 to 10, through the program's own screens opened from mdiPrincipal (run under
-''' Xvfb against the iusdb of db/setup.sh): a second calendar search, a second sources search, the
-''' sub-grids of a new user and a new profile, frmPersonas' Ubicación tab and the captions of the
-''' frmExpedientes and frmUnirPDF tabs. Modal windows are answered by a timer (cseResponder).
+''' Repeated searches, sub-grids and tab captions, through the program's own screens opened from
+''' mdiPrincipal (run under Xvfb against the iusdb of db/setup.sh): a second calendar search, a
+''' second sources search, the sub-grids of a new user and a new profile, frmPersonas' Ubicación tab
+''' and the captions of the frmExpedientes and frmUnirPDF tabs. Modal windows are answered by a
+''' timer (cseResponder).
 ''' </summary>
 Public Class BusquedasPestanasTests
     Inherits PruebaPantallas

@@ -1,7 +1,7 @@
 ''' <summary>
-''' Issue 22, point 6, as the user picks the activity (under Xvfb against the iusdb of db/setup.sh,
-''' with the program's Spanish (Argentina) culture): a new filing's activity chosen in the search
-''' dialog (frmComboForm) of its NetComboForm, and the due date it gives.
+''' The activity search of a NetComboForm, as the user picks the activity (under Xvfb against the
+''' iusdb of db/setup.sh, with the program's Spanish (Argentina) culture): a new filing's activity
+''' chosen in the search dialog (frmComboForm) of its NetComboForm, and the due date it gives.
 ''' </summary>
 Public Class ComboFormTests
     Inherits PruebaPantallas

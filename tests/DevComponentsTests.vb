@@ -1,5 +1,5 @@
 ''' <summary>
-''' The DevComponents stand-in as the program's screens show it (issue 25), run under Xvfb against
+''' The DevComponents stand-in as the program's screens show it, run under Xvfb against
 ''' the iusdb of db/setup.sh: the main window's navigation buttons carry their items' texts, and a
 ''' text box with its button shows its value beside the button.
 ''' </summary>

@@ -1,8 +1,8 @@
 ''' <summary>
-''' Issue 22, points 3 and 4, through the program's own screens (under Xvfb against the iusdb of
-''' db/setup.sh, with the program's Spanish (Argentina) culture): the mail's text editor opened from
-''' a case and a long paragraph typed in it; the instalments of an invoice put on a current
-''' account; the list of update files loaded twice.
+''' The mail editor, instalment due dates and the update files list, through the program's own
+''' screens (under Xvfb against the iusdb of db/setup.sh, with the program's Spanish (Argentina)
+''' culture): the mail's text editor opened from a case and a long paragraph typed in it; the
+''' instalments of an invoice put on a current account; the list of update files loaded twice.
 ''' </summary>
 Public Class EditorColumnasVencimientoTests
     Inherits PruebaPantallas

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The billing tables (issue 12) through their own screens, run under Xvfb against the iusdb of
+''' The billing tables through their own screens, run under Xvfb against the iusdb of
 ''' db/setup.sh: each screen opens from its navigation-pane button, and a record is added, saved,
 ''' found, edited and deleted there, checked in the database. Voucher types and points of sale made
 ''' here are checked in the lists the invoicing reads (cseFacturador).

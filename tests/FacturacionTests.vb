@@ -1,7 +1,7 @@
 Imports MySql.Data.MySqlClient
 
 ''' <summary>
-''' Invoicing (issue 18) run from mdiPrincipal under Xvfb against the iusdb of db/setup.sh: an invoice is
+''' Invoicing run from mdiPrincipal under Xvfb against the iusdb of db/setup.sh: an invoice is
 ''' issued and authorized through the FEAFIPLib stand-in, listed, checked, reprinted and annulled in
 ''' Comprobantes Emitidos; an account instalment is collected with a receipt; the reports open. Each test
 ''' makes its own point of sale (9918), voucher types, concepts and customer, and points the web service

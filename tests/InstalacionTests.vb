@@ -1,5 +1,5 @@
 ''' <summary>
-''' What a fresh install must give from the login window on (issue 24): a connection typed in the
+''' What a fresh install must give from the login window on: a connection typed in the
 ''' list that frmLogin's "..." opens is saved as one complete row and offered by the login, and the
 ''' licence terms shipped beside the program are shown. frmDialogo and the login's dialogs are
 ''' modal; a timer (cseResponder) answers them.

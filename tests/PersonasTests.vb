@@ -1,5 +1,5 @@
 ''' <summary>
-''' Personas (issue 16) opened from mdiPrincipal's Personas button, run under Xvfb against the iusdb
+''' Personas opened from mdiPrincipal's Personas button, run under Xvfb against the iusdb
 ''' of db/setup.sh: a person with personal, location, work and category data and an attachment is
 ''' saved, found, edited and deleted; a wrong CUIT is refused; the person's cases are listed and one
 ''' opens in frmExpedientes. frmDialogo and frmPersonasAdjuntos are modal; a timer (cseResponder)

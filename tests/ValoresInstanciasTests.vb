@@ -1,10 +1,11 @@
 ''' <summary>
-''' Issue 23, points 1 to 5, through the program's own screens (run under Xvfb against the iusdb of
-''' db/setup.sh): what a filing's document editor and the mail's recipient picker hand back reaches
-''' the window the user works in; a CUIT whose check digit is 0 is taken; an event keeps its
-''' importance and the owner its Tipo responsable when edited; the tasks report filters by start
-''' date. The program builds dates as dd/MM/yyyy text, so the tests run with the Spanish
-''' (Argentina) date format. Modal windows are answered by a timer (cseResponder).
+''' Values the screens hand back, check, keep and filter by, through the program's own screens (run
+''' under Xvfb against the iusdb of db/setup.sh): what a filing's document editor and the mail's
+''' recipient picker hand back reaches the window the user works in; a CUIT whose check digit is 0
+''' is taken; an event keeps its importance and the owner its Tipo responsable when edited; the
+''' tasks report filters by start date. The program builds dates as dd/MM/yyyy text, so the tests
+''' run with the Spanish (Argentina) date format. Modal windows are answered by a timer
+''' (cseResponder).
 ''' </summary>
 Public Class ValoresInstanciasTests
     Inherits PruebaPantallas
