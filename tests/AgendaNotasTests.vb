@@ -87,8 +87,8 @@ Public Class AgendaNotasTests
             pdmGuardarEvento(oMarca)
             Assert.Contains(oAsunto, fcnAsuntos(oMdi.CalendarView))
 
-            ' Actualizar (what the timer does; it skips a reload in the second of the last change):
-            ' still there, and "Eventos agendados" is lit.
+            ' Actualizar (what the timer does; it reloads the two weeks around today only when the
+            ' events changed since its last reload): still there, and "Eventos agendados" is lit.
             Threading.Thread.Sleep(1100)
             oMdi.mnuActualizar.PerformClick()
             Assert.Contains(oAsunto, fcnAsuntos(oMdi.CalendarView))
