@@ -386,7 +386,7 @@ Public Class NetTextBoxSearch
     ''' Buttons are added here rather than in New so that property values set after construction
     ''' take effect. A change to TipoBuscador made once the handle exists is not picked up here.
     ''' </summary>
-    Private Sub NetTextBox_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.HandleCreated
+    Private Sub NetTextBoxSearch_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.HandleCreated
 
         ' Image 2 is search-icon-2.png; per the designer key names, 1 is the folder, 3 the file
         ' magnifier and 4 the attachment icon.
@@ -464,7 +464,7 @@ Public Class NetTextBoxSearch
             Me.RequeridoProvider.SetError(Me, "Campo obligatorio..!")
         End If
     End Sub
-    Private Sub NetTextBox_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub NetTextBoxSearch_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         ' Height is locked to the bottom-docked text box, so a height set elsewhere is undone on
         ' each resize. Docked Fill, the parent sets the height: under Mono each height set here
         ' makes the parent lay it out again, and the two sizes went back and forth for ever.
