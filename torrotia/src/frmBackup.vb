@@ -139,12 +139,6 @@ Public Class frmBackup
         Me.Text = "Backup / "
     End Sub
 
-    Dim oImagenesEstado As New Dictionary(Of Integer, Image)
-    Private Function fcnImagenEstado(ByVal vIndice As Integer) As Image
-        If Not oImagenesEstado.ContainsKey(vIndice) Then oImagenesEstado(vIndice) = ImageList.Images(vIndice)
-        Return oImagenesEstado(vIndice)
-    End Function
-
     Private Sub dgBase_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgBase.CellFormatting
         Try
             With dgBase
@@ -155,12 +149,12 @@ Public Class frmBackup
                     If .Rows(e.RowIndex).Cells("PATH_ARCHIVO").Value.ToString <> "" Then
                         oPath = VAR_PATH_BACKUP & .Rows(e.RowIndex).Cells("PATH_ARCHIVO").Value.ToString
                         If objArchivos.fcnVerificarSiExisteArchivo(oPath) = True Then
-                            e.Value = fcnImagenEstado(17)
+                            e.Value = fcnImagenGrilla(17)
                         Else
-                            e.Value = fcnImagenEstado(18)
+                            e.Value = fcnImagenGrilla(18)
                         End If
                     Else
-                        e.Value = fcnImagenEstado(19)
+                        e.Value = fcnImagenGrilla(19)
                     End If
                 End If
             End With

@@ -151,13 +151,6 @@ Public Class frmEnviarMailContactos
         End Try
 
     End Sub
-    ' Each grid image is taken from ImageList once and reused on every repaint.
-    Private oImagenesGrilla As New Dictionary(Of Integer, Image)
-    Private Function fcnImagenGrilla(ByVal vIndice As Integer) As Image
-        If Not oImagenesGrilla.ContainsKey(vIndice) Then oImagenesGrilla(vIndice) = ImageList.Images(vIndice)
-        Return oImagenesGrilla(vIndice)
-    End Function
-
     Private Sub dgBase_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgBase.CellFormatting
         Try
             With dgBase

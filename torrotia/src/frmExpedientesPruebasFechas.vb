@@ -173,13 +173,6 @@ Public Class frmExpedientesPruebasFechas
 
     End Sub
 
-    ' Each grid image is taken from ImageList once and reused on every repaint.
-    Private oImagenesGrilla As New Dictionary(Of Integer, Image)
-    Private Function fcnImagenGrilla(ByVal vIndice As Integer) As Image
-        If Not oImagenesGrilla.ContainsKey(vIndice) Then oImagenesGrilla(vIndice) = ImageList.Images(vIndice)
-        Return oImagenesGrilla(vIndice)
-    End Function
-
     Private Sub dgPruebasFechas_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgPruebasFechas.CellFormatting
         If dgPruebasFechas.Columns(e.ColumnIndex).Name = "imagen" Then
 

@@ -12,6 +12,13 @@ Public Class frmVALVONIABase
     Protected Friend dsFormParametros As New DataSet
     Dim objParametros As New cseParametros
 
+    ' Each grid image is taken from ImageList once and reused on every repaint of the forms' grids.
+    Private oImagenesGrilla As New Dictionary(Of Integer, Image)
+    Protected Friend Function fcnImagenGrilla(ByVal vIndice As Integer) As Image
+        If Not oImagenesGrilla.ContainsKey(vIndice) Then oImagenesGrilla(vIndice) = ImageList.Images(vIndice)
+        Return oImagenesGrilla(vIndice)
+    End Function
+
     Private Sub frmVALVONIABase_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyClass.Load
         ' The indices are positions in ImageList as keyed in the designer (12 cancel, 8 disk, 5
         ' help, 6 support, 7 door-out), so reordering that list changes these icons.
