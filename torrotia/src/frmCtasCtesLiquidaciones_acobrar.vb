@@ -30,8 +30,6 @@ Public Class frmCtasCtesLiquidaciones_acobrar
     Dim oId_Liquidacion As Integer = Nothing
     Dim oFilasAfectadas As Long
     Dim oImp_Acobrar As Decimal = Nothing
-    Dim oImagenParcial As System.Drawing.Image                        'Imagen de cobro parcial, creada una sola vez
-    Dim oImagenTotal As System.Drawing.Image                          'Imagen de cobro total, creada una sola vez
 
     ''' <summary>
     ''' Read when the form is constructed. It throws if PROPIETARIO_BSQ has no rows.
@@ -96,11 +94,9 @@ Public Class frmCtasCtesLiquidaciones_acobrar
                 ' the pending balance, meaning a partial payment. The plain bullet (image 17)
                 ' marks rows where the full balance is collected.
                 If CDec(.Rows(e.RowIndex).Cells("IMP_SALDO").Value) <> CDec(.Rows(e.RowIndex).Cells("IMP_ACOBRAR").Value) Then
-                    If oImagenParcial Is Nothing Then oImagenParcial = ImageList.Images(16)
-                    e.Value = oImagenParcial
+                    e.Value = fcnImagenGrilla(16)
                 Else
-                    If oImagenTotal Is Nothing Then oImagenTotal = ImageList.Images(17)
-                    e.Value = oImagenTotal
+                    e.Value = fcnImagenGrilla(17)
                 End If
             End If
         End With

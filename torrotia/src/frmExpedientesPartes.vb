@@ -12,8 +12,6 @@ Public Class frmExpedientesPartes
     Private dsFormPersonas As New dsPersonas
     Private objPersonas As New csePersonas
     Private objTiposPartes As New cseTiposPartes
-    Private imgCliente As Image
-    Private imgNoCliente As Image
 #End Region
 
 #Region " Formulario "
@@ -242,11 +240,9 @@ Public Class frmExpedientesPartes
                         ' A client ("S") shows the gold medal icon; any other value shows the
                         ' white bullet.
                         If .Rows(e.RowIndex).Cells("ES_CLIENTE").Value.ToString = "S" Then
-                            If imgCliente Is Nothing Then imgCliente = ImageList.Images(17)
-                            e.Value = imgCliente
+                            e.Value = fcnImagenGrilla(17)
                         Else
-                            If imgNoCliente Is Nothing Then imgNoCliente = ImageList.Images(16)
-                            e.Value = imgNoCliente
+                            e.Value = fcnImagenGrilla(16)
                         End If
                     End If
                 End If

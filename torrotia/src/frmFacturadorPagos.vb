@@ -6,7 +6,6 @@ Imports Itextsharp.text
 Imports Itextsharp.text.pdf
 Imports System.Security.Cryptography
 Imports MySql.Data
-Imports System.Collections.Generic
 
 ''' <summary>
 ''' Payments screen for the invoice being built. It works on a copy of the invoicer's dataset and
@@ -167,15 +166,6 @@ Public Class frmFacturadorPagos
 
 #End Region
 
-	Private imagenesCache As New Dictionary(Of Integer, System.Drawing.Image)
-
-	Private Function fcnImagenCache(ByVal oIndice As Integer) As System.Drawing.Image
-		If Not imagenesCache.ContainsKey(oIndice) Then
-			imagenesCache.Add(oIndice, Me.ImageList.Images(oIndice))
-		End If
-		Return imagenesCache(oIndice)
-	End Function
-
 	''' <summary>
 	''' Icon indices follow the ImageList keys. Types 1 and 2 use 22, types 3 and 4 use 20, type 5
 	''' uses 17 and type 6 uses 24. Any other id leaves the cell unchanged.
@@ -185,17 +175,17 @@ Public Class frmFacturadorPagos
 			If .Columns(e.ColumnIndex).Name = "imagen" Then
 				If .Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value IsNot Nothing Then
 					If CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = Identificador.Descuento_item Then
-						e.Value = fcnImagenCache(22) 'Toma la imagen directamente del Image List.
+						e.Value = fcnImagenGrilla(22) 'Toma la imagen directamente del Image List.
 					ElseIf CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = Identificador.Descuento_general Then
-						e.Value = fcnImagenCache(22) 'Toma la imagen directamente del Image List.
+						e.Value = fcnImagenGrilla(22) 'Toma la imagen directamente del Image List.
 					ElseIf CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = Identificador.Adicional_cuentacorriente Then
-						e.Value = fcnImagenCache(20) 'Toma la imagen directamente del Image List.
+						e.Value = fcnImagenGrilla(20) 'Toma la imagen directamente del Image List.
 					ElseIf CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = Identificador.Impuestos Then
-						e.Value = fcnImagenCache(20) 'Toma la imagen directamente del Image List.
+						e.Value = fcnImagenGrilla(20) 'Toma la imagen directamente del Image List.
 					ElseIf CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = Identificador.Cuenta_corriente Then
-						e.Value = fcnImagenCache(17) 'Toma la imagen directamente del Image List.
+						e.Value = fcnImagenGrilla(17) 'Toma la imagen directamente del Image List.
 					ElseIf CInt(.Rows(e.RowIndex).Cells.Item("ID_TIPOPAGO").Value) = Identificador.Efectivo Then
-						e.Value = fcnImagenCache(24) 'Toma la imagen directamente del Image List.
+						e.Value = fcnImagenGrilla(24) 'Toma la imagen directamente del Image List.
 					End If
 				End If
 			End If
