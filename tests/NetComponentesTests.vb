@@ -56,6 +56,27 @@ Public Class NetComponentesTests
     End Sub
 
     <Fact>
+    Public Sub NetEditorTexto_BuscarDeNuevoPasaDeLaPalabraDelPrincipio()
+        Using oEditor As New NetComponentes.NetEditorTexto, oDialogo As NetComponentes.frmBuscar = fcnDialogoBuscar(oEditor, "dos uno dos")
+            pdmInvocar(oDialogo.Controls("btnBuscar"), GetType(Button), "OnClick", EventArgs.Empty)
+            Assert.Equal(0, oEditor.richDocumento.SelectionStart)
+            pdmInvocar(oDialogo.Controls("btnBuscar"), GetType(Button), "OnClick", EventArgs.Empty)
+            Assert.Equal(8, oEditor.richDocumento.SelectionStart)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The find dialog joined to the editor (its private WithEvents field), with "dos" typed in it.
+    ''' </summary>
+    Private Function fcnDialogoBuscar(ByVal oEditor As NetComponentes.NetEditorTexto, ByVal oTexto As String) As NetComponentes.frmBuscar
+        oEditor.richDocumento.Text = oTexto
+        Dim oDialogo As New NetComponentes.frmBuscar
+        GetType(NetComponentes.NetEditorTexto).GetProperty("findDialog", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).SetValue(oEditor, oDialogo)
+        oDialogo.Controls("txtBuscar").Text = "dos"
+        Return oDialogo
+    End Function
+
+    <Fact>
     Public Sub NetRichTextBox_PrintPaginaHastaElFinal()
         Using oTexto As New NetComponentes.NetRichTextBox, oImagen As New Bitmap(300, 300), oGraphics As Graphics = Graphics.FromImage(oImagen)
             oTexto.Text = String.Join(vbLf, Enumerable.Range(1, 60).Select(Function(n) "Linea numero " & n & " del documento"))

@@ -482,7 +482,7 @@ Imports System
 
             ' Find returns -1 when nothing matches, and then the stored word and position stay as
             ' they were.
-            If searchIndex > 0 Then
+            If searchIndex >= 0 Then
 
                 foundWord = findWhat
 
