@@ -65,6 +65,16 @@ Public Class NetComponentesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub NetEditorTexto_BuscarHaciaArribaUnaPalabraNuevaEncuentraLaUltima()
+        Using oEditor As New NetComponentes.NetEditorTexto, oDialogo As NetComponentes.frmBuscar = fcnDialogoBuscar(oEditor, "uno dos tres dos")
+            CType(oDialogo.Controls("chkHaciaArriba"), CheckBox).Checked = True
+            pdmInvocar(oDialogo.Controls("btnBuscar"), GetType(Button), "OnClick", EventArgs.Empty)
+            Assert.Equal(13, oEditor.richDocumento.SelectionStart)
+            Assert.Equal("dos", oEditor.richDocumento.SelectedText)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' The find dialog joined to the editor (its private WithEvents field), with "dos" typed in it.
     ''' </summary>

@@ -468,10 +468,11 @@ Imports System
         Try
 
             ' Repeating the same search word resumes from the stored position. A different word
-            ' starts again from 0.
+            ' starts again from 0, or from the end of the text when searching upwards.
             If findWhat.Equals(foundWord) Then
                 searchIndex = foundIndex
-
+            ElseIf (findOption And RichTextBoxFinds.Reverse) = RichTextBoxFinds.Reverse Then
+                searchIndex = richDocumento.TextLength
             End If
 
             If (findOption And RichTextBoxFinds.Reverse) = RichTextBoxFinds.Reverse Then
