@@ -87,6 +87,19 @@ Public Class NetComponentesTests
     End Function
 
     <Fact>
+    Public Sub NetEditorTexto_BorrarElTamanoDejaLaFuenteDeLaSeleccion()
+        Using oEditor As New NetComponentes.NetEditorTexto
+            oEditor.richDocumento.Text = "uno dos"
+            oEditor.richDocumento.Select(0, 3)
+            Dim oTamano As ToolStripComboBox = GetType(NetComponentes.NetEditorTexto).GetProperty("tscmbFontSize", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).GetValue(oEditor)
+            oTamano.Text = "14"
+            oTamano.Text = ""
+            oTamano.Text = "1a"
+            Assert.Equal(14.0F, oEditor.richDocumento.SelectionFont.Size)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub NetRichTextBox_PrintPaginaHastaElFinal()
         Using oTexto As New NetComponentes.NetRichTextBox, oImagen As New Bitmap(300, 300), oGraphics As Graphics = Graphics.FromImage(oImagen)
             oTexto.Text = String.Join(vbLf, Enumerable.Range(1, 60).Select(Function(n) "Linea numero " & n & " del documento"))

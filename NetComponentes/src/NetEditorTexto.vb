@@ -346,8 +346,7 @@ Imports System
 
                 tscmbFont.SelectedItem = richDocumento.SelectionFont.FontFamily.Name
                 ' The size item is chosen by its text, e.g. 9 becomes "9". Sizes whose text matches no
-                ' list entry ("8,25") leave the box as it is: Mono would empty it, and its TextChanged
-                ' cannot convert "".
+                ' list entry ("8,25") leave the box as it is, where Mono would empty it.
                 If tscmbFontSize.Items.Contains(richDocumento.SelectionFont.Size.ToString) Then tscmbFontSize.SelectedItem = richDocumento.SelectionFont.Size.ToString
             End If
         Catch ex As NullReferenceException
@@ -358,21 +357,23 @@ Imports System
         If Not richDocumento.SelectionFont Is Nothing Then
             Dim _font As System.Drawing.Font = richDocumento.SelectionFont
             Dim _newSize As System.Single
-            _newSize = Convert.ToSingle(tscmbFontSize.Text)
-            richDocumento.SelectionFont = New Font(_font.FontFamily, _newSize, _font.Style)
+            If Single.TryParse(tscmbFontSize.Text, _newSize) AndAlso _newSize > 0 Then
+                richDocumento.SelectionFont = New Font(_font.FontFamily, _newSize, _font.Style)
+            End If
         End If
     End Sub
 
     ''' <summary>
     ''' This also fires when SelectionChanged sets the size item, so the selection font is rebuilt
-    ''' on caret moves. Text that is empty or not a number makes Convert.ToSingle throw.
+    ''' on caret moves. Text that is empty, not a number or not above 0 leaves the font as it is.
     ''' </summary>
     Private Sub tscmbFontSize_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tscmbFontSize.TextChanged
         If Not richDocumento.SelectionFont Is Nothing Then
             Dim _font As System.Drawing.Font = richDocumento.SelectionFont
             Dim _newSize As System.Single
-            _newSize = Convert.ToSingle(tscmbFontSize.Text)
-            richDocumento.SelectionFont = New Font(_font.FontFamily, _newSize, _font.Style)
+            If Single.TryParse(tscmbFontSize.Text, _newSize) AndAlso _newSize > 0 Then
+                richDocumento.SelectionFont = New Font(_font.FontFamily, _newSize, _font.Style)
+            End If
         End If
     End Sub
 
