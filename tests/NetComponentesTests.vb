@@ -100,6 +100,27 @@ Public Class NetComponentesTests
     End Sub
 
     <Fact>
+    Public Sub NetEditorTexto_AbreUnTxtEnMayusculasComoTexto()
+        Dim oArchivo As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "nc_" & Guid.NewGuid().ToString("N") & ".TXT")
+        System.IO.File.WriteAllText(oArchivo, "Hola {mundo}")
+        Try
+            Using oEditor As New NetComponentes.NetEditorTexto, oResponder As New cseResponder
+                ' The file dialog's window: the name is typed and Abrir clicked, as the user does.
+                oResponder.pdmAlAbrir(GetType(CommonDialog).GetNestedType("DialogForm", System.Reflection.BindingFlags.NonPublic), Sub(f)
+                    Dim oTipo As Type = GetType(FileDialog)
+                    CType(oTipo.GetField("fileNameComboBox", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).GetValue(oEditor.OpenFileDialog), ComboBox).Text = oArchivo
+                    CType(oTipo.GetField("openSaveButton", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).GetValue(oEditor.OpenFileDialog), Button).PerformClick()
+                End Sub)
+                pdmInvocar(oEditor.tsbAbrir, GetType(ToolStripItem), "OnClick", EventArgs.Empty)
+                Assert.Empty(oResponder.Mensajes)
+                Assert.Equal("Hola {mundo}", oEditor.richDocumento.Text)
+            End Using
+        Finally
+            System.IO.File.Delete(oArchivo)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub NetRichTextBox_PrintPaginaHastaElFinal()
         Using oTexto As New NetComponentes.NetRichTextBox, oImagen As New Bitmap(300, 300), oGraphics As Graphics = Graphics.FromImage(oImagen)
             oTexto.Text = String.Join(vbLf, Enumerable.Range(1, 60).Select(Function(n) "Linea numero " & n & " del documento"))

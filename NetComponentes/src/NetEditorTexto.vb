@@ -412,9 +412,10 @@ Imports System
         End If
         Try
             If oArchivo <> "" Then
-                ' Only an extension equal to ".txt" loads as plain text. Every other type, .doc
-                ' and .docx included, is read as RTF.
-                If objArchivos.fcnExtensionArchivo(oArchivo) = ".txt" Then
+                ' A .txt extension, in any case, loads as plain text. Every other type is read as
+                ' RTF: a .doc is what tsbGuardar writes, RTF under that name; a Word .docx is a zip
+                ' archive, not RTF, and does not load.
+                If LCase(objArchivos.fcnExtensionArchivo(oArchivo)) = ".txt" Then
                     richDocumento.Clear()
                     richDocumento.LoadFile(oArchivo, RichTextBoxStreamType.PlainText)
                 Else
