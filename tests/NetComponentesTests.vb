@@ -56,6 +56,71 @@ Public Class NetComponentesTests
     End Sub
 
     <Fact>
+    Public Sub NetEditorTexto_BuscarDeNuevoPasaDeLaPalabraDelPrincipio()
+        Using oEditor As New NetComponentes.NetEditorTexto, oDialogo As NetComponentes.frmBuscar = fcnDialogoBuscar(oEditor, "dos uno dos")
+            pdmInvocar(oDialogo.Controls("btnBuscar"), GetType(Button), "OnClick", EventArgs.Empty)
+            Assert.Equal(0, oEditor.richDocumento.SelectionStart)
+            pdmInvocar(oDialogo.Controls("btnBuscar"), GetType(Button), "OnClick", EventArgs.Empty)
+            Assert.Equal(8, oEditor.richDocumento.SelectionStart)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NetEditorTexto_BuscarHaciaArribaUnaPalabraNuevaEncuentraLaUltima()
+        Using oEditor As New NetComponentes.NetEditorTexto, oDialogo As NetComponentes.frmBuscar = fcnDialogoBuscar(oEditor, "uno dos tres dos")
+            CType(oDialogo.Controls("chkHaciaArriba"), CheckBox).Checked = True
+            pdmInvocar(oDialogo.Controls("btnBuscar"), GetType(Button), "OnClick", EventArgs.Empty)
+            Assert.Equal(13, oEditor.richDocumento.SelectionStart)
+            Assert.Equal("dos", oEditor.richDocumento.SelectedText)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The find dialog joined to the editor (its private WithEvents field), with "dos" typed in it.
+    ''' </summary>
+    Private Function fcnDialogoBuscar(ByVal oEditor As NetComponentes.NetEditorTexto, ByVal oTexto As String) As NetComponentes.frmBuscar
+        oEditor.richDocumento.Text = oTexto
+        Dim oDialogo As New NetComponentes.frmBuscar
+        GetType(NetComponentes.NetEditorTexto).GetProperty("findDialog", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).SetValue(oEditor, oDialogo)
+        oDialogo.Controls("txtBuscar").Text = "dos"
+        Return oDialogo
+    End Function
+
+    <Fact>
+    Public Sub NetEditorTexto_BorrarElTamanoDejaLaFuenteDeLaSeleccion()
+        Using oEditor As New NetComponentes.NetEditorTexto
+            oEditor.richDocumento.Text = "uno dos"
+            oEditor.richDocumento.Select(0, 3)
+            Dim oTamano As ToolStripComboBox = GetType(NetComponentes.NetEditorTexto).GetProperty("tscmbFontSize", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).GetValue(oEditor)
+            oTamano.Text = "14"
+            oTamano.Text = ""
+            oTamano.Text = "1a"
+            Assert.Equal(14.0F, oEditor.richDocumento.SelectionFont.Size)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NetEditorTexto_AbreUnTxtEnMayusculasComoTexto()
+        Dim oArchivo As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "nc_" & Guid.NewGuid().ToString("N") & ".TXT")
+        System.IO.File.WriteAllText(oArchivo, "Hola {mundo}")
+        Try
+            Using oEditor As New NetComponentes.NetEditorTexto, oResponder As New cseResponder
+                ' The file dialog's window: the name is typed and Abrir clicked, as the user does.
+                oResponder.pdmAlAbrir(GetType(CommonDialog).GetNestedType("DialogForm", System.Reflection.BindingFlags.NonPublic), Sub(f)
+                    Dim oTipo As Type = GetType(FileDialog)
+                    CType(oTipo.GetField("fileNameComboBox", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).GetValue(oEditor.OpenFileDialog), ComboBox).Text = oArchivo
+                    CType(oTipo.GetField("openSaveButton", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).GetValue(oEditor.OpenFileDialog), Button).PerformClick()
+                End Sub)
+                pdmInvocar(oEditor.tsbAbrir, GetType(ToolStripItem), "OnClick", EventArgs.Empty)
+                Assert.Empty(oResponder.Mensajes)
+                Assert.Equal("Hola {mundo}", oEditor.richDocumento.Text)
+            End Using
+        Finally
+            System.IO.File.Delete(oArchivo)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub NetRichTextBox_PrintPaginaHastaElFinal()
         Using oTexto As New NetComponentes.NetRichTextBox, oImagen As New Bitmap(300, 300), oGraphics As Graphics = Graphics.FromImage(oImagen)
             oTexto.Text = String.Join(vbLf, Enumerable.Range(1, 60).Select(Function(n) "Linea numero " & n & " del documento"))

@@ -346,8 +346,7 @@ Imports System
 
                 tscmbFont.SelectedItem = richDocumento.SelectionFont.FontFamily.Name
                 ' The size item is chosen by its text, e.g. 9 becomes "9". Sizes whose text matches no
-                ' list entry ("8,25") leave the box as it is: Mono would empty it, and its TextChanged
-                ' cannot convert "".
+                ' list entry ("8,25") leave the box as it is, where Mono would empty it.
                 If tscmbFontSize.Items.Contains(richDocumento.SelectionFont.Size.ToString) Then tscmbFontSize.SelectedItem = richDocumento.SelectionFont.Size.ToString
             End If
         Catch ex As NullReferenceException
@@ -358,21 +357,23 @@ Imports System
         If Not richDocumento.SelectionFont Is Nothing Then
             Dim _font As System.Drawing.Font = richDocumento.SelectionFont
             Dim _newSize As System.Single
-            _newSize = Convert.ToSingle(tscmbFontSize.Text)
-            richDocumento.SelectionFont = New Font(_font.FontFamily, _newSize, _font.Style)
+            If Single.TryParse(tscmbFontSize.Text, _newSize) AndAlso _newSize > 0 Then
+                richDocumento.SelectionFont = New Font(_font.FontFamily, _newSize, _font.Style)
+            End If
         End If
     End Sub
 
     ''' <summary>
     ''' This also fires when SelectionChanged sets the size item, so the selection font is rebuilt
-    ''' on caret moves. Text that is empty or not a number makes Convert.ToSingle throw.
+    ''' on caret moves. Text that is empty, not a number or not above 0 leaves the font as it is.
     ''' </summary>
     Private Sub tscmbFontSize_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tscmbFontSize.TextChanged
         If Not richDocumento.SelectionFont Is Nothing Then
             Dim _font As System.Drawing.Font = richDocumento.SelectionFont
             Dim _newSize As System.Single
-            _newSize = Convert.ToSingle(tscmbFontSize.Text)
-            richDocumento.SelectionFont = New Font(_font.FontFamily, _newSize, _font.Style)
+            If Single.TryParse(tscmbFontSize.Text, _newSize) AndAlso _newSize > 0 Then
+                richDocumento.SelectionFont = New Font(_font.FontFamily, _newSize, _font.Style)
+            End If
         End If
     End Sub
 
@@ -411,9 +412,10 @@ Imports System
         End If
         Try
             If oArchivo <> "" Then
-                ' Only an extension equal to ".txt" loads as plain text. Every other type, .doc
-                ' and .docx included, is read as RTF.
-                If objArchivos.fcnExtensionArchivo(oArchivo) = ".txt" Then
+                ' A .txt extension, in any case, loads as plain text. Every other type is read as
+                ' RTF: a .doc is what tsbGuardar writes, RTF under that name; a Word .docx is a zip
+                ' archive, not RTF, and does not load.
+                If LCase(objArchivos.fcnExtensionArchivo(oArchivo)) = ".txt" Then
                     richDocumento.Clear()
                     richDocumento.LoadFile(oArchivo, RichTextBoxStreamType.PlainText)
                 Else
@@ -468,10 +470,11 @@ Imports System
         Try
 
             ' Repeating the same search word resumes from the stored position. A different word
-            ' starts again from 0.
+            ' starts again from 0, or from the end of the text when searching upwards.
             If findWhat.Equals(foundWord) Then
                 searchIndex = foundIndex
-
+            ElseIf (findOption And RichTextBoxFinds.Reverse) = RichTextBoxFinds.Reverse Then
+                searchIndex = richDocumento.TextLength
             End If
 
             If (findOption And RichTextBoxFinds.Reverse) = RichTextBoxFinds.Reverse Then
@@ -482,7 +485,7 @@ Imports System
 
             ' Find returns -1 when nothing matches, and then the stored word and position stay as
             ' they were.
-            If searchIndex > 0 Then
+            If searchIndex >= 0 Then
 
                 foundWord = findWhat
 
