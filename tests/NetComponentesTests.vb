@@ -127,4 +127,14 @@ Public Class NetComponentesTests
             Assert.False(oDigito.Handled)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub NetManejodeArchivos_UnAtributoQueFaltaDevuelveElValorPorDefecto()
+        Dim oDoc As New System.Xml.XmlDocument
+        oDoc.LoadXml("<conexion nombre=""Local"" />")
+        Dim objArchivos As New NetComponentes.NetManejodeArchivos
+        Assert.Equal("Local", objArchivos.fcnLeerAtributos(oDoc.DocumentElement, "nombre", "x"))
+        Assert.Equal("127.0.0.1", objArchivos.fcnLeerAtributos(oDoc.DocumentElement, "servidor", "127.0.0.1"))
+        Assert.Equal("127.0.0.1", New NetComponentes.cseArchivos().fcnLeerAtributos(oDoc.DocumentElement, "servidor", "127.0.0.1"))
+    End Sub
 End Class

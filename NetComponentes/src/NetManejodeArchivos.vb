@@ -149,10 +149,10 @@ Public Class NetManejodeArchivos
 
         Try
 
-            ' GetNamedItem returns Nothing for a missing attribute, and reading Value then throws,
-            ' so the default is used only when the attribute exists with an empty value. VB's "=
-            ' Nothing" on a String is also true for "".
-            vdato = If(_xmlnodo.Attributes.GetNamedItem(_nombreatributo).Value = Nothing, _valorxdefecto, _xmlnodo.Attributes.GetNamedItem(_nombreatributo).Value)
+            ' GetNamedItem returns Nothing for a missing attribute, so a missing attribute and one
+            ' with an empty value both give the default. VB's "= Nothing" on a String is also true
+            ' for "".
+            vdato = If(_xmlnodo.Attributes.GetNamedItem(_nombreatributo) Is Nothing OrElse _xmlnodo.Attributes.GetNamedItem(_nombreatributo).Value = Nothing, _valorxdefecto, _xmlnodo.Attributes.GetNamedItem(_nombreatributo).Value)
 
             Return vdato
         Catch ex As Exception

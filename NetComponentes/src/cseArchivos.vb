@@ -64,10 +64,10 @@ Public Class cseArchivos
     Public Function fcnLeerAtributos(ByVal _xmlnodo As XmlNode, ByVal _nombreatributo As String, ByVal _valorxdefecto As String) As String
         Dim _valor As String = ""
         Try
-            ' GetNamedItem returns Nothing for a missing attribute, so a missing attribute ends up
-            ' as an exception. An empty value equals Nothing in VB string comparison, so an empty
-            ' attribute returns the default.
-            If _xmlnodo.Attributes.GetNamedItem(_nombreatributo).Value = Nothing Then
+            ' GetNamedItem returns Nothing for a missing attribute, which returns the default. An
+            ' empty value equals Nothing in VB string comparison, so an empty attribute returns the
+            ' default too.
+            If _xmlnodo.Attributes.GetNamedItem(_nombreatributo) Is Nothing OrElse _xmlnodo.Attributes.GetNamedItem(_nombreatributo).Value = Nothing Then
                 _valor = _valorxdefecto
             Else
                 _valor = _xmlnodo.Attributes.GetNamedItem(_nombreatributo).Value
