@@ -137,4 +137,30 @@ Public Class NetComponentesTests
         Assert.Equal("127.0.0.1", objArchivos.fcnLeerAtributos(oDoc.DocumentElement, "servidor", "127.0.0.1"))
         Assert.Equal("127.0.0.1", New NetComponentes.cseArchivos().fcnLeerAtributos(oDoc.DocumentElement, "servidor", "127.0.0.1"))
     End Sub
+
+    <Fact>
+    Public Sub NetManejodeArchivos_ComprimeConNombreAutomaticoEnLaCarpetaYDescomprimeEnLaActual()
+        Dim oDir As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "nc_" & Guid.NewGuid().ToString("N"))
+        System.IO.Directory.CreateDirectory(oDir)
+        Dim oActual As String = Environment.CurrentDirectory
+        Try
+            Dim oTexto As String = System.IO.Path.Combine(oDir, "a.txt")
+            System.IO.File.WriteAllText(oTexto, "uno")
+            Dim objArchivos As New NetComponentes.NetManejodeArchivos
+            Dim oZip As String = objArchivos.fcnComprimir(New List(Of String) From {oTexto}, oDir, "copia", True, True, False)
+            Assert.True(System.IO.File.Exists(System.IO.Path.Combine(oDir, System.IO.Path.GetFileName(oZip))))
+
+            ' An empty target folder unzips into the current one.
+            Environment.CurrentDirectory = oDir
+            objArchivos.fcnDescomprimir("", oZip)
+            Assert.Equal("uno", System.IO.File.ReadAllText(oTexto))
+            System.IO.File.Delete(oTexto)
+            Dim objBase As New NetComponentes.cseArchivos
+            objBase.fcnDescomprimir("", oZip)
+            Assert.Equal("uno", System.IO.File.ReadAllText(oTexto))
+        Finally
+            Environment.CurrentDirectory = oActual
+            System.IO.Directory.Delete(oDir, True)
+        End Try
+    End Sub
 End Class

@@ -478,8 +478,8 @@ Public Class NetManejodeArchivos
 
             If _nombreautomatico Then
                 ' With automatic naming, zipFic is only a prefix followed by a 14-digit timestamp,
-                ' and oPath is not used.
-                zipFic = zipFic & System.DateTime.Now.ToString("yyyyMMddHHmmss") & ".zip"
+                ' and the zip is written in oPath as well.
+                zipFic = oPath & zipFic & System.DateTime.Now.ToString("yyyyMMddHHmmss") & ".zip"
             Else
                 zipFic = oPath & zipFic & ".zip"
             End If
@@ -559,7 +559,7 @@ Public Class NetManejodeArchivos
             _carpetayarchivozip = archZip(0)
         End If
 
-        If _carpeta = "" Then _carpeta = "."
+        If _carpeta = "" Then _carpeta = ".\"
 
         Try
             Dim Str As New ICSharpCode.SharpZipLib.Zip.ZipInputStream(System.IO.File.OpenRead(_carpetayarchivozip))

@@ -263,7 +263,7 @@ Public Class cseArchivos
         ' first .zip file is used; a folder with no .zip throws IndexOutOfRangeException.
         If Not _carpetayarchivozip.ToLower.EndsWith(".zip") Then _carpetayarchivozip = Directory.GetFiles(_carpetayarchivozip, "*.zip")(0)
 
-        If _carpeta = "" Then _carpeta = "."
+        If _carpeta = "" Then _carpeta = ".\"
         Try
             Dim zipFile As New Zip.ZipInputStream(File.OpenRead(_carpetayarchivozip))
             Dim zipEntry As Zip.ZipEntry
