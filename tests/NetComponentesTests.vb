@@ -163,4 +163,25 @@ Public Class NetComponentesTests
             System.IO.Directory.Delete(oDir, True)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub NetLog_LogXMLCierraSistemaOSAntesDelMotor()
+        Dim oDir As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "nc_" & Guid.NewGuid().ToString("N"))
+        System.IO.Directory.CreateDirectory(oDir)
+        Try
+            Dim oPropietario As New DataTable
+            oPropietario.Columns.Add("cuit")
+            oPropietario.Columns.Add("nombre")
+            oPropietario.Rows.Add("20123456789", "Estudio")
+            Using oLog As New NetComponentes.NetLog
+                Dim oZip As String = oLog.fcnLogXML(oPropietario, New Exception("Error de prueba"), oDir, "1", "admin")
+                ' The zip holds the screenshot and then the XML; the last entry unzipped is the XML.
+                Dim oXml As New System.Xml.XmlDocument
+                oXml.Load(New NetComponentes.NetManejodeArchivos().fcnDescomprimir(oDir & System.IO.Path.DirectorySeparatorChar, oZip))
+                Assert.Equal(New String() {"ID", "Propietario", "Terminal", "Usuario", "Sistema", "SistemaOS", "Motor", "Memoria", "Error"}, oXml.DocumentElement.ChildNodes.Cast(Of System.Xml.XmlNode).Select(Function(n) n.Name).ToArray())
+            End Using
+        Finally
+            System.IO.Directory.Delete(oDir, True)
+        End Try
+    End Sub
 End Class

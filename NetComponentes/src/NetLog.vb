@@ -371,6 +371,9 @@ Imports NetComponentes.NetFunciones
                 'Fin Etiqueta "Versión"
                 .myXmlTextWriter.WriteEndElement()
 
+                ' Fin Etiqueta "SistemaOS"
+                .myXmlTextWriter.WriteEndElement()
+
                 'Etiqueta "Motor"
                 .myXmlTextWriter.WriteStartElement("Motor")
 
@@ -490,8 +493,7 @@ Imports NetComponentes.NetFunciones
                 'Fin Error
                 .myXmlTextWriter.WriteEndElement()
 
-                ' This closes SistemaOS, not the root. Motor, Memoria and Error are therefore
-                ' nested inside SistemaOS, and Incidencia is still open when Flush and Close run.
+                ' Fin Etiqueta raiz "Incidencia"
                 .myXmlTextWriter.WriteEndElement()
 
                 ' Escribimos en el XML.
