@@ -192,4 +192,61 @@ Public Class NetComponentesTests
             Assert.False(oDigito.Handled)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub NetManejodeArchivos_UnAtributoQueFaltaDevuelveElValorPorDefecto()
+        Dim oDoc As New System.Xml.XmlDocument
+        oDoc.LoadXml("<conexion nombre=""Local"" />")
+        Dim objArchivos As New NetComponentes.NetManejodeArchivos
+        Assert.Equal("Local", objArchivos.fcnLeerAtributos(oDoc.DocumentElement, "nombre", "x"))
+        Assert.Equal("127.0.0.1", objArchivos.fcnLeerAtributos(oDoc.DocumentElement, "servidor", "127.0.0.1"))
+        Assert.Equal("127.0.0.1", New NetComponentes.cseArchivos().fcnLeerAtributos(oDoc.DocumentElement, "servidor", "127.0.0.1"))
+    End Sub
+
+    <Fact>
+    Public Sub NetManejodeArchivos_ComprimeConNombreAutomaticoEnLaCarpetaYDescomprimeEnLaActual()
+        Dim oDir As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "nc_" & Guid.NewGuid().ToString("N"))
+        System.IO.Directory.CreateDirectory(oDir)
+        Dim oActual As String = Environment.CurrentDirectory
+        Try
+            Dim oTexto As String = System.IO.Path.Combine(oDir, "a.txt")
+            System.IO.File.WriteAllText(oTexto, "uno")
+            Dim objArchivos As New NetComponentes.NetManejodeArchivos
+            Dim oZip As String = objArchivos.fcnComprimir(New List(Of String) From {oTexto}, oDir, "copia", True, True, False)
+            Assert.True(System.IO.File.Exists(System.IO.Path.Combine(oDir, System.IO.Path.GetFileName(oZip))))
+
+            ' An empty target folder unzips into the current one.
+            Environment.CurrentDirectory = oDir
+            objArchivos.fcnDescomprimir("", oZip)
+            Assert.Equal("uno", System.IO.File.ReadAllText(oTexto))
+            System.IO.File.Delete(oTexto)
+            Dim objBase As New NetComponentes.cseArchivos
+            objBase.fcnDescomprimir("", oZip)
+            Assert.Equal("uno", System.IO.File.ReadAllText(oTexto))
+        Finally
+            Environment.CurrentDirectory = oActual
+            System.IO.Directory.Delete(oDir, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NetLog_LogXMLCierraSistemaOSAntesDelMotor()
+        Dim oDir As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "nc_" & Guid.NewGuid().ToString("N"))
+        System.IO.Directory.CreateDirectory(oDir)
+        Try
+            Dim oPropietario As New DataTable
+            oPropietario.Columns.Add("cuit")
+            oPropietario.Columns.Add("nombre")
+            oPropietario.Rows.Add("20123456789", "Estudio")
+            Using oLog As New NetComponentes.NetLog
+                Dim oZip As String = oLog.fcnLogXML(oPropietario, New Exception("Error de prueba"), oDir, "1", "admin")
+                ' The zip holds the screenshot and then the XML; the last entry unzipped is the XML.
+                Dim oXml As New System.Xml.XmlDocument
+                oXml.Load(New NetComponentes.NetManejodeArchivos().fcnDescomprimir(oDir & System.IO.Path.DirectorySeparatorChar, oZip))
+                Assert.Equal(New String() {"ID", "Propietario", "Terminal", "Usuario", "Sistema", "SistemaOS", "Motor", "Memoria", "Error"}, oXml.DocumentElement.ChildNodes.Cast(Of System.Xml.XmlNode).Select(Function(n) n.Name).ToArray())
+            End Using
+        Finally
+            System.IO.Directory.Delete(oDir, True)
+        End Try
+    End Sub
 End Class

@@ -64,10 +64,10 @@ Public Class cseArchivos
     Public Function fcnLeerAtributos(ByVal _xmlnodo As XmlNode, ByVal _nombreatributo As String, ByVal _valorxdefecto As String) As String
         Dim _valor As String = ""
         Try
-            ' GetNamedItem returns Nothing for a missing attribute, so a missing attribute ends up
-            ' as an exception. An empty value equals Nothing in VB string comparison, so an empty
-            ' attribute returns the default.
-            If _xmlnodo.Attributes.GetNamedItem(_nombreatributo).Value = Nothing Then
+            ' GetNamedItem returns Nothing for a missing attribute, which returns the default. An
+            ' empty value equals Nothing in VB string comparison, so an empty attribute returns the
+            ' default too.
+            If _xmlnodo.Attributes.GetNamedItem(_nombreatributo) Is Nothing OrElse _xmlnodo.Attributes.GetNamedItem(_nombreatributo).Value = Nothing Then
                 _valor = _valorxdefecto
             Else
                 _valor = _xmlnodo.Attributes.GetNamedItem(_nombreatributo).Value
@@ -263,7 +263,7 @@ Public Class cseArchivos
         ' first .zip file is used; a folder with no .zip throws IndexOutOfRangeException.
         If Not _carpetayarchivozip.ToLower.EndsWith(".zip") Then _carpetayarchivozip = Directory.GetFiles(_carpetayarchivozip, "*.zip")(0)
 
-        If _carpeta = "" Then _carpeta = "."
+        If _carpeta = "" Then _carpeta = ".\"
         Try
             Dim zipFile As New Zip.ZipInputStream(File.OpenRead(_carpetayarchivozip))
             Dim zipEntry As Zip.ZipEntry
