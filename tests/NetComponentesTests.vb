@@ -192,4 +192,15 @@ Public Class NetComponentesTests
             Assert.False(oDigito.Handled)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub NetFunciones_UnRequeridoVacioDentroDeUnPanelCancelaElFormulario()
+        Using frm As New Form, oPanel As New Panel, oTexto As New NetComponentes.NetTextBox
+            oTexto.EsRequerido = True
+            oPanel.Controls.Add(oTexto)
+            frm.Controls.Add(oPanel)
+            Assert.True(New NetComponentes.NetFunciones().fcnRecorrerControl(frm, False))
+        End Using
+    End Sub
+
 End Class

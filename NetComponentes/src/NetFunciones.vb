@@ -360,7 +360,8 @@ Public Class NetFunciones
                 If TypeOf oControl Is NetComboBox Then
                 End If
 
-                fcnRecorrerControl(oControl, oFormCancel)
+                oFormCancel = fcnRecorrerControl(oControl, oFormCancel)
+                If oFormCancel Then Exit For
             Next
 
             Return oFormCancel
