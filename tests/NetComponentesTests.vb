@@ -203,4 +203,32 @@ Public Class NetComponentesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub cseAdaptadorArchivoCSV_UnaLineaCortaDeshaceLaImportacion()
+        Dim sCarpeta As String = IO.Path.Combine(IO.Path.GetTempPath, "csv_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(sCarpeta)
+        Try
+            ' The second line has no second field, so the import stops there.
+            Dim sCsv As String = IO.Path.Combine(sCarpeta, "paises.csv")
+            IO.File.WriteAllText(sCsv, "S;PAIS CSV CORTO" & vbLf & "N" & vbLf)
+            Dim sGuion As String = IO.Path.Combine(sCarpeta, "paises.xml")
+            IO.File.WriteAllText(sGuion,
+                "<Interfaz>" & vbLf &
+                "  <Comando ID=""INS"" TIPO=""ABRIR"" EXTENSION=""CSV"" />" & vbLf &
+                "  <Comando ID=""LPS"" SEPARADOR="";"" TIPO=""ARCHIVO"" />" & vbLf &
+                "  <Comando ID=""SQL"" TIPO=""INSERT"" TABLA=""PAISES"" POSICION=""0"" FIELDNAME=""activo"" />" & vbLf &
+                "  <Comando ID=""SQL"" TIPO=""INSERT"" TABLA=""PAISES"" POSICION=""1"" FIELDNAME=""descripcion"" />" & vbLf &
+                "  <Comando ID=""INS"" TIPO=""CERRAR"" />" & vbLf &
+                "</Interfaz>")
+            Dim objInOut As New NetComponentes.NetInOut
+            objInOut.TipoProceso = NetComponentes.NetInOut.Identificador.Importacion
+            objInOut.pdmActivar()
+            Assert.ThrowsAny(Of Exception)(Sub() objInOut.pdmProcesarXML(sGuion, sCsv, TestDb.ConnectionString, NetComponentes.NetBDAdaptador.Identificador.TipoMySql))
+
+            ' No transaction of the import is left open on this database.
+            Assert.Equal(0L, CLng(fcnEscalar("SELECT COUNT(*) FROM information_schema.INNODB_TRX t JOIN information_schema.PROCESSLIST p ON p.ID = t.trx_mysql_thread_id WHERE p.DB = DATABASE()")))
+        Finally
+            IO.Directory.Delete(sCarpeta, True)
+        End Try
+    End Sub
 End Class

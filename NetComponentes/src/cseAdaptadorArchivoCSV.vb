@@ -20,7 +20,8 @@ Public Class cseAdaptadorArchivoCSV
 
 
     ''' <summary>
-    ''' Opens the connection and one transaction, inserts every line, then commits. olstTabla,
+    ''' Opens the connection and one transaction, inserts every line, then commits; on an error
+    ''' it rolls the inserts back and rethrows. The connection is closed either way. olstTabla,
     ''' olstParametros and olstInicial/olstAncho (or olstPosicion) are parallel lists: index i
     ''' describes one column, so they must be set and equally long before this runs.
     ''' </summary>
@@ -30,6 +31,7 @@ Public Class cseAdaptadorArchivoCSV
         NetBDAdaptador.StringConexion = oConexionString
         NetBDAdaptador.pdmConectar()
         NetBDAdaptador.BDAdaptador.pdmBeginTransaction()
+        Try
         NetBDStr = New NetBDStr
         Dim i As Integer
         Dim oTablaAux As String = Nothing
@@ -95,8 +97,15 @@ Public Class cseAdaptadorArchivoCSV
             Next
 
         End If
-        ' Reached only if every insert succeeded; an exception before this skips the commit.
+        ' Reached only if every insert succeeded; an exception before this skips the commit
+        ' and the Catch below rolls back every insert made so far.
         NetBDAdaptador.BDAdaptador.pdmCommitTransaction()
+        Catch ex As Exception
+            NetBDAdaptador.BDAdaptador.pdmRollBackTransaction()
+            Throw
+        Finally
+            NetBDAdaptador.BDAdaptador.pdmCerrar()
+        End Try
 
     End Sub
 
