@@ -75,4 +75,21 @@ Public Class ComboFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Cargar_UnTextoFiltraLasActividadesQueLoNombran()
+        Dim dtActividades As New DataTable
+        dtActividades.Columns.Add("id_tipoactividad", GetType(Integer))
+        dtActividades.Columns.Add("descripcion", GetType(String))
+        dtActividades.Rows.Add(1, "DEMANDA")
+        dtActividades.Rows.Add(2, "RECURSO ART. 75")
+        Using frm As New Form, oCombo As New NetComponentes.NetComboForm
+            frm.Controls.Add(oCombo)
+            frm.Show()
+            ' A text filter lists only the activities whose description holds it.
+            oCombo.Cargar("recurso", dtActividades, "descripcion", "id_tipoactividad")
+            Assert.Equal(1, oCombo.ComboBox.Items.Count)
+            Assert.Equal(2, CInt(oCombo.ComboBox.SelectedValue))
+        End Using
+    End Sub
+
 End Class

@@ -137,13 +137,13 @@ Public Class NetComboForm
         Try
             Me.Cargar(oDataTable, oDisplayMember, oValueMember)
             ' Numbers match the value column exactly, e.g. ValueMember "Id" and 12 give "Id = 12";
-            ' values beyond Int32 throw. Other input becomes a LIKE on the same column with quotes
-            ' doubled: O'Neil gives "Id LIKE '%O''Neil%'".
+            ' values beyond Int32 throw. Other input becomes a LIKE on the display column with
+            ' quotes doubled: DisplayMember "Nombre" and O'Neil give "Nombre LIKE '%O''Neil%'".
             If IsNumeric(filtro) Then
                 filtro = oValueMember & " = " & Convert.ToInt32(filtro)
 
             Else
-                filtro = oValueMember & " LIKE '%" & filtro.ToString.Replace("'", "''") & "%'"
+                filtro = oDisplayMember & " LIKE '%" & filtro.ToString.Replace("'", "''") & "%'"
             End If
 
             Dim rows() As DataRow
