@@ -110,6 +110,16 @@ Public Class SistemaTests
     Public Sub Backup_GeneraZipConRegistro_YSeRestauraDesdeLaLista()
         ' Nothing is prepared beside the program: the screen makes the folders it writes to.
         Dim iPaises As Long = CLng(fcnEscalar("SELECT COUNT(*) FROM PAISES"))
+        ' mysqldump and mysql ahead on the PATH, which note their arguments and run the real ones:
+        ' root's password must not be among them, where any user of the machine can list it.
+        Dim sClientes As String = IO.Path.Combine(IO.Path.GetTempPath, "clientes_" & Format(Now, "yyyyMMddHHmmss"))
+        IO.Directory.CreateDirectory(sClientes)
+        For Each sCliente As String In {"mysqldump", "mysql"}
+            IO.File.WriteAllText(IO.Path.Combine(sClientes, sCliente), "#!/bin/sh" & vbLf & "echo ""$*"" >> " & sClientes & "/argumentos" & vbLf & "PATH=${PATH#*:} exec " & sCliente & " ""$@""" & vbLf)
+            Process.Start("chmod", "+x " & IO.Path.Combine(sClientes, sCliente)).WaitForExit()
+        Next
+        Dim sPath As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", sClientes & ":" & sPath)
 
         Using oDialogos As New cseResponderDialogos
             pdmClick(fcnIniciarSesion().btnBackup)
@@ -139,6 +149,11 @@ Public Class SistemaTests
             IO.File.Delete(torrotia.VAR_PATH_BACKUP & sZip)
             IO.File.Delete(torrotia.VAR_PATH_BACKUP & IO.Path.GetFileNameWithoutExtension(sZip) & ".SQL")
         End Using
+        Environment.SetEnvironmentVariable("PATH", sPath)
+        Dim sArgumentos() As String = IO.File.ReadAllLines(IO.Path.Combine(sClientes, "argumentos"))
+        IO.Directory.Delete(sClientes, True)
+        Assert.Equal(2, sArgumentos.Length)
+        Assert.DoesNotContain(sArgumentos, Function(a) a.Contains("DB_PASSWORD"))
     End Sub
 
     <Fact>

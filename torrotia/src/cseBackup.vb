@@ -27,13 +27,16 @@ Public Class cseBackup
             oProceso.StartInfo.WorkingDirectory = VAR_PATH_BACKUP.Replace("\"c, IO.Path.DirectorySeparatorChar)
             oProceso.StartInfo.RedirectStandardInput = True
             oProceso.StartInfo.RedirectStandardOutput = True
+            ' mysqldump reads root's password from MYSQL_PWD, which cmd passes on to it, so the
+            ' password is not on a command line that other users of the machine can list.
+            oProceso.StartInfo.EnvironmentVariables("MYSQL_PWD") = "DB_PASSWORD"
             oProceso.Start()
             Dim oSWOut As StreamWriter = oProceso.StandardInput
             Dim oSWin As StreamReader = oProceso.StandardOutput
             ' With --databases and --add-drop-database the file drops and recreates iusdb, so
             ' restoring it replaces the whole database. The "&gt;" redirect is done by cmd, so the
             ' dump never reaches StandardOutput.
-            oSWOut.WriteLine("mysqldump --user=root --password=DB_PASSWORD --create-options --add-drop-database --force --databases iusdb > """ & oPath & """")
+            oSWOut.WriteLine("mysqldump --user=root --create-options --add-drop-database --force --databases iusdb > """ & oPath & """")
             ' Closing input ends cmd after the command; without it WaitForExit would never return.
             oSWOut.Close()
             oProceso.WaitForExit()
@@ -56,12 +59,14 @@ Public Class cseBackup
             oProceso.StartInfo.WorkingDirectory = VAR_PATH_BACKUP.Replace("\"c, IO.Path.DirectorySeparatorChar)
             oProceso.StartInfo.RedirectStandardInput = True
             oProceso.StartInfo.RedirectStandardOutput = True
+            ' As in the backup, mysql reads root's password from MYSQL_PWD.
+            oProceso.StartInfo.EnvironmentVariables("MYSQL_PWD") = "DB_PASSWORD"
             oProceso.Start()
             Dim oSWOut As StreamWriter = oProceso.StandardInput
             Dim oSWin As StreamReader = oProceso.StandardOutput
             ' The dump file names its own database, so no database is given to mysql here.
             ' When the file cannot be read or mysql fails, cmd exits with 1.
-            oSWOut.WriteLine("mysql -u root -pDB_PASSWORD < """ & oFile & """ || exit 1")
+            oSWOut.WriteLine("mysql -u root < """ & oFile & """ || exit 1")
             oSWOut.Close()
             oProceso.WaitForExit()
             ' Returns True only when cmd's exit code is zero.
