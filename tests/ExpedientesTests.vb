@@ -384,4 +384,33 @@ Public Class ExpedientesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Saldos_CierraLaConexionDeCadaExpedienteYElArchivo()
+        Dim sAutos As String = "SALDOS " & oSufijo
+        Dim sCarpeta As String = IO.Path.GetDirectoryName(torrotia.mdlRecursosString.VAR_PATH_DOCUMENTOS & "00000001\x")
+        Using c As New cseResponder With {.Respuesta = DialogResult.Cancel}
+            Dim frm As torrotia.frmExpedientes = fcnAbrirExpedientes()
+            Dim sConexion As String = torrotia.tblTablasInternas.oConexionString
+            Try
+                pdmCrearExpediente(frm, c, sAutos & " A")
+                pdmCrearExpediente(frm, c, sAutos & " B")
+                pdmBuscar(frm, sAutos)
+                ' Saldos queries each listed case on a connection of its own. With a pool of one
+                ' connection, the second case finds it free only if the first one closed it.
+                torrotia.tblTablasInternas.oConexionString = New MySql.Data.MySqlClient.MySqlConnectionStringBuilder(sConexion) With {.MaximumPoolSize = 1}.ToString
+                frm.btnSaldos.PerformClick()
+
+                Assert.True(frm.dsFormExpedientes.Tables("SALDOS").Rows.Count = 2, String.Join(" | ", c.Mensajes))
+                ' The PDF is released: it opens for writing with no sharing.
+                Dim sArchivo As String = IO.Directory.GetFiles(sCarpeta, "*_SALDOS.PDF").OrderBy(Function(f) IO.File.GetLastWriteTime(f)).Last
+                IO.File.Open(sArchivo, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None).Dispose()
+            Finally
+                torrotia.tblTablasInternas.oConexionString = sConexion
+                pdmCerrarTodo()
+                pdmBorrar(sAutos & " A")
+                pdmBorrar(sAutos & " B")
+            End Try
+        End Using
+    End Sub
+
 End Class

@@ -895,7 +895,8 @@ Public Class cseExportarPDF
             fontChunk = New iTextSharp.text.Chunk(_line)
             Dim olista As New List(Of String)
 
-            writer = iTextSharp.text.pdf.PdfWriter.GetInstance(document, New System.IO.FileStream(oNombreArchivo, IO.FileMode.Create))
+            Dim fs As New System.IO.FileStream(oNombreArchivo, IO.FileMode.Create)
+            writer = iTextSharp.text.pdf.PdfWriter.GetInstance(document, fs)
 
             Dim frmCaracteres As New frmDialogo
 
@@ -983,6 +984,9 @@ Public Class cseExportarPDF
             document.AddCreationDate()
 
             document.Close()
+            ' Closing the document does not close the output stream in iTextSharp.LGPLv2.Core, so
+            ' it is closed here and the file is released before it is opened.
+            fs.Dispose()
 
             objFunciones.pdmEjecutarArchivo(oNombreArchivo)
 
@@ -1030,6 +1034,8 @@ Public Class cseExportarPDF
             oDA.SelectCommand = oCmd
 
             oDA.Fill(otb)
+            ' The export calls this once per listed case, so each call closes its connection.
+            oMySQLConnection.Close()
             Return otb
 
         Catch x As Exception
