@@ -374,6 +374,10 @@ Public Class ExpedientesTests
                     .Where(Function(s) s.Replace("\"c, "/"c).StartsWith(sPrefijo.Replace("\"c, "/"c)) AndAlso IO.File.GetLastWriteTime(s) >= dInicio).ToList
                 Assert.True(lstNuevos.Any(Function(s) s.EndsWith("_EXPEDIENTE.PDF") AndAlso New IO.FileInfo(s).Length > 0), sMensajes)
                 Assert.True(lstNuevos.Any(Function(s) s.EndsWith("_ETIQUETAS.PDF") AndAlso New IO.FileInfo(s).Length > 0), sMensajes)
+                ' The PDFs are released: each opens for writing with no sharing.
+                For Each sArchivo As String In lstNuevos
+                    IO.File.Open(sArchivo, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None).Dispose()
+                Next
                 Dim oReporte As torrotia.frmReporteBase = torrotia.My.MyProject.Forms.frmReporteBase
                 Assert.EndsWith("rptCaratula.rdlc", oReporte.rpGeneral.LocalReport.ReportPath)
                 oReporte.Close()

@@ -38,7 +38,8 @@ Public Class cseExportarPDF
 
         ' FileMode.Create replaces any existing file at this path. The file is opened here, before
         ' the password question is asked.
-        writer = iTextSharp.text.pdf.PdfWriter.GetInstance(document, New System.IO.FileStream(oNombreArchivo, IO.FileMode.Create))
+        Dim fs As New System.IO.FileStream(oNombreArchivo, IO.FileMode.Create)
+        writer = iTextSharp.text.pdf.PdfWriter.GetInstance(document, fs)
 
         Dim frmCaracteres As New frmDialogo
 
@@ -148,9 +149,11 @@ Public Class cseExportarPDF
             document.AddTitle("REPORTE")
             document.AddCreationDate()
 
-            ' Close finishes the PDF and releases the file. pdmEjecutarArchivo must run after it
-            ' so that it gets a complete file.
+            ' Close finishes the PDF, but leaves the file open (iTextSharp.LGPLv2.Core), so it is
+            ' closed here. pdmEjecutarArchivo must run after both so that it gets a complete,
+            ' released file.
             document.Close()
+            fs.Dispose()
 
             objFunciones.pdmEjecutarArchivo(oNombreArchivo)
 
@@ -177,7 +180,8 @@ Public Class cseExportarPDF
         Dim _line As New iTextSharp.text.pdf.draw.LineSeparator
         fontChunk = New iTextSharp.text.Chunk(_line)
 
-        writer = iTextSharp.text.pdf.PdfWriter.GetInstance(document, New System.IO.FileStream(oNombreArchivo, IO.FileMode.Create))
+        Dim fs As New System.IO.FileStream(oNombreArchivo, IO.FileMode.Create)
+        writer = iTextSharp.text.pdf.PdfWriter.GetInstance(document, fs)
 
         Dim frmCaracteres As New frmDialogo
 
@@ -303,6 +307,8 @@ Public Class cseExportarPDF
             document.AddCreationDate()
 
             document.Close()
+            ' Closing the document leaves the file open (iTextSharp.LGPLv2.Core), so it is closed here.
+            fs.Dispose()
 
             objFunciones.pdmEjecutarArchivo(oNombreArchivo)
 
@@ -328,7 +334,8 @@ Public Class cseExportarPDF
         fontChunk = New iTextSharp.text.Chunk(_line)
         Dim olista As New List(Of String)
 
-        writer = iTextSharp.text.pdf.PdfWriter.GetInstance(document, New System.IO.FileStream(oNombreArchivo, IO.FileMode.Create))
+        Dim fs As New System.IO.FileStream(oNombreArchivo, IO.FileMode.Create)
+        writer = iTextSharp.text.pdf.PdfWriter.GetInstance(document, fs)
 
         Dim frmCaracteres As New frmDialogo
         Dim oPDFconClave As Boolean
@@ -460,6 +467,8 @@ Public Class cseExportarPDF
             document.AddCreationDate()
 
             document.Close()
+            ' Closing the document leaves the file open (iTextSharp.LGPLv2.Core), so it is closed here.
+            fs.Dispose()
 
             objFunciones.pdmEjecutarArchivo(oNombreArchivo)
 
@@ -484,7 +493,8 @@ Public Class cseExportarPDF
         fontChunk = New iTextSharp.text.Chunk(_line)
         Dim olista As New List(Of String)
 
-        writer = iTextSharp.text.pdf.PdfWriter.GetInstance(document, New System.IO.FileStream(oNombreArchivo, IO.FileMode.Create))
+        Dim fs As New System.IO.FileStream(oNombreArchivo, IO.FileMode.Create)
+        writer = iTextSharp.text.pdf.PdfWriter.GetInstance(document, fs)
 
         Dim frmCaracteres As New frmDialogo
 
@@ -575,6 +585,8 @@ Public Class cseExportarPDF
             document.AddCreationDate()
 
             document.Close()
+            ' Closing the document leaves the file open (iTextSharp.LGPLv2.Core), so it is closed here.
+            fs.Dispose()
 
             objFunciones.pdmEjecutarArchivo(oNombreArchivo)
 
@@ -598,7 +610,8 @@ Public Class cseExportarPDF
         fontChunk = New iTextSharp.text.Chunk(_line)
         Dim olista As New List(Of String)
 
-        writer = iTextSharp.text.pdf.PdfWriter.GetInstance(document, New System.IO.FileStream(oNombreArchivo, IO.FileMode.Create))
+        Dim fs As New System.IO.FileStream(oNombreArchivo, IO.FileMode.Create)
+        writer = iTextSharp.text.pdf.PdfWriter.GetInstance(document, fs)
 
         Dim frmCaracteres As New frmDialogo
 
@@ -679,6 +692,8 @@ Public Class cseExportarPDF
             document.AddCreationDate()
 
             document.Close()
+            ' Closing the document leaves the file open (iTextSharp.LGPLv2.Core), so it is closed here.
+            fs.Dispose()
 
             objFunciones.pdmEjecutarArchivo(oNombreArchivo)
 
@@ -809,7 +824,8 @@ Public Class cseExportarPDF
         ' The same margin is used on all four sides, and it also feeds the cell height below.
         Dim document As New iTextSharp.text.Document(iTextSharp.text.PageSize.A4, oMargen, oMargen, oMargen, oMargen)
 
-        writer = iTextSharp.text.pdf.PdfWriter.GetInstance(document, New System.IO.FileStream(oNombreArchivo, IO.FileMode.Create))
+        Dim fs As New System.IO.FileStream(oNombreArchivo, IO.FileMode.Create)
+        writer = iTextSharp.text.pdf.PdfWriter.GetInstance(document, fs)
 
         Try
             document.Open()
@@ -868,6 +884,8 @@ Public Class cseExportarPDF
             oTabla.CompleteRow()
             document.Add(oTabla)
             document.Close()
+            ' Closing the document leaves the file open (iTextSharp.LGPLv2.Core), so it is closed here.
+            fs.Dispose()
 
             objFunciones.pdmEjecutarArchivo(oNombreArchivo)
         Catch x As Exception
@@ -1055,7 +1073,8 @@ Public Class cseExportarPDF
         Dim _line As New iTextSharp.text.pdf.draw.LineSeparator
         fontChunk = New iTextSharp.text.Chunk(_line)
 
-        writer = iTextSharp.text.pdf.PdfWriter.GetInstance(document, New System.IO.FileStream(oNombreArchivo, IO.FileMode.Create))
+        Dim fs As New System.IO.FileStream(oNombreArchivo, IO.FileMode.Create)
+        writer = iTextSharp.text.pdf.PdfWriter.GetInstance(document, fs)
 
         Dim frmCaracteres As New frmDialogo
 
@@ -1088,6 +1107,8 @@ Public Class cseExportarPDF
             document.AddCreationDate()
 
             document.Close()
+            ' Closing the document leaves the file open (iTextSharp.LGPLv2.Core), so it is closed here.
+            fs.Dispose()
 
         Catch x As Exception
             Throw New Exception(x.Message)
