@@ -374,12 +374,45 @@ Public Class ExpedientesTests
                     .Where(Function(s) s.Replace("\"c, "/"c).StartsWith(sPrefijo.Replace("\"c, "/"c)) AndAlso IO.File.GetLastWriteTime(s) >= dInicio).ToList
                 Assert.True(lstNuevos.Any(Function(s) s.EndsWith("_EXPEDIENTE.PDF") AndAlso New IO.FileInfo(s).Length > 0), sMensajes)
                 Assert.True(lstNuevos.Any(Function(s) s.EndsWith("_ETIQUETAS.PDF") AndAlso New IO.FileInfo(s).Length > 0), sMensajes)
+                ' The PDFs are released: each opens for writing with no sharing.
+                For Each sArchivo As String In lstNuevos
+                    IO.File.Open(sArchivo, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None).Dispose()
+                Next
                 Dim oReporte As torrotia.frmReporteBase = torrotia.My.MyProject.Forms.frmReporteBase
                 Assert.EndsWith("rptCaratula.rdlc", oReporte.rpGeneral.LocalReport.ReportPath)
                 oReporte.Close()
             Finally
                 pdmCerrarTodo()
                 pdmBorrar(sAutos)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Saldos_CierraLaConexionDeCadaExpedienteYElArchivo()
+        Dim sAutos As String = "SALDOS " & oSufijo
+        Dim sCarpeta As String = IO.Path.GetDirectoryName(torrotia.mdlRecursosString.VAR_PATH_DOCUMENTOS & "00000001\x")
+        Using c As New cseResponder With {.Respuesta = DialogResult.Cancel}
+            Dim frm As torrotia.frmExpedientes = fcnAbrirExpedientes()
+            Dim sConexion As String = torrotia.tblTablasInternas.oConexionString
+            Try
+                pdmCrearExpediente(frm, c, sAutos & " A")
+                pdmCrearExpediente(frm, c, sAutos & " B")
+                pdmBuscar(frm, sAutos)
+                ' Saldos queries each listed case on a connection of its own. With a pool of one
+                ' connection, the second case finds it free only if the first one closed it.
+                torrotia.tblTablasInternas.oConexionString = New MySql.Data.MySqlClient.MySqlConnectionStringBuilder(sConexion) With {.MaximumPoolSize = 1}.ToString
+                frm.btnSaldos.PerformClick()
+
+                Assert.True(frm.dsFormExpedientes.Tables("SALDOS").Rows.Count = 2, String.Join(" | ", c.Mensajes))
+                ' The PDF is released: it opens for writing with no sharing.
+                Dim sArchivo As String = IO.Directory.GetFiles(sCarpeta, "*_SALDOS.PDF").OrderBy(Function(f) IO.File.GetLastWriteTime(f)).Last
+                IO.File.Open(sArchivo, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None).Dispose()
+            Finally
+                torrotia.tblTablasInternas.oConexionString = sConexion
+                pdmCerrarTodo()
+                pdmBorrar(sAutos & " A")
+                pdmBorrar(sAutos & " B")
             End Try
         End Using
     End Sub
