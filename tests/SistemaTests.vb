@@ -161,6 +161,8 @@ Public Class SistemaTests
                     ' The main window's update button, after the login.
                     fcnIniciarSesion().btnActualizarNovedades.PerformClick()
                     Dim frm As torrotia.frmActualizacion = torrotia.My.MyProject.Forms.frmActualizacion
+                    ' The workers leave the screen's controls to its own thread.
+                    Control.CheckForIllegalCrossThreadCalls = True
                     frm.btnDescargar.PerformClick()
                     Assert.Contains(frm.dgBase.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("ARCHIVO").Value.ToString = sNombre & ".zip")
                     pdmEsperar(Function() Not frm.bwDescargar.IsBusy, 60)
@@ -174,6 +176,7 @@ Public Class SistemaTests
                     Assert.Equal("FERIADO DE PRUEBA", CStr(fcnEscalar("SELECT DESCRIPCION FROM DIASFERIADOS WHERE ID_DIAFERIADO = @p0", iFeriado)))
                     Assert.True(IO.File.Exists(torrotia.VAR_PATH_ACTUALIZACIONES_BACKUP & sNombre & ".zip"))
                 Finally
+                    Control.CheckForIllegalCrossThreadCalls = False
                     pdmCerrarTodo()
                     fcnEscalar("DELETE FROM DIASFERIADOS WHERE ID_DIAFERIADO = @p0", iFeriado)
                     fcnEscalar("DELETE FROM PUBLICACIONES WHERE ARCHIVO = @p0", sNombre & ".zip")

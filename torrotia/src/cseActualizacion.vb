@@ -3,7 +3,8 @@ Imports MySql.Data.MySqlClient
 ''' <summary>
 ''' Applies downloaded update packages to the database and lists publications. Each processing
 ''' method opens its own connection from the adapter configured in New and closes it again in its
-''' Finally.
+''' Finally. The update screen runs them on a worker thread, so they set its progress bar through
+''' the bar's Invoke.
 ''' </summary>
 Public Class cseActualizacion
     Private NetBDStr As NetComponentes.NetBDStr
@@ -87,8 +88,10 @@ Public Class cseActualizacion
 
     Protected Friend Function fcnProcesarDiasFeriados(ByVal opBar As System.Windows.Forms.ProgressBar, ByVal oArchivoOrigen As String) As Boolean
         '' Iniciamos el progressBar
-        opBar.Value = 0
-        opBar.Minimum = 0
+        opBar.Invoke(New MethodInvoker(Sub()
+                                           opBar.Value = 0
+                                           opBar.Minimum = 0
+                                       End Sub))
 
         ' Ponemos en nothing el SQL. por las dudas.
         strSQL = Nothing
@@ -114,11 +117,13 @@ Public Class cseActualizacion
             '' Processo de Dias Feriados.
             For Each oCseActualizacionPropiedades As cseActualizacionPropiedades In objActualizacionLeerNovedades.fcnCargarDiasFeriados(strArchivoAProcesar)
                 '' Ponemos los datos en el progressBar
-                opBar.Maximum = objActualizacionLeerNovedades.oTotalLineas
-                ''cADA LINEA LEIDA EN EL XML.
-                If opBar.Value < opBar.Maximum Then
-                    opBar.Value = opBar.Value + 1
-                End If
+                opBar.Invoke(New MethodInvoker(Sub()
+                                                   opBar.Maximum = objActualizacionLeerNovedades.oTotalLineas
+                                                   ''cADA LINEA LEIDA EN EL XML.
+                                                   If opBar.Value < opBar.Maximum Then
+                                                       opBar.Value = opBar.Value + 1
+                                                   End If
+                                               End Sub))
 
                 '' Buscamos si existe el dia en la tabla de DIASFERIADOS
                 NetBDStr.fcnLimpiarListas()
@@ -173,17 +178,21 @@ Public Class cseActualizacion
             '' Cerramos la conexión de MySQL.
             NetBDAdaptador.BDAdaptador.pdmCerrar()
             '' Reseteamos el progressBar
-            opBar.Value = 0
-            ' The bar is reset to 0..100 on success and on failure alike.
-            opBar.Maximum = 100
+            opBar.Invoke(New MethodInvoker(Sub()
+                                               opBar.Value = 0
+                                               ' The bar is reset to 0..100 on success and on failure alike.
+                                               opBar.Maximum = 100
+                                           End Sub))
 
         End Try
     End Function
 
     Protected Friend Function fcnProcesarPlantillas(ByVal opBar As System.Windows.Forms.ProgressBar, ByVal oArchivoOrigen As String) As Boolean
         '' Iniciamos el progressBar
-        opBar.Value = 0
-        opBar.Minimum = 0
+        opBar.Invoke(New MethodInvoker(Sub()
+                                           opBar.Value = 0
+                                           opBar.Minimum = 0
+                                       End Sub))
 
         ' Ponemos en nothing el SQL. por las dudas.
         strSQL = Nothing
@@ -207,11 +216,13 @@ Public Class cseActualizacion
             '' Proceso de Plantillas.
             For Each oCseActualizacionPropiedades As cseActualizacionPropiedades In objActualizacionLeerNovedades.fcnCargarPlantillas(strArchivoAProcesar)
                 '' Ponemos los datos en el progressBar
-                opBar.Maximum = objActualizacionLeerNovedades.oTotalLineas
-                ''Cada linea leida en el archivo.
-                If opBar.Value < opBar.Maximum Then
-                    opBar.Value = opBar.Value + 1
-                End If
+                opBar.Invoke(New MethodInvoker(Sub()
+                                                   opBar.Maximum = objActualizacionLeerNovedades.oTotalLineas
+                                                   ''Cada linea leida en el archivo.
+                                                   If opBar.Value < opBar.Maximum Then
+                                                       opBar.Value = opBar.Value + 1
+                                                   End If
+                                               End Sub))
 
                 ' Buscamos si existe la plantilla en la tabla de PLANTILLASDOCUMENTOS
                 NetBDStr.fcnLimpiarListas()
@@ -352,9 +363,11 @@ Public Class cseActualizacion
             '' Cerramos la conexión de MySQL.
             NetBDAdaptador.BDAdaptador.pdmCerrar()
             '' Reseteamos el progressBar
-            opBar.Value = 0
-            ' Reset on every exit, as in the holiday import.
-            opBar.Maximum = 100
+            opBar.Invoke(New MethodInvoker(Sub()
+                                               opBar.Value = 0
+                                               ' Reset on every exit, as in the holiday import.
+                                               opBar.Maximum = 100
+                                           End Sub))
 
         End Try
     End Function

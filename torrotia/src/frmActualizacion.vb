@@ -150,7 +150,7 @@ Public Class frmActualizacion
             oRowAux = Me.dtArchivosOrdenados.Select("archivo = '" & _nombrearchivo & "'").First
             pdmMarcarEstado(oRowAux, 3)
 
-            objLog.fcnMostrarEstado(Me.listEstado, oEx.Message, False, NetComponentes.NetLog.Identificador.ICONO_ERROR, torrotia.VAR_PATH_LOG, Nothing)
+            Invoke(New MethodInvoker(Sub() objLog.fcnMostrarEstado(Me.listEstado, oEx.Message, False, NetComponentes.NetLog.Identificador.ICONO_ERROR, torrotia.VAR_PATH_LOG, Nothing)))
             Throw New System.Exception(oEx.ToString)
         End Try
     End Sub
@@ -184,7 +184,7 @@ Public Class frmActualizacion
             response = DirectCast(request.GetResponse(), FtpWebResponse)
 
         Catch ex As Exception
-            objLog.fcnMostrarEstado(Me.listEstado, ex.ToString, False, NetComponentes.NetLog.Identificador.ICONO_ERROR, torrotia.VAR_PATH_LOG, Nothing)
+            Invoke(New MethodInvoker(Sub() objLog.fcnMostrarEstado(Me.listEstado, ex.ToString, False, NetComponentes.NetLog.Identificador.ICONO_ERROR, torrotia.VAR_PATH_LOG, Nothing)))
 
             Dim d As New DownloadCompleteSafe(AddressOf DownloadComplete)
             Invoke(d, True)
@@ -392,7 +392,7 @@ Public Class frmActualizacion
 
     End Sub
     Public Sub pdmProcesar()
-        Me.Text = "Actualizar /  [ Procesando.. ] "
+        Invoke(New MethodInvoker(Sub() Me.Text = "Actualizar /  [ Procesando.. ] "))
 
         Dim dt As DataTable
         Dim _lista As List(Of String)
@@ -423,7 +423,7 @@ Public Class frmActualizacion
                         result = objActualizacion.fcnProcesarDiasFeriados(Me.pBar1, row("ARCHIVO").ToString)
                         If result Then
                             objActualizacion.fcnActualizarTablaPublicacion(row)
-                            objLog.fcnMostrarEstado(Me.listEstado, "Archivo procesado: " & row("ARCHIVO").ToString, False, NetComponentes.NetLog.Identificador.SALIR, torrotia.VAR_PATH_LOG, Nothing)
+                            Invoke(New MethodInvoker(Sub() objLog.fcnMostrarEstado(Me.listEstado, "Archivo procesado: " & row("ARCHIVO").ToString, False, NetComponentes.NetLog.Identificador.SALIR, torrotia.VAR_PATH_LOG, Nothing)))
 
                             dr = Me.dtArchivosOrdenados.Select("archivo = '" & row("ARCHIVO").ToString & "'").First
                             pdmMarcarEstado(dr, 4)
@@ -433,7 +433,7 @@ Public Class frmActualizacion
                         result = objActualizacion.fcnProcesarPlantillas(Me.pBar1, row("ARCHIVO").ToString)
                         If result Then
                             objActualizacion.fcnActualizarTablaPublicacion(row)
-                            objLog.fcnMostrarEstado(Me.listEstado, "Archivo procesado: " & row("ARCHIVO").ToString, False, NetComponentes.NetLog.Identificador.SALIR, torrotia.VAR_PATH_LOG, Nothing)
+                            Invoke(New MethodInvoker(Sub() objLog.fcnMostrarEstado(Me.listEstado, "Archivo procesado: " & row("ARCHIVO").ToString, False, NetComponentes.NetLog.Identificador.SALIR, torrotia.VAR_PATH_LOG, Nothing)))
 
                             dr = Me.dtArchivosOrdenados.Select("archivo = '" & row("ARCHIVO").ToString & "'").First
                             pdmMarcarEstado(dr, 4)
@@ -465,8 +465,10 @@ Public Class frmActualizacion
             End If
 
         Catch oEx As Exception
-            objLog.fcnMostrarEstado(Me.listEstado, "Error procesando.", False, NetComponentes.NetLog.Identificador.ICONO_SISTEMA, torrotia.VAR_PATH_LOG, Nothing)
-            frmDialogo.Mostrar("Error", "Error", oEx)
+            Invoke(New MethodInvoker(Sub()
+                                         objLog.fcnMostrarEstado(Me.listEstado, "Error procesando.", False, NetComponentes.NetLog.Identificador.ICONO_SISTEMA, torrotia.VAR_PATH_LOG, Nothing)
+                                         frmDialogo.Mostrar("Error", "Error", oEx)
+                                     End Sub))
         End Try
 
     End Sub
