@@ -168,6 +168,8 @@ Public Class SistemaTests
                     pdmEsperar(Function() Not frm.bwDescargar.IsBusy, 60)
                     Assert.True(frm.btnProcesar.Enabled)
 
+                    ' A second click while it runs does nothing.
+                    frm.btnProcesar.PerformClick()
                     frm.btnProcesar.PerformClick()
                     pdmEsperar(Function() Not frm.bwProcesar.IsBusy, 60)
                     Assert.Empty(oDialogos.Mensajes)

@@ -385,6 +385,8 @@ Public Class frmActualizacion
 
 #Region "Procesar"
     Private Sub btnProcesar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProcesar.Click
+        ' Off while it runs; only a finished download turns it on again.
+        Me.btnProcesar.Enabled = False
         bwProcesar.RunWorkerAsync()
     End Sub
     Public Sub ChangeTexts2(ByVal oTexto As String)
