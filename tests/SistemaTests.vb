@@ -189,6 +189,32 @@ Public Class SistemaTests
     End Sub
 
     <Fact>
+    Public Sub Actualizacion_UnaDescargaFallidaNoHabilitaProcesar()
+        TestDb.Preparar()
+        ' The server lists the update but cannot send it (a folder stands in for it).
+        Dim sNombre As String = "03" & Format(Now, "yyyyMMddHHmmss") & ".zip"
+        Dim sCarpetaFtp As String = IO.Path.Combine(IO.Path.GetTempPath, "ftp_" & sNombre)
+        IO.Directory.CreateDirectory(IO.Path.Combine(sCarpetaFtp, sNombre))
+
+        Using oFtp As New cseServidorLocal("-m pyftpdlib -i 127.0.0.1 -p 2121 -d " & sCarpetaFtp, 2121)
+            Using oDialogos As New cseResponderDialogos
+                Try
+                    fcnIniciarSesion().btnActualizarNovedades.PerformClick()
+                    Dim frm As torrotia.frmActualizacion = torrotia.My.MyProject.Forms.frmActualizacion
+                    frm.btnDescargar.PerformClick()
+                    pdmEsperar(Function() Not frm.bwDescargar.IsBusy AndAlso oDialogos.Mensajes.Count > 0, 60)
+                    Assert.Single(oDialogos.Mensajes)
+                    Assert.False(frm.btnProcesar.Enabled)
+                    Assert.True(frm.btnDescargar.Enabled)
+                Finally
+                    pdmCerrarTodo()
+                    IO.Directory.Delete(sCarpetaFtp, True)
+                End Try
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Licencia_DeshabilitaLosBotonesQueNoEstanEnSusProcesos()
         torrotia.tblTablasInternas.oConexionString = TestDb.ConnectionString
         torrotia.tblTablasInternas.oBaseDatosConectada = "iusdb"

@@ -361,6 +361,8 @@ Public Class frmActualizacion
         Me.Text = "Actualizar / "
 
         Try
+            ' A failed download is shown and leaves Procesar off; DoWork has already marked its file.
+            If e.Error IsNot Nothing Then Throw e.Error
 
             objLog.fcnMostrarEstado(Me.listEstado, "Archivos bajados.", False, NetComponentes.NetLog.Identificador.ICONO_SISTEMA, torrotia.VAR_PATH_LOG, Nothing)
             Me.dgBase.Refresh()
