@@ -189,6 +189,72 @@ Public Class SistemaTests
     End Sub
 
     <Fact>
+    Public Sub Actualizacion_UnaDescargaCortadaSeBajaDeNuevo()
+        TestDb.Preparar()
+        Dim iFeriado As Integer = 1 + CInt(Now.Ticks Mod 499999)
+        Dim sNombre As String = "03" & Format(Now, "yyyyMMddHHmmss")
+        Dim sCarpetaFtp As String = IO.Path.Combine(IO.Path.GetTempPath, "ftp_" & sNombre)
+        IO.Directory.CreateDirectory(sCarpetaFtp)
+        Dim sTexto As String = IO.Path.Combine(sCarpetaFtp, sNombre & ".txt")
+        IO.File.WriteAllText(sTexto, iFeriado & "¦20301225¦FERIADO DE PRUEBA" & vbCrLf)
+        Dim objArchivos As New NetComponentes.NetManejodeArchivos
+        objArchivos.fcnComprimir(New List(Of String) From {sTexto}, sCarpetaFtp, sNombre, True, False, False)
+        ' The server breaks off the first transfer of each file after 10 bytes, as a dropped
+        ' connection would; the next one sends it whole. Like most servers (not pyftpdlib's own), it
+        ' answers SIZE in ASCII mode, which is how the screen asks.
+        Dim sServidor As String = sCarpetaFtp & ".py"
+        IO.File.WriteAllText(sServidor, String.Join(vbLf, {
+            "import sys",
+            "from pyftpdlib.authorizers import DummyAuthorizer",
+            "from pyftpdlib.filesystems import AbstractedFS",
+            "from pyftpdlib.handlers import FTPHandler",
+            "from pyftpdlib.servers import FTPServer",
+            "class Cortado:",
+            "    def __init__(self, f): self.f, self.n = f, 0",
+            "    def read(self, n):",
+            "        self.n += 1",
+            "        if self.n > 1: raise OSError(5, 'Input/output error')",
+            "        return self.f.read(10)",
+            "    def __getattr__(self, a): return getattr(self.f, a)",
+            "class Archivos(AbstractedFS):",
+            "    enviados = set()",
+            "    def open(self, nombre, modo):",
+            "        f = AbstractedFS.open(self, nombre, modo)",
+            "        if nombre in Archivos.enviados: return f",
+            "        Archivos.enviados.add(nombre)",
+            "        return Cortado(f)",
+            "class Servidor(FTPHandler):",
+            "    def ftp_SIZE(self, path):",
+            "        self._current_type = 'i'",
+            "        return FTPHandler.ftp_SIZE(self, path)",
+            "Servidor.authorizer = DummyAuthorizer()",
+            "Servidor.authorizer.add_anonymous(sys.argv[1])",
+            "Servidor.abstracted_fs, Servidor.use_sendfile = Archivos, False",
+            "FTPServer(('127.0.0.1', 2121), Servidor).serve_forever()"}))
+
+        Using oFtp As New cseServidorLocal(sServidor & " " & sCarpetaFtp, 2121)
+            Using oDialogos As New cseResponderDialogos
+                Try
+                    fcnIniciarSesion().btnActualizarNovedades.PerformClick()
+                    Dim frm As torrotia.frmActualizacion = torrotia.My.MyProject.Forms.frmActualizacion
+                    frm.btnDescargar.PerformClick()
+                    pdmEsperar(Function() Not frm.bwDescargar.IsBusy, 60)
+                    frm.btnProcesar.PerformClick()
+                    pdmEsperar(Function() Not frm.bwProcesar.IsBusy, 60)
+                    Assert.Empty(oDialogos.Mensajes)
+                    Assert.Equal("FERIADO DE PRUEBA", CStr(fcnEscalar("SELECT DESCRIPCION FROM DIASFERIADOS WHERE ID_DIAFERIADO = @p0", iFeriado)))
+                Finally
+                    pdmCerrarTodo()
+                    fcnEscalar("DELETE FROM DIASFERIADOS WHERE ID_DIAFERIADO = @p0", iFeriado)
+                    fcnEscalar("DELETE FROM PUBLICACIONES WHERE ARCHIVO = @p0", sNombre & ".zip")
+                    IO.Directory.Delete(sCarpetaFtp, True)
+                    IO.File.Delete(sServidor)
+                End Try
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Actualizacion_UnaDescargaFallidaNoHabilitaProcesar()
         TestDb.Preparar()
         ' The server lists the update but cannot send it (a folder stands in for it).

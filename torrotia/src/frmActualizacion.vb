@@ -192,14 +192,14 @@ Public Class frmActualizacion
             Return False
         End Try
 
-
+        Dim writeStream As FileStream = Nothing
         Try
             Dim totalLength As Int64 = fcnTamanoArchivoFTP(oOrigen, oUsuario, oClave)
 
             Dim etTextRemote As New ChangeTextsSafe(AddressOf ChangeTexts)
             Invoke(etTextRemote, totalLength, 0, 0, 0, oOrigen, oDestino)
 
-            Dim writeStream As New FileStream(oDestino, FileMode.Create)
+            writeStream = New FileStream(oDestino, FileMode.Create)
             Dim timer As New Stopwatch 'Use to calculate download speed.
             Dim averageSpeed As Double = -1
             Dim dataLength As Integer
@@ -258,6 +258,13 @@ Public Class frmActualizacion
             Invoke(d2, False)
             Return True
         Catch ex As Exception
+            ' A transfer broken midway leaves no partial file, so the caller downloads it again, and
+            ' its connection is released for that download.
+            If writeStream IsNot Nothing Then
+                writeStream.Close()
+                File.Delete(oDestino)
+            End If
+            response.Close()
             Return False
         End Try
 
