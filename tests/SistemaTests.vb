@@ -154,6 +154,8 @@ Public Class SistemaTests
         IO.File.WriteAllText(sTexto, iFeriado & "¦20301225¦FERIADO DE PRUEBA" & vbCrLf)
         Dim objArchivos As New NetComponentes.NetManejodeArchivos
         objArchivos.fcnComprimir(New List(Of String) From {sTexto}, sCarpetaFtp, sNombre, True, False, False)
+        ' A file beside it that is no update is passed over.
+        IO.File.WriteAllText(IO.Path.Combine(sCarpetaFtp, "LEAME_ACTUALIZACIONES.txt"), "Archivos de actualización.")
 
         Using oFtp As New cseServidorLocal("-m pyftpdlib -i 127.0.0.1 -p 2121 -d " & sCarpetaFtp, 2121)
             Using oDialogos As New cseResponderDialogos

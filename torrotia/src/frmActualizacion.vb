@@ -74,7 +74,7 @@ Public Class frmActualizacion
                         'Existe el archivo; no se hace nada.
                     Else
                         If Archivo <> "" Then
-                            If fcnEsNombreArchivo(Archivo) AndAlso dtTiposPublicaciones.Select("ID_TIPOPUBLICACION = " & CInt(Mid(Archivo, 1, 2))).Count > 0 Then
+                            If fcnEsNombreArchivo(Archivo) AndAlso Archivo Like "##*" AndAlso dtTiposPublicaciones.Select("ID_TIPOPUBLICACION = " & CInt(Mid(Archivo, 1, 2))).Count > 0 Then
                                 _tipo = dtTiposPublicaciones.Select("ID_TIPOPUBLICACION = " & CInt(Mid(Archivo, 1, 2))).First
                                 dr = Me.dsFormActualizacion.Tables("archivosaprocesar_bsq").NewRow()
                                 dr("archivo") = Archivo
