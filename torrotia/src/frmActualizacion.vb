@@ -74,7 +74,7 @@ Public Class frmActualizacion
                         'Existe el archivo; no se hace nada.
                     Else
                         If Archivo <> "" Then
-                            If fcnEsNombreArchivo(Archivo) AndAlso dtTiposPublicaciones.Select("ID_TIPOPUBLICACION = " & CInt(Mid(Archivo, 1, 2))).Count > 0 Then
+                            If fcnEsNombreArchivo(Archivo) AndAlso Archivo Like "##*" AndAlso dtTiposPublicaciones.Select("ID_TIPOPUBLICACION = " & CInt(Mid(Archivo, 1, 2))).Count > 0 Then
                                 _tipo = dtTiposPublicaciones.Select("ID_TIPOPUBLICACION = " & CInt(Mid(Archivo, 1, 2))).First
                                 dr = Me.dsFormActualizacion.Tables("archivosaprocesar_bsq").NewRow()
                                 dr("archivo") = Archivo
@@ -150,7 +150,7 @@ Public Class frmActualizacion
             oRowAux = Me.dtArchivosOrdenados.Select("archivo = '" & _nombrearchivo & "'").First
             pdmMarcarEstado(oRowAux, 3)
 
-            objLog.fcnMostrarEstado(Me.listEstado, oEx.Message, False, NetComponentes.NetLog.Identificador.ICONO_ERROR, torrotia.VAR_PATH_LOG, Nothing)
+            Invoke(New MethodInvoker(Sub() objLog.fcnMostrarEstado(Me.listEstado, oEx.Message, False, NetComponentes.NetLog.Identificador.ICONO_ERROR, torrotia.VAR_PATH_LOG, Nothing)))
             Throw New System.Exception(oEx.ToString)
         End Try
     End Sub
@@ -184,7 +184,7 @@ Public Class frmActualizacion
             response = DirectCast(request.GetResponse(), FtpWebResponse)
 
         Catch ex As Exception
-            objLog.fcnMostrarEstado(Me.listEstado, ex.ToString, False, NetComponentes.NetLog.Identificador.ICONO_ERROR, torrotia.VAR_PATH_LOG, Nothing)
+            Invoke(New MethodInvoker(Sub() objLog.fcnMostrarEstado(Me.listEstado, ex.ToString, False, NetComponentes.NetLog.Identificador.ICONO_ERROR, torrotia.VAR_PATH_LOG, Nothing)))
 
             Dim d As New DownloadCompleteSafe(AddressOf DownloadComplete)
             Invoke(d, True)
@@ -192,14 +192,14 @@ Public Class frmActualizacion
             Return False
         End Try
 
-
+        Dim writeStream As FileStream = Nothing
         Try
             Dim totalLength As Int64 = fcnTamanoArchivoFTP(oOrigen, oUsuario, oClave)
 
             Dim etTextRemote As New ChangeTextsSafe(AddressOf ChangeTexts)
             Invoke(etTextRemote, totalLength, 0, 0, 0, oOrigen, oDestino)
 
-            Dim writeStream As New FileStream(oDestino, FileMode.Create)
+            writeStream = New FileStream(oDestino, FileMode.Create)
             Dim timer As New Stopwatch 'Use to calculate download speed.
             Dim averageSpeed As Double = -1
             Dim dataLength As Integer
@@ -258,6 +258,13 @@ Public Class frmActualizacion
             Invoke(d2, False)
             Return True
         Catch ex As Exception
+            ' A transfer broken midway leaves no partial file, so the caller downloads it again, and
+            ' its connection is released for that download.
+            If writeStream IsNot Nothing Then
+                writeStream.Close()
+                File.Delete(oDestino)
+            End If
+            response.Close()
             Return False
         End Try
 
@@ -361,6 +368,8 @@ Public Class frmActualizacion
         Me.Text = "Actualizar / "
 
         Try
+            ' A failed download is shown and leaves Procesar off; DoWork has already marked its file.
+            If e.Error IsNot Nothing Then Throw e.Error
 
             objLog.fcnMostrarEstado(Me.listEstado, "Archivos bajados.", False, NetComponentes.NetLog.Identificador.ICONO_SISTEMA, torrotia.VAR_PATH_LOG, Nothing)
             Me.dgBase.Refresh()
@@ -385,6 +394,8 @@ Public Class frmActualizacion
 
 #Region "Procesar"
     Private Sub btnProcesar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProcesar.Click
+        ' Off while it runs; only a finished download turns it on again.
+        Me.btnProcesar.Enabled = False
         bwProcesar.RunWorkerAsync()
     End Sub
     Public Sub ChangeTexts2(ByVal oTexto As String)
@@ -392,7 +403,7 @@ Public Class frmActualizacion
 
     End Sub
     Public Sub pdmProcesar()
-        Me.Text = "Actualizar /  [ Procesando.. ] "
+        Invoke(New MethodInvoker(Sub() Me.Text = "Actualizar /  [ Procesando.. ] "))
 
         Dim dt As DataTable
         Dim _lista As List(Of String)
@@ -423,7 +434,7 @@ Public Class frmActualizacion
                         result = objActualizacion.fcnProcesarDiasFeriados(Me.pBar1, row("ARCHIVO").ToString)
                         If result Then
                             objActualizacion.fcnActualizarTablaPublicacion(row)
-                            objLog.fcnMostrarEstado(Me.listEstado, "Archivo procesado: " & row("ARCHIVO").ToString, False, NetComponentes.NetLog.Identificador.SALIR, torrotia.VAR_PATH_LOG, Nothing)
+                            Invoke(New MethodInvoker(Sub() objLog.fcnMostrarEstado(Me.listEstado, "Archivo procesado: " & row("ARCHIVO").ToString, False, NetComponentes.NetLog.Identificador.SALIR, torrotia.VAR_PATH_LOG, Nothing)))
 
                             dr = Me.dtArchivosOrdenados.Select("archivo = '" & row("ARCHIVO").ToString & "'").First
                             pdmMarcarEstado(dr, 4)
@@ -433,7 +444,7 @@ Public Class frmActualizacion
                         result = objActualizacion.fcnProcesarPlantillas(Me.pBar1, row("ARCHIVO").ToString)
                         If result Then
                             objActualizacion.fcnActualizarTablaPublicacion(row)
-                            objLog.fcnMostrarEstado(Me.listEstado, "Archivo procesado: " & row("ARCHIVO").ToString, False, NetComponentes.NetLog.Identificador.SALIR, torrotia.VAR_PATH_LOG, Nothing)
+                            Invoke(New MethodInvoker(Sub() objLog.fcnMostrarEstado(Me.listEstado, "Archivo procesado: " & row("ARCHIVO").ToString, False, NetComponentes.NetLog.Identificador.SALIR, torrotia.VAR_PATH_LOG, Nothing)))
 
                             dr = Me.dtArchivosOrdenados.Select("archivo = '" & row("ARCHIVO").ToString & "'").First
                             pdmMarcarEstado(dr, 4)
@@ -465,8 +476,10 @@ Public Class frmActualizacion
             End If
 
         Catch oEx As Exception
-            objLog.fcnMostrarEstado(Me.listEstado, "Error procesando.", False, NetComponentes.NetLog.Identificador.ICONO_SISTEMA, torrotia.VAR_PATH_LOG, Nothing)
-            frmDialogo.Mostrar("Error", "Error", oEx)
+            Invoke(New MethodInvoker(Sub()
+                                         objLog.fcnMostrarEstado(Me.listEstado, "Error procesando.", False, NetComponentes.NetLog.Identificador.ICONO_SISTEMA, torrotia.VAR_PATH_LOG, Nothing)
+                                         frmDialogo.Mostrar("Error", "Error", oEx)
+                                     End Sub))
         End Try
 
     End Sub
