@@ -1,7 +1,7 @@
 ''' <summary>
 ''' NetComponentes through its own code: the formula box, the editor's find dialog, page printing,
-''' the SQL builder, the file cipher and the digits-only masked box. Controls are built on no shown
-''' form (run under Xvfb).
+''' the SQL builder, the file cipher, the digits-only masked box and the user box docked in a bar.
+''' Controls are built on no shown form, but for the user box's (run under Xvfb).
 ''' </summary>
 Public Class NetComponentesTests
 
@@ -257,6 +257,22 @@ Public Class NetComponentesTests
             oPanel.Controls.Add(oTexto)
             frm.Controls.Add(oPanel)
             Assert.True(New NetComponentes.NetFunciones().fcnRecorrerControl(frm, False))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NetUsuarioBox_AcopladoEnUnaBarraMasAltaQuedaDe30PorLado()
+        ' The main window docks it at the right of its top bar, which Mono's scaling makes 32 high.
+        Using frm As New Form, oBarra As New Panel With {.Dock = DockStyle.Top, .Height = 32}, oCaja As New NetComponentes.NetUsuarioBox
+            Dim nCambios As Integer = 0
+            AddHandler oCaja.Resize, Sub() nCambios += 1
+            oCaja.Dock = DockStyle.Right
+            oBarra.Controls.Add(oCaja)
+            frm.Controls.Add(oBarra)
+            frm.Show()
+            Application.DoEvents()
+            Assert.Equal(New Drawing.Size(30, 30), oCaja.Size)
+            Assert.InRange(nCambios, 0, 10)
         End Using
     End Sub
 

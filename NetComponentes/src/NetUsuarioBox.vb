@@ -17,6 +17,9 @@ Public Class NetUsuarioBox
         SizeMode = Windows.Forms.PictureBoxSizeMode.StretchImage
         Width = 30
         Height = 30
+        ' Docked in a taller bar, the layout gives it the bar's height, and the Resize handler below
+        ' would take it back again without end: the layout keeps it to 30 by 30 as well.
+        MaximumSize = Size
     End Sub
 
     ''' <summary>
